@@ -1,0 +1,3 @@
+Public Class frmPayMode
+
+End Class
