@@ -385,9 +385,9 @@ Public Class frmDayCloseStore
                     Doc.PrinterSettings.PrinterName = vnPrint.PrintOptions.PrinterName
                     For J = 0 To Doc.PrinterSettings.PaperSizes.Count - 1
                         If Doc.PrinterSettings.PaperSizes(J).PaperName = PrinterCombo1.cmbPages.Text Then
-                            ' The PaperSize's non-public "kind" field is read to get its raw paper
+                            ' The PaperSize's RawKind is read to get its raw paper
                             ' kind number, which is then cast to the Crystal paper size.
-                            val = Doc.PrinterSettings.PaperSizes(J).GetType().GetField("kind", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(Doc.PrinterSettings.PaperSizes(J))
+                            val = Doc.PrinterSettings.PaperSizes(J).RawKind
                             vnPrint.PrintOptions.PaperSize = CType(val, CrystalDecisions.Shared.PaperSize)
                             Exit For
                         End If
@@ -424,7 +424,7 @@ Public Class frmDayCloseStore
                     Doc.PrinterSettings.PrinterName = vnPrint.PrintOptions.PrinterName
                     For J = 0 To Doc.PrinterSettings.PaperSizes.Count - 1
                         If Doc.PrinterSettings.PaperSizes(J).PaperName = PrinterCombo1.cmbPages.Text Then
-                            val = Doc.PrinterSettings.PaperSizes(J).GetType().GetField("kind", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(Doc.PrinterSettings.PaperSizes(J))
+                            val = Doc.PrinterSettings.PaperSizes(J).RawKind
                             vnPrint.PrintOptions.PaperSize = CType(val, CrystalDecisions.Shared.PaperSize)
                             Exit For
                         End If

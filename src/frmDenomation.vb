@@ -52,8 +52,9 @@ Public Class frmDenomation
                     Gen_AGInvDenomationTableAdapter1.Connection = lcon1.Business_conn
                     Gen_AGInvDenomationTableAdapter1.Transaction = Trn
                     Gen_AGInvDenomationTableAdapter1.Update(DssoDetail1.Gen_AGInvDenomation)
+                    Trn.Commit()
                     ' Callers read pbValid after the form closes; it is set true only after the
-                    ' update returns.
+                    ' commit.
                     pbValid = True
                 Else
                     MsgBox("Balance Mis Match")

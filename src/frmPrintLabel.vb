@@ -110,9 +110,9 @@ Public Class frmPrintLabel
                     For j As Integer = 0 To pd.PrinterSettings.PaperSizes.Count - 1
 
                         If pd.PrinterSettings.PaperSizes.Item(j).PaperName = PrinterCombo1.cmbPages.Text Then
-                            ' Reading the non-public "kind" field takes the value stored in the
+                            ' Reading RawKind takes the value stored in the
                             ' PaperSize, not what the Kind property reports.
-                            iPaperKind = pd.PrinterSettings.PaperSizes.Item(j).GetType.GetField("kind", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pd.PrinterSettings.PaperSizes.Item(j))
+                            iPaperKind = pd.PrinterSettings.PaperSizes.Item(j).RawKind
                             rpt.PrintOptions.PaperSize = iPaperKind
                             Exit For
                         End If

@@ -125,11 +125,11 @@ Public Class frmPurchaseRpt
                         For PgSizeIndex = 0 To PrintDoc.PrinterSettings.PaperSizes.Count - 1
                             If PrintDoc.PrinterSettings.PaperSizes.Item(PgSizeIndex).PaperName = PrinterCombo1.cmbPages.Text Then
                                 ' The paper is matched by its display name against the page combo,
-                                ' and the first match wins. Its non-public "kind" integer is cast
+                                ' and the first match wins. Its RawKind integer is cast
                                 ' straight to the Crystal paper size enum, so the two enums must
                                 ' share numbering. With no match, the report keeps its own paper
                                 ' size.
-                                Dim PaperKind As Integer = CInt(PrintDoc.PrinterSettings.PaperSizes.Item(PgSizeIndex).GetType.GetField("kind", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(PrintDoc.PrinterSettings.PaperSizes.Item(PgSizeIndex)))
+                                Dim PaperKind As Integer = PrintDoc.PrinterSettings.PaperSizes.Item(PgSizeIndex).RawKind
                                 rpt.PrintOptions.PaperSize = CType(PaperKind, Global.CrystalDecisions.Shared.PaperSize)
                                 Exit For
                             End If
@@ -154,7 +154,7 @@ Public Class frmPurchaseRpt
                         Dim PgSizeIndex As Integer
                         For PgSizeIndex = 0 To PrintDoc.PrinterSettings.PaperSizes.Count - 1
                             If PrintDoc.PrinterSettings.PaperSizes.Item(PgSizeIndex).PaperName = PrinterCombo1.cmbPages.Text Then
-                                Dim PaperKind As Integer = CInt(PrintDoc.PrinterSettings.PaperSizes.Item(PgSizeIndex).GetType.GetField("kind", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(PrintDoc.PrinterSettings.PaperSizes.Item(PgSizeIndex)))
+                                Dim PaperKind As Integer = PrintDoc.PrinterSettings.PaperSizes.Item(PgSizeIndex).RawKind
                                 rpt1.PrintOptions.PaperSize = CType(PaperKind, Global.CrystalDecisions.Shared.PaperSize)
                                 Exit For
                             End If

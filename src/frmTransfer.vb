@@ -54,7 +54,7 @@ Public Class frmTransfer
     Private Sub Fill_MaterialItem()
         Try
             Dim cSql As String = ""
-            cSql = clsAllString.get_Get_Item_Detail()
+            cSql = clsAllString.Get_Item_Detail()
             DsMaterialManagement1.GenAGItemMaster.Clear()
             Fill_Adp(cSql, DsMaterialManagement1.GenAGItemMaster.TableName)
 
@@ -69,7 +69,7 @@ Public Class frmTransfer
         Try
             Dim cSql As String = ""
             ' A filter sends its combo's value only when its check box is ticked, and 0 otherwise.
-            cSql = clsAllString.get_Get_Trnafer(dtpFrom.Value, dtpTo.Value, IIf(chkItem.Checked, cmbRptItem.SelectedValue, 0), IIf(chkFrom.Checked, cmbRptFromStore.SelectedValue, 0), IIf(chkToStore.Checked, cmbRptToStore.SelectedValue, 0))
+            cSql = clsAllString.Get_Trnafer(dtpFrom.Value, dtpTo.Value, IIf(chkItem.Checked, cmbRptItem.SelectedValue, 0), IIf(chkFrom.Checked, cmbRptFromStore.SelectedValue, 0), IIf(chkToStore.Checked, cmbRptToStore.SelectedValue, 0))
             DsMaterialManagement1.Gen_StoreTransfer_View.Clear()
             Fill_Adp(cSql, DsMaterialManagement1.Gen_StoreTransfer_View.TableName)
             DsMaterialManagement1.Gen_StoreTransfer_View.AcceptChanges()
@@ -117,12 +117,12 @@ Public Class frmTransfer
 
         ' The transfer is refused if either store is closed on the transfer date. Both checks run
         ' before anything is written.
-        If clsAllString.get_Get_Close_Valid(dtpDate.Value, cmbFromStore.SelectedValue) = False Then
+        If clsAllString.Get_Close_Valid(dtpDate.Value, cmbFromStore.SelectedValue) = False Then
             MsgBox("From Store is Closed")
             Exit Sub
         End If
 
-        If clsAllString.get_Get_Close_Valid(dtpDate.Value, cmbToStore.SelectedValue) = False Then
+        If clsAllString.Get_Close_Valid(dtpDate.Value, cmbToStore.SelectedValue) = False Then
             MsgBox("To Store is Closed")
             Exit Sub
         End If
@@ -191,11 +191,9 @@ Public Class frmTransfer
                     For num = 0 To (pdDocs.PrinterSettings.PaperSizes.Count) - 1
                         If (pdDocs.PrinterSettings.PaperSizes.Item(num).PaperName = PrinterCombo1.cmbPages.Text) Then
                             Dim rawKind As Integer
-                            ' The private field holds the driver's raw paper number, which the
+                            ' RawKind holds the driver's raw paper number, which the
                             ' Kind property reports as Custom when it is outside the known range.
-                            ' If the field is missing, this throws and the Catch reports it, so
-                            ' nothing prints.
-                            rawKind = CInt(pdDocs.PrinterSettings.PaperSizes.Item(num).GetType().GetField("kind", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic).GetValue(pdDocs.PrinterSettings.PaperSizes.Item(num)))
+                            rawKind = pdDocs.PrinterSettings.PaperSizes.Item(num).RawKind
                             Rpt_Trnasfer.PrintOptions.PaperSize = CType(rawKind, CrystalDecisions.Shared.PaperSize)
                             Exit For
                         End If
