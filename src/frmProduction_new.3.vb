@@ -444,7 +444,7 @@ Partial Public Class frmProduction_new
         ' If adding the Gen_MatInfo row fails, the error is swallowed and the material row is
         ' still added below.
         Try
-            Me.ProductionOrder1.Gen_MatInfo.AddGen_MatInfoRow(Me.ProductionOrder1.Gen_MatInfo.Count + 1, 0, vnItCode, vnItMCode, vnQty, Now.Date, 0, vnIssue, vcItDesc, vcItUnit, vnPerQty, vnStock, vnReq, DRowItem.Item("Stk_Uncldea"), 0, DRowItem.Item("nJob"))
+            Me.ProductionOrder1.Gen_MatInfo.AddGen_MatInfoRow(Me.ProductionOrder1.Gen_MatInfo.Count + 1, 0, vnItCode, vnItMCode, vnQty, Now.Date, 0, vnIssue, vcItDesc, vcItUnit, vnPerQty, vnStock, vnReq, DRowItem.Item("Stk_Unclear"), 0, DRowItem.Item("nJob"))
         Catch ex As Exception
 
         End Try
