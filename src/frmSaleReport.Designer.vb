@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmInventory
+Partial Class frmSaleReport
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -298,7 +298,7 @@ Partial Class frmInventory
         Me.dtpFromDate.Size = New System.Drawing.Size(209, 21)
         Me.dtpFromDate.TabIndex = 13
         '
-        'frmInventory
+        'frmSaleReport
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(909, 459)
@@ -313,7 +313,7 @@ Partial Class frmInventory
         Me.Controls.Add(Me.dtpToDate)
         Me.Controls.Add(Me.dtpFromDate)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Name = "frmInventory"
+        Me.Name = "frmSaleReport"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Inventory Status"
         Me.TabControl1.ResumeLayout(False)

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmActualProduction
+Partial Class frmIssueReport
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -334,7 +334,7 @@ Partial Class frmActualProduction
         Me.nQty.Name = "nQty"
         Me.nQty.ReadOnly = True
         '
-        'frmActualProduction
+        'frmIssueReport
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1280, 477)
@@ -354,7 +354,7 @@ Partial Class frmActualProduction
         Me.Controls.Add(Me.dtpFromDate)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.Name = "frmActualProduction"
+        Me.Name = "frmIssueReport"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Actual Production Report"
         CType(Me.DsMaterialManagement1, System.ComponentModel.ISupportInitialize).EndInit()
