@@ -8,9 +8,12 @@ cd "$(dirname "$0")"
 dotnet build tests/ZenraLin.Tests.vbproj -nologo -v q
 start_sqlserver "$(mktemp -d)"
 
-runner=$(ls ~/.nuget/packages/xunit.runner.console/*/tools/net48/xunit.console.exe | tail -1)
+# The runner is copied beside the program so that Application.StartupPath holds SrvName.txt.
+out=tests/bin/Debug/net48
+cp "$(dirname "$(ls ~/.nuget/packages/xunit.runner.console/*/tools/net48/xunit.console.exe | tail -1)")"/* "$out"/
+export MONO_IOMAP=all REPORT_OUTPUT="$(mktemp -d)"
 set +e
-xvfb-run -a mono "$runner" tests/bin/Debug/net48/ZenraLin.Tests.dll -noappdomain -parallel none | tee /tmp/zenralin-tests.log
+xvfb-run -a mono "$out/xunit.console.exe" "$out/ZenraLin.Tests.dll" -noappdomain -parallel none | tee /tmp/zenralin-tests.log
 rc=${PIPESTATUS[0]}
 set -e
 total=$(grep -oE 'Total: [0-9]+' /tmp/zenralin-tests.log | grep -oE '[0-9]+' | tail -1)

@@ -26,3 +26,8 @@ start_sqlserver() {
     echo "SQL Server stand-in did not start" >&2
     return 1
 }
+
+# Windows sign-in (the program's first-run server check uses Integrated Security): Mono's client
+# sends it through gss-ntlmssp with the credentials named here; the stand-in accepts it.
+export NTLM_USER_FILE="${NTLM_USER_FILE:-$(mktemp)}"
+[ -s "$NTLM_USER_FILE" ] || echo "WORKGROUP:tester:tester" > "$NTLM_USER_FILE"
