@@ -433,7 +433,7 @@ Partial Public Class frmPurchase
                         ' Reverses this receipt's earlier quantities against the quotation. The
                         ' current quantities are added back after the items are saved. Example:
                         ' nComplet 25, stored qty 10, edited to 7: 25 − 10 = 15, then 15 + 7 = 22.
-                        objds.ExecuteCommand(sqlConn, Trn, "Update Gen_PurchaseItem_Quat  set nComplet = isnull(nComplet,0) - " & objds.TempDataset.Tables(0).Rows(I)("nQty") & " Where nQuat_No = " & CDbl(txtOrderNo.Text) & " and nItCode = " & objds.TempDataset.Tables(0).Rows(I)("nItCode"), " ", " ", 0)
+                        Call New clsTestDataSet().ExecuteCommand(sqlConn, Trn, "Update Gen_PurchaseItem_Quat  set nComplet = isnull(nComplet,0) - " & objds.TempDataset.Tables(0).Rows(I)("nQty") & " Where nQuat_No = " & CDbl(txtOrderNo.Text) & " and nItCode = " & objds.TempDataset.Tables(0).Rows(I)("nItCode"), " ", " ", 0)
                     Next
                 End If
             End If

@@ -1,0 +1,50 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Tests begin behind the licence check: Begin sets the globals a registered copy holds after its
+''' start and login (server and database read from SrvName.txt as frmMain reads them, user, store,
+''' year dates), and the query helpers read or prepare rows with parameters @p0, @p1, ...
+''' </summary>
+Public Module TestDb
+    Public Sub Begin(Optional ByVal vnUserCode As Integer = 1, Optional ByVal vnStore As Integer = 1)
+        Dim Server As New UpdateServer
+        Server.DatabaseReq = 0
+        ReDim Server.DSN1(0)
+        ReDim Server.Database1(0)
+        Server.ServerFilename = "SrvName.txt"
+        GlbSrvName = Server.Update_Server(Application.StartupPath)
+        GlbDatabaseName = Server.Database1(0)
+        GlbUserCode = vnUserCode
+        GlbUserName = CStr(Scalar("Select cUserName from Gen_TortaLioUser where nUserID = @p0", vnUserCode))
+        GlbSalesStore = vnStore
+    End Sub
+
+    Private Function Command(ByVal con As SqlConnection, ByVal sql As String, ByVal args() As Object) As SqlCommand
+        Dim cmd As New SqlCommand(sql, con)
+        For i As Integer = 0 To args.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, If(args(i), DBNull.Value))
+        Next
+        Return cmd
+    End Function
+
+    Public Function Rows(ByVal sql As String, ByVal ParamArray args() As Object) As DataTable
+        Dim con As New GeneralConnection
+        con.cnn("OPEN")
+        Dim dt As New DataTable
+        Call New SqlDataAdapter(Command(con.Business_conn, sql, args)).Fill(dt)
+        con.cnn("CLS")
+        Return dt
+    End Function
+
+    Public Function Scalar(ByVal sql As String, ByVal ParamArray args() As Object) As Object
+        Dim dt = Rows(sql, args)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
+    End Function
+
+    Public Sub Exec(ByVal sql As String, ByVal ParamArray args() As Object)
+        Dim con As New GeneralConnection
+        con.cnn("OPEN")
+        Command(con.Business_conn, sql, args).ExecuteNonQuery()
+        con.cnn("CLS")
+    End Sub
+End Module
