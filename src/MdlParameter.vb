@@ -169,7 +169,7 @@ Module MdlParameter
     Public GlbBrandName As String = ""
     Public GlbSlogan As String
     Public GlbWebSite As String = ""
-    Public GlbEmail As String
+    Public GlbEmail As String = ""
     Public GlbManageBy As String = ""
     Public GlbPrintMode As Integer = 0
     ''' <summary>

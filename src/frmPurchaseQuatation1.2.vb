@@ -568,6 +568,9 @@ Partial Public Class frmPurchaseQuatation1
         DT_Name = Dt_Obj.TempDataset.Tables(0)
         If DT_Name.Rows.Count > 0 Then
             DV_Name = DT_Name.DefaultView
+            ' Hides deactivated parties; the list binds to this same view, so they cannot be
+            ' picked.
+            DT_Name.DefaultView.RowFilter = "nDeact = 0"
 
             With lstPrtName
                 .DataSource = DT_Name.DefaultView
@@ -575,9 +578,6 @@ Partial Public Class frmPurchaseQuatation1
                 .DisplayMember = "cPartyName"
 
             End With
-            ' Hides deactivated parties; the list binds to this same view, so they cannot be
-            ' picked.
-            DT_Name.DefaultView.RowFilter = "nDeact = 0"
             ' Must be set before set_Cont_Person below, which does nothing while it is False.
             PrtFill = True
             ' Raises an error when every party is deactivated, as the filtered view is then empty.

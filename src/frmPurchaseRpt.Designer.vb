@@ -344,15 +344,15 @@ Partial Class frmPurchaseRpt
         '
         'cmbItem
         '
-        Me.cmbItem.DataSource = Me.PurchaseDetail1
-        Me.cmbItem.DisplayMember = "GenItemMaster.cItName"
+        Me.cmbItem.DataSource = Me.PurchaseDetail1.GenItemMaster
+        Me.cmbItem.DisplayMember = "cItName"
         Me.cmbItem.DropDownWidth = 300
         Me.cmbItem.FormattingEnabled = True
         Me.cmbItem.Location = New System.Drawing.Point(56, 99)
         Me.cmbItem.Name = "cmbItem"
         Me.cmbItem.Size = New System.Drawing.Size(210, 23)
         Me.cmbItem.TabIndex = 14
-        Me.cmbItem.ValueMember = "GenItemMaster.nItCode"
+        Me.cmbItem.ValueMember = "nItCode"
         '
         'Label4
         '
@@ -374,15 +374,15 @@ Partial Class frmPurchaseRpt
         '
         'cmbSupplier
         '
-        Me.cmbSupplier.DataSource = Me.PurchaseDetail1
-        Me.cmbSupplier.DisplayMember = "GenPartyInfo.cPartyName"
+        Me.cmbSupplier.DataSource = Me.PurchaseDetail1.GenPartyInfo
+        Me.cmbSupplier.DisplayMember = "cPartyName"
         Me.cmbSupplier.DropDownWidth = 300
         Me.cmbSupplier.FormattingEnabled = True
         Me.cmbSupplier.Location = New System.Drawing.Point(56, 70)
         Me.cmbSupplier.Name = "cmbSupplier"
         Me.cmbSupplier.Size = New System.Drawing.Size(210, 23)
         Me.cmbSupplier.TabIndex = 14
-        Me.cmbSupplier.ValueMember = "GenPartyInfo.nPartyCode"
+        Me.cmbSupplier.ValueMember = "nPartyCode"
         '
         'PrinterCombo1
         '
@@ -427,15 +427,15 @@ Partial Class frmPurchaseRpt
         '
         'cmbStore
         '
-        Me.cmbStore.DataSource = Me.PurchaseDetail1
-        Me.cmbStore.DisplayMember = "GenSalesStore.cSellStoreName"
+        Me.cmbStore.DataSource = Me.PurchaseDetail1.GenSalesStore
+        Me.cmbStore.DisplayMember = "cSellStoreName"
         Me.cmbStore.DropDownWidth = 300
         Me.cmbStore.FormattingEnabled = True
         Me.cmbStore.Location = New System.Drawing.Point(57, 128)
         Me.cmbStore.Name = "cmbStore"
         Me.cmbStore.Size = New System.Drawing.Size(210, 23)
         Me.cmbStore.TabIndex = 20
-        Me.cmbStore.ValueMember = "GenSalesStore.nSellStore"
+        Me.cmbStore.ValueMember = "nSellStore"
         '
         'Label6
         '

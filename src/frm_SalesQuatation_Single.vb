@@ -152,6 +152,8 @@ Public Class frm_SalesQuatation_Single
             If Not IsDBNull(ova) Then
                 nTaxTotal = Convert.ToDouble(ova)
             End If
+            ' The order's net, as the order screen totals it, includes these taxes.
+            nAmount = nAmount + nTaxTotal
 
             Rpt.SetParameterValue("cGSTNo", MdlParameter.GlbGSTNo)
 
