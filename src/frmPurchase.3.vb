@@ -393,7 +393,11 @@ Partial Public Class frmPurchase
             End If
 
             ' Pushes pending grid and control edits into the DataTables. Without this, the count
-            ' and updates below would miss the row being edited.
+            ' and updates below would miss the row being edited. The header's controls are written
+            ' to its row first, which .NET's EndCurrentEdit does itself and Mono's does not.
+            For Each vBinding As Binding In Me.BindingContext(PurchaseDetail1, "Gen_PurchaseMast_Pur").Bindings
+                vBinding.WriteValue()
+            Next
             Me.BindingContext(PurchaseDetail1, "Gen_PurchaseMast_Pur").EndCurrentEdit()
             Me.BindingContext(PurchaseDetail1, "Gen_PurchaseItem_Pur").EndCurrentEdit()
             Me.BindingContext(PurchaseDetail1, "Gen_PurchaseTax_Pur").EndCurrentEdit()

@@ -130,8 +130,10 @@ Partial Public Class frmPurchase
 
                     If loDs1.call_datset(lsSql1, " ", " ", 0) Then
                         If loDs1.TempDataset.Tables(0).Rows.Count > 0 Then
-                            ' The party is set before Fill_ContInfo is called.
-                            cmbPartyName.SelectedValue = loDs1.TempDataset.Tables(0).Rows(0).Item("nPartyCode")
+                            ' The party is set before Fill_ContInfo is called. The order keeps the code
+                            ' as float; the party list's nPartyCode is Integer, and Mono's combo matches
+                            ' the value by type as well.
+                            cmbPartyName.SelectedValue = CInt(loDs1.TempDataset.Tables(0).Rows(0).Item("nPartyCode"))
                             Fill_ContInfo()
                             ' The box receives the quotation's nUcode, not the nComp_Srno shown as
                             ' Order No. in the list.
@@ -184,6 +186,17 @@ Partial Public Class frmPurchase
             If ADD_EDIT = True Then
                 If pnOrder_No > 0 Then
                     If MsgBox("Are You Sure for Delete this Purchase", MsgBoxStyle.YesNo, "Conformation") = MsgBoxResult.Yes Then
+                        ' The received quantities are taken back from the order's lines first, as
+                        ' saving an edited receipt takes back its earlier quantities.
+                        Dim loConn As New GeneralConnection
+                        loConn.cnn("OPEN")
+                        Dim loCmd As New SqlClient.SqlCommand("Update Gen_PurchaseItem_Quat set nComplet = isnull(nComplet,0) - " & _
+                              "(Select isnull(sum(nQty),0) from Gen_PurchaseItem_Pur where nPOrd_No = @nPOrd_No and " & _
+                              "Gen_PurchaseItem_Pur.nItCode = Gen_PurchaseItem_Quat.nItCode) Where nQuat_No = @nQuat_No", loConn.Business_conn)
+                        loCmd.Parameters.AddWithValue("@nPOrd_No", pnOrder_No)
+                        loCmd.Parameters.AddWithValue("@nQuat_No", Val(txtOrderNo.Text))
+                        loCmd.ExecuteNonQuery()
+                        loConn.cnn("CLS")
                         ' Item and tax rows go before the master row, all sent in one command
                         ' string keyed on pnOrder_No.
                         Dim lscmd As String = "Delete from Gen_PurchaseItem_Pur where nPOrd_No = " & pnOrder_No & "; " & _

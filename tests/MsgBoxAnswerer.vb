@@ -39,11 +39,17 @@ Public Class MsgBoxAnswerer
                 If buttons Is Nothing OrElse buttons(0) Is Nothing Then Continue For
                 Dim want = If(answers.Count > 0, answers.Dequeue().ToString(), buttons(0).Text.Replace("&", ""))
                 Shown.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", Flags).GetValue(f)))
-                buttons.First(Function(x) x IsNot Nothing AndAlso x.Text.Replace("&", "") = want).PerformClick()
+                Dim b = buttons.FirstOrDefault(Function(x) x IsNot Nothing AndAlso x.Text.Replace("&", "") = want)
+                If b Is Nothing Then
+                    Shown.Add("(no " & want & " button)")
+                    b = buttons(0)
+                End If
+                b.PerformClick()
             ElseIf f.Modal AndAlso dialogs.ContainsKey(f.Name) Then
                 Dim act = dialogs(f.Name)
                 dialogs.Remove(f.Name)
-                act(f)
+                ' Posted, so that a message box the action raises is answered by a later tick.
+                f.BeginInvoke(act, f)
             End If
         Next
     End Sub

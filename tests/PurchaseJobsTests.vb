@@ -14,29 +14,46 @@ Public Class PurchaseJobsTests
         c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {e.GetType()}, Nothing).Invoke(c, New Object() {e})
     End Sub
 
+    ' Leaving a field validates it; a bound control hands its value to its row then.
+    Private Shared Sub Leave(ByVal c As Control)
+        Raise(c, "OnValidating", New System.ComponentModel.CancelEventArgs())
+        Raise(c, "OnValidated", EventArgs.Empty)
+    End Sub
+
     Private Shared Sub Press(ByVal c As Control, ByVal key As Keys)
         Raise(c, "OnKeyDown", New KeyEventArgs(key))
         Application.DoEvents()
     End Sub
 
-    ' In frmList (the program's pick list) double-clicks the row whose column holds the value.
+    ' In frmList or frmList_item (the program's pick lists) double-clicks the row whose column holds
+    ' the value; with no such row (or a failure, kept in PickFailure) the list is closed unpicked.
+    Private Shared PickFailure As String = ""
+
     Private Shared Sub PickInList(ByVal f As Form, ByVal column As String, ByVal value As Object)
-        Dim lst = CType(f, frmList)
-        For i As Integer = 0 To lst.DV_List.Count - 1
-            If CStr(lst.DV_List(i)(column)).Trim = CStr(value) Then
-                lst.grdList.CurrentRowIndex = i
-                Raise(lst.grdList, "OnDoubleClick", EventArgs.Empty)
-                Exit Sub
+        Try
+            Dim rows As DataView, grid As DataGrid
+            If TypeOf f Is frmList Then
+                rows = CType(f, frmList).DV_List : grid = CType(f, frmList).grdList
+            Else
+                rows = CType(f, frmList_item).DV_List : grid = CType(f, frmList_item).grdList
             End If
-        Next
+            For i As Integer = 0 To rows.Count - 1
+                If CStr(rows(i)(column)).Trim = CStr(value) Then
+                    grid.CurrentRowIndex = i
+                    Raise(grid, "OnDoubleClick", EventArgs.Empty)
+                    Exit Sub
+                End If
+            Next
+        Catch ex As Exception
+            PickFailure = ex.ToString()
+        End Try
         f.Close()
     End Sub
-
 
     ' A supplier with one contact, as the party detail screen leaves them.
     Private Shared Function NewParty(ByVal name As String, ByVal contact As String) As Integer
         Dim code = CInt(TestDb.Scalar("Select isnull(max(nPartyCode),0) + 1 from GenPartyInfo"))
-        TestDb.Exec("Insert into GenPartyInfo (nPartyCode, cPartyName, cPartyAdd1, cPartyCity, nDeact) values (@p0, @p1, 'Ring Road', 'Surat', 0)", code, name)
+        TestDb.Exec("Insert into GenPartyInfo (nPartyCode, cPartyName, cPartyAdd1, cPartyAdd2, cPartyAdd3, cPartyCity, cPartyState, cPartyNation, cPartyPin, nDeact) values (@p0, @p1, 'Ring Road', '', '', 'Surat', '', '', '', 0)", code, name)
         TestDb.Exec("Insert into GenPartyContact (nPContCode, nPartyCode, cContName, nDel) values ((Select isnull(max(nPContCode),0) + 1 from GenPartyContact), @p0, @p1, 0)", code, contact)
         Return code
     End Function
@@ -55,7 +72,7 @@ Public Class PurchaseJobsTests
         TestDb.Exec("Insert into GenTaxGroupItem (nUCode, nMastcode, nTaxCode, nPer, nSrNo) values (@p0, @p1, @p0, 2, 2)", code + 1, code)
     End Sub
 
-    ' A saved purchase order (as the order screen leaves it) with its lines and one tax row.
+    ' A saved purchase order (as the order screen leaves it) with its lines: item, qty, disc %, rate, CGST = SGST %.
     Private Shared Function NewOrder(ByVal refNo As String, ByVal party As Integer, ByVal dDate As Date, ByVal ParamArray lines()() As Object) As Long
         Dim cont = TestDb.Scalar("Select nPContCode from GenPartyContact where nPartyCode = @p0", party)
         TestDb.Exec("Insert into Gen_PurchaseMast_Quat (nComp_Srno, cComp_Srno, dDate, cRef_no, nPartyCode, nContCode, nDiscPer, nDiscAmt, nCompCode) values (90, '90', @p0, @p1, @p2, @p3, 0, 0, 1)", dDate, refNo, party, cont)
@@ -73,6 +90,26 @@ Public Class PurchaseJobsTests
         For Each l In lines
             TestDb.Exec("Insert into Gen_PurchaseItem_Pur (nItCode, nLocation, nQty, nRate, nPOrd_No, nCompCode) values (@p0, @p1, @p2, @p3, @p4, 1)", l(0), l(1), l(2), l(3), pur)
         Next
+    End Sub
+
+    Private Shared Function OpenInward() As frmPurchase
+        Dim f As New frmPurchase With {.pnCompCode = 1, .vdST_DT = #4/1/2026#, .vdED_DT = #3/31/2027#}
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' A line as typed into the inward item grid: item, store, rate, quantity.
+    Private Shared Sub AddInwardLine(ByVal f As frmPurchase, ByVal item As Integer, ByVal store As Integer, ByVal rate As Double, ByVal qty As Double)
+        Dim lines = f.PurchaseDetail1.Tables("Gen_PurchaseItem_Pur")
+        Dim r = lines.NewRow()
+        r("nItCode") = item
+        r("nLocation") = store
+        r("nRate") = rate
+        r("nQty") = qty
+        r("nFreeQty") = 0
+        lines.Rows.Add(r)
+        Application.DoEvents()
     End Sub
 
     Private Shared Function OpenOrder() As frmPurchaseQuatation1
@@ -149,12 +186,13 @@ Public Class PurchaseJobsTests
         Assert.Equal(0, f.LstCont.Items.Count)
         f.Close()
     End Sub
+
     <Fact>
     Public Sub PurchaseOrderComputesGroupTaxesIsSavedAndEditedWithF2()
         Dim party = NewParty("Pj Order Supplier", "Kiran")
         Dim rice = NewItem("Pj Order Rice")
         NewItem("Pj Order Dal")
-        NewTaxGroup(201, "Pj Order Vat+Cess")
+        NewTaxGroup(9201, "Pj Order Vat+Cess")
         Dim f = OpenOrder()
         f.lstPrtName.SelectedIndex = f.lstPrtName.FindStringExact("Pj Order Supplier")
         f.txtQuatDate.Value = #5/10/2026#
@@ -214,6 +252,7 @@ Public Class PurchaseJobsTests
         Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseMast_Quat where cRef_no = @p0", "PJ-PO-REFUSED").Rows.Count)
         f.Close()
     End Sub
+
     <Fact>
     Public Sub PurchaseOrderPrintShowsLinesTaxesNetAndWords()
         Dim party = NewParty("Pj Print Supplier", "Nilesh")
@@ -257,14 +296,15 @@ Public Class PurchaseJobsTests
         Assert.Contains("cAmountinWord = Rs. Five Hundred Four", shown)
         f.Close()
     End Sub
+
     <Fact>
     Public Sub PurchaseReportListsReceivedPurchasesByFiltersNormalAndItemWise()
         Dim ramesh = NewParty("Pj Report Ramesh", "Ramesh")
         Dim suresh = NewParty("Pj Report Suresh", "Suresh")
         Dim ghee = NewItem("Pj Report Ghee")
         Dim jaggery = NewItem("Pj Report Jaggery")
-        TestDb.Exec("Insert into GenSalesStore (nSellStore, cSellStoreName, nActive, nCompCode) values (72, 'Pj Report Godown', 0, 1)")
-        NewInward(ramesh, #7/3/2026#, New Object() {ghee, 1, 4, 12.5}, New Object() {jaggery, 72, 2, 30})
+        TestDb.Exec("Insert into GenSalesStore (nSellStore, cSellStoreName, nActive, nCompCode) values (9072, 'Pj Report Godown', 0, 1)")
+        NewInward(ramesh, #7/3/2026#, New Object() {ghee, 1, 4, 12.5}, New Object() {jaggery, 9072, 2, 30})
         NewInward(suresh, #7/5/2026#, New Object() {ghee, 1, 6, 10})
         NewInward(ramesh, #8/10/2026#, New Object() {ghee, 1, 100, 1})
         Dim f As New frmPurchaseRpt With {.pdST_DT = #4/1/2026#, .pdED_DT = #3/31/2027#, .pnCompCode = 1}
@@ -307,6 +347,91 @@ Public Class PurchaseJobsTests
         Assert.Equal("Gen_PurchaseViewRow", gheeRow.GetType().Name)
         Assert.Equal(10.0, CDbl(gheeRow("nQty")))
         Assert.Equal(110.0, CDbl(gheeRow("nRate")))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseInwardReceivesAnOrderAndItsDeleteReturnsThePendingQuantities()
+        TestDb.Exec("Insert into GenSalesStore (nSellStore, cSellStoreName, nActive, nCompCode) values (9073, 'Pj Inward Store', 0, 1)")
+        GlbSalesStore = 9073
+        Dim party = NewParty("Pj Inward Supplier", "Vijay")
+        Dim flour = NewItem("Pj Inward Flour")
+        Dim butter = NewItem("Pj Inward Butter")
+        Dim order = NewOrder("PJ-INW-PO", party, #9/1/2026#, New Object() {flour, 10, 0, 30, 0}, New Object() {butter, 5, 0, 200, 0})
+        Dim pending = Function() TestDb.Rows("Select nComplet from Gen_PurchaseItem_Quat where nQuat_No = @p0 order by nItCode", order).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("nComplet"))).ToArray()
+        Dim f = OpenInward()
+        Using mb As New MsgBoxAnswerer()
+            mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", order))
+            Press(f.txtOrderNo, Keys.F3)
+            Assert.Equal("", PickFailure & mb.Texts())
+            Assert.Equal(CStr(order), f.txtOrderNo.Text)
+            Assert.Equal("Pj Inward Supplier", f.cmbPartyName.Text)
+            f.dtpOrderDate.Value = #9/5/2026#
+            Leave(f.dtpOrderDate)
+            f.txtInvoiceNo.Text = "PJ-BILL-7"
+            Leave(f.txtInvoiceNo)
+            AddInwardLine(f, flour, 9073, 30, 6)
+            AddInwardLine(f, butter, 9073, 200, 5)
+            f.cmbTaxGroup.SelectedIndex = f.cmbTaxGroup.FindStringExact("GST 5%")
+            f.btnSave.PerformClick()
+            Assert.Equal("ZenraLin: Purchase Updated", mb.Texts())
+        End Using
+        Dim grn = TestDb.Rows("Select nUcode, nPartycode, nQuat_no, dDate from Gen_PurchaseMast_Pur where cPONO = @p0", "PJ-BILL-7").Rows.Cast(Of DataRow).Single()
+        Assert.Equal(CDbl(order), CDbl(grn("nQuat_no")))
+        Assert.Equal(#9/5/2026#, CDate(grn("dDate")).Date)
+        Assert.Equal(2, TestDb.Rows("Select * from Gen_PurchaseItem_Pur where nPOrd_No = @p0 and nLocation = 9073", grn("nUcode")).Rows.Count)
+        Assert.Equal(1, TestDb.Rows("Select * from Gen_PurchaseTax_Pur where nPurOrdNo = @p0 and nTaxCode = 1", grn("nUcode")).Rows.Count)
+        Assert.Equal({6.0, 5.0}, pending())
+
+        Using mb As New MsgBoxAnswerer(MsgBoxResult.Yes)
+            mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", grn("nUcode")))
+            Press(f, Keys.F2)
+            Assert.Equal(CStr(order), f.txtOrderNo.Text)
+            f.cmdDelete.PerformClick()
+            Assert.Equal("Conformation: Are You Sure for Delete this Purchase" & vbLf & "ZenraLin: Purchase Inward Deteleted", mb.Texts())
+        End Using
+        Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseMast_Pur where nUcode = @p0", grn("nUcode")).Rows.Count)
+        Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseItem_Pur where nPOrd_No = @p0", grn("nUcode")).Rows.Count)
+        Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseTax_Pur where nPurOrdNo = @p0", grn("nUcode")).Rows.Count)
+        Assert.Equal({0.0, 0.0}, pending())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseInwardOnAClosedStoreDayIsRefused()
+        TestDb.Exec("Insert into GenSalesStore (nSellStore, cSellStoreName, nActive, nCompCode) values (9074, 'Pj Closed Store', 0, 1)")
+        TestDb.Exec("Insert into Gen_DayClose_Main (nUserID, dDate, dEnterDate, nSellStore, nCompCode) values (1, @p0, @p0, 9074, 1)", #10/10/2026#)
+        GlbSalesStore = 9074
+        NewParty("Pj Closed Supplier", "Meena")
+        Dim tea = NewItem("Pj Closed Tea")
+        Dim f = OpenInward()
+        Using mb As New MsgBoxAnswerer()
+            ' The party is found with the A-Z finder: "P" opens it, the name narrows it, Enter picks.
+            mb.OnDialog("frmFindScreen",
+                Sub(d) d.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Dim fs = CType(d, frmFindScreen)
+                    Try
+                        fs.txtName.Text = "Pj Closed"
+                        Raise(fs.txtName, "OnKeyUp", New KeyEventArgs(Keys.D))
+                        Raise(fs, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+                    Catch ex As Exception
+                        PickFailure = ex.ToString()
+                        fs.Close()
+                    End Try
+                End Sub)))
+            Press(f.cmbPartyName, Keys.P)
+            Assert.Equal("", PickFailure & mb.Texts())
+            Assert.Equal("Pj Closed Supplier", f.cmbPartyName.Text)
+            f.dtpOrderDate.Value = #10/2/2026#
+            Leave(f.dtpOrderDate)
+            f.txtInvoiceNo.Text = "PJ-BILL-CLOSED"
+            Leave(f.txtInvoiceNo)
+            AddInwardLine(f, tea, 9074, 90, 8)
+            f.btnSave.PerformClick()
+            Assert.Equal("ZenraLin: Store is Closed", mb.Texts())
+        End Using
+        Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseMast_Pur where cPONO = @p0", "PJ-BILL-CLOSED").Rows.Count)
         f.Close()
     End Sub
 End Class
