@@ -21,6 +21,11 @@ Public Class frmHappyHour
             With Me
                 EnableDisable(True)
                 Me.cmbTital.Enabled = False
+                ' A new offer starts dated now, so the date pickers bound to it have a date to show
+                ' (Mono's binding throws on a DBNull date).
+                For Each vcCol As String In New String() {"nFromDate", "nToDate", "nFromdateTime", "nToDateTime"}
+                    Me.DssoDetail1.Gen_Happy.Columns(vcCol).DefaultValue = Now
+                Next
                 Me.BindingContext(Me.DssoDetail1, "Gen_Happy").AddNew()
                 Me.BindingContext(Me.DssoDetail1, "Gen_Happy").Position = DssoDetail1.Gen_Happy.Count
                 txtTital.Focus()
@@ -63,6 +68,15 @@ Public Class frmHappyHour
     End Sub
     Private Sub frmHappyHour_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Refresh_Form()
+        ' The offers are listed from the table itself (Mono's combo does not follow "Gen_Happy.cTital"
+        ' through the DataSet); choosing one moves the bound fields to it.
+        cmbTital.DataSource = DssoDetail1.Gen_Happy
+        cmbTital.DisplayMember = "cTital"
+        cmbTital.ValueMember = "nHappyCode"
+    End Sub
+
+    Private Sub cmbTital_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTital.SelectedIndexChanged
+        If cmbTital.SelectedIndex >= 0 Then Me.BindingContext(Me.DssoDetail1, "Gen_Happy").Position = cmbTital.SelectedIndex
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
@@ -72,6 +86,14 @@ Public Class frmHappyHour
 
                 ' Commit the bound control values first. A row from AddNew is not in the table
                 ' until this call, so indexing it below would fail.
+                ' The bound boxes are written into the row first, as .NET's EndCurrentEdit does and
+                ' Mono's does not; a box that does not parse leaves the row's value.
+                For Each vBind As Binding In Me.BindingContext(Me.DssoDetail1, "Gen_Happy").Bindings
+                    Try
+                        vBind.WriteValue()
+                    Catch ex As Exception
+                    End Try
+                Next
                 Me.BindingContext(Me.DssoDetail1, "Gen_Happy").EndCurrentEdit()
 
                 ' Position is used as a row index in the table. This holds only while the bound

@@ -82,6 +82,9 @@ Partial Public Class frmInvoiceNewEntry
             Else
                 ' AddNew through the form's BindingContext gives the bound controls a fresh master
                 ' row to edit.
+                ' The new bill row starts dated now, so the date pickers bound to dDate have a date
+                ' to show (Mono's binding throws on a DBNull date).
+                DssoDetail1.Gen_AGInvMast.dDateColumn.DefaultValue = Now
                 Me.BindingContext(DssoDetail1, "Gen_AGInvMast").AddNew()
                 If pnTableCode > 0 Then
                     txtTable.Text = pnTableCode
@@ -308,7 +311,11 @@ Partial Public Class frmInvoiceNewEntry
                                         cmdSave.Enabled = False
                                         MsgBox(ClsCurrItem.cItName & " Item has stop Sell please remove it")
                                     End If
+                                    ' The grid's new row is off while the line is added: Mono's
+                                    ' grid would take the line for a new row of its own.
+                                    grdItem.AllowUserToAddRows = False
                                     DssoDetail1.Gen_AGInvItem.AddGen_AGInvItemRow(ClsCurrItem)
+                                    grdItem.AllowUserToAddRows = True
                                     Calcualte_tota()
                                     Exit For
                                 End If

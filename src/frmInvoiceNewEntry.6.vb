@@ -38,8 +38,7 @@ Partial Public Class frmInvoiceNewEntry
                         DrInv.nPrint = 0
                         DrInv.nRate = .nPrice
                         ' The line total is quantity times master price, e.g. 2 × 150 = 300. Tax
-                        ' columns are copied from the master unchanged, and the discount starts at
-                        ' 0.
+                        ' columns and the item's discount flag are copied from the master unchanged.
                         DrInv.nTotal = vnNetQty * .nPrice
                         DrInv.cItName = txtITemName.Text
                         DrInv.nSGST = .nSGST
@@ -49,7 +48,7 @@ Partial Public Class frmInvoiceNewEntry
                         DrInv.nACCess = .nACCess
                         DrInv.nACCGST = .nACCGST
                         DrInv.nACSGST = .nACSGST
-                        DrInv.nDisc1 = 0
+                        DrInv.nDisc1 = .nDisc1
                         DrInv.nSel = 0
                         DrInv.nDeposit = .nDeposit
 
@@ -109,7 +108,11 @@ Partial Public Class frmInvoiceNewEntry
                         End If
                         ' The row must be in the table before Calcualte_tota runs so the new line
                         ' is counted.
+                        ' The grid's new row is off while the line is added: Mono's grid would take the
+                        ' line for a new row of its own.
+                        grdItem.AllowUserToAddRows = False
                         DssoDetail1.Gen_AGInvItem.AddGen_AGInvItemRow(DrInv)
+                        grdItem.AllowUserToAddRows = True
                         Me.Calcualte_tota()
                         Exit Sub
                     End If
