@@ -90,6 +90,9 @@ Public Class frmInvoice
                 ' A new bill gets its master row through the binding, so the bound text boxes
                 ' write into it. VAT rates and labels come from the first company info row, or 0
                 ' when there is none.
+                ' The new row starts on today, so the bound date picker gets a date (Mono's binding
+                ' cannot show a null date).
+                Me.DssoDetail1.Gen_AGInvMast.dDateColumn.DefaultValue = Now.Date
                 Me.BindingContext(Me.DssoDetail1, "Gen_AGInvMast").AddNew()
                 Dim oclsTestDataSet As New clsTestDataSet
                 If (oclsTestDataSet.call_datset("Select * from GenTortaLioCompInfo", " ", " ", 0)) Then
@@ -183,7 +186,18 @@ Public Class frmInvoice
     End Sub
 
     Private Sub frmInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each txt As TextBox In New TextBox() {txtOther, txtCard, txtCash, txtAVatPer, txtDiscPer, txtVatPer, txtTable}
+            AddHandler txt.DataBindings("Text").Parse, AddressOf Blank_Parse
+        Next
         Refresh_form()
+    End Sub
+
+    ''' <summary>
+    ''' A blank amount box stands for a null column, as .NET's binding formatting reads it; Mono's
+    ''' binding would refuse the blank text and keep the form from closing.
+    ''' </summary>
+    Private Sub Blank_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso CStr(e.Value).Trim.Length = 0 Then e.Value = DBNull.Value
     End Sub
 
 

@@ -771,6 +771,11 @@ Public Class frmMain
             Dim da As SqlDataAdapter
             Dim nConsum As Double
             Dim iC As Integer = 0
+            ' The consumption adapters write on this connection and inside this transaction.
+            Me.Gen_TortaLioConsumtionMastTableAdapter1.Connection = con.Business_conn
+            Me.Gen_TortaLioConsumtionMastTableAdapter1.Transaction = Trn
+            Me.Gen_TortaLioConsumtionItemTableAdapter1.Connection = con.Business_conn
+            Me.Gen_TortaLioConsumtionItemTableAdapter1.Transaction = Trn
             ' The table is cleared and accepted before filling so that only rows from this fill
             ' are processed.
             Me.DssoDetail1.Gen_AGInvItem.Clear()

@@ -56,14 +56,14 @@ Partial Class frmUserUpdate
         '
         'cmbUser
         '
-        Me.cmbUser.DataSource = Me.DsUserDetail1
-        Me.cmbUser.DisplayMember = "Gen_TortaLioUser1.cUserName"
+        Me.cmbUser.DataSource = Me.DsUserDetail1.Gen_TortaLioUser1
+        Me.cmbUser.DisplayMember = "cUserName"
         Me.cmbUser.FormattingEnabled = True
         Me.cmbUser.Location = New System.Drawing.Point(52, 12)
         Me.cmbUser.Name = "cmbUser"
         Me.cmbUser.Size = New System.Drawing.Size(181, 25)
         Me.cmbUser.TabIndex = 0
-        Me.cmbUser.ValueMember = "Gen_TortaLioUser1.nUserID"
+        Me.cmbUser.ValueMember = "nUserID"
         '
         'cmdNew
         '
@@ -174,14 +174,14 @@ Partial Class frmUserUpdate
         '
         'cmbStore
         '
-        Me.cmbStore.DataSource = Me.DsUserDetail1
-        Me.cmbStore.DisplayMember = "GenSalesStore.cSellStoreName"
+        Me.cmbStore.DataSource = Me.DsUserDetail1.GenSalesStore
+        Me.cmbStore.DisplayMember = "cSellStoreName"
         Me.cmbStore.FormattingEnabled = True
         Me.cmbStore.Location = New System.Drawing.Point(83, 47)
         Me.cmbStore.Name = "cmbStore"
         Me.cmbStore.Size = New System.Drawing.Size(173, 25)
         Me.cmbStore.TabIndex = 9
-        Me.cmbStore.ValueMember = "GenSalesStore.nSellStore"
+        Me.cmbStore.ValueMember = "nSellStore"
         '
         'Label4
         '

@@ -51,8 +51,8 @@ Public Class SalesJobsTests
 
     Private Function NewItem(ByVal name As String, ByVal price As Double, ByVal grp As Long, ByVal stock As Double,
                              Optional ByVal deposit As Double = 0, Optional ByVal stopSell As Integer = 0) As Long
-        TestDb.Exec("Insert into GenAGItemMaster (cItName, cItDesc, nItPrimaryCode, nItGrp1, nPrice, cHSNCode, nSGST, nCGST, nIGST, nCess, nDisc1, nDeposit, nStop) " &
-                    "values (@p0, @p0, @p1, @p2, @p3, 'H1', 2.5, 2.5, 0, 0, 1, @p4, @p5)", name, GlbSalesStore, grp, price, deposit, stopSell)
+        TestDb.Exec("Insert into GenAGItemMaster (cItName, cItDesc, cItUnit, nItPrimaryCode, nItGrp1, nPrice, cHSNCode, nSGST, nCGST, nIGST, nCess, nDisc1, nDeposit, nStop) " &
+                    "values (@p0, @p0, 'Nos', @p1, @p2, @p3, 'H1', 2.5, 2.5, 0, 0, 1, @p4, @p5)", name, GlbSalesStore, grp, price, deposit, stopSell)
         Dim code = CLng(TestDb.Scalar("Select max(nItCode) from GenAGItemMaster where cItName = @p0", name))
         TestDb.Exec("Insert into Gen_DayClose_t (nItCode, nCloseQty, nSellStore, nCompCode, nTodaySale) values (@p0, @p1, @p2, 1, 0)", code, stock, GlbSalesStore)
         Return code

@@ -1,0 +1,160 @@
+''' <summary>
+''' Invoice List (frmInvoiceList) with the bill screen it opens (frmInvoice), and the User Log
+''' (frmUserLog), behind the licence check: globals as after start and login, items as the item
+''' master would have written them, bills saved through frmInvoice's own Save.
+''' </summary>
+Public Class InvoiceListTests
+    Private Shared Sub Begin()
+        TestDb.Begin()
+        GlbSlogan = ""
+    End Sub
+
+    Private Shared Function NewItem(name As String, price As Double) As Integer
+        TestDb.Exec("INSERT INTO GenAGItemMaster (cItName, cItDesc, cItUnit, nPrice, nItPrimaryCode, nItGrp1, nRaw, nStop) VALUES (@p0, @p0, 'Nos', @p1, 1, 1, 0, 0)", name, price)
+        Return CInt(TestDb.Scalar("Select nItCode from GenAGItemMaster where cItName = @p0", name))
+    End Function
+
+    ''' <summary>A new bill in frmInvoice: lines as the grid holds them (item, its price, quantity),
+    ''' the bill date picked, Save; returns the new invoice code.</summary>
+    Private Shared Function SaveBill(day As Date, ParamArray lines() As Object) As Integer
+        Dim f As New frmInvoice
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            Dim t = f.DssoDetail1.Tables("Gen_AGInvItem")
+            For i = 0 To lines.Length - 1 Step 3
+                Dim r = t.NewRow()
+                r("nItCode") = lines(i) : r("nRate") = lines(i + 1) : r("nQty") = lines(i + 2)
+                t.Rows.Add(r)
+            Next
+            f.DateTimePicker1.Focus()
+            f.DateTimePicker1.Value = day
+            f.txtSTax.Focus()
+            f.cmdSave.PerformClick()
+            Application.DoEvents()
+            Assert.Equal("ZenraLin: Updated", mb.Texts())
+        End Using
+        Assert.True(f.IsDisposed)
+        Return CInt(TestDb.Scalar("Select max(nInvCode) from Gen_AGInvMast"))
+    End Function
+
+    Private Shared Function OpenList(from As Date, till As Date) As frmInvoiceList
+        Dim l As New frmInvoiceList
+        l.pnCompCode = 1 : l.pdST_DT = from : l.pdED_DT = till
+        l.Show()
+        Application.DoEvents()
+        Return l
+    End Function
+
+    Private Shared Function Listed(l As frmInvoiceList) As List(Of Integer)
+        Return l.grdInvoice.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells("nInvCode").Value)).ToList()
+    End Function
+
+    ''' <summary>Chooses the invoice in the list and presses Open; returns the bill screen shown.</summary>
+    Private Shared Function OpenBill(l As frmInvoiceList, invCode As Integer) As frmInvoice
+        Dim row = l.grdInvoice.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso CInt(r.Cells("nInvCode").Value) = invCode)
+        l.grdInvoice.CurrentCell = row.Cells("nInvCode")
+        l.cmdOpen.PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of frmInvoice).Last()
+    End Function
+
+    <Fact>
+    Public Sub SavedInvoicesAreListedForTheirDatesAndNotOutside()
+        Begin()
+        Dim tea = NewItem("list-tea", 20), cake = NewItem("list-cake", 45)
+        Dim first = SaveBill(New Date(2026, 6, 10), tea, 20.0, 3.0)
+        Dim second = SaveBill(New Date(2026, 6, 12), cake, 45.0, 2.0, tea, 20.0, 1.0)
+        Using mb As New MsgBoxAnswerer()
+            Dim l = OpenList(New Date(2026, 6, 10), New Date(2026, 6, 12))
+            Assert.Contains(first, Listed(l))
+            Assert.Contains(second, Listed(l))
+            Dim total = l.grdInvoice.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso CInt(r.Cells("nInvCode").Value) = second).Cells("SalTotal").Value
+            Assert.Equal(110.0, CDbl(total))
+            l.dtpFrom.Value = New Date(2026, 6, 11)
+            l.cmdShow.PerformClick()
+            Assert.DoesNotContain(first, Listed(l))
+            Assert.Contains(second, Listed(l))
+            l.dtpFrom.Value = New Date(2026, 6, 13)
+            l.dtpTo.Value = New Date(2026, 6, 30)
+            l.cmdShow.PerformClick()
+            Assert.DoesNotContain(second, Listed(l))
+            Assert.Equal("", mb.Texts())
+            l.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OpeningAnInvoiceShowsThatBill()
+        Begin()
+        Dim soup = NewItem("open-soup", 60), bread = NewItem("open-bread", 15)
+        Dim inv = SaveBill(New Date(2026, 7, 3), soup, 60.0, 2.0, bread, 15.0, 4.0)
+        Using mb As New MsgBoxAnswerer()
+            Dim l = OpenList(New Date(2026, 7, 3), New Date(2026, 7, 3))
+            Dim f = OpenBill(l, inv)
+            Assert.Equal(inv, CInt(f.pnOrderNo))
+            Dim lines = f.DssoDetail1.Tables("Gen_AGInvItem").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("nItCode")) & "x" & CDbl(r("nQty"))).OrderBy(Function(s) s).ToList()
+            Assert.Equal({bread & "x4", soup & "x2"}.OrderBy(Function(s) s).ToList(), lines)
+            Assert.Equal("180", f.txtGrossTotal.Text)
+            Assert.Equal(New Date(2026, 7, 3), f.DateTimePicker1.Value.Date)
+            Assert.False(f.cmdClear.Visible)
+            Assert.Equal("", mb.Texts())
+            f.Close()
+            l.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearBillSettlesACreditBill()
+        Begin()
+        Dim juice = NewItem("credit-juice", 30)
+        Dim inv = SaveBill(New Date(2026, 7, 8), juice, 30.0, 5.0)
+        Using mb As New MsgBoxAnswerer()
+            Dim pay As New frmCashCard
+            pay.pnInvCode = inv : pay.pnTotal = 150
+            pay.Show()
+            pay.txtCreditNote.Text = "pay next week"
+            pay.txtPaidAmount.Text = "0"
+            pay.cmdCredit.PerformClick()
+            Assert.Equal(2, CInt(TestDb.Scalar("Select nPayOn from Gen_AGInvMast where nInvCode = @p0", inv)))
+            Dim l = OpenList(New Date(2026, 7, 8), New Date(2026, 7, 8))
+            Dim f = OpenBill(l, inv)
+            Assert.True(f.cmdClear.Visible)
+            f.cmdClear.PerformClick()
+            Application.DoEvents()
+            Assert.Equal("ZenraLin: Thank you for your Payment", mb.Texts())
+            Assert.True(f.IsDisposed)
+            l.Close()
+        End Using
+        Dim row = TestDb.Rows("Select nPayOn, dPaymentDate from Gen_AGInvMast where nInvCode = @p0", inv).Rows(0)
+        Assert.Equal(0, CInt(row("nPayOn")))
+        Assert.False(IsDBNull(row("dPaymentDate")))
+    End Sub
+
+    <Fact>
+    Public Sub UserLogShowsTheLoginAndTheExitWithTheUserName()
+        Begin()
+        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES ('log-user', 'log-pw', 1, 1, 1, 1)")
+        Using mb As New MsgBoxAnswerer()
+            Dim login As New frmLogin
+            login.Show()
+            login.txtUserName.Text = "log-user"
+            login.txtPassword.Text = "log-pw"
+            login.cmdOK.PerformClick()
+            Assert.True(login.pbValid)
+            ' Leaving the program disposes the main window, which logs the exit.
+            Dim main As New frmMain
+            main.Dispose()
+            Dim f As New frmUserLog
+            f.Show()
+            Application.DoEvents()
+            f.cmdShow.PerformClick()
+            Dim mine = f.DssoDetail1.Tables("RPT_UserLog").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("cUserName")) = "log-user").Select(Function(r) CStr(r("cType"))).ToList()
+            Assert.Equal({"Login", "Exit"}, mine)
+            Assert.Equal(f.DssoDetail1.Tables("RPT_UserLog").Rows.Count, f.grdLog.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal("", mb.Texts())
+            f.Close()
+        End Using
+        TestDb.Begin()
+    End Sub
+End Class

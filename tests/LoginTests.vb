@@ -1,0 +1,80 @@
+''' <summary>
+''' Log in (frmLogin) and change password (frmChangePassword), behind the licence check: each
+''' test makes a user of its own, as frmUserUpdate would have written it, and opens the dialog.
+''' </summary>
+Public Class LoginTests
+    Private Shared Function NewUser(name As String, password As String, store As Integer) As Integer
+        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 1, @p2, 1, 1)", name, password, store)
+        Return CInt(TestDb.Scalar("Select nUserID from Gen_TortaLioUser where cUserName = @p0", name))
+    End Function
+
+    Private Shared Function LogIn(name As String, password As String) As frmLogin
+        Dim f As New frmLogin
+        f.Show()
+        f.txtUserName.Text = name
+        f.txtPassword.Text = password
+        f.cmdOK.PerformClick()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub RightLoginSetsTheUserGlobalsAndLogsTheLogin()
+        TestDb.Begin()
+        Dim id = NewUser("login-ok", "pw-ok", 1)
+        Using mb As New MsgBoxAnswerer()
+            Dim f = LogIn("login-ok", "pw-ok")
+            Assert.Equal("", mb.Texts())
+            Assert.True(f.pbValid)
+            Assert.True(f.IsDisposed)
+            Assert.Equal(1, f.pnCompCode)
+        End Using
+        Assert.Equal(id, GlbUserCode)
+        Assert.Equal("login-ok", GlbUserName)
+        Assert.Equal(1, GlbSalesStore)
+        Assert.Equal(1, CInt(TestDb.Scalar("Select count(*) from Gen_TortaLioUserLog where nUserID = @p0 and nType = 0", id)))
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordIsRefusedAndTheDialogStays()
+        TestDb.Begin()
+        Dim id = NewUser("login-bad", "pw-right", 1)
+        Using mb As New MsgBoxAnswerer()
+            Dim f = LogIn("login-bad", "pw-wrong")
+            Assert.Equal("Login: Invalid User Name or Password", mb.Texts())
+            Assert.False(f.pbValid)
+            Assert.False(f.IsDisposed)
+            f.Close()
+        End Using
+        Assert.Equal(1, GlbUserCode)
+        Assert.Equal(0, CInt(TestDb.Scalar("Select count(*) from Gen_TortaLioUserLog where nUserID = @p0", id)))
+    End Sub
+
+    <Fact>
+    Public Sub ChangedPasswordLogsInAndTheOldOneNoLonger()
+        TestDb.Begin()
+        Dim id = NewUser("login-change", "old-pw", 1)
+        TestDb.Begin(id)
+        Dim f As New frmChangePassword
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            f.txtOldPassword.Text = "old-pw"
+            f.txtNewPassword.Text = "new-pw"
+            f.txtConfirmPassword.Text = "new-pX"
+            f.cmdOK.PerformClick()
+            Assert.Equal("Change Password: New Password and Confirm Password Not Match", mb.Texts())
+            Assert.Equal("old-pw", TestDb.Scalar("Select cPassWord from Gen_TortaLioUser where nUserID = @p0", id))
+            f.txtConfirmPassword.Text = "new-pw"
+            f.cmdOK.PerformClick()
+            Assert.Equal("Change Password: Password Changed", mb.Shown.Last())
+            Assert.True(f.IsDisposed)
+        End Using
+        Using mb As New MsgBoxAnswerer()
+            Dim refused = LogIn("login-change", "old-pw")
+            Assert.False(refused.pbValid)
+            refused.Close()
+            Assert.True(LogIn("login-change", "new-pw").pbValid)
+            Assert.Equal("Login: Invalid User Name or Password", mb.Texts())
+        End Using
+    End Sub
+End Class
