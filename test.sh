@@ -13,7 +13,7 @@ out=tests/bin/Debug/net48
 cp "$(dirname "$(ls ~/.nuget/packages/xunit.runner.console/*/tools/net48/xunit.console.exe | tail -1)")"/* "$out"/
 export MONO_IOMAP=all REPORT_OUTPUT="$(mktemp -d)"
 set +e
-xvfb-run -a mono "$out/xunit.console.exe" "$out/ZenraLin.Tests.dll" -noappdomain -parallel none | tee /tmp/zenralin-tests.log
+timeout 1800 xvfb-run -a mono "$out/xunit.console.exe" "$out/ZenraLin.Tests.dll" -noappdomain -parallel none | tee /tmp/zenralin-tests.log
 rc=${PIPESTATUS[0]}
 set -e
 total=$(grep -oE 'Total: [0-9]+' /tmp/zenralin-tests.log | grep -oE '[0-9]+' | tail -1)

@@ -41,14 +41,14 @@ Partial Class frmBOM
         '
         'cmbProduct
         '
-        Me.cmbProduct.DataSource = Me.DsMaterialManagement1
-        Me.cmbProduct.DisplayMember = "GenAGItemMaster.cItName"
+        Me.cmbProduct.DataSource = Me.DsMaterialManagement1.GenAGItemMaster
+        Me.cmbProduct.DisplayMember = "cItName"
         Me.cmbProduct.FormattingEnabled = True
         Me.cmbProduct.Location = New System.Drawing.Point(104, 12)
         Me.cmbProduct.Name = "cmbProduct"
         Me.cmbProduct.Size = New System.Drawing.Size(505, 23)
         Me.cmbProduct.TabIndex = 0
-        Me.cmbProduct.ValueMember = "GenAGItemMaster.nItCode"
+        Me.cmbProduct.ValueMember = "nItCode"
         '
         'DsMaterialManagement1
         '
@@ -83,13 +83,13 @@ Partial Class frmBOM
         '
         Me.nItMCode.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.nItMCode.DataPropertyName = "nItMCode"
-        Me.nItMCode.DataSource = Me.DsMaterialManagement1
-        Me.nItMCode.DisplayMember = "GenAGItemMaster1.cItName"
+        Me.nItMCode.DataSource = Me.DsMaterialManagement1.GenAGItemMaster1
+        Me.nItMCode.DisplayMember = "cItName"
         Me.nItMCode.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.ComboBox
         Me.nItMCode.HeaderText = "Material Name"
         Me.nItMCode.MinimumWidth = 300
         Me.nItMCode.Name = "nItMCode"
-        Me.nItMCode.ValueMember = "GenAGItemMaster1.nItCode"
+        Me.nItMCode.ValueMember = "nItCode"
         '
         'NQtyDataGridViewTextBoxColumn
         '

@@ -70,15 +70,15 @@ Partial Class frmDayCloseStore
         '
         'cmbStore
         '
-        Me.cmbStore.DataSource = Me.DsMaterialManagement1
-        Me.cmbStore.DisplayMember = "GenSalesStore.cSellStoreName"
+        Me.cmbStore.DataSource = Me.DsMaterialManagement1.GenSalesStore
+        Me.cmbStore.DisplayMember = "cSellStoreName"
         Me.cmbStore.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbStore.FormattingEnabled = True
         Me.cmbStore.Location = New System.Drawing.Point(824, 12)
         Me.cmbStore.Name = "cmbStore"
         Me.cmbStore.Size = New System.Drawing.Size(167, 23)
         Me.cmbStore.TabIndex = 8
-        Me.cmbStore.ValueMember = "GenSalesStore.nSellStore"
+        Me.cmbStore.ValueMember = "nSellStore"
         '
         'DsMaterialManagement1
         '

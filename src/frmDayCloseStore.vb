@@ -327,7 +327,6 @@ Public Class frmDayCloseStore
                     Me.DsMaterialManagement1.Gen_DayClose(I).nDayCloseCode = vnDayCloseCode
                     Dim clsGenCode As New clsTestDataSet
                     If clsGenCode.call_datset_withConn(ConBusiness.Business_conn, Trn, "Select * from Gen_DayClose_t where nItCode = " & .nItCode & " and nSellStore = " & Me.cmbStore.SelectedValue & " and nCompCode = 1", " ", " ", 0) = True Then
-                        If clsGenCode.TempDataset.Tables(0).Rows.Count > 0 Then
                             Dim cmd As New SqlCommand
                             If clsGenCode.TempDataset.Tables(0).Rows.Count > 0 Then
                                 ' nTodaySale becomes the quantity sold strictly after the close
@@ -342,7 +341,6 @@ Public Class frmDayCloseStore
                             cmd.Transaction = Trn
                             cmd.ExecuteNonQuery()
 
-                        End If
                     End If
 
                 End With

@@ -118,14 +118,14 @@ Partial Class frmGroup
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataSource = Me.DsMaterialManagement1
-        Me.ComboBox1.DisplayMember = "GenAGItemPrimary.cItPrimary"
+        Me.ComboBox1.DataSource = Me.DsMaterialManagement1.GenAGItemPrimary
+        Me.ComboBox1.DisplayMember = "cItPrimary"
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(84, 19)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(455, 23)
         Me.ComboBox1.TabIndex = 0
-        Me.ComboBox1.ValueMember = "GenAGItemPrimary.nItPrimaryCode"
+        Me.ComboBox1.ValueMember = "nItPrimaryCode"
         '
         'pct1
         '

@@ -86,9 +86,9 @@ Public Class frmImport
                             strSqlIns = "Insert into GenAGItemMaster (" & _
                         "cItName, cItDesc, nItPrimaryCode, nPrice, nLanding, " & _
                         " cItUnit, nItGrp1, cHSNCode, nSGST, nCGST, nIGST, nCess, " & _
-                        " nMOQ, nMinQty , nRaw, nDisc1, nDay1,nItCode) Values ( " & _
+                        " nMOQ, nMinQty , nRaw, nDisc1, nDay1) Values ( " & _
                         "@ItemName, @Desc1, @ItCode, @Rate, @Landing, @Unit, @GrpCode, @HSN, " & _
-                        "@SGST, @CGST, @IGST, @Cess, @MinOrd, @MinQty, @Raw, @Disc, @DaysIn, @Code)"
+                        "@SGST, @CGST, @IGST, @Cess, @MinOrd, @MinQty, @Raw, @Disc, @DaysIn)"
 
 
                             conn1 = New SqlClient.SqlCommand
@@ -113,7 +113,6 @@ Public Class frmImport
                             ' Only a Disc value of "Y" stores 1; every other value stores 0.
                             conn1.Parameters.AddWithValue("@Disc", IIf(DS.Tables(0).Rows(i).Item("Disc") = "Y", 1, 0))
                             conn1.Parameters.AddWithValue("@DaysIn", DS.Tables(0).Rows(i).Item("DaysIn"))
-                            conn1.Parameters.AddWithValue("@Code", DS.Tables(0).Rows(i).Item("Code"))
                             conn1.Connection = objDb1.Business_conn
                             ' Each row is inserted on its own. If a row fails, the loop stops and
                             ' the rows already inserted stay in the table.

@@ -58,15 +58,15 @@ Partial Class frmIssueMaterial
         '
         'cmbStore
         '
-        Me.cmbStore.DataSource = Me.DsMaterialManagement1
-        Me.cmbStore.DisplayMember = "GenSalesStore.cSellStoreName"
+        Me.cmbStore.DataSource = Me.DsMaterialManagement1.GenSalesStore
+        Me.cmbStore.DisplayMember = "cSellStoreName"
         Me.cmbStore.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbStore.FormattingEnabled = True
         Me.cmbStore.Location = New System.Drawing.Point(343, 5)
         Me.cmbStore.Name = "cmbStore"
         Me.cmbStore.Size = New System.Drawing.Size(167, 23)
         Me.cmbStore.TabIndex = 12
-        Me.cmbStore.ValueMember = "GenSalesStore.nSellStore"
+        Me.cmbStore.ValueMember = "nSellStore"
         '
         'cmdExit
         '
@@ -144,15 +144,15 @@ Partial Class frmIssueMaterial
         '
         'cmbForStore
         '
-        Me.cmbForStore.DataSource = Me.DsMaterialManagement1
-        Me.cmbForStore.DisplayMember = "GenSalesStore1.cSellStoreName"
+        Me.cmbForStore.DataSource = Me.DsMaterialManagement1.GenSalesStore1
+        Me.cmbForStore.DisplayMember = "cSellStoreName"
         Me.cmbForStore.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbForStore.FormattingEnabled = True
         Me.cmbForStore.Location = New System.Drawing.Point(611, 5)
         Me.cmbForStore.Name = "cmbForStore"
         Me.cmbForStore.Size = New System.Drawing.Size(167, 23)
         Me.cmbForStore.TabIndex = 14
-        Me.cmbForStore.ValueMember = "GenSalesStore1.nSellStore"
+        Me.cmbForStore.ValueMember = "nSellStore"
         '
         'nItCode
         '
@@ -164,14 +164,14 @@ Partial Class frmIssueMaterial
         '
         Me.NItCodeDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.NItCodeDataGridViewTextBoxColumn.DataPropertyName = "nItCode"
-        Me.NItCodeDataGridViewTextBoxColumn.DataSource = Me.DsMaterialManagement1
-        Me.NItCodeDataGridViewTextBoxColumn.DisplayMember = "GenAGItemMaster.cItName"
+        Me.NItCodeDataGridViewTextBoxColumn.DataSource = Me.DsMaterialManagement1.GenAGItemMaster
+        Me.NItCodeDataGridViewTextBoxColumn.DisplayMember = "cItName"
         Me.NItCodeDataGridViewTextBoxColumn.HeaderText = "Item Name"
         Me.NItCodeDataGridViewTextBoxColumn.MinimumWidth = 200
         Me.NItCodeDataGridViewTextBoxColumn.Name = "NItCodeDataGridViewTextBoxColumn"
         Me.NItCodeDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.NItCodeDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.NItCodeDataGridViewTextBoxColumn.ValueMember = "GenAGItemMaster.nItCode"
+        Me.NItCodeDataGridViewTextBoxColumn.ValueMember = "nItCode"
         '
         'NQtyDataGridViewTextBoxColumn
         '

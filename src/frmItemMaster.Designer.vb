@@ -171,15 +171,15 @@ Partial Class frmItemMaster
         Me.lstItem.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.lstItem.DataSource = Me.DsMaterialManagement1
-        Me.lstItem.DisplayMember = "GenAGItemMaster.cItName"
+        Me.lstItem.DataSource = Me.DsMaterialManagement1.GenAGItemMaster
+        Me.lstItem.DisplayMember = "cItName"
         Me.lstItem.FormattingEnabled = True
         Me.lstItem.ItemHeight = 17
         Me.lstItem.Location = New System.Drawing.Point(517, 33)
         Me.lstItem.Name = "lstItem"
         Me.lstItem.Size = New System.Drawing.Size(287, 310)
         Me.lstItem.TabIndex = 0
-        Me.lstItem.ValueMember = "GenAGItemMaster.nItCode"
+        Me.lstItem.ValueMember = "nItCode"
         '
         'DsMaterialManagement1
         '
@@ -284,14 +284,14 @@ Partial Class frmItemMaster
         'cmbGroup
         '
         Me.cmbGroup.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DsMaterialManagement1, "GenAGItemMaster.nItPrimaryCode", True))
-        Me.cmbGroup.DataSource = Me.DsMaterialManagement1
-        Me.cmbGroup.DisplayMember = "GenSalesStore.cSellStoreName"
+        Me.cmbGroup.DataSource = Me.DsMaterialManagement1.GenSalesStore
+        Me.cmbGroup.DisplayMember = "cSellStoreName"
         Me.cmbGroup.FormattingEnabled = True
         Me.cmbGroup.Location = New System.Drawing.Point(317, 108)
         Me.cmbGroup.Name = "cmbGroup"
         Me.cmbGroup.Size = New System.Drawing.Size(159, 25)
         Me.cmbGroup.TabIndex = 5
-        Me.cmbGroup.ValueMember = "GenSalesStore.nSellStore"
+        Me.cmbGroup.ValueMember = "nSellStore"
         '
         'OpFileImg
         '
@@ -323,14 +323,14 @@ Partial Class frmItemMaster
         'cmbItemGroup
         '
         Me.cmbItemGroup.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DsMaterialManagement1, "GenAGItemMaster.nItGrp1", True))
-        Me.cmbItemGroup.DataSource = Me.DsMaterialManagement1
-        Me.cmbItemGroup.DisplayMember = "GenAGItemPrimary1.cItPrimary"
+        Me.cmbItemGroup.DataSource = Me.DsMaterialManagement1.GenAGItemPrimary1
+        Me.cmbItemGroup.DisplayMember = "cItPrimary"
         Me.cmbItemGroup.FormattingEnabled = True
         Me.cmbItemGroup.Location = New System.Drawing.Point(90, 108)
         Me.cmbItemGroup.Name = "cmbItemGroup"
         Me.cmbItemGroup.Size = New System.Drawing.Size(174, 25)
         Me.cmbItemGroup.TabIndex = 3
-        Me.cmbItemGroup.ValueMember = "GenAGItemPrimary1.nItPrimaryCode"
+        Me.cmbItemGroup.ValueMember = "nItPrimaryCode"
         '
         'Label7
         '
@@ -473,14 +473,14 @@ Partial Class frmItemMaster
         'cmbMainType
         '
         Me.cmbMainType.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DsMaterialManagement1, "GenAGItemMaster.nRaw", True))
-        Me.cmbMainType.DataSource = Me.DsMaterialManagement1
-        Me.cmbMainType.DisplayMember = "GenMainType.cType"
+        Me.cmbMainType.DataSource = Me.DsMaterialManagement1.GenMainType
+        Me.cmbMainType.DisplayMember = "cType"
         Me.cmbMainType.FormattingEnabled = True
         Me.cmbMainType.Location = New System.Drawing.Point(6, 19)
         Me.cmbMainType.Name = "cmbMainType"
         Me.cmbMainType.Size = New System.Drawing.Size(148, 25)
         Me.cmbMainType.TabIndex = 0
-        Me.cmbMainType.ValueMember = "GenMainType.nType"
+        Me.cmbMainType.ValueMember = "nType"
         '
         'GroupBox3
         '
@@ -495,14 +495,14 @@ Partial Class frmItemMaster
         'cmb
         '
         Me.cmb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DsMaterialManagement1, "GenAGItemMaster.nDisc1", True))
-        Me.cmb.DataSource = Me.DsMaterialManagement1
-        Me.cmb.DisplayMember = "GenDiscType.cDisc"
+        Me.cmb.DataSource = Me.DsMaterialManagement1.GenDiscType
+        Me.cmb.DisplayMember = "cDisc"
         Me.cmb.FormattingEnabled = True
         Me.cmb.Location = New System.Drawing.Point(6, 19)
         Me.cmb.Name = "cmb"
         Me.cmb.Size = New System.Drawing.Size(87, 25)
         Me.cmb.TabIndex = 0
-        Me.cmb.ValueMember = "GenDiscType.nDiscType"
+        Me.cmb.ValueMember = "nDiscType"
         '
         'GroupBox4
         '

@@ -164,7 +164,7 @@ Public Class frmItemMaster
 
     Private Sub lstItem_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstItem.DoubleClick
         Try
-            ' The list and the bound text boxes share one binding position on GenAGItemMaster, so
+            ' Picking in the list moves the bound text boxes to that row (SelectedIndexChanged), so
             ' double-clicking only unlocks the row already shown. Ending the current edit first
             ' commits anything still pending on it.
             Me.BindingContext(DsMaterialManagement1, "GenAGItemMaster").EndCurrentEdit()
@@ -179,6 +179,8 @@ Public Class frmItemMaster
 
     Private Sub lstItem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstItem.SelectedIndexChanged
         Try
+            ' The list is bound to the table itself, so it moves the row the text boxes show.
+            If lstItem.Enabled Then Me.BindingContext(DsMaterialManagement1, "GenAGItemMaster").Position = lstItem.SelectedIndex
         Catch ex As Exception
         End Try
     End Sub

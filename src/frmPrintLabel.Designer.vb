@@ -83,6 +83,7 @@ Partial Class frmPrintLabel
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NLandingDataGridViewTextBoxColumn, Me.CItNameDataGridViewTextBoxColumn, Me.nItPrimaryCode})
         Me.DataGridView1.DataMember = "GenAGItemMaster1"
         Me.DataGridView1.DataSource = Me.DsMaterialManagement1

@@ -56,15 +56,15 @@ Partial Class frmProduction
         '
         'cmbStore
         '
-        Me.cmbStore.DataSource = Me.DsMaterialManagement1
-        Me.cmbStore.DisplayMember = "GenSalesStore.cSellStoreName"
+        Me.cmbStore.DataSource = Me.DsMaterialManagement1.GenSalesStore
+        Me.cmbStore.DisplayMember = "cSellStoreName"
         Me.cmbStore.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbStore.FormattingEnabled = True
         Me.cmbStore.Location = New System.Drawing.Point(486, 6)
         Me.cmbStore.Name = "cmbStore"
         Me.cmbStore.Size = New System.Drawing.Size(167, 23)
         Me.cmbStore.TabIndex = 20
-        Me.cmbStore.ValueMember = "GenSalesStore.nSellStore"
+        Me.cmbStore.ValueMember = "nSellStore"
         '
         'cmdExit
         '
@@ -121,14 +121,14 @@ Partial Class frmProduction
         '
         Me.NItCodeDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.NItCodeDataGridViewTextBoxColumn.DataPropertyName = "nItCode"
-        Me.NItCodeDataGridViewTextBoxColumn.DataSource = Me.DsMaterialManagement1
-        Me.NItCodeDataGridViewTextBoxColumn.DisplayMember = "GenAGItemMaster.cItName"
+        Me.NItCodeDataGridViewTextBoxColumn.DataSource = Me.DsMaterialManagement1.GenAGItemMaster
+        Me.NItCodeDataGridViewTextBoxColumn.DisplayMember = "cItName"
         Me.NItCodeDataGridViewTextBoxColumn.HeaderText = "Item Name"
         Me.NItCodeDataGridViewTextBoxColumn.MinimumWidth = 200
         Me.NItCodeDataGridViewTextBoxColumn.Name = "NItCodeDataGridViewTextBoxColumn"
         Me.NItCodeDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.NItCodeDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.NItCodeDataGridViewTextBoxColumn.ValueMember = "GenAGItemMaster.nItCode"
+        Me.NItCodeDataGridViewTextBoxColumn.ValueMember = "nItCode"
         '
         'NQtyDataGridViewTextBoxColumn
         '

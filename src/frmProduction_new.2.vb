@@ -528,7 +528,8 @@ Partial Public Class frmProduction_new
             MsgBox("Factory Needed")
             Me.Close()
         End If
-        rdAllItem.Checked = True
+        ' All Item is the starting mode; a refresh keeps Based on Indent once chosen.
+        If Not rdBaseOnident.Checked Then rdAllItem.Checked = True
         Try
             ObjGen = New clsTestDataSet
             ObjGen.call_datset("Select cItName as cItDesc, nItCode, cItUnit from GenAGItemMaster Order by cItName", " ", " ", 0)

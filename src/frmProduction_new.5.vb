@@ -3,6 +3,8 @@ Partial Public Class frmProduction_new
 
     Private Sub rdAllItem_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdAllItem.CheckedChanged
         Try
+            ' The event also comes when "Based on Indent" is chosen and this one is unchecked.
+            If Not rdAllItem.Checked Then Exit Sub
             Dim clsTestDataSet As New clsTestDataSet
             Dim cSqlString As String
             ' Only pnPacking = 1 adds the nProcessType = 3 filter; any other value lists every
@@ -44,6 +46,9 @@ Partial Public Class frmProduction_new
     End Sub
 
     Private Sub rdBaseOnident_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdBaseOnident.CheckedChanged
+        ' Based on Indent opens the indent entry again (F3), which All Item closed.
+        txtIndent.Enabled = rdBaseOnident.Checked
+        cmdIndent.Enabled = rdBaseOnident.Checked
         Refresh_Form()
     End Sub
 End Class

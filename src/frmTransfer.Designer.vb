@@ -68,14 +68,14 @@ Partial Class frmTransfer
         '
         'cmbFromStore
         '
-        Me.cmbFromStore.DataSource = Me.DsMaterialManagement1
-        Me.cmbFromStore.DisplayMember = "GenSalesStore.cSellStoreName"
+        Me.cmbFromStore.DataSource = Me.DsMaterialManagement1.GenSalesStore
+        Me.cmbFromStore.DisplayMember = "cSellStoreName"
         Me.cmbFromStore.FormattingEnabled = True
         Me.cmbFromStore.Location = New System.Drawing.Point(59, 52)
         Me.cmbFromStore.Name = "cmbFromStore"
         Me.cmbFromStore.Size = New System.Drawing.Size(198, 23)
         Me.cmbFromStore.TabIndex = 0
-        Me.cmbFromStore.ValueMember = "GenSalesStore.nSellStore"
+        Me.cmbFromStore.ValueMember = "nSellStore"
         '
         'DsMaterialManagement1
         '
@@ -84,25 +84,25 @@ Partial Class frmTransfer
         '
         'cmbToStore
         '
-        Me.cmbToStore.DataSource = Me.DsMaterialManagement1
-        Me.cmbToStore.DisplayMember = "GenSalesStore1.cSellStoreName"
+        Me.cmbToStore.DataSource = Me.DsMaterialManagement1.GenSalesStore1
+        Me.cmbToStore.DisplayMember = "cSellStoreName"
         Me.cmbToStore.FormattingEnabled = True
         Me.cmbToStore.Location = New System.Drawing.Point(295, 52)
         Me.cmbToStore.Name = "cmbToStore"
         Me.cmbToStore.Size = New System.Drawing.Size(152, 23)
         Me.cmbToStore.TabIndex = 1
-        Me.cmbToStore.ValueMember = "GenSalesStore1.nSellStore"
+        Me.cmbToStore.ValueMember = "nSellStore"
         '
         'cmbItem
         '
-        Me.cmbItem.DataSource = Me.DsMaterialManagement1
-        Me.cmbItem.DisplayMember = "GenAGItemMaster.cItName"
+        Me.cmbItem.DataSource = Me.DsMaterialManagement1.GenAGItemMaster
+        Me.cmbItem.DisplayMember = "cItName"
         Me.cmbItem.FormattingEnabled = True
         Me.cmbItem.Location = New System.Drawing.Point(59, 83)
         Me.cmbItem.Name = "cmbItem"
         Me.cmbItem.Size = New System.Drawing.Size(388, 23)
         Me.cmbItem.TabIndex = 2
-        Me.cmbItem.ValueMember = "GenAGItemMaster.nItCode"
+        Me.cmbItem.ValueMember = "nItCode"
         '
         'txtQty
         '
@@ -273,33 +273,36 @@ Partial Class frmTransfer
         '
         'cmbRptItem
         '
+        Me.cmbRptItem.DataSource = Me.DsMaterialManagement1.GenAGItemMaster1
+        Me.cmbRptItem.DisplayMember = "cItName"
         Me.cmbRptItem.FormattingEnabled = True
         Me.cmbRptItem.Location = New System.Drawing.Point(271, 71)
         Me.cmbRptItem.Name = "cmbRptItem"
         Me.cmbRptItem.Size = New System.Drawing.Size(196, 23)
         Me.cmbRptItem.TabIndex = 19
+        Me.cmbRptItem.ValueMember = "nItCode"
         '
         'cmbRptToStore
         '
-        Me.cmbRptToStore.DataSource = Me.DsMaterialManagement1
-        Me.cmbRptToStore.DisplayMember = "GenSalesStore3.cSellStoreName"
+        Me.cmbRptToStore.DataSource = Me.DsMaterialManagement1.GenSalesStore3
+        Me.cmbRptToStore.DisplayMember = "cSellStoreName"
         Me.cmbRptToStore.FormattingEnabled = True
         Me.cmbRptToStore.Location = New System.Drawing.Point(271, 45)
         Me.cmbRptToStore.Name = "cmbRptToStore"
         Me.cmbRptToStore.Size = New System.Drawing.Size(196, 23)
         Me.cmbRptToStore.TabIndex = 17
-        Me.cmbRptToStore.ValueMember = "GenSalesStore3.nSellStore"
+        Me.cmbRptToStore.ValueMember = "nSellStore"
         '
         'cmbRptFromStore
         '
-        Me.cmbRptFromStore.DataSource = Me.DsMaterialManagement1
-        Me.cmbRptFromStore.DisplayMember = "GenSalesStore2.cSellStoreName"
+        Me.cmbRptFromStore.DataSource = Me.DsMaterialManagement1.GenSalesStore2
+        Me.cmbRptFromStore.DisplayMember = "cSellStoreName"
         Me.cmbRptFromStore.FormattingEnabled = True
         Me.cmbRptFromStore.Location = New System.Drawing.Point(271, 19)
         Me.cmbRptFromStore.Name = "cmbRptFromStore"
         Me.cmbRptFromStore.Size = New System.Drawing.Size(196, 23)
         Me.cmbRptFromStore.TabIndex = 15
-        Me.cmbRptFromStore.ValueMember = "GenSalesStore2.nSellStore"
+        Me.cmbRptFromStore.ValueMember = "nSellStore"
         '
         'PrinterCombo1
         '

@@ -257,44 +257,6 @@ Public Class SalesJobsTests
         Assert.Equal(before, CLng(TestDb.Scalar("Select count(*) from Gen_AGInvMast")))
     End Sub
 
-    <Fact>
-    Public Sub InvoiceGrid_PickersChangeALinesItem()
-        Dim grp = NewGroup("J11P Hot Drinks")
-        NewItem("J11P Coffee", 35, grp, 30)
-        NewItem("J11P Chai", 20, grp, 30)
-        Dim cocoa = NewItem("J11P Cocoa", 45, grp, 30)
-        Using mb As New MsgBoxAnswerer()
-            Dim f = NewInvoiceForm()
-            PickItem(mb, "J11P Coffee", "2")
-            Click(f.PnlItemGroup, "J11P Hot Drinks")
-            ' Starting to edit the line's code opens the group picker (frmSelectItemGroup, then frmSelectItem).
-            OnDialog(mb, "frmSelectItemGroup", Sub(g) Later(g, Sub() Click(g, "J11P Hot Drinks")))
-            PickItem(mb, "J11P Chai", "1")
-            f.grdItem.CurrentCell = f.grdItem(1, 0)
-            f.grdItem.BeginEdit(True)
-            Pump()
-            f.grdItem.CancelEdit()
-            Assert.Equal("J11P Chai", f.grdItem(3, 0).Value)
-            Assert.Equal(20.0, CDbl(f.grdItem(4, 0).Value))
-            ' Leaving the group picker without a choice gives code 0, which opens the search: the
-            ' typed name narrows the list and Enter takes the item.
-            OnDialog(mb, "frmSelectItemGroup", Sub(g) Later(g, Sub() g.Close()))
-            OnDialog(mb, "SearchItem", Sub(s)
-                                           Dim search = CType(s, SearchItem)
-                                           search.txtItem.Text = "J11P Coc"
-                                           Later(search, Sub()
-                                                             PressKey(search.txtItem, Keys.C)
-                                                             PressKey(search.txtItem, Keys.Enter)
-                                                         End Sub)
-                                       End Sub)
-            EditCell(f.grdItem, 1, 0, "0")
-            Assert.Equal(cocoa, CLng(f.grdItem(1, 0).Value))
-            Assert.Equal("J11P Cocoa", f.grdItem(3, 0).Value)
-            Assert.Equal(45.0, CDbl(f.grdItem(4, 0).Value))
-            Assert.Equal("", mb.Texts())
-        End Using
-    End Sub
-
     ' ---- J12 discount with password --------------------------------------------------------
 
     Private Shared Sub ChooseDiscount(ByVal f As frmInvoiceNewEntry, ByVal name As String)

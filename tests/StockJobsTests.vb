@@ -1,0 +1,876 @@
+Imports System.Reflection
+
+''' <summary>
+''' Stock jobs (item master, import/export, groups, BOM, dispose, transfer, issue, production,
+''' day close, labels, production planning) driven through their forms as a user would.
+''' </summary>
+Public Class StockJobsTests
+    Implements IDisposable
+
+    ''' <summary>
+    ''' The modal forms the program opened during a test (it does not dispose them); they are
+    ''' disposed after each test, as Mono's finalizer of an undisposed owned form fails.
+    ''' </summary>
+    Private Shared ReadOnly dialogs As New List(Of Form)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each d In dialogs
+            d.Dispose()
+        Next
+        dialogs.Clear()
+    End Sub
+
+    ''' <summary>Raises a protected On... event method of a control (double-click, key down).</summary>
+    Private Shared Sub Raise(ctl As Control, method As String, e As EventArgs)
+        ctl.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
+    End Sub
+
+    ''' <summary>Types a value into a grid cell (a list cell: picks the entry of that text); the cell is entered, edited and left.</summary>
+    Private Shared Sub TypeCell(grd As DataGridView, col As Integer, row As Integer, value As Object)
+        grd.Focus()
+        grd.CurrentCell = grd(col, row)
+        grd.BeginEdit(True)
+        If TypeOf grd.EditingControl Is ComboBox Then
+            Dim cmb = CType(grd.EditingControl, ComboBox)
+            cmb.SelectedIndex = cmb.FindStringExact(CStr(value))
+        ElseIf grd.EditingControl IsNot Nothing Then
+            grd.EditingControl.Text = CStr(value)
+        ElseIf TypeOf grd.CurrentCell Is IDataGridViewEditingCell Then
+            ' A tick box: its shown value is changed, as a click does.
+            CType(grd.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = value
+            grd.NotifyCurrentCellDirty(True)
+        Else
+            grd.CurrentCell.Value = value
+        End If
+        grd.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Starts a new line in a grid bound to a DataSet table, with the value of one cell (the item
+    ''' chosen in the empty last line), and returns its index; the other cells are then typed with
+    ''' TypeCell. Mono's grid cannot add a line to its data itself (its empty last line breaks on the
+    ''' first row added), so the line is added to the bound table with that last line turned off.
+    ''' </summary>
+    Private Shared Function NewLine(grd As DataGridView, col As Integer, value As Object) As Integer
+        grd.AllowUserToAddRows = False
+        Dim t = CType(grd.DataSource, DataSet).Tables(grd.DataMember)
+        Dim row = t.NewRow()
+        row(grd.Columns(col).DataPropertyName) = value
+        t.Rows.Add(row)
+        Application.DoEvents()
+        Return grd.Rows.Cast(Of DataGridViewRow).First(Function(x) CType(x.DataBoundItem, DataRowView).Row Is row).Index
+    End Function
+
+    ''' <summary>Types into a control as a user: it gets the focus, then the text.</summary>
+    Private Shared Sub Type(ctl As Control, text As String)
+        ctl.Focus()
+        ctl.Text = text
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Picks an entry of a combo by its text as a user: it gets the focus, then the choice.</summary>
+    Private Shared Sub Pick(cmb As ComboBox, text As String)
+        cmb.Focus()
+        cmb.SelectedIndex = cmb.FindStringExact(text)
+        Assert.True(cmb.SelectedIndex >= 0, text)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a button as a user: its form is active, the focus moves to it (validating the field
+    ''' left), then the click.
+    ''' </summary>
+    Private Shared Sub Click(btn As Button)
+        btn.FindForm().Activate()
+        btn.Focus()
+        Application.DoEvents()
+        btn.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Accepts the common dialogs (folder, file) the jobs open, as a user pressing OK/Open: while in
+    ''' use, a timer presses the accept button of the dialog form (after the tick returns, so that
+    ''' what the press shows gets answered too).
+    ''' </summary>
+    Private Class DialogPresser
+        Implements IDisposable
+        Private WithEvents tmr As New Timer With {.Interval = 50}
+        Private ReadOnly seen As New Dictionary(Of Form, Date)
+        Public Sub New()
+            tmr.Start()
+        End Sub
+        Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If f.Visible AndAlso f.Modal AndAlso f.GetType().Name = "DialogForm" AndAlso f.AcceptButton IsNot Nothing Then
+                    ' The file dialog reads its folder (thumbnails) on a thread of its own for a moment.
+                    If Not seen.ContainsKey(f) Then seen(f) = Now
+                    If seen(f) <> Date.MinValue AndAlso (Now - seen(f)).TotalMilliseconds > 800 Then
+                        seen(f) = Date.MinValue
+                        f.BeginInvoke(New Action(AddressOf f.AcceptButton.PerformClick))
+                    End If
+                End If
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            tmr.Stop()
+            tmr.Dispose()
+            ' The dialogs' forms are let go of here: Mono's finalizer of an undisposed owned form fails.
+            For Each f In seen.Keys
+                f.Dispose()
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>An item as the item master writes it; its store (nItPrimaryCode) is the store it is sold from.</summary>
+    Private Shared Function NewItem(name As String, Optional raw As Integer = 1, Optional price As Double = 10, Optional store As Integer = 0) As Integer
+        TestDb.Exec("insert into GenAGItemMaster (cItName, cItDesc, cItUnit, nPrice, nLanding, nRaw, nItPrimaryCode, nItGrp1) values (@p0, @p0, 'KG', @p1, @p1, @p2, @p3, 0)", name, price, raw, store)
+        Return CInt(TestDb.Scalar("select nItCode from GenAGItemMaster where cItName = @p0", name))
+    End Function
+
+    ''' <summary>A sale store of the test's own, so that its stock and day closes are its own.</summary>
+    Private Shared Sub NewStore(code As Integer, name As String)
+        TestDb.Exec("insert into GenSalesStore (nSellStore, cSellStoreName, nActive, nCompCode) values (@p0, @p1, 0, 1)", code, name)
+    End Sub
+
+    ''' <summary>The stock an item holds in a store after the last day close (as the day close keeps it).</summary>
+    Private Shared Sub SetStock(item As Integer, store As Integer, qty As Double)
+        TestDb.Exec("insert into Gen_DayClose_t (nItCode, nCloseQty, nSellStore, nCompCode, nTodaySale) values (@p0, @p1, @p2, 1, 0)", item, qty, store)
+    End Sub
+
+    ''' <summary>A day close of a store dated after the job's date, which closes that date.</summary>
+    Private Shared Sub CloseDay(store As Integer, d As Date)
+        TestDb.Exec("insert into Gen_DayClose_Main (nUserID, dDate, dEnterDate, nSellStore, nCompCode) values (1, @p0, @p0, @p1, 1)", d, store)
+    End Sub
+
+    ' J6 and issue 8: a new item and an edit saved through frmItemMaster's own adapter, read back and listed.
+    <Fact>
+    Public Sub ItemMasterSavesNewAndEditedItem()
+        TestDb.Begin()
+        TestDb.Exec("insert into GenAGItemPrimary (cItPrimary) values ('J6 Starters')")
+        Dim grp = CInt(TestDb.Scalar("select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J6 Starters'"))
+        Dim f As New frmItemMaster
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            f.cmdNew.PerformClick()
+            Application.DoEvents()
+            Type(f.txtItName, "J6 Paneer Tikka")
+            Type(f.txtUnit, "PLT")
+            Type(f.txtPrice, "180")
+            Type(f.txtHSN, "2106")
+            Pick(f.cmbGroup, "Main Counter")
+            Pick(f.cmbItemGroup, "J6 Starters")
+            Pick(f.cmbMainType, "Raw Material")
+            Click(f.cmdSave)
+            Assert.Equal("ZenraLin: Updated", mb.Texts())
+            Dim dt = TestDb.Rows("select nItCode, cItUnit, nPrice, cHSNCode, nItPrimaryCode, nItGrp1, nRaw from GenAGItemMaster where cItName = 'J6 Paneer Tikka'")
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal("PLT", dt.Rows(0)("cItUnit"))
+            Assert.Equal(180.0, CDbl(dt.Rows(0)("nPrice")))
+            Assert.Equal("2106", dt.Rows(0)("cHSNCode"))
+            Assert.Equal(1, CInt(dt.Rows(0)("nItPrimaryCode")))
+            Assert.Equal(grp, CInt(dt.Rows(0)("nItGrp1")))
+            Assert.Equal(1, CInt(dt.Rows(0)("nRaw")))
+            Dim code = CInt(dt.Rows(0)("nItCode"))
+
+            ' Listed; pick it, double-click to edit, change the price and save again.
+            Dim ix = f.lstItem.FindStringExact("J6 Paneer Tikka")
+            Assert.True(ix >= 0)
+            f.lstItem.SelectedIndex = ix
+            Application.DoEvents()
+            Assert.Equal("J6 Paneer Tikka", f.txtItName.Text)
+            Raise(f.lstItem, "OnDoubleClick", EventArgs.Empty)
+            Type(f.txtPrice, "195")
+            Click(f.cmdSave)
+            Assert.Equal(195.0, CDbl(TestDb.Scalar("select nPrice from GenAGItemMaster where nItCode = @p0", code)))
+            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from GenAGItemMaster where cItName = 'J6 Paneer Tikka'")))
+        End Using
+        f.Close()
+    End Sub
+
+    ' J7: the export writes the items, with their group names, to ItemMaster<date>.csv in the chosen folder.
+    <Fact>
+    Public Sub ItemExportWritesCsv()
+        TestDb.Begin()
+        TestDb.Exec("insert into GenAGItemPrimary (cItPrimary) values ('J7 Breads')")
+        Dim code = NewItem("J7 Garlic Naan", 0, 45)
+        TestDb.Exec("update GenAGItemMaster set nItGrp1 = (select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J7 Breads') where nItCode = @p0", code)
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "j7export" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Dim f As New frmItemMaster
+        Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
+            f.Show()
+            Application.DoEvents()
+            f.fld1.SelectedPath = dir
+            Click(f.cmdExport)
+            Assert.Equal("ZenraLin: Sample Sucessfully", mb.Texts())
+        End Using
+        f.Close()
+        Dim file = IO.Path.Combine(dir, "ItemMaster" & Now.ToString("dd-MMM-yyyy") & ".csv")
+        Assert.True(IO.File.Exists(file), file)
+        Dim lines = IO.File.ReadAllLines(file)
+        Assert.StartsWith("Code,ItemName,desc1,Rate", lines(0))
+        Dim line = lines.Single(Function(l) l.Contains("J7 Garlic Naan"))
+        Assert.StartsWith(code & ",J7 Garlic Naan,J7 Garlic Naan,45", line)
+        Assert.Contains(",Finish,No,0,", line)
+        Assert.Contains("J7 Breads", line)
+    End Sub
+
+    ' J8: a CSV of two items (and one malformed line, reported and skipped) imported through frmImport,
+    ' opened from the item master; the sample file holds the columns the import reads.
+    <Fact>
+    Public Sub ItemImportReadsCsvAndWritesSample()
+        TestDb.Begin()
+        TestDb.Exec("insert into GenAGItemPrimary (cItPrimary) values ('J8 Sweets')")
+        Dim grp = CInt(TestDb.Scalar("select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J8 Sweets'"))
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "j8import" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Dim csv = IO.Path.Combine(dir, "items.csv")
+        IO.File.WriteAllLines(csv, {
+            "ItemName,Desc1,Store,Rate,Landing,Unit,Grp,HSN,SGST,CGST,IGST,cess,MinOrd,MinQty,FR,Disc,DaysIn",
+            "J8 Rasgulla,Two pieces,,60,40,PLT,J8 Sweets,2106,2.5,2.5,0,0,10,5,F,Y,2",
+            "J8 Khoya,Milk solids,,300,250,KG,J8 Sweets,0401,6,6,0,0,2,1,R,N,0",
+            """J8 Broken,line"})
+        Dim f As New frmItemMaster
+        Dim previewRows As Integer = -1
+        Using mb As New MsgBoxAnswerer()
+            mb.OnDialog("frmImport", Sub(d)
+                                         Dim imp = CType(d, frmImport)
+                                         dialogs.Add(d)
+                                         Type(imp.TextBox1, csv)
+                                         Click(imp.Button2)
+                                         previewRows = imp.BindingContext(imp.GrdExcel.DataSource, imp.GrdExcel.DataMember).Count
+                                         Click(imp.Button1)
+                                     End Sub)
+            f.Show()
+            Application.DoEvents()
+            Click(f.cmdImport)
+            Assert.Contains("is not valid and will be skipped.", mb.Texts())
+            Assert.EndsWith("ZenraLin: Updated", mb.Texts())
+        End Using
+        Assert.Equal(2, previewRows)
+        Dim dt = TestDb.Rows("select cItName, cItDesc, nPrice, nLanding, cItUnit, nItGrp1, cHSNCode, nSGST, nMOQ, nMinQty, nRaw, nDisc1, nDay1 from GenAGItemMaster where cItName like 'J8 %' order by cItName")
+        Assert.Equal(2, dt.Rows.Count)
+        Assert.Equal("J8 Khoya", dt.Rows(0)("cItName"))
+        Assert.Equal(300.0, CDbl(dt.Rows(0)("nPrice")))
+        Assert.Equal(1, CInt(dt.Rows(0)("nRaw")))
+        Assert.Equal(0, CInt(dt.Rows(0)("nDisc1")))
+        Assert.Equal("J8 Rasgulla", dt.Rows(1)("cItName"))
+        Assert.Equal("Two pieces", dt.Rows(1)("cItDesc"))
+        Assert.Equal(40.0, CDbl(dt.Rows(1)("nLanding")))
+        Assert.Equal("PLT", dt.Rows(1)("cItUnit"))
+        Assert.Equal(grp, CInt(dt.Rows(1)("nItGrp1")))
+        Assert.Equal("2106", dt.Rows(1)("cHSNCode"))
+        Assert.Equal(2.5, CDbl(dt.Rows(1)("nSGST")))
+        Assert.Equal(10.0, CDbl(dt.Rows(1)("nMOQ")))
+        Assert.Equal(0, CInt(dt.Rows(1)("nRaw")))
+        Assert.Equal(1, CInt(dt.Rows(1)("nDisc1")))
+        Assert.Equal(2, CInt(dt.Rows(1)("nDay1")))
+        ' The imported items are in the item list.
+        Assert.True(f.lstItem.FindStringExact("J8 Khoya") >= 0)
+        f.Close()
+
+        ' The sample: the import's columns and a row describing them.
+        Dim imp2 As New frmImport
+        Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
+            imp2.Show()
+            imp2.fld1.SelectedPath = dir
+            Click(imp2.cmdSample)
+            Assert.Equal("ZenraLin: Sample Sucessfully", mb.Texts())
+        End Using
+        imp2.Close()
+        Dim sample = IO.File.ReadAllLines(IO.Path.Combine(dir, "ItemMaster" & Now.ToString("dd-MMM-yyyy") & ".csv"))
+        Assert.Equal("ItemName,Desc1,Store,Rate,Landing,Unit,Grp,HSN,SGST,CGST,IGST,cess,MinOrd,MinQty,FR,Disc,DaysIn", sample(0))
+        Assert.StartsWith("Item Name,Description,Store,Rate,", sample(1))
+    End Sub
+
+    ' J9: a group typed into frmGroup's grid (opened by the item master's "+") is saved and offered in the
+    ' item master; an image chosen for it is copied beside the program and named in the group.
+    <Fact>
+    Public Sub GroupSavedWithImage()
+        TestDb.Begin()
+        Dim img = IO.Path.Combine(IO.Path.GetTempPath(), "j9soup" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".png")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(img, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim f As New frmItemMaster
+        Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
+            mb.OnDialog("frmGroup", Sub(d)
+                                         Dim g = CType(d, frmGroup)
+                                         dialogs.Add(d)
+                                         TypeCell(g.grGroup, 0, g.grGroup.NewRowIndex, "J9 Soups")
+                                         Click(g.cmdSave)
+                                         g.TabControl1.SelectedIndex = 1
+                                         Application.DoEvents()
+                                         g.ComboBox1.SelectedIndex = g.ComboBox1.FindStringExact("J9 Soups")
+                                         g.OpImage.InitialDirectory = IO.Path.GetDirectoryName(img)
+                                         g.OpImage.FileName = img
+                                         Click(g.cmdChangeImage)
+                                         Click(g.Button2)
+                                         g.TabControl1.SelectedIndex = 0
+                                         Click(g.cmdExit)
+                                     End Sub)
+            f.Show()
+            Application.DoEvents()
+            Raise(f.Label12, "OnClick", EventArgs.Empty)
+            Assert.Contains("ZenraLin: Updated" & vbLf, mb.Texts())
+            Assert.EndsWith("ZenraLin: Image Uploded", mb.Texts())
+        End Using
+        Dim code = CLng(TestDb.Scalar("select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J9 Soups'"))
+        Assert.True(f.cmbItemGroup.FindStringExact("J9 Soups") >= 0)
+        f.Close()
+        Dim stored = CStr(TestDb.Scalar("select cPrimarySImage from GenAGItemPrimary where nItPrimaryCode = @p0", code))
+        Assert.Equal("Grp-" & code & "-" & IO.Path.GetFileName(img), stored)
+        Assert.True(IO.File.Exists(IO.Path.Combine(Application.StartupPath, stored)))
+    End Sub
+
+    ' J10: two material lines typed for a product in frmBOM are saved under the product and read back.
+    <Fact>
+    Public Sub BomLinesSavedForProduct()
+        TestDb.Begin()
+        Dim product = NewItem("J10 Veg Biryani", 0, 220)
+        Dim rice = NewItem("J10 Basmati Rice", 1)
+        Dim ghee = NewItem("J10 Ghee", 1)
+        Dim f As New frmBOM
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            Pick(f.cmbProduct, "J10 Veg Biryani")
+            Dim r = NewLine(f.grdMaterialDetail, 0, rice)
+            TypeCell(f.grdMaterialDetail, 1, r, "0.25")
+            r = NewLine(f.grdMaterialDetail, 0, ghee)
+            TypeCell(f.grdMaterialDetail, 1, r, "0.05")
+            Click(f.cmdSave)
+            Assert.Equal("ZenraLin: Updated", mb.Texts())
+            Dim dt = TestDb.Rows("select nItMCode, nQty from GenTortaLioBOM where nItCode = @p0 order by nQty", product)
+            Assert.Equal(2, dt.Rows.Count)
+            Assert.Equal(ghee, CInt(dt.Rows(0)("nItMCode")))
+            Assert.Equal(0.05, CDbl(dt.Rows(0)("nQty")))
+            Assert.Equal(rice, CInt(dt.Rows(1)("nItMCode")))
+            Assert.Equal(0.25, CDbl(dt.Rows(1)("nQty")))
+            ' Read back: the product's lines show again in the grid.
+            Pick(f.cmbProduct, "J10 Veg Biryani")
+            Dim shown = f.DsMaterialManagement1.Tables("GenTortaLioBOM").Select("", "nQty")
+            Assert.Equal(2, shown.Length)
+            Assert.Equal(CLng(rice), shown(1)("nItMCode"))
+        End Using
+        f.Close()
+    End Sub
+
+    ' J26 and the dispose report (J39): disposed material is saved with its date, store and company;
+    ' more than the stock and a closed day are refused; the report shows the line for its date only.
+    <Fact>
+    Public Sub DisposeSavedAndReported()
+        TestDb.Begin(1, 261)
+        NewStore(261, "J26 Bakery")
+        Dim milk = NewItem("J26 Milk", 1, 50, 261)
+        SetStock(milk, 261, 10)
+        Dim day = New Date(2026, 5, 10)
+        Dim f As New frmDisposeMaterial With {.pnCompCode = 1}
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            f.DateTimePicker1.Value = day
+            Assert.Equal("J26 Bakery", f.cmbStore.Text)
+            Dim r = NewLine(f.grdItem, 0, milk)
+            TypeCell(f.grdItem, 1, r, "12")
+            Assert.Equal("ZenraLin: Stock is not Present", mb.Texts())
+            Assert.False(f.cmdSave.Enabled)
+            TypeCell(f.grdItem, 1, r, "4")
+            TypeCell(f.grdItem, 2, r, "Spoiled")
+            Assert.True(f.cmdSave.Enabled)
+            Click(f.cmdSave)
+            Assert.EndsWith("ZenraLin: Updated", mb.Texts())
+            Dim dt = TestDb.Rows("select dDisposeDate, nQty, cReson, nSellStore, nCompCode from GenTortaLio_MatDispo where nItCode = @p0", milk)
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal(day, CDate(dt.Rows(0)("dDisposeDate")))
+            Assert.Equal(4.0, CDbl(dt.Rows(0)("nQty")))
+            Assert.Equal("Spoiled", dt.Rows(0)("cReson"))
+            Assert.Equal(261, CInt(dt.Rows(0)("nSellStore")))
+            Assert.Equal(1, CInt(dt.Rows(0)("nCompCode")))
+
+            ' A closed day: the store has been closed on a later date.
+            CloseDay(261, day.AddDays(2))
+            f.DateTimePicker1.Value = day.AddDays(1)
+            r = NewLine(f.grdItem, 0, milk)
+            TypeCell(f.grdItem, 1, r, "1")
+            Click(f.cmdSave)
+            Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
+            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatDispo where nItCode = @p0", milk)))
+        End Using
+        f.Close()
+
+        Dim rpt As New frmDisposeRerpot With {.pnCompCode = 1}
+        Using mb As New MsgBoxAnswerer()
+            rpt.Show()
+            Application.DoEvents()
+            Pick(rpt.cmbStore, "J26 Bakery")
+            rpt.dtpFromDate.Value = day
+            rpt.dtpToDate.Value = day
+            Click(rpt.cmdGenerate)
+            Dim shown = CType(rpt.grdReport.DataSource, DataTable)
+            Assert.Equal(1, shown.Rows.Count)
+            Assert.Equal("J26 Milk", shown.Rows(0)("cItName"))
+            Assert.Equal(4.0, CDbl(shown.Rows(0)("nQty")))
+            rpt.dtpFromDate.Value = day.AddDays(1)
+            rpt.dtpToDate.Value = day.AddDays(5)
+            Click(rpt.cmdGenerate)
+            Assert.Equal(0, CType(rpt.grdReport.DataSource, DataTable).Rows.Count)
+            Assert.Equal("", mb.Texts())
+        End Using
+        rpt.Close()
+    End Sub
+
+    ''' <summary>The text of the reports printed since the given moment (the Crystal stand-in writes one file a print).</summary>
+    Private Shared Function PrintedSince(t As Date) As String
+        Dim folder = Environment.GetEnvironmentVariable("REPORT_OUTPUT")
+        If String.IsNullOrEmpty(folder) Then folder = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Printed")
+        If Not IO.Directory.Exists(folder) Then Return ""
+        Return String.Join(vbLf, IO.Directory.GetFiles(folder).Where(Function(x) IO.File.GetLastWriteTime(x) >= t.AddSeconds(-1)).OrderBy(Function(x) x).Select(Function(x) IO.File.ReadAllText(x)))
+    End Function
+
+    ' J27 (and issues 16, 10): a transfer between two stores is saved with its date and user, listed by
+    ' dates and from-store, and printed with its title; a closed to-store and more than the stock are refused.
+    <Fact>
+    Public Sub TransferSavedListedAndPrinted()
+        TestDb.Begin(1, 271)
+        NewStore(271, "J27 Central")
+        NewStore(272, "J27 Outlet")
+        Dim oil = NewItem("J27 Oil", 1, 120, 271)
+        NewItem("J27 Butter", 1, 300, 271)
+        SetStock(oil, 271, 20)
+        Dim day = New Date(2026, 6, 10)
+        Dim f As New frmTransfer
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            f.dtpDate.Value = day
+            f.dtpFrom.Value = day
+            f.dtpTo.Value = day
+            Pick(f.cmbFromStore, "J27 Central")
+            Pick(f.cmbToStore, "J27 Outlet")
+            ' The stock shown follows the item chosen (after the store).
+            Pick(f.cmbItem, "J27 Butter")
+            Pick(f.cmbItem, "J27 Oil")
+            Assert.Equal("20", f.txtStock.Text)
+            Type(f.txtQty, "5")
+            Click(f.cmdUpdate)
+            Assert.Equal("ZenraLin: Updated", mb.Texts())
+            Dim dt = TestDb.Rows("select nFromStore, nToStore, nQty, dDate, nUserID from Gen_StoreTransfer where nItCode = @p0", oil)
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal(271, CInt(dt.Rows(0)("nFromStore")))
+            Assert.Equal(272, CInt(dt.Rows(0)("nToStore")))
+            Assert.Equal(5.0, CDbl(dt.Rows(0)("nQty")))
+            Assert.Equal(day, CDate(dt.Rows(0)("dDate")))
+            Assert.Equal(1, CInt(dt.Rows(0)("nUserID")))
+
+            ' Listed for its date and from-store, not for the other store.
+            f.chkFrom.Checked = True
+            Pick(f.cmbRptFromStore, "J27 Central")
+            Assert.Equal(1, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow AndAlso CStr(x.Cells(1).Value) = "J27 Oil"))
+            Pick(f.cmbRptFromStore, "J27 Outlet")
+            Assert.Equal(0, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow AndAlso CStr(x.Cells(1).Value) = "J27 Oil"))
+            Pick(f.cmbRptFromStore, "J27 Central")
+
+            ' Printed: the title of the dates and the listed transfer.
+            Dim t = Now
+            Click(f.cmdPrint)
+            Dim printed = PrintedSince(t)
+            Assert.Contains("Report: rpt_Transfer", printed)
+            Assert.Contains("cTital = " & day.ToString("dd-MMM-yyyy") & " To " & day.ToString("dd-MMM-yyyy"), printed)
+            Dim listed = printed.Substring(printed.IndexOf("[Gen_StoreTransfer_View]")).Split(ChrW(10))(2)
+            Assert.Contains("| J27 Oil | KG | J27 Central | 5 | J27 Outlet | 1 |", listed)
+
+            ' The to-store has closed the day; then more than the stock left (20 - 5). The item is
+            ' chosen again: the save reloaded the item list.
+            CloseDay(272, day.AddDays(1))
+            Pick(f.cmbItem, "J27 Oil")
+            Assert.Equal("15", f.txtStock.Text)
+            Type(f.txtQty, "2")
+            Click(f.cmdUpdate)
+            Assert.EndsWith("ZenraLin: To Store is Closed", mb.Texts())
+            Type(f.txtQty, "16")
+            Click(f.cmdUpdate)
+            Assert.EndsWith("ZenraLin: Stock is not Present", mb.Texts())
+            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from Gen_StoreTransfer where nItCode = @p0", oil)))
+        End Using
+        f.Close()
+    End Sub
+
+    ' J28 and the issue report (J40): material issued from a store for another store is saved with its
+    ' date, stores, company and user; more than the stock and a closed day are refused; the report shows
+    ' the issue for its date only.
+    <Fact>
+    Public Sub IssueSavedAndReported()
+        TestDb.Begin(1, 281)
+        NewStore(281, "J28 Kitchen")
+        NewStore(282, "J28 Bar")
+        Dim lime = NewItem("J28 Lime", 1, 5, 281)
+        SetStock(lime, 281, 8)
+        Dim day = New Date(2026, 7, 14)
+        Dim f As New frmIssueMaterial With {.pnCompCode = 1}
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            f.DateTimePicker1.Value = day
+            Assert.Equal("J28 Kitchen", f.cmbStore.Text)
+            Pick(f.cmbForStore, "J28 Bar")
+            Dim r = NewLine(f.grdItem, 0, lime)
+            TypeCell(f.grdItem, 2, r, "9")
+            Assert.Equal("ZenraLin: Stock is not Present", mb.Texts())
+            Assert.False(f.cmdSave.Enabled)
+            TypeCell(f.grdItem, 2, r, "3")
+            Assert.True(f.cmdSave.Enabled)
+            TypeCell(f.grdItem, 3, r, "Mojito")
+            Click(f.cmdSave)
+            Assert.EndsWith("ZenraLin: Updated", mb.Texts())
+            Dim dt = TestDb.Rows("select dIssueDate, nQty, cReson, nSellStore, nForStore, nCompCode, nUserID from GenTortaLio_MatIssue where nItCode = @p0", lime)
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal(day, CDate(dt.Rows(0)("dIssueDate")))
+            Assert.Equal(3.0, CDbl(dt.Rows(0)("nQty")))
+            Assert.Equal("Mojito", dt.Rows(0)("cReson"))
+            Assert.Equal(281, CInt(dt.Rows(0)("nSellStore")))
+            Assert.Equal(282, CInt(dt.Rows(0)("nForStore")))
+            Assert.Equal(1, CInt(dt.Rows(0)("nCompCode")))
+            Assert.Equal(1, CInt(dt.Rows(0)("nUserID")))
+
+            CloseDay(281, day.AddDays(2))
+            f.DateTimePicker1.Value = day.AddDays(1)
+            r = NewLine(f.grdItem, 0, lime)
+            TypeCell(f.grdItem, 2, r, "1")
+            Click(f.cmdSave)
+            Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
+            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatIssue where nItCode = @p0", lime)))
+        End Using
+        f.Close()
+
+        Dim rpt As New frmIssueReport With {.pnCompCode = 1}
+        Using mb As New MsgBoxAnswerer()
+            rpt.Show()
+            Application.DoEvents()
+            rpt.chkFrom.Checked = True
+            Pick(rpt.cmbRptFromStore, "J28 Kitchen")
+            rpt.dtpFromDate.Value = day
+            rpt.dtpToDate.Value = day
+            Click(rpt.cmdGenerate)
+            Dim shown = CType(rpt.grdSale.DataSource, DataTable)
+            Assert.Equal(1, shown.Rows.Count)
+            Assert.Equal("J28 Lime", shown.Rows(0)("cItName"))
+            Assert.Equal(3.0, CDbl(shown.Rows(0)("nQty")))
+            rpt.dtpFromDate.Value = day.AddDays(1)
+            rpt.dtpToDate.Value = day.AddDays(5)
+            Click(rpt.cmdGenerate)
+            Assert.Equal(0, CType(rpt.grdSale.DataSource, DataTable).Rows.Count)
+            Assert.Equal("", mb.Texts())
+        End Using
+        rpt.Close()
+    End Sub
+
+    ' J29 and the production report (J41): a production entry is saved with its date, store, company and
+    ' user; a closed day is refused; the report shows the entry for its date only.
+    <Fact>
+    Public Sub ProductionSavedAndReported()
+        TestDb.Begin(1, 291)
+        NewStore(291, "J29 Central Kitchen")
+        Dim gravy = NewItem("J29 Makhani Gravy", 0, 90, 291)
+        Dim day = New Date(2026, 8, 3)
+        Dim f As New frmProduction With {.pnCompCode = 1}
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            f.DateTimePicker1.Value = day
+            Assert.Equal("J29 Central Kitchen", f.cmbStore.Text)
+            Dim r = NewLine(f.grdItem, 0, gravy)
+            TypeCell(f.grdItem, 2, r, "12.5")
+            TypeCell(f.grdItem, 3, r, "Morning batch")
+            Click(f.cmdSave)
+            Assert.Equal("ZenraLin: Updated", mb.Texts())
+            Dim dt = TestDb.Rows("select dIssueDate, nQty, cReson, nSellStore, nCompCode, nUserID from GenTortaLio_Pro where nItCode = @p0", gravy)
+            Assert.Equal(1, dt.Rows.Count)
+            Assert.Equal(day, CDate(dt.Rows(0)("dIssueDate")))
+            Assert.Equal(12.5, CDbl(dt.Rows(0)("nQty")))
+            Assert.Equal("Morning batch", dt.Rows(0)("cReson"))
+            Assert.Equal(291, CInt(dt.Rows(0)("nSellStore")))
+            Assert.Equal(1, CInt(dt.Rows(0)("nCompCode")))
+            Assert.Equal(1, CInt(dt.Rows(0)("nUserID")))
+
+            CloseDay(291, day.AddDays(2))
+            f.DateTimePicker1.Value = day.AddDays(1)
+            r = NewLine(f.grdItem, 0, gravy)
+            TypeCell(f.grdItem, 2, r, "4")
+            Click(f.cmdSave)
+            Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
+            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from GenTortaLio_Pro where nItCode = @p0", gravy)))
+        End Using
+        f.Close()
+
+        Dim rpt As New frmProductionReport With {.pnCompCode = 1}
+        Using mb As New MsgBoxAnswerer()
+            rpt.Show()
+            Application.DoEvents()
+            Pick(rpt.cmbStore, "J29 Central Kitchen")
+            rpt.dtpFromDate.Value = day
+            rpt.dtpToDate.Value = day
+            Click(rpt.cmdGenerate)
+            Dim shown = CType(rpt.grdReport.DataSource, DataTable)
+            Assert.Equal(1, shown.Rows.Count)
+            Assert.Equal("J29 Makhani Gravy", shown.Rows(0)("cItName"))
+            Assert.Equal(12.5, CDbl(shown.Rows(0)("nQty")))
+            rpt.dtpFromDate.Value = day.AddDays(-5)
+            rpt.dtpToDate.Value = day.AddDays(-1)
+            Click(rpt.cmdGenerate)
+            Assert.Equal(0, CType(rpt.grdReport.DataSource, DataTable).Rows.Count)
+            Assert.Equal("", mb.Texts())
+        End Using
+        rpt.Close()
+    End Sub
+
+    ''' <summary>The grid line of an item (by its name in the given column).</summary>
+    Private Shared Function LineOf(grd As DataGridView, name As String, Optional col As Integer = 0) As Integer
+        Return grd.Rows.Cast(Of DataGridViewRow).First(Function(x) Not x.IsNewRow AndAlso CStr(x.Cells(col).Value) = name).Index
+    End Function
+
+    ' J32: the stock sheet of a store's day is built from its movements; counted stock gives the
+    ' differences; save writes the close, its lines, the surplus and the stock kept for the next day and
+    ' clears stop-sell; both prints hold the lines; the next day opens with the count; a day after a gap
+    ' is refused; delete reopens the day.
+    <Fact>
+    Public Sub DayCloseSavedPrintedAndDeleted()
+        TestDb.Begin(1, 321)
+        NewStore(321, "J32 Store")
+        NewStore(322, "J32 Other")
+        Dim paneer = NewItem("J32 Paneer", 1, 300, 321)
+        Dim cream = NewItem("J32 Cream", 1, 150, 321)
+        TestDb.Exec("update GenAGItemMaster set nStop = 1 where nItCode = @p0", paneer)
+        Dim day = New Date(2026, 9, 15)
+        ' The day's movements as the jobs write them: production 10, purchase 5, transfer in 3,
+        ' sale 2, dispose 1, issue 1, transfer out 2 of paneer; production 3 of cream.
+        TestDb.Exec("insert into GenTortaLio_Pro (dIssueDate, nItCode, nQty, nSellStore, nCompCode, nUserID) values (@p0, @p1, 10, 321, 1, 1)", day, paneer)
+        TestDb.Exec("insert into GenTortaLio_Pro (dIssueDate, nItCode, nQty, nSellStore, nCompCode, nUserID) values (@p0, @p1, 3, 321, 1, 1)", day, cream)
+        TestDb.Exec("insert into Gen_PurchaseMast_Pur (dDate, nCompCode, cRef_no) values (@p0, 1, 'J32')", day)
+        Dim pur = TestDb.Scalar("select nUcode from Gen_PurchaseMast_Pur where cRef_no = 'J32'")
+        TestDb.Exec("insert into Gen_PurchaseItem_Pur (nPOrd_No, nItCode, nQty, nLocation, nCompCode) values (@p0, @p1, 5, 321, 1)", pur, paneer)
+        TestDb.Exec("insert into Gen_StoreTransfer (nFromStore, nToStore, nItCode, nQty, dDate, nUserID) values (322, 321, @p0, 3, @p1, 1)", paneer, day)
+        TestDb.Exec("insert into Gen_StoreTransfer (nFromStore, nToStore, nItCode, nQty, dDate, nUserID) values (321, 322, @p0, 2, @p1, 1)", paneer, day)
+        TestDb.Exec("insert into Gen_AGInvMast (dDate, nCompCode, nSellStore, nInvCancel, nDisc, nDiscType, nUserID) values (@p0, 1, 321, 0, 0, 0, 1)", day.AddHours(13))
+        Dim inv = TestDb.Scalar("select max(nInvCode) from Gen_AGInvMast where nSellStore = 321")
+        TestDb.Exec("insert into Gen_AGInvItem (nInvCode, nItCode, nQty, nRate) values (@p0, @p1, 2, 300)", inv, paneer)
+        TestDb.Exec("insert into GenTortaLio_MatDispo (dDisposeDate, nItCode, nQty, nSellStore, nCompCode) values (@p0, @p1, 1, 321, 1)", day, paneer)
+        TestDb.Exec("insert into GenTortaLio_MatIssue (dIssueDate, nItCode, nQty, nSellStore, nCompCode, nUserID, nForStore) values (@p0, @p1, 1, 321, 1, 1, 322)", day, paneer)
+
+        Dim f As New frmDayCloseStore With {.pnCompCode = 1}
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            f.dtpDate.Value = day
+            Dim g = f.DataGridView1
+            Dim p = LineOf(g, "J32 Paneer")
+            ' Opening, in, transfer in, production, out (sales), transfer out, issue, dispose, system.
+            Assert.Equal({0.0, 5, 3, 10, 2, 2, 1, 1, 12}, Enumerable.Range(2, 9).Select(Function(col) CDbl(g(col, p).Value)).ToArray())
+            TypeCell(g, 11, p, "11")
+            Assert.Equal(-1.0, CDbl(g(12, p).Value))
+            Dim c = LineOf(g, "J32 Cream")
+            Assert.Equal(3.0, CDbl(g(10, c).Value))
+            TypeCell(g, 11, c, "5")
+            TypeCell(g, 13, c, "Found in cold room")
+            Assert.Equal(2.0, CDbl(g(12, c).Value))
+            Assert.True(f.cmdSave.Enabled)
+            Click(f.cmdSave)
+            Assert.Equal("ZenraLin: Updated", mb.Texts())
+
+            Dim main = TestDb.Rows("select nDayCloseCode, nUserID, dDate, nCompCode from Gen_DayClose_Main where nSellStore = 321")
+            Assert.Equal(1, main.Rows.Count)
+            Assert.Equal(day, CDate(main.Rows(0)("dDate")).Date)
+            Assert.Equal(1, CInt(main.Rows(0)("nUserID")))
+            Dim code = main.Rows(0)("nDayCloseCode")
+            Dim lines = TestDb.Rows("select nItCode, nCloseQty, nDiff, nPro, nInQty, nOutQty from Gen_DayClose where nDayCloseCode = @p0 and nItCode in (@p1, @p2) order by nItCode", code, paneer, cream)
+            Assert.Equal(2, lines.Rows.Count)
+            Assert.Equal(11.0, CDbl(lines.Rows(0)("nCloseQty")))
+            Assert.Equal(-1.0, CDbl(lines.Rows(0)("nDiff")))
+            Assert.Equal(10.0, CDbl(lines.Rows(0)("nPro")))
+            Assert.Equal(5.0, CDbl(lines.Rows(1)("nCloseQty")))
+            Dim surplus = TestDb.Rows("select nItCode, nQty, cReason, nUserID from Gen_CALDEZODiff where nStoreCode = 321")
+            Assert.Equal(1, surplus.Rows.Count)
+            Assert.Equal(cream, CInt(surplus.Rows(0)("nItCode")))
+            Assert.Equal(2.0, CDbl(surplus.Rows(0)("nQty")))
+            Assert.Equal("Found in cold room", surplus.Rows(0)("cReason"))
+            Assert.Equal(11.0, CDbl(TestDb.Scalar("select nCloseQty from Gen_DayClose_t where nItCode = @p0 and nSellStore = 321", paneer)))
+            Assert.Equal(0, CInt(TestDb.Scalar("select nStop from GenAGItemMaster where nItCode = @p0", paneer)))
+            ' The saved day shows again, and cannot be saved twice.
+            Assert.False(f.cmdSave.Enabled)
+            Assert.Equal(11.0, CDbl(g(11, LineOf(g, "J32 Paneer")).Value))
+
+            ' The two prints: the stock sheet and the sales with stock.
+            Dim t = Now
+            Click(f.cmdPrint)
+            Click(f.cmdPrintSale)
+            Dim printed = PrintedSince(t)
+            Assert.Contains("Report: rptDayClose_Stk", printed)
+            Assert.Contains("cTital = Stock as one 15-09-2026", printed)
+            Assert.Contains("Report: rptSalesWithStock", printed)
+            Assert.Contains("cTital = 15-09-2026", printed)
+            Assert.Contains("J32 Paneer", printed)
+
+            ' The next day opens with the count; a day after a gap has no previous close.
+            f.dtpDate.Value = day.AddDays(1)
+            Assert.Equal(11.0, CDbl(g(2, LineOf(g, "J32 Paneer")).Value))
+            Assert.Equal(5.0, CDbl(g(2, LineOf(g, "J32 Cream")).Value))
+            f.dtpDate.Value = day.AddDays(2)
+            Click(f.cmdSave)
+            Assert.EndsWith("ZenraLin: No Previous Day close", mb.Texts())
+            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from Gen_DayClose_Main where nSellStore = 321")))
+
+            ' Delete reopens the day.
+            f.dtpDate.Value = day
+            Click(f.cmdDel)
+            Assert.Contains("Conformation: Want to Delete DayClose for : " & day.ToString("dd-MMM-yyyy"), mb.Texts())
+            Assert.EndsWith("ZenraLin: Completed Sucessfully, please close the form and open again", mb.Texts())
+        End Using
+        f.Close()
+        Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from Gen_DayClose_Main where nSellStore = 321")))
+        Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from Gen_DayClose where nSellStore = 321")))
+        Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from Gen_CALDEZODiff where nStoreCode = 321")))
+        Assert.True(clsAllString.Get_Close_Valid(day, 321))
+    End Sub
+
+    ' J33 (and issue 10): the ticked items of a group, each with its number of copies, show in the label
+    ' report in the viewer; items not ticked do not.
+    <Fact>
+    Public Sub LabelsShowChosenItemsWithCopies()
+        TestDb.Begin()
+        TestDb.Exec("insert into GenAGItemPrimary (cItPrimary) values ('J33 Desserts')")
+        Dim grp = CInt(TestDb.Scalar("select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J33 Desserts'"))
+        Dim kulfi = NewItem("J33 Kulfi", 0, 70)
+        Dim halwa = NewItem("J33 Halwa", 0, 90)
+        TestDb.Exec("update GenAGItemMaster set nItGrp1 = @p0, cItDesc = cItName + ' label' where nItCode in (@p1, @p2)", grp, kulfi, halwa)
+        Dim f As New frmPrintLabel
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            Pick(f.cmbGroup, "J33 Desserts")
+            Click(f.cmdSearch)
+            Dim g = f.DataGridView1
+            Assert.Equal("", mb.Texts())
+            Assert.Equal(2, g.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow))
+            Dim k = LineOf(g, "J33 Kulfi", 1)
+            TypeCell(g, 0, k, True)
+            TypeCell(g, 2, k, "3")
+            Click(f.cmdGenerate)
+            Assert.Equal("", mb.Texts())
+        End Using
+        Dim shown = f.CrystalReportViewer1.Controls(0).Text
+        f.Close()
+        Assert.Contains("Report: rptLabal", shown)
+        Dim labels = shown.Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.Contains("| J33 Kulfi label | J33 Kulfi label |")).ToList()
+        Assert.Equal(3, labels.Count)
+        Assert.Contains("| 70 |", labels(0))
+        Assert.DoesNotContain("J33 Halwa", shown.Substring(shown.IndexOf("[GenAGItemMaster]")).Split({"[GenAGItemMaster1]"}, StringSplitOptions.None)(0))
+    End Sub
+
+    ''' <summary>A pending production indent of one item (written by the indenting system, not by a screen here).</summary>
+    Private Shared Sub NewIndent(no As Integer, item As Integer, qty As Double, d As Date)
+        TestDb.Exec("insert into Gen_ProductionMast_Ind (nUcode, nComp_Srno, dDate, nCompCode) values (@p0, @p0, @p1, 1)", no, d)
+        TestDb.Exec("insert into Gen_ProductionItem_Ind (nUcode, nIndNo, nITCode, nQty, nCompleted, nRound, nCompCode) values (@p0, @p0, @p1, @p2, 0, 0, 1)", no, item, qty)
+        TestDb.Exec("insert into GenItemMaster (nItCode, cItemCode, cItDesc, cItUnit, fItMinOrd) select nItCode, 'C' + convert(varchar, nItCode), cItName, cItUnit, 0 from GenAGItemMaster where nItCode = @p0", item)
+    End Sub
+
+    ''' <summary>Picks an indent in the F3 list (frmList_item) by its number, with a double-click.</summary>
+    Private Shared Sub PickIndent(mb As MsgBoxAnswerer, no As Integer)
+        mb.OnDialog("frmList_item", Sub(d)
+                                            Dim l = CType(d, frmList_item)
+                                            dialogs.Add(d)
+                                            Dim rows = CType(l.grdList.DataSource, DataTable).Rows.Count
+                                            l.grdList.CurrentRowIndex = Enumerable.Range(0, rows).First(Function(i) CInt(l.grdList(i, 0)) = no)
+                                            Raise(l.grdList, "OnDoubleClick", EventArgs.Empty)
+                                        End Sub)
+    End Sub
+
+    ' J30 (issues 15 and 6): with a factory, a pending indent and its BOM materials in stock, F3 picks the
+    ' indent, Update works out the materials and save writes the production order through the stored
+    ' procedures, its material information and the stock and godown rows, and tells the new order
+    ' number; the saved material information and the indent read back typed; a material short of stock
+    ' is named.
+    <Fact>
+    Public Sub ProductionPlanFromIndentSaved()
+        TestDb.Begin(1, 301)
+        NewStore(301, "J30 Kitchen")
+        Dim dal = NewItem("J30 Dal Makhani", 0, 180, 301)
+        Dim urad = NewItem("J30 Urad Dal", 1, 90, 301)
+        Dim butter = NewItem("J30 Table Butter", 1, 450, 301)
+        Dim kofta = NewItem("J30 Malai Kofta", 0, 220, 301)
+        Dim cashew = NewItem("J30 Cashew", 1, 900, 301)
+        TestDb.Exec("insert into GenTortaLioBOM (nItCode, nItMCode, nQty) values (@p0, @p1, 0.2)", dal, urad)
+        TestDb.Exec("insert into GenTortaLioBOM (nItCode, nItMCode, nQty) values (@p0, @p1, 0.05)", dal, butter)
+        TestDb.Exec("insert into GenTortaLioBOM (nItCode, nItMCode, nQty) values (@p0, @p1, 0.1)", kofta, cashew)
+        SetStock(urad, 301, 10)
+        SetStock(butter, 301, 5)
+        SetStock(cashew, 301, 0.5)
+        Dim day = New Date(2026, 10, 5)
+        NewIndent(3001, dal, 20, day)
+        NewIndent(3002, kofta, 10, day)
+
+        Dim f As New frmProduction_new With {.nCompCode = 1, .dST_Date = New Date(2026, 4, 1), .dED_Date = New Date(2027, 3, 31)}
+        Using mb As New MsgBoxAnswerer()
+            f.Show()
+            Application.DoEvents()
+            Assert.Equal("Kitchen", f.cmbFactory.Text)
+            f.dtpDate.Value = day
+            f.rdBaseOnident.Checked = True
+            Application.DoEvents()
+            ' Mono's combo raises its selection event while the alternate-item list is bound, before
+            ' any material is worked out (.NET does not), and the program's handler reports that it
+            ' has no stock table yet; those messages are left out here.
+            Assert.True(mb.Shown.All(Function(x) x.StartsWith("item Name: ")), mb.Texts())
+            mb.Shown.Clear()
+            PickIndent(mb, 3001)
+            Click(f.cmdIndent)
+            Assert.Equal("3001", f.txtIndent.Text)
+            Assert.Equal("J30 Dal Makhani", f.txtDesc.Text)
+            Assert.Equal("20", f.txtQty.Text)
+            Click(f.cmdUPD)
+            Assert.Equal("", mb.Texts())
+            Click(f.cmdSave)
+            Dim mast = TestDb.Rows("select nUcode, nInd_no, dDate, nCompCode, nFactCode, nComp_Srno, cRef_no from Gen_ProductionMast_Pro where nInd_no = 3001")
+            Assert.Equal(1, mast.Rows.Count)
+            Dim order = CDbl(mast.Rows(0)("nUcode"))
+            Dim srno = CStr(mast.Rows(0)("nComp_Srno"))
+            Assert.Equal("ZenraLin: Your Production Order Sucessfully Saved with No.: " & srno, mb.Texts())
+            Assert.Equal(day, CDate(mast.Rows(0)("dDate")).Date)
+            Assert.Equal(1, CInt(mast.Rows(0)("nFactCode")))
+            Assert.Equal(srno, CStr(mast.Rows(0)("cRef_no")))
+            Dim items = TestDb.Rows("select nItCode, nQty, nInd_No from Gen_ProductionItem_Pro where nProOrd_No = @p0", order)
+            Assert.Equal(1, items.Rows.Count)
+            Assert.Equal(dal, CInt(items.Rows(0)("nItCode")))
+            Assert.Equal(20.0, CDbl(items.Rows(0)("nQty")))
+            ' The stock of each material goes down by what was issued, booked as godown movements.
+            Assert.Equal(-4.0, CDbl(TestDb.Scalar("select sum(fQty) from GenItemStock where nItCode = @p0", urad)))
+            Assert.Equal(-1.0, CDbl(TestDb.Scalar("select sum(fQty) from GenItemStock where nItCode = @p0", butter)))
+            Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenGodown_Trn where nOrderNo = @p0", order)))
+
+            ' Issue 6: the order's material information and the indent, filled typed by the program's own code.
+            Dim po As New ProductionOrder
+            Assert.True(New clsTestDataSet().call_datset_Type("select nUcode, nProNo, nItCode, nIt_MCode, nQty, dDate, nQtyFinal, nIssue, nJob from Gen_MatInfo where nProNo = " & order & " order by nIssue", po.Tables("Gen_MatInfo"), 0))
+            Dim mat = po.Tables("Gen_MatInfo").Rows.Cast(Of ProductionOrder.Gen_MatInfoRow).ToList()
+            Assert.Equal(2, mat.Count)
+            Assert.Equal(CDbl(butter), mat(0).nIt_MCode)
+            Assert.Equal(1.0, mat(0).nIssue)
+            Assert.Equal(CDbl(urad), mat(1).nIt_MCode)
+            Assert.Equal(4.0, mat(1).nIssue)
+            Assert.Equal(CDbl(dal), mat(1).nItCode)
+            Assert.True(New clsTestDataSet().call_datset_Type("select nUcode, nComp_Srno, dDate, nCompCode from Gen_ProductionMast_Ind where nUcode = 3001", po.Tables("Gen_ProductionMast_Ind"), 0))
+            Dim ind = CType(po.Tables("Gen_ProductionMast_Ind").Rows(0), ProductionOrder.Gen_ProductionMast_IndRow)
+            Assert.Equal(3001.0, ind.nUcode)
+            Assert.Equal(day, ind.dDate)
+
+            ' An indent whose material is short of stock: the material is named.
+            PickIndent(mb, 3002)
+            Click(f.cmdIndent)
+            Assert.Equal("3002", f.txtIndent.Text)
+            Click(f.cmdUPD)
+            Assert.EndsWith(vbLf & "ZenraLin: :: " & cashew & " :: has unsuffesient Stock", mb.Texts())
+        End Using
+        f.Close()
+    End Sub
+End Class
