@@ -362,4 +362,17 @@ Endzz:
         Return False
 
     End Function
+    ''' <summary>
+    ''' Writes the boxes bound through this manager into its current row before EndCurrentEdit, as
+    ''' .NET's EndCurrentEdit does itself and Mono's does not; a box that does not parse leaves the
+    ''' row's value.
+    ''' </summary>
+    Public Sub Write_Bound_Values(ByVal vBM As BindingManagerBase)
+        For Each vBind As Binding In vBM.Bindings
+            Try
+                vBind.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
 End Module

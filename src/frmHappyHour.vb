@@ -86,14 +86,7 @@ Public Class frmHappyHour
 
                 ' Commit the bound control values first. A row from AddNew is not in the table
                 ' until this call, so indexing it below would fail.
-                ' The bound boxes are written into the row first, as .NET's EndCurrentEdit does and
-                ' Mono's does not; a box that does not parse leaves the row's value.
-                For Each vBind As Binding In Me.BindingContext(Me.DssoDetail1, "Gen_Happy").Bindings
-                    Try
-                        vBind.WriteValue()
-                    Catch ex As Exception
-                    End Try
-                Next
+                Write_Bound_Values(Me.BindingContext(Me.DssoDetail1, "Gen_Happy"))
                 Me.BindingContext(Me.DssoDetail1, "Gen_Happy").EndCurrentEdit()
 
                 ' Position is used as a row index in the table. This holds only while the bound

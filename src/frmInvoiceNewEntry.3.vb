@@ -68,14 +68,7 @@ Partial Public Class frmInvoiceNewEntry
             Calcualte_tota()
             ' Pushes pending grid edits into the rows, or the last edited cell would be missed by
             ' the Update calls.
-            ' The boxes bound to the bill row are written into it first, as .NET's EndCurrentEdit
-            ' does and Mono's does not; a box that does not parse leaves the row's value.
-            For Each vBind As Binding In Me.BindingContext(DssoDetail1, "Gen_AGInvMast").Bindings
-                Try
-                    vBind.WriteValue()
-                Catch ex As Exception
-                End Try
-            Next
+            Write_Bound_Values(Me.BindingContext(DssoDetail1, "Gen_AGInvMast"))
             Me.BindingContext(DssoDetail1, "Gen_AGInvMast").EndCurrentEdit()
             Me.BindingContext(DssoDetail1, "Gen_AGInvItem").EndCurrentEdit()
             If pnOrderNo = 0 Then

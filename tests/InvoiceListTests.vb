@@ -9,11 +9,6 @@ Public Class InvoiceListTests
         GlbSlogan = ""
     End Sub
 
-    Private Shared Function NewItem(name As String, price As Double) As Integer
-        TestDb.Exec("INSERT INTO GenAGItemMaster (cItName, cItDesc, cItUnit, nPrice, nItPrimaryCode, nItGrp1, nRaw, nStop) VALUES (@p0, @p0, 'Nos', @p1, 1, 1, 0, 0)", name, price)
-        Return CInt(TestDb.Scalar("Select nItCode from GenAGItemMaster where cItName = @p0", name))
-    End Function
-
     ''' <summary>A new bill in frmInvoice: lines as the grid holds them (item, its price, quantity),
     ''' the bill date picked, Save; returns the new invoice code.</summary>
     Private Shared Function SaveBill(day As Date, ParamArray lines() As Object) As Integer
@@ -62,7 +57,7 @@ Public Class InvoiceListTests
     <Fact>
     Public Sub SavedInvoicesAreListedForTheirDatesAndNotOutside()
         Begin()
-        Dim tea = NewItem("list-tea", 20), cake = NewItem("list-cake", 45)
+        Dim tea = TestDb.NewItem("list-tea", 20), cake = TestDb.NewItem("list-cake", 45)
         Dim first = SaveBill(New Date(2026, 6, 10), tea, 20.0, 3.0)
         Dim second = SaveBill(New Date(2026, 6, 12), cake, 45.0, 2.0, tea, 20.0, 1.0)
         Using mb As New MsgBoxAnswerer()
@@ -87,7 +82,7 @@ Public Class InvoiceListTests
     <Fact>
     Public Sub OpeningAnInvoiceShowsThatBill()
         Begin()
-        Dim soup = NewItem("open-soup", 60), bread = NewItem("open-bread", 15)
+        Dim soup = TestDb.NewItem("open-soup", 60), bread = TestDb.NewItem("open-bread", 15)
         Dim inv = SaveBill(New Date(2026, 7, 3), soup, 60.0, 2.0, bread, 15.0, 4.0)
         Using mb As New MsgBoxAnswerer()
             Dim l = OpenList(New Date(2026, 7, 3), New Date(2026, 7, 3))
@@ -107,7 +102,7 @@ Public Class InvoiceListTests
     <Fact>
     Public Sub ClearBillSettlesACreditBill()
         Begin()
-        Dim juice = NewItem("credit-juice", 30)
+        Dim juice = TestDb.NewItem("credit-juice", 30)
         Dim inv = SaveBill(New Date(2026, 7, 8), juice, 30.0, 5.0)
         Using mb As New MsgBoxAnswerer()
             Dim pay As New frmCashCard

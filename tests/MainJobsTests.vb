@@ -19,11 +19,6 @@ Public Class MainJobsTests
         Return CInt(TestDb.Scalar("Select nUserID from Gen_TortaLioUser where cUserName = @p0", name))
     End Function
 
-    Private Shared Function NewItem(name As String, price As Double) As Integer
-        TestDb.Exec("INSERT INTO GenAGItemMaster (cItName, cItDesc, cItUnit, nPrice, nItPrimaryCode, nItGrp1, nRaw, nStop) VALUES (@p0, @p0, 'Nos', @p1, 1, 1, 0, 0)", name, price)
-        Return CInt(TestDb.Scalar("Select nItCode from GenAGItemMaster where cItName = @p0", name))
-    End Function
-
     Private Shared Function NewBill(user As Integer, day As Date, Optional closed As Integer = 0) As Integer
         TestDb.Exec("INSERT INTO Gen_AGInvMast (dDate, nCompCode, nInvType, nUserID, nSellStore, nClose, nPayOn) VALUES (@p0, 1, 1, @p1, 1, @p2, 0)", day, user, closed)
         Return CInt(TestDb.Scalar("Select max(nInvCode) from Gen_AGInvMast"))
@@ -197,7 +192,7 @@ Public Class MainJobsTests
     <Fact>
     Public Sub StoppedItemIsListedAndRefusedThenSellsAgain()
         TestDb.Begin()
-        Dim pizza = NewItem("stop-pizza", 250), pasta = NewItem("stop-pasta", 180)
+        Dim pizza = TestDb.NewItem("stop-pizza", 250), pasta = TestDb.NewItem("stop-pasta", 180)
         Dim s As New frmStopSell
         Dim stopped = Function() s.DsMaterialManagement1.Tables("GenAGItemMaster1").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("nItCode"))).ToList()
         Using mb As New MsgBoxAnswerer()
@@ -258,8 +253,8 @@ Public Class MainJobsTests
     <Fact>
     Public Sub SyncConsumptionWritesTheBomQuantitiesOnce()
         TestDb.Begin()
-        Dim burger = NewItem("sync-burger", 120), fries = NewItem("sync-fries", 60)
-        Dim bun = NewItem("sync-bun", 5), potato = NewItem("sync-potato", 2)
+        Dim burger = TestDb.NewItem("sync-burger", 120), fries = TestDb.NewItem("sync-fries", 60)
+        Dim bun = TestDb.NewItem("sync-bun", 5), potato = TestDb.NewItem("sync-potato", 2)
         TestDb.Exec("INSERT INTO GenTortaLioBOM (nItCode, nItMCode, nQty) VALUES (@p0, @p1, 1)", burger, bun)
         TestDb.Exec("INSERT INTO GenTortaLioBOM (nItCode, nItMCode, nQty) VALUES (@p0, @p1, 0.25)", burger, potato)
         TestDb.Exec("INSERT INTO GenTortaLioBOM (nItCode, nItMCode, nQty) VALUES (@p0, @p1, 0.5)", fries, potato)

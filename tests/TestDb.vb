@@ -19,6 +19,12 @@ Public Module TestDb
         GlbSalesStore = vnStore
     End Sub
 
+    ''' <summary>A finished item of group 1 sold at the price; returns its code.</summary>
+    Public Function NewItem(ByVal name As String, ByVal price As Double) As Integer
+        Exec("INSERT INTO GenAGItemMaster (cItName, cItDesc, cItUnit, nPrice, nItPrimaryCode, nItGrp1, nRaw, nStop) VALUES (@p0, @p0, 'Nos', @p1, 1, 1, 0, 0)", name, price)
+        Return CInt(Scalar("Select nItCode from GenAGItemMaster where cItName = @p0", name))
+    End Function
+
     Private Function Command(ByVal con As SqlConnection, ByVal sql As String, ByVal args() As Object) As SqlCommand
         Dim cmd As New SqlCommand(sql, con)
         For i As Integer = 0 To args.Length - 1
