@@ -92,6 +92,16 @@ Public Class frmMain
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Each child window gets a BindingContext of its own when it joins the MDI client, as every
+    ''' Form has on .NET (Mono hands a child the main window's).
+    ''' </summary>
+    Private Sub frmMain_ControlAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles Me.ControlAdded
+        If TypeOf e.Control Is MdiClient Then
+            AddHandler e.Control.ControlAdded, Sub(s As Object, c As ControlEventArgs) c.Control.BindingContext = New BindingContext
+        End If
+    End Sub
+
     Private Sub frmMain_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
 
     End Sub

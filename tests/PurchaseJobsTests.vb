@@ -93,10 +93,9 @@ Public Class PurchaseJobsTests
     End Sub
 
     Private Shared Function OpenInward() As frmPurchase
-        Dim f As New frmPurchase With {.pnCompCode = 1, .vdST_DT = #4/1/2026#, .vdED_DT = #3/31/2027#}
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Dim m = TestDb.ShowMain()
+        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
+        Return TestDb.Open(Of frmPurchase)(m, m.cmdPurchaseInward)
     End Function
 
     ' A line as typed into the inward item grid: item, store, rate, quantity.

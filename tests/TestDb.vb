@@ -19,6 +19,28 @@ Public Module TestDb
         GlbSalesStore = vnStore
     End Sub
 
+    ''' <summary>
+    ''' The main window shown as a registered copy shows it after its start and login: its Load (the
+    ''' start, which meets the licence check) is left out, so the window is made the MDI container
+    ''' Load would make it.
+    ''' </summary>
+    Public Function ShowMain() As frmMain
+        Dim m As New frmMain
+        GetType(Form).GetEvent("Load").RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "frmMain_Load"))
+        m.Controls.Add(New MdiClient With {.Dock = DockStyle.Fill, .Name = "mdiClient1", .BackColor = Drawing.Color.CornflowerBlue})
+        m.IsMdiContainer = True
+        m.Show()
+        Application.DoEvents()
+        Return m
+    End Function
+
+    ''' <summary>Presses the main window's button as a click does; returns the MDI child it opened.</summary>
+    Public Function Open(Of T As Form)(ByVal m As frmMain, ByVal button As Control) As T
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
+        Application.DoEvents()
+        Return m.MdiChildren.OfType(Of T)().Last()
+    End Function
+
     ''' <summary>A finished item of group 1 sold at the price; returns its code.</summary>
     Public Function NewItem(ByVal name As String, ByVal price As Double) As Integer
         Exec("INSERT INTO GenAGItemMaster (cItName, cItDesc, cItUnit, nPrice, nItPrimaryCode, nItGrp1, nRaw, nStop) VALUES (@p0, @p0, 'Nos', @p1, 1, 1, 0, 0)", name, price)
