@@ -38,7 +38,7 @@ Partial Public Class frmProduction_new
         If DTGridItem.Rows.Count > 0 Then
             ' Grid columns are read by position (3 code, 4 description, 5 unit, 1 quantity), so
             ' the grid's column order must not change.
-            cmbItemCode.SelectedValue = Find_Itemcode(DTGridItem.Rows(0).Item(3))
+            cmbItemCode.SelectedValue = Convert.ChangeType(Find_Itemcode(DTGridItem.Rows(0).Item(3)), DT_Item.Columns("nITCode").DataType)
             txtDesc.Text = DTGridItem.Rows(0).Item(4)
             txtUnit.Text = DTGridItem.Rows(0).Item(5)
             txtQty.Text = DTGridItem.Rows(0).Item(1)

@@ -33,8 +33,8 @@ Partial Public Class frmProduction_new
                 If DT_Item.Rows.Count > 0 Then
                     cmbItemCode.Enabled = True
                     With cmbItemCode
-                        .DataSource = DV_Item
                         .ValueMember = "nITCode"
+                        .DataSource = DV_Item
                         .DisplayMember = "cItDesc"
                     End With
                 End If
