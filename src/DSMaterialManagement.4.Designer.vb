@@ -398,6 +398,7 @@ Partial Public Class DSMaterialManagement
             MyBase.Columns.Add(Me.columncPrimarySImage)
             Me.columncPrimaryBImage = New Global.System.Data.DataColumn("cPrimaryBImage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncPrimaryBImage)
+            Me.columncPrimarySImage.DefaultValue = CType("",Object)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

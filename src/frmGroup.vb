@@ -78,7 +78,7 @@ Public Class frmGroup
 
             ' SelectedIndex doubles as the row index because the combo is bound to this same
             ' table, so both keep the same order. The image name is never null here because the
-            ' load query turns nulls into ''.
+            ' load query turns nulls into '' and a new row takes the column's '' default.
             If ComboBox1.SelectedIndex >= 0 AndAlso DsMaterialManagement1.GenAGItemPrimary.Item(ComboBox1.SelectedIndex).cPrimarySImage.Trim.Length > 0 Then
                 pct1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\" & DsMaterialManagement1.GenAGItemPrimary.Item(ComboBox1.SelectedIndex).cPrimarySImage)
             End If

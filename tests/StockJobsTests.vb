@@ -295,7 +295,7 @@ Public Class StockJobsTests
         Using bmp As New Drawing.Bitmap(4, 4)
             bmp.Save(img, Drawing.Imaging.ImageFormat.Png)
         End Using
-        Dim f As New frmItemMaster
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
             mb.OnDialog("frmGroup", Sub(d)
                                          Dim g = CType(d, frmGroup)
@@ -312,15 +312,13 @@ Public Class StockJobsTests
                                          g.TabControl1.SelectedIndex = 0
                                          Click(g.cmdExit)
                                      End Sub)
-            f.Show()
-            Application.DoEvents()
+            Dim f = TestDb.Open(Of frmItemMaster)(m, m.cmdITemMaster)
             Raise(f.Label12, "OnClick", EventArgs.Empty)
-            Assert.Contains("ZenraLin: Updated" & vbLf, mb.Texts())
-            Assert.EndsWith("ZenraLin: Image Uploded", mb.Texts())
+            Assert.Equal("ZenraLin: Updated" & vbLf & "ZenraLin: Image Uploded", mb.Texts())
+            Assert.True(f.cmbItemGroup.FindStringExact("J9 Soups") >= 0)
         End Using
+        m.Dispose()
         Dim code = CLng(TestDb.Scalar("select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J9 Soups'"))
-        Assert.True(f.cmbItemGroup.FindStringExact("J9 Soups") >= 0)
-        f.Close()
         Dim stored = CStr(TestDb.Scalar("select cPrimarySImage from GenAGItemPrimary where nItPrimaryCode = @p0", code))
         Assert.Equal("Grp-" & code & "-" & IO.Path.GetFileName(img), stored)
         Assert.True(IO.File.Exists(IO.Path.Combine(Application.StartupPath, stored)))
@@ -787,19 +785,19 @@ Public Class StockJobsTests
                                         End Sub)
     End Sub
 
-    ' J30 (issues 15 and 6): with a factory, a pending indent and its BOM materials in stock, F3 picks the
-    ' indent, Update works out the materials and save writes the production order through the stored
-    ' procedures, its material information and the stock and godown rows, and tells the new order
-    ' number; the saved material information and the indent read back typed; a material short of stock
-    ' is named.
+    ' J30 (issues 15, 6 and 26): opened from the main window in All Item mode, the product shown
+    ' first has its description and unit; a product picked, updated twice and saved keeps its
+    ' product, and save writes the production order through the stored procedures, its material
+    ' information and the stock and godown rows, and tells the new order number; the saved material
+    ' information and an indent read back typed; an indent (F3) whose material is short of stock is named.
     <Fact>
-    Public Sub ProductionPlanFromIndentSaved()
+    Public Sub ProductionPlanSavedAndIndentChecked()
         TestDb.Begin(1, 301)
         NewStore(301, "J30 Kitchen")
         Dim dal = NewItem("J30 Dal Makhani", 0, 180, 301)
         Dim urad = NewItem("J30 Urad Dal", 1, 90, 301)
         Dim butter = NewItem("J30 Table Butter", 1, 450, 301)
-        Dim kofta = NewItem("J30 Malai Kofta", 0, 220, 301)
+        Dim kofta = NewItem("J30 Aloo Kofta", 0, 220, 301)
         Dim cashew = NewItem("J30 Cashew", 1, 900, 301)
         TestDb.Exec("insert into GenTortaLioBOM (nItCode, nItMCode, nQty) values (@p0, @p1, 0.2)", dal, urad)
         TestDb.Exec("insert into GenTortaLioBOM (nItCode, nItMCode, nQty) values (@p0, @p1, 0.05)", dal, butter)
@@ -808,41 +806,39 @@ Public Class StockJobsTests
         SetStock(butter, 301, 5)
         SetStock(cashew, 301, 0.5)
         Dim day = New Date(2026, 10, 5)
-        NewIndent(3001, dal, 20, day)
         NewIndent(3002, kofta, 10, day)
 
-        Dim f As New frmProduction_new With {.nCompCode = 1, .dST_Date = New Date(2026, 4, 1), .dED_Date = New Date(2027, 3, 31)}
+        Dim m = TestDb.ShowMain()
+        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
+            Dim f = TestDb.Open(Of frmProduction_new)(m, m.cmdProduction)
             Assert.Equal("Kitchen", f.cmbFactory.Text)
+            Assert.True(f.rdAllItem.Checked)
+            Assert.Equal(f.cmbItemCode.Text, f.txtDesc.Text)
+            Assert.NotEqual("", f.txtUnit.Text)
             f.dtpDate.Value = day
-            f.rdBaseOnident.Checked = True
-            Application.DoEvents()
+            Pick(f.cmbItemCode, "J30 Dal Makhani")
+            Type(f.txtQty, "20")
+            Click(f.cmdUPD)
+            Click(f.cmdUPD)
+            Assert.Equal("J30 Dal Makhani", f.cmbItemCode.Text)
             ' Mono's combo raises its selection event while the alternate-item list is bound, before
             ' any material is worked out (.NET does not), and the program's handler reports that it
             ' has no stock table yet; those messages are left out here.
             Assert.True(mb.Shown.All(Function(x) x.StartsWith("item Name: ")), mb.Texts())
             mb.Shown.Clear()
-            PickIndent(mb, 3001)
-            Click(f.cmdIndent)
-            Assert.Equal("3001", f.txtIndent.Text)
-            Assert.Equal("J30 Dal Makhani", f.txtDesc.Text)
-            Assert.Equal("20", f.txtQty.Text)
-            Click(f.cmdUPD)
-            Assert.Equal("", mb.Texts())
             Click(f.cmdSave)
-            Dim mast = TestDb.Rows("select nUcode, nInd_no, dDate, nCompCode, nFactCode, nComp_Srno, cRef_no from Gen_ProductionMast_Pro where nInd_no = 3001")
-            Assert.Equal(1, mast.Rows.Count)
+            Dim mast = TestDb.Rows("select nUcode, nInd_no, dDate, nCompCode, nFactCode, nComp_Srno, cRef_no from Gen_ProductionMast_Pro where nUcode = (select max(nUcode) from Gen_ProductionMast_Pro)")
             Dim order = CDbl(mast.Rows(0)("nUcode"))
             Dim srno = CStr(mast.Rows(0)("nComp_Srno"))
             Assert.Equal("ZenraLin: Your Production Order Sucessfully Saved with No.: " & srno, mb.Texts())
             Assert.Equal(day, CDate(mast.Rows(0)("dDate")).Date)
             Assert.Equal(1, CInt(mast.Rows(0)("nFactCode")))
             Assert.Equal(srno, CStr(mast.Rows(0)("cRef_no")))
-            Dim items = TestDb.Rows("select nItCode, nQty, nInd_No from Gen_ProductionItem_Pro where nProOrd_No = @p0", order)
+            Dim items = TestDb.Rows("select nItCode, cItDesc, nQty from Gen_ProductionItem_Pro where nProOrd_No = @p0", order)
             Assert.Equal(1, items.Rows.Count)
             Assert.Equal(dal, CInt(items.Rows(0)("nItCode")))
+            Assert.Equal("J30 Dal Makhani", items.Rows(0)("cItDesc"))
             Assert.Equal(20.0, CDbl(items.Rows(0)("nQty")))
             ' The stock of each material goes down by what was issued, booked as godown movements.
             Assert.Equal(-4.0, CDbl(TestDb.Scalar("select sum(fQty) from GenItemStock where nItCode = @p0", urad)))
@@ -859,18 +855,23 @@ Public Class StockJobsTests
             Assert.Equal(CDbl(urad), mat(1).nIt_MCode)
             Assert.Equal(4.0, mat(1).nIssue)
             Assert.Equal(CDbl(dal), mat(1).nItCode)
-            Assert.True(New clsTestDataSet().call_datset_Type("select nUcode, nComp_Srno, dDate, nCompCode from Gen_ProductionMast_Ind where nUcode = 3001", po.Tables("Gen_ProductionMast_Ind"), 0))
+            Assert.True(New clsTestDataSet().call_datset_Type("select nUcode, nComp_Srno, dDate, nCompCode from Gen_ProductionMast_Ind where nUcode = 3002", po.Tables("Gen_ProductionMast_Ind"), 0))
             Dim ind = CType(po.Tables("Gen_ProductionMast_Ind").Rows(0), ProductionOrder.Gen_ProductionMast_IndRow)
-            Assert.Equal(3001.0, ind.nUcode)
+            Assert.Equal(3002.0, ind.nUcode)
             Assert.Equal(day, ind.dDate)
 
-            ' An indent whose material is short of stock: the material is named.
+            ' An indent whose material is short of stock: F3 fills it in, Update names the material.
+            f.rdBaseOnident.Checked = True
+            Application.DoEvents()
+            mb.Shown.Clear()
             PickIndent(mb, 3002)
             Click(f.cmdIndent)
             Assert.Equal("3002", f.txtIndent.Text)
+            Assert.Equal("J30 Aloo Kofta", f.txtDesc.Text)
+            Assert.Equal("10", f.txtQty.Text)
             Click(f.cmdUPD)
-            Assert.EndsWith(vbLf & "ZenraLin: :: " & cashew & " :: has unsuffesient Stock", mb.Texts())
+            Assert.Equal("ZenraLin: :: " & cashew & " :: has unsuffesient Stock", mb.Texts())
         End Using
-        f.Close()
+        m.Dispose()
     End Sub
 End Class
