@@ -144,31 +144,32 @@ Public Class StockJobsTests
         TestDb.Exec("insert into Gen_DayClose_Main (nUserID, dDate, dEnterDate, nSellStore, nCompCode) values (1, @p0, @p0, @p1, 1)", d, store)
     End Sub
 
-    ' J6 and issue 8: a new item and an edit saved through frmItemMaster's own adapter, read back and listed.
+    ' J6 and issues 8 and 26: a new item (its Landing left empty) and an edit saved through frmItemMaster's
+    ' own adapter, read back and listed; the form then closes with its Exit.
     <Fact>
     Public Sub ItemMasterSavesNewAndEditedItem()
         TestDb.Begin()
         TestDb.Exec("insert into GenAGItemPrimary (cItPrimary) values ('J6 Starters')")
         Dim grp = CInt(TestDb.Scalar("select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J6 Starters'"))
-        Dim f As New frmItemMaster
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
-            f.cmdNew.PerformClick()
-            Application.DoEvents()
+            Dim f = TestDb.Open(Of frmItemMaster)(m, m.cmdITemMaster)
+            Click(f.cmdNew)
             Type(f.txtItName, "J6 Paneer Tikka")
             Type(f.txtUnit, "PLT")
             Type(f.txtPrice, "180")
+            Type(f.txtLanding, "")
             Type(f.txtHSN, "2106")
             Pick(f.cmbGroup, "Main Counter")
             Pick(f.cmbItemGroup, "J6 Starters")
             Pick(f.cmbMainType, "Raw Material")
             Click(f.cmdSave)
             Assert.Equal("ZenraLin: Updated", mb.Texts())
-            Dim dt = TestDb.Rows("select nItCode, cItUnit, nPrice, cHSNCode, nItPrimaryCode, nItGrp1, nRaw from GenAGItemMaster where cItName = 'J6 Paneer Tikka'")
+            Dim dt = TestDb.Rows("select nItCode, cItUnit, nPrice, nLanding, cHSNCode, nItPrimaryCode, nItGrp1, nRaw from GenAGItemMaster where cItName = 'J6 Paneer Tikka'")
             Assert.Equal(1, dt.Rows.Count)
             Assert.Equal("PLT", dt.Rows(0)("cItUnit"))
             Assert.Equal(180.0, CDbl(dt.Rows(0)("nPrice")))
+            Assert.Equal(DBNull.Value, dt.Rows(0)("nLanding"))
             Assert.Equal("2106", dt.Rows(0)("cHSNCode"))
             Assert.Equal(1, CInt(dt.Rows(0)("nItPrimaryCode")))
             Assert.Equal(grp, CInt(dt.Rows(0)("nItGrp1")))
@@ -186,8 +187,10 @@ Public Class StockJobsTests
             Click(f.cmdSave)
             Assert.Equal(195.0, CDbl(TestDb.Scalar("select nPrice from GenAGItemMaster where nItCode = @p0", code)))
             Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from GenAGItemMaster where cItName = 'J6 Paneer Tikka'")))
+            Click(f.cmdExit)
+            Assert.True(f.IsDisposed)
         End Using
-        f.Close()
+        m.Dispose()
     End Sub
 
     ' J7: the export writes the items, with their group names, to ItemMaster<date>.csv in the chosen folder.
