@@ -6,8 +6,8 @@
 INSERT INTO GenSalesStore (nSellStore, cSellStoreName, nActive, nCompCode) VALUES (1, 'Main Counter', 0, 1)
 GO
 
--- The login user admin / admin (nUserID 1 from the identity), store 1, company 1, year 1.
-INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES ('admin', 'admin', 1, 1, 1, 1)
+-- The login user admin / admin (nUserID 1 from the identity; nActive 0 = active), store 1, company 1, year 1.
+INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES ('admin', 'admin', 0, 1, 1, 1)
 GO
 
 -- Accounting year 1 (the user's nYcode): 1 April 2026 to 31 March 2027.

@@ -19,7 +19,7 @@ Public Class frmLogin
             End If
             Dim con As New GeneralConnection
             con.cnn("OPEN")
-            Dim cmd As New SqlCommand("Select nUserID, cUserName, isnull(nStore,0) as nStore, isnull(nCompCode,1) as nCompCode from Gen_TortaLioUser where cUserName = @cUserName and cPassWord = @cPassWord and isnull(nActive,0) = 1", con.Business_conn)
+            Dim cmd As New SqlCommand("Select nUserID, cUserName, isnull(nStore,0) as nStore, isnull(nCompCode,1) as nCompCode from Gen_TortaLioUser where cUserName = @cUserName and cPassWord = @cPassWord and isnull(nActive,0) = 0", con.Business_conn)
             cmd.Parameters.AddWithValue("@cUserName", txtUserName.Text.Trim)
             cmd.Parameters.AddWithValue("@cPassWord", txtPassword.Text)
             Dim dtUser As New DataTable

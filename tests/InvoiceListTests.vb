@@ -129,7 +129,7 @@ Public Class InvoiceListTests
     <Fact>
     Public Sub UserLogShowsTheLoginAndTheExitWithTheUserName()
         Begin()
-        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES ('log-user', 'log-pw', 1, 1, 1, 1)")
+        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES ('log-user', 'log-pw', 0, 1, 1, 1)")
         Using mb As New MsgBoxAnswerer()
             Dim login As New frmLogin
             login.Show()

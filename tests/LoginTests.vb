@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class LoginTests
     Private Shared Function NewUser(name As String, password As String, store As Integer) As Integer
-        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 1, @p2, 1, 1)", name, password, store)
+        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 0, @p2, 1, 1)", name, password, store)
         Return CInt(TestDb.Scalar("Select nUserID from Gen_TortaLioUser where cUserName = @p0", name))
     End Function
 

@@ -15,7 +15,7 @@ Public Class MainJobsTests
     End Sub
 
     Private Shared Function NewUser(name As String, password As String) As Integer
-        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 1, 1, 1, 1)", name, password)
+        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 0, 1, 1, 1)", name, password)
         Return CInt(TestDb.Scalar("Select nUserID from Gen_TortaLioUser where cUserName = @p0", name))
     End Function
 
@@ -276,8 +276,9 @@ Public Class MainJobsTests
         TestDb.Begin()
     End Sub
 
-    ' J36: User Update makes a user with a store, active flag and menu rights (its key from
-    ' @vnOut); saved inactive the user cannot log in, made active with a right edited it can.
+    ' J36: User Update (opened from the main window) makes a user with a store, "De-Activate" and
+    ' menu rights (its key from @vnOut); saved with "De-Activate" unticked (nActive 0) the user logs
+    ' in, re-saved with it ticked (nActive 1) and a right edited the user is refused; admin still logs in.
     <Fact>
     Public Sub NewUserWithStoreAndRightsLogsInOnceActive()
         TestDb.Begin()
@@ -286,12 +287,12 @@ Public Class MainJobsTests
                 TestDb.Exec("INSERT INTO GenCALDEZOMenu (nMenuNo, cMenuName, cSysName, nType) VALUES (@p0, @p1, @p2, 1)", m.No, m.Name, m.Sys)
             End If
         Next
-        Dim f As New frmUserUpdate
+        Dim main = TestDb.ShowMain()
+        main.pnCompCode = 1 : main.pdST_DT = #4/1/2026# : main.pdED_DT = #3/31/2027#
         Dim rights = Function(user As Integer) TestDb.Rows("Select nMenuNo, nA from GenTortaLioUserRights where nUserCode = @p0 and nMenuNo in (3, 8) order by nMenuNo", user).Rows.Cast(Of DataRow).Select(Function(r) $"{r("nMenuNo")}:{r("nA")}").ToList()
         Dim userId As Integer
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
+            Dim f = TestDb.Open(Of frmUserUpdate)(main, main.cmdUM)
             f.cmdNew.PerformClick()
             f.txtUserName.Focus()
             f.txtUserName.Text = "um-waiter"
@@ -299,6 +300,7 @@ Public Class MainJobsTests
             f.txtPassword.Text = "um-pw"
             f.cmbStore.Focus()
             f.cmbStore.SelectedValue = 1L
+            Assert.Equal("De-Activate", f.chkActive.Text)
             f.chkActive.Checked = False
             Tick(f, "Invoice List", True)
             f.cmdSave.PerformClick()
@@ -309,7 +311,9 @@ Public Class MainJobsTests
             Assert.Equal(0, CInt(row("nActive")))
             Assert.Equal(1, CInt(row("nStore")))
             Assert.Equal({"3:1", "8:0"}, rights(userId))
-            Assert.False(LogIn("um-waiter", "um-pw"))
+            Assert.Equal("logged in", LogIn("um-waiter", "um-pw"))
+            Assert.Equal(userId, GlbUserCode)
+            Assert.Equal(1, GlbSalesStore)
 
             mb.Shown.Clear()
             f.cmbUser.SelectedValue = CLng(userId)
@@ -322,9 +326,9 @@ Public Class MainJobsTests
         End Using
         Assert.Equal(1, Count("Select nActive from Gen_TortaLioUser where nUserID = @p0", userId))
         Assert.Equal({"3:1", "8:1"}, rights(userId))
-        Assert.True(LogIn("um-waiter", "um-pw"))
-        Assert.Equal(userId, GlbUserCode)
-        Assert.Equal(1, GlbSalesStore)
+        Assert.Equal("Login: Invalid User Name or Password", LogIn("um-waiter", "um-pw"))
+        Assert.Equal("logged in", LogIn("admin", "admin"))
+        main.Dispose()
         TestDb.Begin()
     End Sub
 
@@ -334,7 +338,8 @@ Public Class MainJobsTests
         row.Cells(0).Value = If(value, 1, 0)
     End Sub
 
-    Private Shared Function LogIn(name As String, password As String) As Boolean
+    ''' <summary>Logs in through frmLogin; returns "logged in", else the messages it showed.</summary>
+    Private Shared Function LogIn(name As String, password As String) As String
         Using mb As New MsgBoxAnswerer()
             Dim l As New frmLogin
             l.Show()
@@ -343,7 +348,7 @@ Public Class MainJobsTests
             l.cmdOK.PerformClick()
             Application.DoEvents()
             If Not l.pbValid Then l.Close()
-            Return l.pbValid
+            Return If(l.pbValid, "logged in", mb.Texts())
         End Using
     End Function
 End Class
