@@ -736,7 +736,7 @@ Public Class StockJobsTests
     End Sub
 
     ' J33 (and issue 10): the ticked items of a group, each with its number of copies, show in the label
-    ' report in the viewer; items not ticked do not.
+    ' report in the viewer (its text filling the viewer); items not ticked do not.
     <Fact>
     Public Sub LabelsShowChosenItemsWithCopies()
         TestDb.Begin()
@@ -745,10 +745,10 @@ Public Class StockJobsTests
         Dim kulfi = NewItem("J33 Kulfi", 0, 70)
         Dim halwa = NewItem("J33 Halwa", 0, 90)
         TestDb.Exec("update GenAGItemMaster set nItGrp1 = @p0, cItDesc = cItName + ' label' where nItCode in (@p1, @p2)", grp, kulfi, halwa)
-        Dim f As New frmPrintLabel
+        Dim m = TestDb.ShowMain(), shown = ""
+        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
+            Dim f = TestDb.Open(Of frmPrintLabel)(m, m.Button1)
             Pick(f.cmbGroup, "J33 Desserts")
             Click(f.cmdSearch)
             Dim g = f.DataGridView1
@@ -759,9 +759,10 @@ Public Class StockJobsTests
             TypeCell(g, 2, k, "3")
             Click(f.cmdGenerate)
             Assert.Equal("", mb.Texts())
+            Assert.Equal(f.CrystalReportViewer1.ClientSize, f.CrystalReportViewer1.Controls(0).Size)
+            shown = f.CrystalReportViewer1.Controls(0).Text
         End Using
-        Dim shown = f.CrystalReportViewer1.Controls(0).Text
-        f.Close()
+        m.Dispose()
         Assert.Contains("Report: rptLabal", shown)
         Dim labels = shown.Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.Contains("| J33 Kulfi label | J33 Kulfi label |")).ToList()
         Assert.Equal(3, labels.Count)

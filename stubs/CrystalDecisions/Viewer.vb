@@ -1,5 +1,6 @@
 ' Stand-in for the Crystal Reports viewer (CrystalDecisions.Windows.Forms.CrystalReportViewer),
 ' which can't be had. It shows the report's plain text (see Engine.vb) in a read-only text box.
+' A Panel, as under Mono a plain Control does not lay the docked box out again once it is shown.
 ' Only the members the program calls.
 Imports System.Windows.Forms
 Imports CrystalDecisions.CrystalReports.Engine
@@ -7,7 +8,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Namespace CrystalDecisions.Windows.Forms
 
     Public Class CrystalReportViewer
-        Inherits Control
+        Inherits Panel
 
         Private ReadOnly txtReport As New TextBox With {.Multiline = True, .ReadOnly = True, .WordWrap = False,
             .ScrollBars = ScrollBars.Both, .Dock = DockStyle.Fill, .Font = New System.Drawing.Font(System.Drawing.FontFamily.GenericMonospace, 9)}
@@ -22,7 +23,7 @@ Namespace CrystalDecisions.Windows.Forms
             Controls.Add(txtReport)
         End Sub
 
-        Public Property BorderStyle As BorderStyle
+        Public Shadows Property BorderStyle As BorderStyle
             Get
                 Return txtReport.BorderStyle
             End Get
