@@ -51,6 +51,8 @@ Public Class frmImport
                 If objclsPrim.TempDataset.Tables(0).Rows.Count > 0 Then
 
                     Dim objClsMast As New clsTestDataSet
+                    Dim objclsStore As New clsTestDataSet
+                    objclsStore.call_datset("SELECT nSellStore, cSellStoreName FROM GenSalesStore", " ", " ", 0)
                     Dim i, j As Integer
                     j = 0
                     i = 0
@@ -66,16 +68,15 @@ Public Class frmImport
                             Dim itCode As Integer = 0
                             Dim GrpCode As Integer = 0
 
-                            ' The Store name is matched against cItPrimary. With no match itCode
-                            ' stays 0, and with several matches the last one found wins.
-                            row = objclsPrim.TempDataset.Tables(0).Select("cItPrimary = '" & DS.Tables(0).Rows(i).Item("Store") & "'")
+                            ' The Store name is matched against the sale stores' cSellStoreName. With
+                            ' no match itCode stays 0, and with several matches the last one found wins.
+                            row = objclsStore.TempDataset.Tables(0).Select("cSellStoreName = '" & DS.Tables(0).Rows(i).Item("Store") & "'")
                             Dim erow As DataRow
                             For Each erow In row
-                                itCode = erow.Item("nItPrimaryCode")
+                                itCode = erow.Item("nSellStore")
                             Next
                             Dim Grow() As DataRow
-                            ' Grp is looked up in the same GenAGItemPrimary table as Store, so a
-                            ' group name must also exist there as a cItPrimary value.
+                            ' Grp is looked up in GenAGItemPrimary, the groups.
                             Grow = objclsPrim.TempDataset.Tables(0).Select("cItPrimary = '" & DS.Tables(0).Rows(i).Item("Grp") & "'")
                             Dim gerow As DataRow
                             For Each gerow In Grow

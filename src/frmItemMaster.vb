@@ -202,24 +202,24 @@ Public Class frmItemMaster
             Dim dt As New DataTable
             Dim DtObj As New clsTestDataSet
 
-            ' The left joins keep items whose group codes match no primary row. Their names come
+            ' The left joins keep items whose store or group code matches no row. Their names come
             ' out blank.
             If DtObj.call_datset("SELECT GenAGItemMaster.nItCode as Code, GenAGItemMaster.cItName as ItemName, " & _
                                  " GenAGItemMaster.cItDesc as desc1, GenAGItemMaster.nPrice as Rate, " & _
                                  " GenAGItemMaster.nLanding as Landing, GenAGItemMaster.cItUnit as Unit, " & _
                                  " GenAGItemMaster.cHSNCode as HSN, GenAGItemMaster.nSGST as SGST, " & _
                                  " GenAGItemMaster.nCGST as CGST, GenAGItemMaster.nIGST as IGST, " & _
-                                 " GenAGItemMaster.nCess as Cess, GenAGItemMaster.nMOQ as MinQty, " & _
+                                 " GenAGItemMaster.nCess as Cess, GenAGItemMaster.nMOQ as MinOrd, " & _
                                   " GenAGItemMaster.nMinQty as MinQty, " & _
                                  " case when  isnull(GenAGItemMaster.nRaw,0) = 0 then 'Finish' else 'Raw' end as FR ," & _
-                                 " case when  isnull(GenAGItemMaster.nDisc1,0)= 0 then 'No' else 'Yes' end as Disc1," & _
+                                 " case when  isnull(GenAGItemMaster.nDisc1,0)= 0 then 'No' else 'Yes' end as Disc," & _
                                  " isnull(GenAGItemMaster.nDay1,0) as DaysIn, " & _
-                                 " isnull(GenAGItemPrimary.cItPrimary,'') AS Store," & _
-                                 " isnull(GenAGItemPrimary_1.cItPrimary,'') AS Grp " & _
+                                 " isnull(GenSalesStore.cSellStoreName,'') AS Store," & _
+                                 " isnull(GenAGItemPrimary.cItPrimary,'') AS Grp " & _
                                  " FROM GenAGItemMaster LEFT OUTER JOIN GenAGItemPrimary ON " & _
                                  " GenAGItemMaster.nItGrp1 = GenAGItemPrimary.nItPrimaryCode " & _
-                                 " LEFT OUTER JOIN GenAGItemPrimary AS GenAGItemPrimary_1 ON " & _
-                                 " GenAGItemMaster.nItPrimaryCode = GenAGItemPrimary_1.nItPrimaryCode " & _
+                                 " LEFT OUTER JOIN GenSalesStore ON " & _
+                                 " GenAGItemMaster.nItPrimaryCode = GenSalesStore.nSellStore " & _
                                  " ORder by cItName", " ", " ", 0) = True Then
                 ' The file name is "ItemMaster" followed by the current day in dd-MMM-yyyy form,
                 ' with the month abbreviation taken from the current culture. Two exports on the

@@ -190,36 +190,57 @@ Public Class StockJobsTests
         f.Close()
     End Sub
 
-    ' J7: the export writes the items, with their group names, to ItemMaster<date>.csv in the chosen folder.
+    ' J7: the export (Item Master, from the main window) writes every item with its store and group
+    ' in the sample's columns to ItemMaster<date>.csv in the chosen folder; two items of two stores
+    ' re-import (J8) from it with the same store and group.
     <Fact>
     Public Sub ItemExportWritesCsv()
         TestDb.Begin()
+        NewStore(707, "J7 Tandoor")
         TestDb.Exec("insert into GenAGItemPrimary (cItPrimary) values ('J7 Breads')")
-        Dim code = NewItem("J7 Garlic Naan", 0, 45)
-        TestDb.Exec("update GenAGItemMaster set nItGrp1 = (select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J7 Breads') where nItCode = @p0", code)
+        TestDb.Exec("insert into GenAGItemPrimary (cItPrimary) values ('J7 Soups')")
+        Dim naan = NewItem("J7 Garlic Naan", 0, 45, 707)
+        Dim soup = NewItem("J7 Tomato Soup", 0, 60, 1)
+        TestDb.Exec("update GenAGItemMaster set nItGrp1 = (select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J7 Breads') where nItCode = @p0", naan)
+        TestDb.Exec("update GenAGItemMaster set nItGrp1 = (select nItPrimaryCode from GenAGItemPrimary where cItPrimary = 'J7 Soups') where nItCode = @p0", soup)
+        Dim before = TestDb.Rows("select cItName, nItPrimaryCode, nItGrp1 from GenAGItemMaster where cItName like 'J7 %' order by cItName")
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "j7export" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(dir)
-        Dim f As New frmItemMaster
+        Dim file = IO.Path.Combine(dir, "ItemMaster" & Now.ToString("dd-MMM-yyyy") & ".csv")
+        Dim m = TestDb.ShowMain()
+        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
-            f.Show()
-            Application.DoEvents()
+            Dim f = TestDb.Open(Of frmItemMaster)(m, m.cmdITemMaster)
             f.fld1.SelectedPath = dir
             Click(f.cmdExport)
             Assert.Equal("ZenraLin: Sample Sucessfully", mb.Texts())
+            Dim lines = IO.File.ReadAllLines(file)
+            Assert.Equal("Code,ItemName,desc1,Rate,Landing,Unit,HSN,SGST,CGST,IGST,Cess,MinOrd,MinQty,FR,Disc,DaysIn,Store,Grp", lines(0))
+            Dim line = lines.Single(Function(l) l.Contains("J7 Garlic Naan"))
+            Assert.StartsWith(naan & ",J7 Garlic Naan,J7 Garlic Naan,45", line)
+            Assert.EndsWith(",Finish,No,0,J7 Tandoor,J7 Breads", line)
+
+            ' The two items' lines imported into a database without them.
+            IO.File.WriteAllLines(file, {lines(0), line, lines.Single(Function(l) l.Contains("J7 Tomato Soup"))})
+            TestDb.Exec("delete from GenAGItemMaster where nItCode in (@p0, @p1)", naan, soup)
+            mb.OnDialog("frmImport", Sub(d)
+                                         dialogs.Add(d)
+                                         Type(CType(d, frmImport).TextBox1, file)
+                                         Click(CType(d, frmImport).Button2)
+                                         Click(CType(d, frmImport).Button1)
+                                     End Sub)
+            Click(f.cmdImport)
+            Assert.EndsWith("ZenraLin: Updated", mb.Texts())
         End Using
-        f.Close()
-        Dim file = IO.Path.Combine(dir, "ItemMaster" & Now.ToString("dd-MMM-yyyy") & ".csv")
-        Assert.True(IO.File.Exists(file), file)
-        Dim lines = IO.File.ReadAllLines(file)
-        Assert.StartsWith("Code,ItemName,desc1,Rate", lines(0))
-        Dim line = lines.Single(Function(l) l.Contains("J7 Garlic Naan"))
-        Assert.StartsWith(code & ",J7 Garlic Naan,J7 Garlic Naan,45", line)
-        Assert.Contains(",Finish,No,0,", line)
-        Assert.Contains("J7 Breads", line)
+        m.Dispose()
+        Dim after = TestDb.Rows("select cItName, nItPrimaryCode, nItGrp1 from GenAGItemMaster where cItName like 'J7 %' order by cItName")
+        Assert.Equal({"J7 Garlic Naan", "707"}, after.Rows(0).ItemArray.Take(2).Select(Function(v) CStr(v)))
+        Assert.Equal(before.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)), after.Rows.Cast(Of DataRow).Select(Function(r) String.Join(",", r.ItemArray)))
     End Sub
 
     ' J8: a CSV of two items (and one malformed line, reported and skipped) imported through frmImport,
-    ' opened from the item master; the sample file holds the columns the import reads.
+    ' opened from the item master on the main window, the store looked up by its name; the sample file
+    ' written there holds the columns the import reads.
     <Fact>
     Public Sub ItemImportReadsCsvAndWritesSample()
         TestDb.Begin()
@@ -230,28 +251,34 @@ Public Class StockJobsTests
         Dim csv = IO.Path.Combine(dir, "items.csv")
         IO.File.WriteAllLines(csv, {
             "ItemName,Desc1,Store,Rate,Landing,Unit,Grp,HSN,SGST,CGST,IGST,cess,MinOrd,MinQty,FR,Disc,DaysIn",
-            "J8 Rasgulla,Two pieces,,60,40,PLT,J8 Sweets,2106,2.5,2.5,0,0,10,5,F,Y,2",
+            "J8 Rasgulla,Two pieces,Main Counter,60,40,PLT,J8 Sweets,2106,2.5,2.5,0,0,10,5,F,Y,2",
             "J8 Khoya,Milk solids,,300,250,KG,J8 Sweets,0401,6,6,0,0,2,1,R,N,0",
             """J8 Broken,line"})
-        Dim f As New frmItemMaster
+        Dim m = TestDb.ShowMain()
+        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Dim previewRows As Integer = -1
-        Using mb As New MsgBoxAnswerer()
+        Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
             mb.OnDialog("frmImport", Sub(d)
                                          Dim imp = CType(d, frmImport)
                                          dialogs.Add(d)
+                                         imp.fld1.SelectedPath = dir
+                                         Click(imp.cmdSample)
                                          Type(imp.TextBox1, csv)
                                          Click(imp.Button2)
                                          previewRows = imp.BindingContext(imp.GrdExcel.DataSource, imp.GrdExcel.DataMember).Count
                                          Click(imp.Button1)
                                      End Sub)
-            f.Show()
-            Application.DoEvents()
+            Dim f = TestDb.Open(Of frmItemMaster)(m, m.cmdITemMaster)
             Click(f.cmdImport)
+            Assert.StartsWith("ZenraLin: Sample Sucessfully", mb.Texts())
             Assert.Contains("is not valid and will be skipped.", mb.Texts())
             Assert.EndsWith("ZenraLin: Updated", mb.Texts())
+            ' The imported items are in the item list.
+            Assert.True(f.lstItem.FindStringExact("J8 Khoya") >= 0)
         End Using
+        m.Dispose()
         Assert.Equal(2, previewRows)
-        Dim dt = TestDb.Rows("select cItName, cItDesc, nPrice, nLanding, cItUnit, nItGrp1, cHSNCode, nSGST, nMOQ, nMinQty, nRaw, nDisc1, nDay1 from GenAGItemMaster where cItName like 'J8 %' order by cItName")
+        Dim dt = TestDb.Rows("select cItName, cItDesc, nPrice, nLanding, cItUnit, nItPrimaryCode, nItGrp1, cHSNCode, nSGST, nMOQ, nMinQty, nRaw, nDisc1, nDay1 from GenAGItemMaster where cItName like 'J8 %' order by cItName")
         Assert.Equal(2, dt.Rows.Count)
         Assert.Equal("J8 Khoya", dt.Rows(0)("cItName"))
         Assert.Equal(300.0, CDbl(dt.Rows(0)("nPrice")))
@@ -261,6 +288,7 @@ Public Class StockJobsTests
         Assert.Equal("Two pieces", dt.Rows(1)("cItDesc"))
         Assert.Equal(40.0, CDbl(dt.Rows(1)("nLanding")))
         Assert.Equal("PLT", dt.Rows(1)("cItUnit"))
+        Assert.Equal(1, CInt(dt.Rows(1)("nItPrimaryCode")))
         Assert.Equal(grp, CInt(dt.Rows(1)("nItGrp1")))
         Assert.Equal("2106", dt.Rows(1)("cHSNCode"))
         Assert.Equal(2.5, CDbl(dt.Rows(1)("nSGST")))
@@ -268,19 +296,7 @@ Public Class StockJobsTests
         Assert.Equal(0, CInt(dt.Rows(1)("nRaw")))
         Assert.Equal(1, CInt(dt.Rows(1)("nDisc1")))
         Assert.Equal(2, CInt(dt.Rows(1)("nDay1")))
-        ' The imported items are in the item list.
-        Assert.True(f.lstItem.FindStringExact("J8 Khoya") >= 0)
-        f.Close()
-
         ' The sample: the import's columns and a row describing them.
-        Dim imp2 As New frmImport
-        Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
-            imp2.Show()
-            imp2.fld1.SelectedPath = dir
-            Click(imp2.cmdSample)
-            Assert.Equal("ZenraLin: Sample Sucessfully", mb.Texts())
-        End Using
-        imp2.Close()
         Dim sample = IO.File.ReadAllLines(IO.Path.Combine(dir, "ItemMaster" & Now.ToString("dd-MMM-yyyy") & ".csv"))
         Assert.Equal("ItemName,Desc1,Store,Rate,Landing,Unit,Grp,HSN,SGST,CGST,IGST,cess,MinOrd,MinQty,FR,Disc,DaysIn", sample(0))
         Assert.StartsWith("Item Name,Description,Store,Rate,", sample(1))
