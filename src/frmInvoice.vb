@@ -120,8 +120,12 @@ Public Class frmInvoice
     End Sub
     Private Sub Fill_Item()
         Try
+            ' The grid's new row is off while the lines are loaded: Mono's grid would answer the first
+            ' loaded line with a blank line of its own and then show none of them.
+            grdItem.AllowUserToAddRows = False
             Me.DssoDetail1.Gen_AGInvItem.Clear()
             Fill_Adp(clsAllString.Get_All_Invoice_Item(pnOrderNo), Me.DssoDetail1.Gen_AGInvItem.TableName)
+            grdItem.AllowUserToAddRows = True
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill Item")
 

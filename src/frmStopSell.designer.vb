@@ -119,14 +119,14 @@ Partial Class frmStopSell
     '
     'cmbItemMAster
     '
-    Me.cmbItemMAster.DataSource = Me.DsMaterialManagement1
-    Me.cmbItemMAster.DisplayMember = "GenAGItemMaster.cItName"
+    Me.cmbItemMAster.DataSource = Me.DsMaterialManagement1.GenAGItemMaster
+    Me.cmbItemMAster.DisplayMember = "cItName"
     Me.cmbItemMAster.FormattingEnabled = True
     Me.cmbItemMAster.Location = New System.Drawing.Point(60, 35)
     Me.cmbItemMAster.Name = "cmbItemMAster"
     Me.cmbItemMAster.Size = New System.Drawing.Size(233, 23)
     Me.cmbItemMAster.TabIndex = 5
-    Me.cmbItemMAster.ValueMember = "GenAGItemMaster.nItCode"
+    Me.cmbItemMAster.ValueMember = "nItCode"
     '
     'cmdStopSell
     '

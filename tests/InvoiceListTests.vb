@@ -33,11 +33,13 @@ Public Class InvoiceListTests
         Return CInt(TestDb.Scalar("Select max(nInvCode) from Gen_AGInvMast"))
     End Function
 
+    ''' <summary>The main window's Invoice List, showing the invoices of the given dates.</summary>
     Private Shared Function OpenList(from As Date, till As Date) As frmInvoiceList
-        Dim l As New frmInvoiceList
-        l.pnCompCode = 1 : l.pdST_DT = from : l.pdED_DT = till
-        l.Show()
-        Application.DoEvents()
+        Dim m = TestDb.ShowMain()
+        m.pnCompCode = 1 : m.pdST_DT = New Date(2026, 4, 1) : m.pdED_DT = New Date(2027, 3, 31)
+        Dim l = TestDb.Open(Of frmInvoiceList)(m, m.cmdInvoice)
+        l.dtpFrom.Value = from : l.dtpTo.Value = till
+        l.cmdShow.PerformClick()
         Return l
     End Function
 
@@ -51,7 +53,7 @@ Public Class InvoiceListTests
         l.grdInvoice.CurrentCell = row.Cells("nInvCode")
         l.cmdOpen.PerformClick()
         Application.DoEvents()
-        Return Application.OpenForms.OfType(Of frmInvoice).Last()
+        Return l.MdiParent.MdiChildren.OfType(Of frmInvoice).Last()
     End Function
 
     <Fact>
@@ -75,7 +77,7 @@ Public Class InvoiceListTests
             l.cmdShow.PerformClick()
             Assert.DoesNotContain(second, Listed(l))
             Assert.Equal("", mb.Texts())
-            l.Close()
+            l.MdiParent.Dispose()
         End Using
     End Sub
 
@@ -88,14 +90,14 @@ Public Class InvoiceListTests
             Dim l = OpenList(New Date(2026, 7, 3), New Date(2026, 7, 3))
             Dim f = OpenBill(l, inv)
             Assert.Equal(inv, CInt(f.pnOrderNo))
-            Dim lines = f.DssoDetail1.Tables("Gen_AGInvItem").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("nItCode")) & "x" & CDbl(r("nQty"))).OrderBy(Function(s) s).ToList()
+            Dim lines = f.grdItem.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells("nItCode").Value) & "x" & CDbl(r.Cells("nQty").Value)).OrderBy(Function(s) s).ToList()
             Assert.Equal({bread & "x4", soup & "x2"}.OrderBy(Function(s) s).ToList(), lines)
             Assert.Equal("180", f.txtGrossTotal.Text)
             Assert.Equal(New Date(2026, 7, 3), f.DateTimePicker1.Value.Date)
             Assert.False(f.cmdClear.Visible)
             Assert.Equal("", mb.Texts())
             f.Close()
-            l.Close()
+            l.MdiParent.Dispose()
         End Using
     End Sub
 
@@ -119,7 +121,7 @@ Public Class InvoiceListTests
             Application.DoEvents()
             Assert.Equal("ZenraLin: Thank you for your Payment", mb.Texts())
             Assert.True(f.IsDisposed)
-            l.Close()
+            l.MdiParent.Dispose()
         End Using
         Dim row = TestDb.Rows("Select nPayOn, dPaymentDate from Gen_AGInvMast where nInvCode = @p0", inv).Rows(0)
         Assert.Equal(0, CInt(row("nPayOn")))

@@ -187,39 +187,44 @@ Public Class MainJobsTests
         TestDb.Begin()
     End Sub
 
-    ' J18: Stop Sell lists the stopped item and the invoice screen refuses it; started again it
-    ' sells. A code that is not a number does nothing.
+    ' J18: F9 on the main window opens Stop Sell; an item picked by its code (the list shows its
+    ' name) is stopped, listed and refused by the invoice screen; started again it sells. A code
+    ' that is not a number does nothing.
     <Fact>
     Public Sub StoppedItemIsListedAndRefusedThenSellsAgain()
         TestDb.Begin()
         Dim pizza = TestDb.NewItem("stop-pizza", 250), pasta = TestDb.NewItem("stop-pasta", 180)
-        Dim s As New frmStopSell
+        Dim m = TestDb.ShowMain()
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {New KeyEventArgs(Keys.F9)})
+        Application.DoEvents()
+        Dim s = m.MdiChildren.OfType(Of frmStopSell).Single()
         Dim stopped = Function() s.DsMaterialManagement1.Tables("GenAGItemMaster1").Rows.Cast(Of DataRow).Select(Function(r) CInt(r("nItCode"))).ToList()
         Using mb As New MsgBoxAnswerer()
-            s.Show()
-            Application.DoEvents()
-            s.txtCode.Text = "pizza"
+            s.txtCode.Text = "pasta"
             s.chkStopSell.Checked = True
             s.cmdStopSell.PerformClick()
             Assert.Equal("", mb.Texts())
-            s.txtCode.Text = CStr(pizza)
+            s.txtCode.Focus()
+            s.txtCode.Text = CStr(pasta)
+            s.chkStopSell.Focus()
+            Assert.Equal("stop-pasta", s.cmbItemMAster.Text)
             s.cmdStopSell.PerformClick()
             Assert.Equal("ZenraLin: Sell Stop", mb.Texts())
-            Assert.Contains(pizza, stopped())
-            Assert.DoesNotContain(pasta, stopped())
+            Assert.Contains(pasta, stopped())
+            Assert.DoesNotContain(pizza, stopped())
             Assert.Equal(stopped().Count, s.grdStop.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         End Using
-        Assert.False(Sells(pizza, "stop-pizza"))
-        Assert.True(Sells(pasta, "stop-pasta"))
+        Assert.False(Sells(pasta, "stop-pasta"))
+        Assert.True(Sells(pizza, "stop-pizza"))
         Using mb As New MsgBoxAnswerer()
-            s.txtCode.Text = CStr(pizza)
+            s.txtCode.Text = CStr(pasta)
             s.chkStopSell.Checked = False
             s.cmdStopSell.PerformClick()
             Assert.Equal("ZenraLin: Sell Start", mb.Texts())
-            Assert.DoesNotContain(pizza, stopped())
-            s.Close()
+            Assert.DoesNotContain(pasta, stopped())
+            m.Dispose()
         End Using
-        Assert.True(Sells(pizza, "stop-pizza"))
+        Assert.True(Sells(pasta, "stop-pasta"))
     End Sub
 
     ''' <summary>Enters the item by its code on the invoice screen (F9's neighbour, New Invoice)

@@ -92,33 +92,44 @@ Public Class PurchaseJobsTests
         Next
     End Sub
 
-    Private Shared Function OpenInward() As frmPurchase
+    ' The main window, in the seed's accounting year, opens the job's form with its button.
+    Private Shared Function Open(Of T As Form)(ByVal button As Func(Of frmMain, Control)) As T
         Dim m = TestDb.ShowMain()
-        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
-        Return TestDb.Open(Of frmPurchase)(m, m.cmdPurchaseInward)
+        m.pnCompCode = 1 : m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
+        Return TestDb.Open(Of T)(m, button(m))
     End Function
 
-    ' A line as typed into the inward item grid: item, store, rate, quantity.
+    Private Shared Function OpenInward() As frmPurchase
+        Return Open(Of frmPurchase)(Function(m) m.cmdPurchaseInward)
+    End Function
+
+    ' A line of the inward item grid: its item and store are set in a row of the grid's table, with
+    ' the grid's empty last line off (Mono's grid can't take a new line yet); its rate and quantity
+    ' are typed into the grid's cells.
     Private Shared Sub AddInwardLine(ByVal f As frmPurchase, ByVal item As Integer, ByVal store As Integer, ByVal rate As Double, ByVal qty As Double)
-        Dim lines = f.PurchaseDetail1.Tables("Gen_PurchaseItem_Pur")
-        Dim r = lines.NewRow()
+        f.grdItem.AllowUserToAddRows = False
+        Dim r = f.PurchaseDetail1.Tables("Gen_PurchaseItem_Pur").Rows.Add()
         r("nItCode") = item
         r("nLocation") = store
-        r("nRate") = rate
-        r("nQty") = qty
         r("nFreeQty") = 0
-        lines.Rows.Add(r)
+        Application.DoEvents()
+        Dim line = f.grdItem.Rows.Cast(Of DataGridViewRow).First(Function(x) CType(x.DataBoundItem, DataRowView).Row Is r).Index
+        TypeCell(f.grdItem, 2, line, rate)
+        TypeCell(f.grdItem, 3, line, qty)
+    End Sub
+
+    ' Types a value into a grid cell as a user does: the cell is entered, edited and left.
+    Private Shared Sub TypeCell(ByVal grd As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal value As Object)
+        grd.Focus()
+        grd.CurrentCell = grd(col, row)
+        grd.BeginEdit(True)
+        grd.EditingControl.Text = CStr(value)
+        grd.EndEdit()
         Application.DoEvents()
     End Sub
 
     Private Shared Function OpenOrder() As frmPurchaseQuatation1
-        Dim f As New frmPurchaseQuatation1
-        f.nCompCode = 1
-        f.dSt_date = #4/1/2026#
-        f.dEd_date = #3/31/2027#
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return Open(Of frmPurchaseQuatation1)(Function(m) m.cmdPurchase)
     End Function
 
     Private Shared Sub AddLine(ByVal f As frmPurchaseQuatation1, ByVal item As String, ByVal qty As String, ByVal rate As String, ByVal disc As String)
@@ -133,9 +144,7 @@ Public Class PurchaseJobsTests
 
     <Fact>
     Public Sub PartyWithTwoContactsIsSavedFoundWithF2EditedAndAContactDeleted()
-        Dim f As New frmPartyInformation
-        f.Show()
-        Application.DoEvents()
+        Dim f = Open(Of frmPartyInformation)(Function(m) m.cmdPartyDetail)
         f.TxtPartyName.Text = "Pj Party Anand"
         f.txtCity.Text = "Surat"
         f.tabCollection.SelectedIndex = 1
@@ -167,14 +176,12 @@ Public Class PurchaseJobsTests
         Assert.Equal("Vadodara", TestDb.Scalar("Select cPartyCity from GenPartyInfo where nPartyCode = @p0", code))
         Dim live = TestDb.Rows("Select cContName from GenPartyContact where nPartyCode = @p0 and nDel = 0", code)
         Assert.Equal("Ravi", live.Rows.Cast(Of DataRow).Single()("cContName"))
-        f.Close()
+        f.MdiParent.Dispose()
     End Sub
 
     <Fact>
     Public Sub ContactWithoutANameIsRefused()
-        Dim f As New frmPartyInformation
-        f.Show()
-        Application.DoEvents()
+        Dim f = Open(Of frmPartyInformation)(Function(m) m.cmdPartyDetail)
         f.tabCollection.SelectedIndex = 1
         Using mb As New MsgBoxAnswerer()
             f.cmdContAdd.PerformClick()
@@ -183,7 +190,7 @@ Public Class PurchaseJobsTests
             Assert.Equal("ZenraLin: Please Enter Valid Name", mb.Texts())
         End Using
         Assert.Equal(0, f.LstCont.Items.Count)
-        f.Close()
+        f.MdiParent.Dispose()
     End Sub
 
     <Fact>
@@ -229,7 +236,7 @@ Public Class PurchaseJobsTests
         End Using
         Assert.Equal(12.0, CDbl(TestDb.Scalar("Select nQty from Gen_PurchaseItem_Quat where nQuat_No = @p0 and nItCode = @p1", order, rice)))
         Assert.Equal(1, TestDb.Rows("Select * from Gen_PurchaseMast_Quat where cRef_no = @p0", "PJ-PO-1").Rows.Count)
-        f.Close()
+        f.MdiParent.Dispose()
     End Sub
 
     <Fact>
@@ -249,7 +256,7 @@ Public Class PurchaseJobsTests
             Assert.Equal("ZenraLin: Please Select Valid date" & vbLf & "ZenraLin: Please Select Items", mb.Texts())
         End Using
         Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseMast_Quat where cRef_no = @p0", "PJ-PO-REFUSED").Rows.Count)
-        f.Close()
+        f.MdiParent.Dispose()
     End Sub
 
     <Fact>
@@ -293,7 +300,7 @@ Public Class PurchaseJobsTests
         Assert.Contains("GST 5%", shown)
         Assert.Contains("nNetTotal = 504", shown)
         Assert.Contains("cAmountinWord = Rs. Five Hundred Four", shown)
-        f.Close()
+        f.MdiParent.Dispose()
     End Sub
 
     <Fact>
@@ -306,9 +313,7 @@ Public Class PurchaseJobsTests
         NewInward(ramesh, #7/3/2026#, New Object() {ghee, 1, 4, 12.5}, New Object() {jaggery, 9072, 2, 30})
         NewInward(suresh, #7/5/2026#, New Object() {ghee, 1, 6, 10})
         NewInward(ramesh, #8/10/2026#, New Object() {ghee, 1, 100, 1})
-        Dim f As New frmPurchaseRpt With {.pdST_DT = #4/1/2026#, .pdED_DT = #3/31/2027#, .pnCompCode = 1}
-        f.Show()
-        Application.DoEvents()
+        Dim f = Open(Of frmPurchaseRpt)(Function(m) m.cmdPurchaseReport)
         f.dtpFromDate.Value = #7/1/2026#
         f.dtpToDate.Value = #7/31/2026#
         Dim totals As New List(Of String)
@@ -346,7 +351,7 @@ Public Class PurchaseJobsTests
         Assert.Equal("Gen_PurchaseViewRow", gheeRow.GetType().Name)
         Assert.Equal(10.0, CDbl(gheeRow("nQty")))
         Assert.Equal(110.0, CDbl(gheeRow("nRate")))
-        f.Close()
+        f.MdiParent.Dispose()
     End Sub
 
     <Fact>
@@ -376,9 +381,11 @@ Public Class PurchaseJobsTests
             Assert.Equal("ZenraLin: Purchase Updated", mb.Texts())
         End Using
         Dim grn = TestDb.Rows("Select nUcode, nPartycode, nQuat_no, dDate from Gen_PurchaseMast_Pur where cPONO = @p0", "PJ-BILL-7").Rows.Cast(Of DataRow).Single()
+        Assert.Equal(CDbl(party), CDbl(grn("nPartycode")))
         Assert.Equal(CDbl(order), CDbl(grn("nQuat_no")))
         Assert.Equal(#9/5/2026#, CDate(grn("dDate")).Date)
-        Assert.Equal(2, TestDb.Rows("Select * from Gen_PurchaseItem_Pur where nPOrd_No = @p0 and nLocation = 9073", grn("nUcode")).Rows.Count)
+        Dim lines = TestDb.Rows("Select nItCode, nRate, nQty from Gen_PurchaseItem_Pur where nPOrd_No = @p0 and nLocation = 9073 order by nItCode", grn("nUcode"))
+        Assert.Equal({flour & ": 30 x 6", butter & ": 200 x 5"}, lines.Rows.Cast(Of DataRow).Select(Function(l) l("nItCode") & ": " & CDbl(l("nRate")) & " x " & CDbl(l("nQty"))).ToArray())
         Assert.Equal(1, TestDb.Rows("Select * from Gen_PurchaseTax_Pur where nPurOrdNo = @p0 and nTaxCode = 1", grn("nUcode")).Rows.Count)
         Assert.Equal({6.0, 5.0}, pending())
 
@@ -393,7 +400,7 @@ Public Class PurchaseJobsTests
         Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseItem_Pur where nPOrd_No = @p0", grn("nUcode")).Rows.Count)
         Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseTax_Pur where nPurOrdNo = @p0", grn("nUcode")).Rows.Count)
         Assert.Equal({0.0, 0.0}, pending())
-        f.Close()
+        f.MdiParent.Dispose()
     End Sub
 
     <Fact>
@@ -431,6 +438,6 @@ Public Class PurchaseJobsTests
             Assert.Equal("ZenraLin: Store is Closed", mb.Texts())
         End Using
         Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseMast_Pur where cPONO = @p0", "PJ-BILL-CLOSED").Rows.Count)
-        f.Close()
+        f.MdiParent.Dispose()
     End Sub
 End Class

@@ -442,10 +442,9 @@ Public Class StockJobsTests
         NewItem("J27 Butter", 1, 300, 271)
         SetStock(oil, 271, 20)
         Dim day = New Date(2026, 6, 10)
-        Dim f As New frmTransfer
+        Dim m = TestDb.ShowMain()
+        Dim f = TestDb.Open(Of frmTransfer)(m, m.cmdTrsferMain)
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
             f.dtpDate.Value = day
             f.dtpFrom.Value = day
             f.dtpTo.Value = day
@@ -466,7 +465,8 @@ Public Class StockJobsTests
             Assert.Equal(day, CDate(dt.Rows(0)("dDate")))
             Assert.Equal(1, CInt(dt.Rows(0)("nUserID")))
 
-            ' Listed for its date and from-store, not for the other store.
+            ' Listed for its date and from-store, not for the other store; the filters list the stores and items.
+            Assert.DoesNotContain(-1, {f.cmbRptFromStore.FindStringExact("J27 Central"), f.cmbRptToStore.FindStringExact("J27 Outlet"), f.cmbRptItem.FindStringExact("J27 Oil")})
             f.chkFrom.Checked = True
             Pick(f.cmbRptFromStore, "J27 Central")
             Assert.Equal(1, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow AndAlso CStr(x.Cells(1).Value) = "J27 Oil"))
@@ -496,7 +496,7 @@ Public Class StockJobsTests
             Assert.EndsWith("ZenraLin: Stock is not Present", mb.Texts())
             Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from Gen_StoreTransfer where nItCode = @p0", oil)))
         End Using
-        f.Close()
+        m.Dispose()
     End Sub
 
     ' J28 and the issue report (J40): material issued from a store for another store is saved with its
