@@ -127,6 +127,7 @@ Public Class clsColor
                             dgView.BackgroundColor = Color.White
                             dgView.Font = New Font("ARIAL", 9, FontStyle.Regular)
                             dgView.ColumnHeadersDefaultCellStyle.Font = New Font("Arial", 9, FontStyle.Regular)
+                            Set_Grid(dgView)
                         End If
                         If TypeOf ChildCTL Is GroupBox Then
                             Tab1.Backcolor = Color.OldLace
@@ -224,6 +225,7 @@ Public Class clsColor
                     dgView.BackgroundColor = Color.White
                     dgView.Font = New Font("ARIAL", 9, FontStyle.Regular)
                     dgView.ColumnHeadersDefaultCellStyle.Font = New Font("Arial", 9, FontStyle.Regular)
+                    Set_Grid(dgView)
                 End If
                 If TypeOf Child Is Label Then
                     Child.ForeColor = Color.Blue
@@ -320,6 +322,113 @@ Public Class clsColor
         If e.KeyCode = Keys.Enter Then
         End If
     End Sub
+    ''' <summary>
+    ''' Under Mono a bound grid's new row adds its data row as soon as the cursor enters it (twice,
+    ''' the first committed blank), and a list column shows and parses the stored code instead of
+    ''' the list's text. There the grid is bound to a NewRowView of its table, whose pending new row
+    ''' stands last while the grid has the focus, in the table only once something is typed in it
+    ''' and it is left (or its last cell reached), as on .NET; and list columns use ListCell.
+    ''' </summary>
+    Private Sub Set_Grid(ByVal dgView As DataGridView)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        For Each vCol In dgView.Columns.OfType(Of DataGridViewComboBoxColumn)()
+            vCol.CellTemplate = New ListCell With {.DataSource = vCol.DataSource, .DisplayMember = vCol.DisplayMember, .ValueMember = vCol.ValueMember}
+        Next
+        Dim vTable = If(TypeOf dgView.DataSource Is DataSet, CType(dgView.DataSource, DataSet).Tables(dgView.DataMember), TryCast(dgView.DataSource, DataTable))
+        If dgView.ReadOnly Or Not dgView.AllowUserToAddRows Or vTable Is Nothing Then Exit Sub
+        dgView.AllowUserToAddRows = False
+        dgView.DataSource = Nothing
+        dgView.DataMember = ""
+        dgView.DataSource = New NewRowView(vTable)
+        AddHandler dgView.Enter, AddressOf Grid_Open
+        AddHandler dgView.RowEnter, AddressOf Grid_Open
+        AddHandler dgView.CellEnter, AddressOf Grid_Next
+        AddHandler dgView.CellValueChanged, AddressOf Grid_Next
+        AddHandler dgView.Leave, AddressOf Grid_Close
+    End Sub
+    ''' <summary>
+    ''' Whether anything is typed in a row: a cell of the grid differs from its column's default.
+    ''' </summary>
+    Private Function Grid_Typed(ByVal dgView As DataGridView, ByVal vRow As DataRow) As Boolean
+        Return dgView.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.DataPropertyName <> "" AndAlso Not Equals(vRow(c.DataPropertyName), vRow.Table.Columns(c.DataPropertyName).DefaultValue))
+    End Function
+    ''' <summary>
+    ''' Opens the pending new row at the end of the grid when it has none.
+    ''' </summary>
+    Private Sub Grid_Open(ByVal sender As Object, ByVal e As EventArgs)
+        Dim vView As NewRowView = sender.DataSource
+        If vView.Count = 0 OrElse Not vView(vView.Count - 1).IsNew Then vView.AddNew()
+    End Sub
+    ''' <summary>
+    ''' The last cell of the new row reached with something typed in the row: the row joins the
+    ''' table and the next new row opens below it, where Tab goes on.
+    ''' </summary>
+    Private Sub Grid_Next(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Dim vView As NewRowView = sender.DataSource
+        Dim vGrid As DataGridView = sender
+        If vView.Count = 0 OrElse Not vView(vView.Count - 1).IsNew OrElse vGrid.CurrentCellAddress.Y <> vView.Count - 1 Then Exit Sub
+        If vGrid.CurrentCell.OwningColumn.DisplayIndex = vGrid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Max(Function(c) c.DisplayIndex) AndAlso Grid_Typed(vGrid, vView(vView.Count - 1).Row) Then vView.AddNew()
+    End Sub
+    ''' <summary>
+    ''' Leaving the grid (for Save, say) drops its new row when nothing is typed in it and ends the
+    ''' edit of its current row, so a typed new row joins the table; rows left with nothing typed
+    ''' in them are dropped.
+    ''' </summary>
+    Private Sub Grid_Close(ByVal sender As Object, ByVal e As EventArgs)
+        Dim vView As NewRowView = sender.DataSource
+        If vView.Count > 0 AndAlso vView(vView.Count - 1).IsNew AndAlso Not Grid_Typed(sender, vView(vView.Count - 1).Row) Then vView(vView.Count - 1).CancelEdit()
+        sender.BindingContext(vView).EndCurrentEdit()
+        For Each vRow In vView.Table.Select("", "", DataViewRowState.Added)
+            If Not Grid_Typed(sender, vRow) Then vRow.Delete()
+        Next
+    End Sub
+    ''' <summary>
+    ''' The DataView a Mono grid is bound to. A new row is reported twice (when added, and again
+    ''' when it joins the table, as IBindingList does); Mono's grid and CurrencyManager take the
+    ''' second report for another row, so it is not passed on.
+    ''' </summary>
+    Private Class NewRowView
+        Inherits DataView
+        Private vNewRow As DataRow
+        Public Sub New(ByVal vTable As DataTable)
+            MyBase.New(vTable)
+        End Sub
+        Public Overrides Function AddNew() As DataRowView
+            AddNew = MyBase.AddNew()
+            vNewRow = AddNew.Row
+        End Function
+        Protected Overrides Sub OnListChanged(ByVal e As System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso vNewRow IsNot Nothing AndAlso vNewRow.RowState <> DataRowState.Detached Then
+                vNewRow = Nothing
+            Else
+                MyBase.OnListChanged(e)
+            End If
+        End Sub
+    End Class
+    ''' <summary>
+    ''' A list cell that shows the list's text for the stored value, takes the value of the text
+    ''' picked, and opens its list on the current entry, as .NET's does.
+    ''' </summary>
+    Private Class ListCell
+        Inherits DataGridViewComboBoxCell
+        Private Function Find(ByVal vFrom As String, ByVal vTo As String, ByVal vKey As Object) As Object
+            Dim vProps = ListBindingHelper.GetListItemProperties(DataSource)
+            For Each vItem In CType(ListBindingHelper.GetList(DataSource), IList)
+                If Convert.ToString(vKey) <> "" AndAlso Convert.ToString(vProps(vFrom).GetValue(vItem)) = Convert.ToString(vKey) Then Return vProps(vTo).GetValue(vItem)
+            Next
+            Return Nothing
+        End Function
+        Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, ByVal valueTypeConverter As System.ComponentModel.TypeConverter, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
+            Return MyBase.GetFormattedValue(If(Find(ValueMember, DisplayMember, value), value), rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+        End Function
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As System.ComponentModel.TypeConverter, ByVal valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+            Return If(Find(DisplayMember, ValueMember, formattedValue), DBNull.Value)
+        End Function
+        Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+            CType(DataGridView.EditingControl, ComboBox).SelectedIndex = CType(DataGridView.EditingControl, ComboBox).FindStringExact(initialFormattedValue)
+        End Sub
+    End Class
     Dim A_Newfrm As New Form
     ''' <summary>
     ''' Escape closes the form stored by Set_Col, not necessarily the form that raised the event.
@@ -401,6 +510,7 @@ Public Class clsColor
                     dgView.BackgroundColor = Color.White
                     dgView.Font = New Font("ARIAL", 9, FontStyle.Regular)
                     dgView.ColumnHeadersDefaultCellStyle.Font = New Font("Arial", 9, FontStyle.Regular)
+                    Set_Grid(dgView)
                 End If
                 If TypeOf child Is DateTimePicker Then
                     dt1 = child

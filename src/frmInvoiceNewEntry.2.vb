@@ -311,11 +311,7 @@ Partial Public Class frmInvoiceNewEntry
                                         cmdSave.Enabled = False
                                         MsgBox(ClsCurrItem.cItName & " Item has stop Sell please remove it")
                                     End If
-                                    ' The grid's new row is off while the line is added: Mono's
-                                    ' grid would take the line for a new row of its own.
-                                    grdItem.AllowUserToAddRows = False
                                     DssoDetail1.Gen_AGInvItem.AddGen_AGInvItemRow(ClsCurrItem)
-                                    grdItem.AllowUserToAddRows = True
                                     Calcualte_tota()
                                     Exit For
                                 End If

@@ -108,11 +108,7 @@ Partial Public Class frmInvoiceNewEntry
                         End If
                         ' The row must be in the table before Calcualte_tota runs so the new line
                         ' is counted.
-                        ' The grid's new row is off while the line is added: Mono's grid would take the
-                        ' line for a new row of its own.
-                        grdItem.AllowUserToAddRows = False
                         DssoDetail1.Gen_AGInvItem.AddGen_AGInvItemRow(DrInv)
-                        grdItem.AllowUserToAddRows = True
                         Me.Calcualte_tota()
                         Exit Sub
                     End If

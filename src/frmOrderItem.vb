@@ -822,11 +822,8 @@ Public Class frmOrderItem
                         vcRow.nDisc1 = 0
                         vcRow.nIGST = .nIGST
                         ' Each press adds a new row. The same item added twice gives two rows, not
-                        ' a merged quantity. The grid's new row is off meanwhile: Mono's grid would
-                        ' take the line for a new row of its own.
-                        grdItem.AllowUserToAddRows = False
+                        ' a merged quantity.
                         DssoDetail1.Gen_AGInvItem.AddGen_AGInvItemRow(vcRow)
-                        grdItem.AllowUserToAddRows = True
                         Exit Sub
                     End If
                 End With

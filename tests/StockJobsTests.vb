@@ -46,22 +46,6 @@ Public Class StockJobsTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>
-    ''' Starts a new line in a grid bound to a DataSet table, with the value of one cell (the item
-    ''' chosen in the empty last line), and returns its index; the other cells are then typed with
-    ''' TypeCell. Mono's grid cannot add a line to its data itself (its empty last line breaks on the
-    ''' first row added), so the line is added to the bound table with that last line turned off.
-    ''' </summary>
-    Private Shared Function NewLine(grd As DataGridView, col As Integer, value As Object) As Integer
-        grd.AllowUserToAddRows = False
-        Dim t = CType(grd.DataSource, DataSet).Tables(grd.DataMember)
-        Dim row = t.NewRow()
-        row(grd.Columns(col).DataPropertyName) = value
-        t.Rows.Add(row)
-        Application.DoEvents()
-        Return grd.Rows.Cast(Of DataGridViewRow).First(Function(x) CType(x.DataBoundItem, DataRowView).Row Is row).Index
-    End Function
-
     ''' <summary>Types into a control as a user: it gets the focus, then the text.</summary>
     Private Shared Sub Type(ctl As Control, text As String)
         ctl.Focus()
@@ -300,7 +284,7 @@ Public Class StockJobsTests
             mb.OnDialog("frmGroup", Sub(d)
                                          Dim g = CType(d, frmGroup)
                                          dialogs.Add(d)
-                                         TypeCell(g.grGroup, 0, g.grGroup.NewRowIndex, "J9 Soups")
+                                         TestDb.TypeLine(g.grGroup, "J9 Soups")
                                          Click(g.cmdSave)
                                          g.TabControl1.SelectedIndex = 1
                                          Application.DoEvents()
@@ -326,22 +310,20 @@ Public Class StockJobsTests
         Assert.True(IO.File.Exists(IO.Path.Combine(Application.StartupPath, stored)))
     End Sub
 
-    ' J10: two material lines typed for a product in frmBOM are saved under the product and read back.
+    ' J10: two material lines typed into frmBOM's grid (opened from the main window), each material
+    ' picked in its list, are saved under the product and show again by name.
     <Fact>
     Public Sub BomLinesSavedForProduct()
         TestDb.Begin()
         Dim product = NewItem("J10 Veg Biryani", 0, 220)
         Dim rice = NewItem("J10 Basmati Rice", 1)
         Dim ghee = NewItem("J10 Ghee", 1)
-        Dim f As New frmBOM
+        Dim m = TestDb.ShowMain()
+        Dim f = TestDb.Open(Of frmBOM)(m, m.cmdBOM)
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
             Pick(f.cmbProduct, "J10 Veg Biryani")
-            Dim r = NewLine(f.grdMaterialDetail, 0, rice)
-            TypeCell(f.grdMaterialDetail, 1, r, "0.25")
-            r = NewLine(f.grdMaterialDetail, 0, ghee)
-            TypeCell(f.grdMaterialDetail, 1, r, "0.05")
+            TestDb.TypeLine(f.grdMaterialDetail, "J10 Basmati Rice", "0.25")
+            TestDb.TypeLine(f.grdMaterialDetail, "J10 Ghee", "0.05")
             Click(f.cmdSave)
             Assert.Equal("ZenraLin: Updated", mb.Texts())
             Dim dt = TestDb.Rows("select nItMCode, nQty from GenTortaLioBOM where nItCode = @p0 order by nQty", product)
@@ -350,57 +332,65 @@ Public Class StockJobsTests
             Assert.Equal(0.05, CDbl(dt.Rows(0)("nQty")))
             Assert.Equal(rice, CInt(dt.Rows(1)("nItMCode")))
             Assert.Equal(0.25, CDbl(dt.Rows(1)("nQty")))
-            ' Read back: the product's lines show again in the grid.
+            ' Read back: the product's lines show again in the grid, by material name.
             Pick(f.cmbProduct, "J10 Veg Biryani")
-            Dim shown = f.DsMaterialManagement1.Tables("GenTortaLioBOM").Select("", "nQty")
-            Assert.Equal(2, shown.Length)
-            Assert.Equal(CLng(rice), shown(1)("nItMCode"))
+            Assert.Equal({"J10 Basmati Rice", "J10 Ghee"}, Shown(f.grdMaterialDetail, 0))
         End Using
-        f.Close()
+        m.Dispose()
     End Sub
 
-    ' J26 and the dispose report (J39): disposed material is saved with its date, store and company;
-    ' more than the stock and a closed day are refused; the report shows the line for its date only.
+    ''' <summary>The texts a grid column shows in its lines, in order.</summary>
+    Private Shared Function Shown(grd As DataGridView, col As Integer) As String()
+        Return grd.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(col).FormattedValue)).Where(Function(x) x <> "").OrderBy(Function(x) x).ToArray()
+    End Function
+
+    ' J26 and the dispose report (J39): two lines typed into the grid (opened from the main window) are
+    ' saved with their date, store and company; more than the stock and a closed day are refused; the
+    ' report shows the lines for their date only.
     <Fact>
     Public Sub DisposeSavedAndReported()
         TestDb.Begin(1, 261)
         NewStore(261, "J26 Bakery")
         Dim milk = NewItem("J26 Milk", 1, 50, 261)
+        Dim curd = NewItem("J26 Curd", 1, 40, 261)
         SetStock(milk, 261, 10)
+        SetStock(curd, 261, 3)
         Dim day = New Date(2026, 5, 10)
-        Dim f As New frmDisposeMaterial With {.pnCompCode = 1}
+        Dim m = TestDb.ShowMain()
+        m.pnCompCode = 1
+        Dim f = TestDb.Open(Of frmDisposeMaterial)(m, m.cmdDispose)
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
             f.DateTimePicker1.Value = day
             Assert.Equal("J26 Bakery", f.cmbStore.Text)
-            Dim r = NewLine(f.grdItem, 0, milk)
-            TypeCell(f.grdItem, 1, r, "12")
+            TestDb.TypeLine(f.grdItem, "J26 Milk", "12")
             Assert.Equal("ZenraLin: Stock is not Present", mb.Texts())
             Assert.False(f.cmdSave.Enabled)
-            TypeCell(f.grdItem, 1, r, "4")
-            TypeCell(f.grdItem, 2, r, "Spoiled")
+            TypeCell(f.grdItem, 1, 0, "4")
+            TypeCell(f.grdItem, 2, 0, "Spoiled")
             Assert.True(f.cmdSave.Enabled)
+            TestDb.TypeLine(f.grdItem, "J26 Curd", "1", "Sour")
+            Assert.Equal({"J26 Curd", "J26 Milk"}, Shown(f.grdItem, 0))
             Click(f.cmdSave)
             Assert.EndsWith("ZenraLin: Updated", mb.Texts())
-            Dim dt = TestDb.Rows("select dDisposeDate, nQty, cReson, nSellStore, nCompCode from GenTortaLio_MatDispo where nItCode = @p0", milk)
-            Assert.Equal(1, dt.Rows.Count)
-            Assert.Equal(day, CDate(dt.Rows(0)("dDisposeDate")))
-            Assert.Equal(4.0, CDbl(dt.Rows(0)("nQty")))
-            Assert.Equal("Spoiled", dt.Rows(0)("cReson"))
-            Assert.Equal(261, CInt(dt.Rows(0)("nSellStore")))
-            Assert.Equal(1, CInt(dt.Rows(0)("nCompCode")))
+            Dim dt = TestDb.Rows("select nItCode, dDisposeDate, nQty, cReson, nSellStore, nCompCode from GenTortaLio_MatDispo where nSellStore = 261 order by nQty")
+            Assert.Equal(2, dt.Rows.Count)
+            Assert.Equal(curd, CInt(dt.Rows(0)("nItCode")))
+            Assert.Equal("Sour", dt.Rows(0)("cReson"))
+            Assert.Equal(milk, CInt(dt.Rows(1)("nItCode")))
+            Assert.Equal(day, CDate(dt.Rows(1)("dDisposeDate")))
+            Assert.Equal(4.0, CDbl(dt.Rows(1)("nQty")))
+            Assert.Equal("Spoiled", dt.Rows(1)("cReson"))
+            Assert.Equal(1, CInt(dt.Rows(1)("nCompCode")))
 
             ' A closed day: the store has been closed on a later date.
             CloseDay(261, day.AddDays(2))
             f.DateTimePicker1.Value = day.AddDays(1)
-            r = NewLine(f.grdItem, 0, milk)
-            TypeCell(f.grdItem, 1, r, "1")
+            TestDb.TypeLine(f.grdItem, "J26 Milk", "1")
             Click(f.cmdSave)
             Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
-            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatDispo where nItCode = @p0", milk)))
+            Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatDispo where nSellStore = 261")))
         End Using
-        f.Close()
+        m.Dispose()
 
         Dim rpt As New frmDisposeRerpot With {.pnCompCode = 1}
         Using mb As New MsgBoxAnswerer()
@@ -411,9 +401,8 @@ Public Class StockJobsTests
             rpt.dtpToDate.Value = day
             Click(rpt.cmdGenerate)
             Dim shown = CType(rpt.grdReport.DataSource, DataTable)
-            Assert.Equal(1, shown.Rows.Count)
-            Assert.Equal("J26 Milk", shown.Rows(0)("cItName"))
-            Assert.Equal(4.0, CDbl(shown.Rows(0)("nQty")))
+            Assert.Equal(2, shown.Rows.Count)
+            Assert.Equal(4.0, CDbl(shown.Select("cItName = 'J26 Milk'").Single()("nQty")))
             rpt.dtpFromDate.Value = day.AddDays(1)
             rpt.dtpToDate.Value = day.AddDays(5)
             Click(rpt.cmdGenerate)
@@ -499,33 +488,38 @@ Public Class StockJobsTests
         f.Close()
     End Sub
 
-    ' J28 and the issue report (J40): material issued from a store for another store is saved with its
-    ' date, stores, company and user; more than the stock and a closed day are refused; the report shows
-    ' the issue for its date only.
+    ' J28 and the issue report (J40): two lines of material issued from a store for another store, typed
+    ' into the grid (opened from the main window), are saved with their date, stores, company and user;
+    ' more than the stock and a closed day are refused; the report shows the issue for its date only.
     <Fact>
     Public Sub IssueSavedAndReported()
         TestDb.Begin(1, 281)
         NewStore(281, "J28 Kitchen")
         NewStore(282, "J28 Bar")
         Dim lime = NewItem("J28 Lime", 1, 5, 281)
+        Dim mint = NewItem("J28 Mint", 1, 2, 281)
         SetStock(lime, 281, 8)
+        SetStock(mint, 281, 4)
         Dim day = New Date(2026, 7, 14)
-        Dim f As New frmIssueMaterial With {.pnCompCode = 1}
+        Dim m = TestDb.ShowMain()
+        m.pnCompCode = 1
+        Dim f = TestDb.Open(Of frmIssueMaterial)(m, m.cmdMatIssue)
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
             f.DateTimePicker1.Value = day
             Assert.Equal("J28 Kitchen", f.cmbStore.Text)
             Pick(f.cmbForStore, "J28 Bar")
-            Dim r = NewLine(f.grdItem, 0, lime)
-            TypeCell(f.grdItem, 2, r, "9")
+            TestDb.TypeLine(f.grdItem, Nothing, "J28 Lime", "9")
             Assert.Equal("ZenraLin: Stock is not Present", mb.Texts())
             Assert.False(f.cmdSave.Enabled)
-            TypeCell(f.grdItem, 2, r, "3")
+            TypeCell(f.grdItem, 2, 0, "3")
             Assert.True(f.cmdSave.Enabled)
-            TypeCell(f.grdItem, 3, r, "Mojito")
+            TypeCell(f.grdItem, 3, 0, "Mojito")
+            TestDb.TypeLine(f.grdItem, Nothing, "J28 Mint", "1", "Garnish")
+            Assert.Equal({"J28 Lime", "J28 Mint"}, Shown(f.grdItem, 1))
             Click(f.cmdSave)
             Assert.EndsWith("ZenraLin: Updated", mb.Texts())
+            Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatIssue where nSellStore = 281")))
+            Assert.Equal(1.0, CDbl(TestDb.Scalar("select nQty from GenTortaLio_MatIssue where nItCode = @p0", mint)))
             Dim dt = TestDb.Rows("select dIssueDate, nQty, cReson, nSellStore, nForStore, nCompCode, nUserID from GenTortaLio_MatIssue where nItCode = @p0", lime)
             Assert.Equal(1, dt.Rows.Count)
             Assert.Equal(day, CDate(dt.Rows(0)("dIssueDate")))
@@ -538,13 +532,12 @@ Public Class StockJobsTests
 
             CloseDay(281, day.AddDays(2))
             f.DateTimePicker1.Value = day.AddDays(1)
-            r = NewLine(f.grdItem, 0, lime)
-            TypeCell(f.grdItem, 2, r, "1")
+            TestDb.TypeLine(f.grdItem, Nothing, "J28 Lime", "1")
             Click(f.cmdSave)
             Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
-            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatIssue where nItCode = @p0", lime)))
+            Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatIssue where nSellStore = 281")))
         End Using
-        f.Close()
+        m.Dispose()
 
         Dim rpt As New frmIssueReport With {.pnCompCode = 1}
         Using mb As New MsgBoxAnswerer()
@@ -556,9 +549,8 @@ Public Class StockJobsTests
             rpt.dtpToDate.Value = day
             Click(rpt.cmdGenerate)
             Dim shown = CType(rpt.grdSale.DataSource, DataTable)
-            Assert.Equal(1, shown.Rows.Count)
-            Assert.Equal("J28 Lime", shown.Rows(0)("cItName"))
-            Assert.Equal(3.0, CDbl(shown.Rows(0)("nQty")))
+            Assert.Equal(2, shown.Rows.Count)
+            Assert.Equal(3.0, CDbl(shown.Select("cItName = 'J28 Lime'").Single()("nQty")))
             rpt.dtpFromDate.Value = day.AddDays(1)
             rpt.dtpToDate.Value = day.AddDays(5)
             Click(rpt.cmdGenerate)
@@ -568,25 +560,28 @@ Public Class StockJobsTests
         rpt.Close()
     End Sub
 
-    ' J29 and the production report (J41): a production entry is saved with its date, store, company and
-    ' user; a closed day is refused; the report shows the entry for its date only.
+    ' J29 and the production report (J41): two production lines typed into the grid (opened from the main
+    ' window) are saved with their date, store, company and user; a closed day is refused; the report
+    ' shows the entry for its date only.
     <Fact>
     Public Sub ProductionSavedAndReported()
         TestDb.Begin(1, 291)
         NewStore(291, "J29 Central Kitchen")
         Dim gravy = NewItem("J29 Makhani Gravy", 0, 90, 291)
+        Dim dal = NewItem("J29 Dal Tadka", 0, 80, 291)
         Dim day = New Date(2026, 8, 3)
-        Dim f As New frmProduction With {.pnCompCode = 1}
+        Dim m = TestDb.ShowMain()
+        Dim f = TestDb.Open(Of frmProduction)(m, m.cmdMatReq)
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
             f.DateTimePicker1.Value = day
             Assert.Equal("J29 Central Kitchen", f.cmbStore.Text)
-            Dim r = NewLine(f.grdItem, 0, gravy)
-            TypeCell(f.grdItem, 2, r, "12.5")
-            TypeCell(f.grdItem, 3, r, "Morning batch")
+            TestDb.TypeLine(f.grdItem, Nothing, "J29 Makhani Gravy", "12.5", "Morning batch")
+            TestDb.TypeLine(f.grdItem, Nothing, "J29 Dal Tadka", "8", "Lunch")
+            Assert.Equal({"J29 Dal Tadka", "J29 Makhani Gravy"}, Shown(f.grdItem, 1))
             Click(f.cmdSave)
             Assert.Equal("ZenraLin: Updated", mb.Texts())
+            Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_Pro where nSellStore = 291")))
+            Assert.Equal(8.0, CDbl(TestDb.Scalar("select nQty from GenTortaLio_Pro where nItCode = @p0", dal)))
             Dim dt = TestDb.Rows("select dIssueDate, nQty, cReson, nSellStore, nCompCode, nUserID from GenTortaLio_Pro where nItCode = @p0", gravy)
             Assert.Equal(1, dt.Rows.Count)
             Assert.Equal(day, CDate(dt.Rows(0)("dIssueDate")))
@@ -598,13 +593,12 @@ Public Class StockJobsTests
 
             CloseDay(291, day.AddDays(2))
             f.DateTimePicker1.Value = day.AddDays(1)
-            r = NewLine(f.grdItem, 0, gravy)
-            TypeCell(f.grdItem, 2, r, "4")
+            TestDb.TypeLine(f.grdItem, Nothing, "J29 Makhani Gravy", "4")
             Click(f.cmdSave)
             Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
-            Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from GenTortaLio_Pro where nItCode = @p0", gravy)))
+            Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_Pro where nSellStore = 291")))
         End Using
-        f.Close()
+        m.Dispose()
 
         Dim rpt As New frmProductionReport With {.pnCompCode = 1}
         Using mb As New MsgBoxAnswerer()
@@ -615,9 +609,8 @@ Public Class StockJobsTests
             rpt.dtpToDate.Value = day
             Click(rpt.cmdGenerate)
             Dim shown = CType(rpt.grdReport.DataSource, DataTable)
-            Assert.Equal(1, shown.Rows.Count)
-            Assert.Equal("J29 Makhani Gravy", shown.Rows(0)("cItName"))
-            Assert.Equal(12.5, CDbl(shown.Rows(0)("nQty")))
+            Assert.Equal(2, shown.Rows.Count)
+            Assert.Equal(12.5, CDbl(shown.Select("cItName = 'J29 Makhani Gravy'").Single()("nQty")))
             rpt.dtpFromDate.Value = day.AddDays(-5)
             rpt.dtpToDate.Value = day.AddDays(-1)
             Click(rpt.cmdGenerate)

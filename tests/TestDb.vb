@@ -41,6 +41,33 @@ Public Module TestDb
         Return m.MdiChildren.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>
+    ''' Types a line into a grid as a user does: its new row (the last) made current, each value
+    ''' typed into its cell's editing box (in a list cell, the entry of that text picked; Nothing
+    ''' passes the cell over), then Tab, on until Tab reaches the next line.
+    ''' </summary>
+    Public Sub TypeLine(ByVal grd As DataGridView, ByVal ParamArray values() As Object)
+        grd.Focus()
+        Application.DoEvents()
+        Dim row = grd.Rows.Count - 1
+        grd.CurrentCell = grd.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        For i = 0 To 20
+            If i < values.Length AndAlso values(i) IsNot Nothing Then
+                grd.BeginEdit(True)
+                Dim cmb = TryCast(grd.EditingControl, ComboBox)
+                If cmb Is Nothing Then
+                    grd.EditingControl.Text = CStr(values(i))
+                Else
+                    cmb.SelectedIndex = cmb.FindStringExact(CStr(values(i)))
+                    Assert.True(cmb.SelectedIndex >= 0, CStr(values(i)))
+                End If
+            End If
+            GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grd, {Keys.Tab})
+            Application.DoEvents()
+            If i >= values.Length - 1 AndAlso grd.CurrentCellAddress.Y <> row Then Exit For
+        Next
+    End Sub
+
     ''' <summary>A finished item of group 1 sold at the price; returns its code.</summary>
     Public Function NewItem(ByVal name As String, ByVal price As Double) As Integer
         Exec("INSERT INTO GenAGItemMaster (cItName, cItDesc, cItUnit, nPrice, nItPrimaryCode, nItGrp1, nRaw, nStop) VALUES (@p0, @p0, 'Nos', @p1, 1, 1, 0, 0)", name, price)
