@@ -325,26 +325,17 @@ Public Class clsColor
     ''' <summary>
     ''' Under Mono a bound grid's new row adds its data row as soon as the cursor enters it (twice,
     ''' the first committed blank), and a list column shows and parses the stored code instead of
-    ''' the list's text. There the grid is bound to a NewRowView of its table, whose pending new row
-    ''' stands last while the grid has the focus, in the table only once something is typed in it
-    ''' and it is left (or its last cell reached), as on .NET; and list columns use ListCell.
+    ''' the list's text. There list columns use ListCell, and a grid that keeps its new row is bound,
+    ''' when first entered (its form in place by then), to a NewRowView of its table, whose pending
+    ''' new row stands last, in the table only once something is typed in it and it is left (or its
+    ''' last cell reached), as on .NET.
     ''' </summary>
     Private Sub Set_Grid(ByVal dgView As DataGridView)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
         For Each vCol In dgView.Columns.OfType(Of DataGridViewComboBoxColumn)()
             vCol.CellTemplate = New ListCell With {.DataSource = vCol.DataSource, .DisplayMember = vCol.DisplayMember, .ValueMember = vCol.ValueMember}
         Next
-        Dim vTable = If(TypeOf dgView.DataSource Is DataSet, CType(dgView.DataSource, DataSet).Tables(dgView.DataMember), TryCast(dgView.DataSource, DataTable))
-        If dgView.ReadOnly Or Not dgView.AllowUserToAddRows Or vTable Is Nothing Then Exit Sub
-        dgView.AllowUserToAddRows = False
-        dgView.DataSource = Nothing
-        dgView.DataMember = ""
-        dgView.DataSource = New NewRowView(vTable)
-        AddHandler dgView.Enter, AddressOf Grid_Open
-        AddHandler dgView.RowEnter, AddressOf Grid_Open
-        AddHandler dgView.CellEnter, AddressOf Grid_Next
-        AddHandler dgView.CellValueChanged, AddressOf Grid_Next
-        AddHandler dgView.Leave, AddressOf Grid_Close
+        If Not dgView.ReadOnly Then AddHandler dgView.Enter, AddressOf Grid_Open
     End Sub
     ''' <summary>
     ''' Whether anything is typed in a row: a cell of the grid differs from its column's default.
@@ -356,7 +347,22 @@ Public Class clsColor
     ''' Opens the pending new row at the end of the grid when it has none.
     ''' </summary>
     Private Sub Grid_Open(ByVal sender As Object, ByVal e As EventArgs)
-        Dim vView As NewRowView = sender.DataSource
+        Dim vGrid As DataGridView = sender
+        If Not TypeOf vGrid.DataSource Is NewRowView Then
+            Dim vTable = If(TypeOf vGrid.DataSource Is DataSet, CType(vGrid.DataSource, DataSet).Tables(vGrid.DataMember), TryCast(vGrid.DataSource, DataTable))
+            RemoveHandler vGrid.Enter, AddressOf Grid_Open
+            If vTable Is Nothing OrElse Not vGrid.AllowUserToAddRows Then Exit Sub
+            vGrid.AllowUserToAddRows = False
+            vGrid.DataSource = Nothing
+            vGrid.DataMember = ""
+            vGrid.DataSource = New NewRowView(vTable)
+            AddHandler vGrid.Enter, AddressOf Grid_Open
+            AddHandler vGrid.RowEnter, AddressOf Grid_Open
+            AddHandler vGrid.CellEnter, AddressOf Grid_Next
+            AddHandler vGrid.CellValueChanged, AddressOf Grid_Next
+            AddHandler vGrid.Leave, AddressOf Grid_Close
+        End If
+        Dim vView As NewRowView = vGrid.DataSource
         If vView.Count = 0 OrElse Not vView(vView.Count - 1).IsNew Then vView.AddNew()
     End Sub
     ''' <summary>

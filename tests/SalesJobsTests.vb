@@ -137,12 +137,13 @@ Public Class SalesJobsTests
         Return PrintedFiles().Except(before).OrderBy(Function(p) p).Select(Function(p) File.ReadAllText(p)).ToArray()
     End Function
 
+    ''' <summary>The new invoice as the main window's button opens it.</summary>
     Private Function NewInvoiceForm() As frmInvoiceNewEntry
-        Dim f As New frmInvoiceNewEntry
-        f.pnCompCode = 1
-        f.pdST_DT = New Date(2026, 4, 1)
-        f.pdED_DT = New Date(2027, 3, 31)
-        f.Show()
+        Dim m = TestDb.ShowMain()
+        m.pnCompCode = 1
+        m.pdST_DT = New Date(2026, 4, 1)
+        m.pdED_DT = New Date(2027, 3, 31)
+        Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
         Pump()
         Return f
     End Function
