@@ -98,19 +98,6 @@ Public Class PurchaseJobsTests
         Return TestDb.Open(Of frmPurchase)(m, m.cmdPurchaseInward)
     End Function
 
-    ' A line as typed into the inward item grid: item, store, rate, quantity.
-    Private Shared Sub AddInwardLine(ByVal f As frmPurchase, ByVal item As Integer, ByVal store As Integer, ByVal rate As Double, ByVal qty As Double)
-        Dim lines = f.PurchaseDetail1.Tables("Gen_PurchaseItem_Pur")
-        Dim r = lines.NewRow()
-        r("nItCode") = item
-        r("nLocation") = store
-        r("nRate") = rate
-        r("nQty") = qty
-        r("nFreeQty") = 0
-        lines.Rows.Add(r)
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function OpenOrder() As frmPurchaseQuatation1
         Dim f As New frmPurchaseQuatation1
         f.nCompCode = 1
@@ -369,8 +356,9 @@ Public Class PurchaseJobsTests
             Leave(f.dtpOrderDate)
             f.txtInvoiceNo.Text = "PJ-BILL-7"
             Leave(f.txtInvoiceNo)
-            AddInwardLine(f, flour, 9073, 30, 6)
-            AddInwardLine(f, butter, 9073, 200, 5)
+            ' The lines typed into the item grid: item and store picked in their lists, rate, quantity.
+            TestDb.TypeLine(f.grdItem, "Pj Inward Flour", "Pj Inward Store", "30", "6")
+            TestDb.TypeLine(f.grdItem, "Pj Inward Butter", "Pj Inward Store", "200", "5")
             f.cmbTaxGroup.SelectedIndex = f.cmbTaxGroup.FindStringExact("GST 5%")
             f.btnSave.PerformClick()
             Assert.Equal("ZenraLin: Purchase Updated", mb.Texts())
@@ -378,7 +366,8 @@ Public Class PurchaseJobsTests
         Dim grn = TestDb.Rows("Select nUcode, nPartycode, nQuat_no, dDate from Gen_PurchaseMast_Pur where cPONO = @p0", "PJ-BILL-7").Rows.Cast(Of DataRow).Single()
         Assert.Equal(CDbl(order), CDbl(grn("nQuat_no")))
         Assert.Equal(#9/5/2026#, CDate(grn("dDate")).Date)
-        Assert.Equal(2, TestDb.Rows("Select * from Gen_PurchaseItem_Pur where nPOrd_No = @p0 and nLocation = 9073", grn("nUcode")).Rows.Count)
+        Assert.Equal({6.0, 5.0}, TestDb.Rows("Select nQty from Gen_PurchaseItem_Pur where nPOrd_No = @p0 and nLocation = 9073 order by nRate", grn("nUcode")).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("nQty"))).ToArray())
+        Assert.Equal(2, TestDb.Rows("Select * from Gen_PurchaseItem_Pur where nPOrd_No = @p0", grn("nUcode")).Rows.Count)
         Assert.Equal(1, TestDb.Rows("Select * from Gen_PurchaseTax_Pur where nPurOrdNo = @p0 and nTaxCode = 1", grn("nUcode")).Rows.Count)
         Assert.Equal({6.0, 5.0}, pending())
 
@@ -402,7 +391,6 @@ Public Class PurchaseJobsTests
         TestDb.Exec("Insert into Gen_DayClose_Main (nUserID, dDate, dEnterDate, nSellStore, nCompCode) values (1, @p0, @p0, 9074, 1)", #10/10/2026#)
         GlbSalesStore = 9074
         NewParty("Pj Closed Supplier", "Meena")
-        Dim tea = NewItem("Pj Closed Tea")
         Dim f = OpenInward()
         Using mb As New MsgBoxAnswerer()
             ' The party is found with the A-Z finder: "P" opens it, the name narrows it, Enter picks.
@@ -426,7 +414,6 @@ Public Class PurchaseJobsTests
             Leave(f.dtpOrderDate)
             f.txtInvoiceNo.Text = "PJ-BILL-CLOSED"
             Leave(f.txtInvoiceNo)
-            AddInwardLine(f, tea, 9074, 90, 8)
             f.btnSave.PerformClick()
             Assert.Equal("ZenraLin: Store is Closed", mb.Texts())
         End Using
