@@ -327,8 +327,8 @@ Public Class clsColor
     ''' the first committed blank), and a list column shows and parses the stored code instead of
     ''' the list's text. There list columns use ListCell, and a grid that keeps its new row is bound,
     ''' when first entered (its form in place by then), to a NewRowView of its table, whose pending
-    ''' new row stands last, in the table only once something is typed in it and it is left (or its
-    ''' last cell reached), as on .NET.
+    ''' new row stands last and is in the table only once something is typed in it and it is left
+    ''' (or its last cell reached), as on .NET.
     ''' </summary>
     Private Sub Set_Grid(ByVal dgView As DataGridView)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
@@ -337,70 +337,68 @@ Public Class clsColor
         Next
         If Not dgView.ReadOnly Then AddHandler dgView.Enter, AddressOf Grid_Open
     End Sub
-    ''' <summary>
-    ''' Whether anything is typed in a row: a cell of the grid differs from its column's default.
-    ''' </summary>
-    Private Function Grid_Typed(ByVal dgView As DataGridView, ByVal vRow As DataRow) As Boolean
-        Return dgView.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.DataPropertyName <> "" AndAlso Not Equals(vRow(c.DataPropertyName), vRow.Table.Columns(c.DataPropertyName).DefaultValue))
-    End Function
-    ''' <summary>
-    ''' Opens the pending new row at the end of the grid when it has none.
-    ''' </summary>
     Private Sub Grid_Open(ByVal sender As Object, ByVal e As EventArgs)
         Dim vGrid As DataGridView = sender
-        If Not TypeOf vGrid.DataSource Is NewRowView Then
-            Dim vTable = If(TypeOf vGrid.DataSource Is DataSet, CType(vGrid.DataSource, DataSet).Tables(vGrid.DataMember), TryCast(vGrid.DataSource, DataTable))
-            RemoveHandler vGrid.Enter, AddressOf Grid_Open
-            If vTable Is Nothing OrElse Not vGrid.AllowUserToAddRows Then Exit Sub
-            vGrid.AllowUserToAddRows = False
-            vGrid.DataSource = Nothing
-            vGrid.DataMember = ""
-            vGrid.DataSource = New NewRowView(vTable)
-            AddHandler vGrid.Enter, AddressOf Grid_Open
-            AddHandler vGrid.RowEnter, AddressOf Grid_Open
-            AddHandler vGrid.CellEnter, AddressOf Grid_Next
-            AddHandler vGrid.CellValueChanged, AddressOf Grid_Next
-            AddHandler vGrid.Leave, AddressOf Grid_Close
-        End If
-        Dim vView As NewRowView = vGrid.DataSource
-        If vView.Count = 0 OrElse Not vView(vView.Count - 1).IsNew Then vView.AddNew()
+        RemoveHandler vGrid.Enter, AddressOf Grid_Open
+        Dim vTable = If(TypeOf vGrid.DataSource Is DataSet, CType(vGrid.DataSource, DataSet).Tables(vGrid.DataMember), TryCast(vGrid.DataSource, DataTable))
+        If vTable Is Nothing OrElse Not vGrid.AllowUserToAddRows Then Exit Sub
+        vGrid.AllowUserToAddRows = False
+        vGrid.DataSource = Nothing
+        vGrid.DataMember = ""
+        vGrid.DataSource = New NewRowView(vTable)
+        AddHandler vGrid.CellEnter, AddressOf Grid_Next
+        AddHandler vGrid.CellValueChanged, AddressOf Grid_Next
+        AddHandler vGrid.Leave, AddressOf Grid_Close
     End Sub
     ''' <summary>
-    ''' The last cell of the new row reached with something typed in the row: the row joins the
-    ''' table and the next new row opens below it, where Tab goes on.
+    ''' Whether anything is typed in a row: a cell of the grid differs from its column's default
+    ''' (computed columns aside).
+    ''' </summary>
+    Private Function Grid_Typed(ByVal dgView As DataGridView, ByVal vRow As DataRow) As Boolean
+        Return dgView.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.DataPropertyName <> "" AndAlso Not vRow.Table.Columns(c.DataPropertyName).ReadOnly AndAlso Not Equals(vRow(c.DataPropertyName), vRow.Table.Columns(c.DataPropertyName).DefaultValue))
+    End Function
+    ''' <summary>
+    ''' Moving about the grid (the pending new row joins the table when the cursor leaves it) drops
+    ''' rows nothing is typed in, but the current one. The last cell of the new row reached with
+    ''' something typed in it makes it a row of the table, and the next new row opens below it,
+    ''' where Tab goes on.
     ''' </summary>
     Private Sub Grid_Next(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         Dim vView As NewRowView = sender.DataSource
         Dim vGrid As DataGridView = sender
-        If vView.Count = 0 OrElse Not vView(vView.Count - 1).IsNew OrElse vGrid.CurrentCellAddress.Y <> vView.Count - 1 Then Exit Sub
+        For Each vRow In vView.Table.Select("", "", DataViewRowState.Added)
+            If Not Grid_Typed(vGrid, vRow) AndAlso (vGrid.CurrentRow Is Nothing OrElse vGrid.CurrentRow.DataBoundItem.Row IsNot vRow) Then vRow.Delete()
+        Next
+        If vGrid.CurrentCellAddress.Y <> vView.Count - 1 OrElse Not vView(vView.Count - 1).IsNew Then Exit Sub
         If vGrid.CurrentCell.OwningColumn.DisplayIndex = vGrid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Max(Function(c) c.DisplayIndex) AndAlso Grid_Typed(vGrid, vView(vView.Count - 1).Row) Then vView.AddNew()
     End Sub
     ''' <summary>
-    ''' Leaving the grid (for Save, say) drops its new row when nothing is typed in it and ends the
-    ''' edit of its current row, so a typed new row joins the table; rows left with nothing typed
-    ''' in them are dropped.
+    ''' Leaving the grid (for Save, say) ends the edit of its current row, so a typed new row joins
+    ''' the table (an empty one stays pending).
     ''' </summary>
     Private Sub Grid_Close(ByVal sender As Object, ByVal e As EventArgs)
-        Dim vView As NewRowView = sender.DataSource
-        If vView.Count > 0 AndAlso vView(vView.Count - 1).IsNew AndAlso Not Grid_Typed(sender, vView(vView.Count - 1).Row) Then vView(vView.Count - 1).CancelEdit()
-        sender.BindingContext(vView).EndCurrentEdit()
-        For Each vRow In vView.Table.Select("", "", DataViewRowState.Added)
-            If Not Grid_Typed(sender, vRow) Then vRow.Delete()
-        Next
+        Dim vCM As BindingManagerBase = sender.BindingContext(sender.DataSource)
+        If vCM.Position >= 0 AndAlso (Not vCM.Current.IsNew OrElse Grid_Typed(sender, vCM.Current.Row)) Then vCM.EndCurrentEdit()
+        Grid_Next(sender, Nothing)
     End Sub
     ''' <summary>
-    ''' The DataView a Mono grid is bound to. A new row is reported twice (when added, and again
-    ''' when it joins the table, as IBindingList does); Mono's grid and CurrencyManager take the
-    ''' second report for another row, so it is not passed on.
+    ''' The DataView a Mono grid is bound to, which keeps a pending new row at its end. A new row is
+    ''' reported twice (when added, and again when it joins the table, as IBindingList does); Mono's
+    ''' grid and CurrencyManager take the second report for another row, so it is not passed on.
     ''' </summary>
     Private Class NewRowView
         Inherits DataView
         Private vNewRow As DataRow
+        Private vOpen, vAdding As Boolean
         Public Sub New(ByVal vTable As DataTable)
             MyBase.New(vTable)
+            vOpen = True
+            AddNew()
         End Sub
         Public Overrides Function AddNew() As DataRowView
+            vAdding = True
             AddNew = MyBase.AddNew()
+            vAdding = False
             vNewRow = AddNew.Row
         End Function
         Protected Overrides Sub OnListChanged(ByVal e As System.ComponentModel.ListChangedEventArgs)
@@ -409,6 +407,7 @@ Public Class clsColor
             Else
                 MyBase.OnListChanged(e)
             End If
+            If vOpen AndAlso Not vAdding AndAlso (Count = 0 OrElse Not Me(Count - 1).IsNew) Then AddNew()
         End Sub
     End Class
     ''' <summary>

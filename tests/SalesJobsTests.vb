@@ -223,6 +223,32 @@ Public Class SalesJobsTests
         Assert.Contains("[RptTaxAmt]", printedBill)
     End Sub
 
+    ' J11 with items keyed by code (the settings' code entry, no touch screen): two lines typed into the
+    ' bill's grid, each a quantity and then the item's code, are looked up and saved, with no blank one.
+    <Fact>
+    Public Sub NewInvoice_TypedCodeLinesAreSaved()
+        Dim grp = NewGroup("J11T Hot")
+        Dim soup = NewItem("J11T Soup", 40, grp, 50)
+        Dim roll = NewItem("J11T Roll", 25, grp, 50)
+        TestDb.Exec("Update GenGeneralFunction set nCodeName = 1, nScreen = 0")
+        Try
+            Using mb As New MsgBoxAnswerer()
+                Dim f = NewInvoiceForm()
+                TestDb.TypeLine(f.grdItem, "2", CStr(soup))
+                TestDb.TypeLine(f.grdItem, "3", CStr(roll))
+                OnDialog(mb, "frmCashCard", Sub(p) CType(p, frmCashCard).cmdCASH.PerformClick())
+                f.cmdSave.Focus()
+                f.cmdSave.PerformClick()
+                Pump()
+                Assert.Equal("", mb.Texts())
+            End Using
+        Finally
+            TestDb.Exec("Update GenGeneralFunction set nCodeName = 0, nScreen = 1")
+        End Try
+        Dim lines = TestDb.Rows("Select nItCode, nQty, nRate from Gen_AGInvItem where nInvCode = (Select max(nInvCode) from Gen_AGInvMast) order by nItCode")
+        Assert.Equal({CDbl(soup), 2, 40, CDbl(roll), 3, 25}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray.Select(Function(x) CDbl(x))).ToArray())
+    End Sub
+
     <Fact>
     Public Sub NewInvoice_RefusesStoppedItemAndItemShortOfStock()
         Dim grp = NewGroup("J11R Drinks")
