@@ -337,6 +337,9 @@ Public Class clsColor
         Next
         If Not dgView.ReadOnly Then AddHandler dgView.Enter, AddressOf Grid_Open
     End Sub
+    ''' <summary>
+    ''' The grid first entered: one that keeps its new row is bound to a NewRowView of its table.
+    ''' </summary>
     Private Sub Grid_Open(ByVal sender As Object, ByVal e As EventArgs)
         Dim vGrid As DataGridView = sender
         RemoveHandler vGrid.Enter, AddressOf Grid_Open

@@ -359,6 +359,7 @@ Public Class PurchaseJobsTests
             ' The lines typed into the item grid: item and store picked in their lists, rate, quantity.
             TestDb.TypeLine(f.grdItem, "Pj Inward Flour", "Pj Inward Store", "30", "6")
             TestDb.TypeLine(f.grdItem, "Pj Inward Butter", "Pj Inward Store", "200", "5")
+            Assert.Equal("Pj Inward Butter|Pj Inward Store", f.grdItem(0, 1).FormattedValue & "|" & f.grdItem(1, 1).FormattedValue)
             f.cmbTaxGroup.SelectedIndex = f.cmbTaxGroup.FindStringExact("GST 5%")
             f.btnSave.PerformClick()
             Assert.Equal("ZenraLin: Purchase Updated", mb.Texts())
