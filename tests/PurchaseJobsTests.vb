@@ -103,31 +103,6 @@ Public Class PurchaseJobsTests
         Return Open(Of frmPurchase)(Function(m) m.cmdPurchaseInward)
     End Function
 
-    ' A line of the inward item grid: its item and store are set in a row of the grid's table, with
-    ' the grid's empty last line off (Mono's grid can't take a new line yet); its rate and quantity
-    ' are typed into the grid's cells.
-    Private Shared Sub AddInwardLine(ByVal f As frmPurchase, ByVal item As Integer, ByVal store As Integer, ByVal rate As Double, ByVal qty As Double)
-        f.grdItem.AllowUserToAddRows = False
-        Dim r = f.PurchaseDetail1.Tables("Gen_PurchaseItem_Pur").Rows.Add()
-        r("nItCode") = item
-        r("nLocation") = store
-        r("nFreeQty") = 0
-        Application.DoEvents()
-        Dim line = f.grdItem.Rows.Cast(Of DataGridViewRow).First(Function(x) CType(x.DataBoundItem, DataRowView).Row Is r).Index
-        TypeCell(f.grdItem, 2, line, rate)
-        TypeCell(f.grdItem, 3, line, qty)
-    End Sub
-
-    ' Types a value into a grid cell as a user does: the cell is entered, edited and left.
-    Private Shared Sub TypeCell(ByVal grd As DataGridView, ByVal col As Integer, ByVal row As Integer, ByVal value As Object)
-        grd.Focus()
-        grd.CurrentCell = grd(col, row)
-        grd.BeginEdit(True)
-        grd.EditingControl.Text = CStr(value)
-        grd.EndEdit()
-        Application.DoEvents()
-    End Sub
-
     Private Shared Function OpenOrder() As frmPurchaseQuatation1
         Return Open(Of frmPurchaseQuatation1)(Function(m) m.cmdPurchase)
     End Function
@@ -374,8 +349,10 @@ Public Class PurchaseJobsTests
             Leave(f.dtpOrderDate)
             f.txtInvoiceNo.Text = "PJ-BILL-7"
             Leave(f.txtInvoiceNo)
-            AddInwardLine(f, flour, 9073, 30, 6)
-            AddInwardLine(f, butter, 9073, 200, 5)
+            ' The lines typed into the item grid: item and store picked in their lists, rate, quantity.
+            TestDb.TypeLine(f.grdItem, "Pj Inward Flour", "Pj Inward Store", "30", "6")
+            TestDb.TypeLine(f.grdItem, "Pj Inward Butter", "Pj Inward Store", "200", "5")
+            Assert.Equal("Pj Inward Butter|Pj Inward Store", f.grdItem(0, 1).FormattedValue & "|" & f.grdItem(1, 1).FormattedValue)
             f.cmbTaxGroup.SelectedIndex = f.cmbTaxGroup.FindStringExact("GST 5%")
             f.btnSave.PerformClick()
             Assert.Equal("ZenraLin: Purchase Updated", mb.Texts())
@@ -384,7 +361,7 @@ Public Class PurchaseJobsTests
         Assert.Equal(CDbl(party), CDbl(grn("nPartycode")))
         Assert.Equal(CDbl(order), CDbl(grn("nQuat_no")))
         Assert.Equal(#9/5/2026#, CDate(grn("dDate")).Date)
-        Dim lines = TestDb.Rows("Select nItCode, nRate, nQty from Gen_PurchaseItem_Pur where nPOrd_No = @p0 and nLocation = 9073 order by nItCode", grn("nUcode"))
+        Dim lines = TestDb.Rows("Select nItCode, nRate, nQty from Gen_PurchaseItem_Pur where nPOrd_No = @p0 order by nItCode", grn("nUcode"))
         Assert.Equal({flour & ": 30 x 6", butter & ": 200 x 5"}, lines.Rows.Cast(Of DataRow).Select(Function(l) l("nItCode") & ": " & CDbl(l("nRate")) & " x " & CDbl(l("nQty"))).ToArray())
         Assert.Equal(1, TestDb.Rows("Select * from Gen_PurchaseTax_Pur where nPurOrdNo = @p0 and nTaxCode = 1", grn("nUcode")).Rows.Count)
         Assert.Equal({6.0, 5.0}, pending())
@@ -409,7 +386,6 @@ Public Class PurchaseJobsTests
         TestDb.Exec("Insert into Gen_DayClose_Main (nUserID, dDate, dEnterDate, nSellStore, nCompCode) values (1, @p0, @p0, 9074, 1)", #10/10/2026#)
         GlbSalesStore = 9074
         NewParty("Pj Closed Supplier", "Meena")
-        Dim tea = NewItem("Pj Closed Tea")
         Dim f = OpenInward()
         Using mb As New MsgBoxAnswerer()
             ' The party is found with the A-Z finder: "P" opens it, the name narrows it, Enter picks.
@@ -433,7 +409,6 @@ Public Class PurchaseJobsTests
             Leave(f.dtpOrderDate)
             f.txtInvoiceNo.Text = "PJ-BILL-CLOSED"
             Leave(f.txtInvoiceNo)
-            AddInwardLine(f, tea, 9074, 90, 8)
             f.btnSave.PerformClick()
             Assert.Equal("ZenraLin: Store is Closed", mb.Texts())
         End Using

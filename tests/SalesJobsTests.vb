@@ -137,12 +137,13 @@ Public Class SalesJobsTests
         Return PrintedFiles().Except(before).OrderBy(Function(p) p).Select(Function(p) File.ReadAllText(p)).ToArray()
     End Function
 
+    ''' <summary>The new invoice as the main window's button opens it.</summary>
     Private Function NewInvoiceForm() As frmInvoiceNewEntry
-        Dim f As New frmInvoiceNewEntry
-        f.pnCompCode = 1
-        f.pdST_DT = New Date(2026, 4, 1)
-        f.pdED_DT = New Date(2027, 3, 31)
-        f.Show()
+        Dim m = TestDb.ShowMain()
+        m.pnCompCode = 1
+        m.pdST_DT = New Date(2026, 4, 1)
+        m.pdED_DT = New Date(2027, 3, 31)
+        Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
         Pump()
         Return f
     End Function
@@ -220,6 +221,32 @@ Public Class SalesJobsTests
         Dim printedBill = Printed(since).Single(Function(t) t.StartsWith("Report: RptPrintKOT_Grp_Bill.rpt"))
         Assert.Contains("J11 Tea", printedBill)
         Assert.Contains("[RptTaxAmt]", printedBill)
+    End Sub
+
+    ' J11 with items keyed by code (the settings' code entry, no touch screen): two lines typed into the
+    ' bill's grid, each a quantity and then the item's code, are looked up and saved, with no blank one.
+    <Fact>
+    Public Sub NewInvoice_TypedCodeLinesAreSaved()
+        Dim grp = NewGroup("J11T Hot")
+        Dim soup = NewItem("J11T Soup", 40, grp, 50)
+        Dim roll = NewItem("J11T Roll", 25, grp, 50)
+        TestDb.Exec("Update GenGeneralFunction set nCodeName = 1, nScreen = 0")
+        Try
+            Using mb As New MsgBoxAnswerer()
+                Dim f = NewInvoiceForm()
+                TestDb.TypeLine(f.grdItem, "2", CStr(soup))
+                TestDb.TypeLine(f.grdItem, "3", CStr(roll))
+                OnDialog(mb, "frmCashCard", Sub(p) CType(p, frmCashCard).cmdCASH.PerformClick())
+                f.cmdSave.Focus()
+                f.cmdSave.PerformClick()
+                Pump()
+                Assert.Equal("", mb.Texts())
+            End Using
+        Finally
+            TestDb.Exec("Update GenGeneralFunction set nCodeName = 0, nScreen = 1")
+        End Try
+        Dim lines = TestDb.Rows("Select nItCode, nQty, nRate from Gen_AGInvItem where nInvCode = (Select max(nInvCode) from Gen_AGInvMast) order by nItCode")
+        Assert.Equal({CDbl(soup), 2, 40, CDbl(roll), 3, 25}, lines.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray.Select(Function(x) CDbl(x))).ToArray())
     End Sub
 
     <Fact>
