@@ -52,6 +52,7 @@ Public Class UpdateServer
         If frm.Valid1 Then
             Call_Server = frm.ServerName
         End If
+        frm.Dispose()
     End Function
 
     Public Function Update_Server(Optional ByVal ServerPath As String = "") As String

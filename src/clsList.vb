@@ -94,6 +94,7 @@ Public Class clsList
             ' Val reads the leading number of the label, so an empty or non-numeric label gives 0
             ' and "12abc" gives 12.
             nUcode = Val(frmlist.lblCode.Text)
+            frmlist.Dispose()
 
         Else
             MsgBox("No Item for " & ls_Heading, MsgBoxStyle.OkOnly)

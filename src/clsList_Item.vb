@@ -172,6 +172,7 @@ Public Class clsList_Item
             nUcode = Val(frmlist.lblCode.Text)   '-- return values of call from frmList
             nCompnUCode = Val(frmlist.lblCompNUCode.Text)   '-- return values of call from frmList
             nCompDate = frmlist.dCompDate    '-- return values of call from frmList
+            frmlist.Dispose()
 
         Else
             MsgBox("No Item for " & ls_Heading, MsgBoxStyle.OkOnly)

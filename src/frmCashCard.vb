@@ -65,6 +65,7 @@ Public Class frmCashCard
                 Else
                     MsgBox("Denomation Not Match")
                 End If
+                lo_Deno.Dispose()
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "CASH")
@@ -107,6 +108,7 @@ Public Class frmCashCard
                     Else
                         MsgBox("Denomation Not Match")
                     End If
+                    lo_Deno.Dispose()
                 End If
 
             ElseIf e.KeyCode = Keys.D And e.Control Then

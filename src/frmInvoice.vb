@@ -466,6 +466,7 @@ Public Class frmInvoice
                         ofrmPassword.txtDiscPer.Text = txtDiscPer.Text
                         ofrmPassword.pnPassFor = 1
                         ofrmPassword.ShowDialog()
+                        ofrmPassword.Dispose()
 
                         ' A rejected approval goes back to the first entry and 0%.
                         If ofrmPassword.pbValid = False Then

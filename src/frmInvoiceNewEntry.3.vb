@@ -205,6 +205,7 @@ Partial Public Class frmInvoiceNewEntry
                         vnfrmpayment.ShowDialog()
                     End While
                     pnCASHCREDit = vnfrmpayment.pnNoCash
+                    vnfrmpayment.Dispose()
                     Print_Invoice(vnNewrowID, "")
                     ' When pnNoCash is above 1, a second copy is printed with vbPrintKOT off.
                     If pnCASHCREDit > 1 Then
@@ -226,6 +227,7 @@ Partial Public Class frmInvoiceNewEntry
                         vnfrmpayment1.ShowDialog()
                     End While
                     pnCASHCREDit = vnfrmpayment1.pnNoCash
+                    vnfrmpayment1.Dispose()
                     If pnCASHCREDit > 1 Then
                         vbPrintKOT = False
                         Print_Invoice(vnNewrowID, "")

@@ -25,6 +25,7 @@ Partial Public Class frmInvoiceNewEntry
                 pfrmSelectItemGroup.ShowDialog()
                 vnItCode = pfrmSelectItemGroup.pnItCode
                 pcItName = pfrmSelectItemGroup.pcItName
+                pfrmSelectItemGroup.Dispose()
                 grdItem(1, e.RowIndex).Value = vnItCode
                 grdItem(3, e.RowIndex).Value = pcItName
 
@@ -77,6 +78,7 @@ Partial Public Class frmInvoiceNewEntry
                         Exit For
                     End If
                 Next
+                pfrmSearchItem.Dispose()
             End If
         Catch ex As Exception
         End Try
@@ -132,6 +134,7 @@ Partial Public Class frmInvoiceNewEntry
                     pfrmPassword.txtDiscPer.Text = txtDiscPer.Text
                     pfrmPassword.pnPassFor = 1
                     pfrmPassword.ShowDialog()
+                    pfrmPassword.Dispose()
                     If Not pfrmPassword.pbValid Then
                         MsgBox("No Right of Discount")
                         ' Changing SelectedIndex raises SelectedIndexChanged again, so this
@@ -354,6 +357,7 @@ Partial Public Class frmInvoiceNewEntry
                         End If
 
                     Next
+                    pfrmSearchItem.Dispose()
                 End If
             End If
         Catch ex As Exception

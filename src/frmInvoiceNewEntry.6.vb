@@ -219,6 +219,7 @@ Partial Public Class frmInvoiceNewEntry
                 txtITemName.Text = frmSelectItem1.pcItName
                 cmdOK.PerformClick()
             End If
+            frmSelectItem1.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Select Item")
@@ -523,6 +524,7 @@ Partial Public Class frmInvoiceNewEntry
                     End With
                 Next
             Next
+            frmOrderItem1.Dispose()
             Me.Calcualte_tota()
         Catch ex As Exception
             MsgBox(ex.Message, , "Order Base KOT")

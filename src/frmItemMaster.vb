@@ -82,6 +82,7 @@ Public Class frmItemMaster
         Dim ocolor As New clsColor
         ocolor.Set_Col(oFrmGroup)
         oFrmGroup.ShowDialog()
+        oFrmGroup.Dispose()
 
         ' Reloads the groups so any added in the dialog appear in the combo.
         Call Fill_ItemGroup()
@@ -189,6 +190,7 @@ Public Class frmItemMaster
         Try
             Dim oFrmImport As New frmImport()
             oFrmImport.ShowDialog()
+            oFrmImport.Dispose()
             Call Fill_ItemMaster()
         Catch ex As Exception
             MsgBox(ex.Message, , "Import")

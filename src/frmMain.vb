@@ -615,6 +615,7 @@ Public Class frmMain
 
             ' The login's company code replaces the default of 1 only here, at the end of Load.
             pnCompCode = frmlogin.pnCompCode
+            frmlogin.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1009,6 +1010,7 @@ Public Class frmMain
         Try
             Dim frmChangePass As New frmChangePassword
             frmChangePass.ShowDialog()
+            frmChangePass.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -1155,6 +1157,7 @@ Public Class frmMain
             Batch_Close()
             Dim frmlogin As New frmLogin
             frmlogin.ShowDialog()
+            frmlogin.Dispose()
             If frmlogin.pbValid = False Then
                 Me.Close()
                 Exit Sub

@@ -198,6 +198,7 @@ Public Class frmOrderItem
                             End If
                         End With
                     Next
+                    VnItFrm.Dispose()
                 End If
             End If
         Catch ex As Exception
@@ -249,6 +250,7 @@ Public Class frmOrderItem
                 vnItFrm.ShowDialog()
                 Dim vnItCode As Integer = vnItFrm.pnItCode
                 Dim vcItName As String = vnItFrm.pcItName
+                vnItFrm.Dispose()
                 grdItem.Item(1, e.RowIndex).Value = vnItCode
                 grdItem.Item(3, e.RowIndex).Value = vcItName
                 Dim vnI As Integer
@@ -296,6 +298,7 @@ Public Class frmOrderItem
                         End If
                     End With
                 Next
+                VnItFrm.Dispose()
             End If
         Catch ex As Exception
 
@@ -556,6 +559,7 @@ Public Class frmOrderItem
                 txtITemName.Text = vnSelect.pcItName
                 cmdOK.PerformClick()
             End If
+            vnSelect.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, , "Select Item")
         End Try
@@ -853,6 +857,7 @@ Public Class frmOrderItem
                     Dim adp As New SqlClient.SqlDataAdapter(Str, CnnGeneral.Business_conn)
                     adp.Fill(vnfrm.DssoDetail1.Gen_AGInvItem)
                     vnfrm.ShowDialog()
+                    vnfrm.Dispose()
                 Else
                     MsgBox("No Open Order for this Table", , Nothing)
                     Exit Sub
@@ -926,6 +931,7 @@ Public Class frmOrderItem
                         tst.ExecuteCommand(" Update Gen_AGOrderMast  set nOpen = 1 Where nTableCode = " & vnTable & " And isnull(nOpen,0) = 0  And nSellStore = " & MdlParameter.GlbSalesStore, " ", " ", 0)
 
                     End If
+                    vnfrm.Dispose()
                     Me.Close()
                 Else
                     MsgBox("No Open Order for this Table", , Nothing)

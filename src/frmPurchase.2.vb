@@ -58,6 +58,7 @@ Partial Public Class frmPurchase
             Dim frmPartyinfo As New frmPartyInformation
             frmPartyinfo.isShowDilog = True
             frmPartyinfo.ShowDialog()
+            frmPartyinfo.Dispose()
             ' Reload after the dialog closes so that a party added there can be selected. The
             ' reload clears the table first, so no rows are duplicated.
             Fill_PartyInfo()
@@ -109,6 +110,7 @@ Partial Public Class frmPurchase
                     End If
                 Next
             End If
+            objResult.Dispose()
         End If
     End Sub
     Private Sub lstPartyName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPartyName.SelectedIndexChanged

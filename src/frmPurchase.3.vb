@@ -249,6 +249,7 @@ Partial Public Class frmPurchase
         Try
             Dim FrmItm As New frmItemMaster
             FrmItm.ShowDialog()
+            FrmItm.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, , "Activate Item Master")
             Return ""

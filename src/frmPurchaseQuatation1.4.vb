@@ -246,6 +246,7 @@ Partial Public Class frmPurchaseQuatation1
             Else
                 DT_TaxGroupDetail.RejectChanges()
             End If
+            Obj.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -369,6 +370,7 @@ Partial Public Class frmPurchaseQuatation1
         Ocr.Set_Col(Obj)
         Obj.isShowDilog = True
         Obj.ShowDialog()
+        Obj.Dispose()
         ' The party list is reloaded after the dialog, so a party added there can be picked at
         ' once.
         Call Set_AllParty()
@@ -389,6 +391,7 @@ Partial Public Class frmPurchaseQuatation1
         Obv.dED_Dt = dEd_date
         Obv.dSt_Dt = dSt_date
         Obv.ShowDialog()
+        Obv.Dispose()
     End Sub
 
     Private Sub Label31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label31.Click
@@ -642,6 +645,7 @@ Partial Public Class frmPurchaseQuatation1
                 End If
                 cmbItemName.SelectedValue = Dbj.pnItCode
             End If
+            Dbj.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, , "Search Item")
         End Try

@@ -90,6 +90,7 @@ Public Class frmSelectItemGroup
             fSelect.ShowDialog()
             pnItCode = fSelect.pnItCode
             pcItName = fSelect.pcItName
+            fSelect.Dispose()
             ' The picker closes after any group press, whether or not an item was picked. The
             ' caller gets whatever the item form left in its fields.
             Me.Close()

@@ -189,6 +189,7 @@ Public Class frmShowTable
             frm.pdED_DT = pdED_DT
             frm.vnTable = vnTable
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Call Table")
         End Try

@@ -89,10 +89,8 @@ Public Class MainJobsTests
             ReDim lookup.Database1(0)
             lookup.DSN1(0) = "BusinessMaster_Repo"
             lookup.ServerFilename = "SrvName.txt"
-            Dim dialog As Form = Nothing
             Using mb As New MsgBoxAnswerer()
                 mb.OnDialog("frmGetServerName", Sub(d)
-                                                    dialog = d
                                                     Dim g = CType(d, frmGetServerName)
                                                     g.txtServerName.Text = server
                                                     g.txtDatabase1.Text = "NA"
@@ -104,7 +102,6 @@ Public Class MainJobsTests
                                                     g.Button1.PerformClick()
                                                 End Sub)
                 Assert.Equal(server, lookup.Update_Server(Application.StartupPath))
-                dialog.Dispose()
                 Assert.Equal({"ZenraLin: Please Specify The Database Name or Contect Vendor",
                               "ZenraLin: You Must Have Administrator Rights on the server",
                               "ZenraLin: Database Sucessfully Atteched",
@@ -155,10 +152,8 @@ Public Class MainJobsTests
         Dim closed = NewBill(user, New Date(2026, 7, 30), 1), othersBill = NewBill(other, New Date(2026, 8, 1))
         TestDb.Begin(user)
         Dim f As New frmMain
-        Dim dialog As Form = Nothing
         Using mb As New MsgBoxAnswerer()
             mb.OnDialog("frmLogin", Sub(d)
-                                        dialog = d
                                         Dim l = CType(d, frmLogin)
                                         l.txtUserName.Text = "batch-user"
                                         l.txtPassword.Text = "wrong"
@@ -169,7 +164,6 @@ Public Class MainJobsTests
             Press(f.cmdBatchClose)
             Assert.Equal("Login: Invalid User Name or Password", mb.Texts())
         End Using
-        dialog.Dispose()
         Assert.False(f.IsDisposed)
         Dim batch = TestDb.Rows("Select nBatchNo, cBatchName from Gen_Inv_Batch where nUserID = @p0", user)
         Assert.Equal(1, batch.Rows.Count)

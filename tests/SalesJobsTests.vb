@@ -9,7 +9,6 @@ Public Class SalesJobsTests
     Implements IDisposable
 
     Private ReadOnly vGroups As New List(Of Long)
-    Private ReadOnly vDialogs As New List(Of Form)
 
     Public Sub New()
         TestDb.Begin()
@@ -28,11 +27,6 @@ Public Class SalesJobsTests
         TestDb.Exec("Delete from Gen_AG_CurrentSaleEntry where nUserID = @p0", GlbUserCode)
         For Each g In vGroups
             TestDb.Exec("Delete from GenPrimaryStore where nItPrimaryCode = @p0", g)
-        Next
-        ' The program's modal forms are hidden, not disposed, when they close; they are disposed here
-        ' while the forms that own them are still open (Mono's finalizer would do it too late).
-        For Each d In vDialogs
-            d.Dispose()
         Next
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
@@ -60,12 +54,9 @@ Public Class SalesJobsTests
 
     ' ---- driving the forms -------------------------------------------------------------------
 
-    ''' <summary>When the program shows a modal form of this name, act on it (and dispose it at the end).</summary>
+    ''' <summary>When the program shows a modal form of this name, act on it.</summary>
     Private Sub OnDialog(ByVal mb As MsgBoxAnswerer, ByVal name As String, ByVal act As Action(Of Form))
-        mb.OnDialog(name, Sub(f)
-                              vDialogs.Add(f)
-                              act(f)
-                          End Sub)
+        mb.OnDialog(name, act)
     End Sub
 
     Private Shared Sub Pump(Optional ByVal times As Integer = 5)
@@ -220,6 +211,39 @@ Public Class SalesJobsTests
         Dim printedBill = Printed(since).Single(Function(t) t.StartsWith("Report: RptPrintKOT_Grp_Bill.rpt"))
         Assert.Contains("J11 Tea", printedBill)
         Assert.Contains("[RptTaxAmt]", printedBill)
+    End Sub
+
+    ' A few bills from the main window, each payment dialog showing a message (a credit note without
+    ' its detail) before cash is taken: the program lets go of the dialogs, and their finalizing
+    ' (forced here) leaves the program running.
+    <Fact>
+    Public Sub NewInvoice_PaymentDialogsLetGoDoNotEndTheProgram()
+        Dim vada = NewItem("J11G Vada", 10, NewGroup("J11G Snacks"), 50)
+        Dim m = TestDb.ShowMain()
+        m.pdST_DT = New Date(2026, 4, 1) : m.pdED_DT = New Date(2027, 3, 31)
+        Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
+        For bill = 1 To 3
+            Using mb As New MsgBoxAnswerer()
+                PickItem(mb, "J11G Vada", "1")
+                Click(f.PnlItemGroup, "J11G Snacks")
+                OnDialog(mb, "frmCashCard", Sub(p)
+                                               CType(p, frmCashCard).cmdCredit.PerformClick()
+                                               CType(p, frmCashCard).cmdCASH.PerformClick()
+                                           End Sub)
+                ' Save is pressed as a click does it: the button takes the focus first.
+                f.cmdSave.Focus()
+                f.cmdSave.PerformClick()
+                Pump()
+                Assert.Equal("ZenraLin: Please enter credit note detail", mb.Texts())
+            End Using
+        Next
+        For i = 1 To 3
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            Pump()
+        Next
+        Assert.Equal(3, CInt(TestDb.Scalar("Select count(*) from Gen_AGInvItem where nItCode = @p0", vada)))
+        m.Dispose()
     End Sub
 
     <Fact>

@@ -5,20 +5,6 @@ Imports System.Reflection
 ''' day close, labels, production planning) driven through their forms as a user would.
 ''' </summary>
 Public Class StockJobsTests
-    Implements IDisposable
-
-    ''' <summary>
-    ''' The modal forms the program opened during a test (it does not dispose them); they are
-    ''' disposed after each test, as Mono's finalizer of an undisposed owned form fails.
-    ''' </summary>
-    Private Shared ReadOnly dialogs As New List(Of Form)
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each d In dialogs
-            d.Dispose()
-        Next
-        dialogs.Clear()
-    End Sub
 
     ''' <summary>Raises a protected On... event method of a control (double-click, key down).</summary>
     Private Shared Sub Raise(ctl As Control, method As String, e As EventArgs)
@@ -116,10 +102,6 @@ Public Class StockJobsTests
         Public Sub Dispose() Implements IDisposable.Dispose
             tmr.Stop()
             tmr.Dispose()
-            ' The dialogs' forms are let go of here: Mono's finalizer of an undisposed owned form fails.
-            For Each f In seen.Keys
-                f.Dispose()
-            Next
         End Sub
     End Class
 
@@ -238,7 +220,6 @@ Public Class StockJobsTests
         Using mb As New MsgBoxAnswerer()
             mb.OnDialog("frmImport", Sub(d)
                                          Dim imp = CType(d, frmImport)
-                                         dialogs.Add(d)
                                          Type(imp.TextBox1, csv)
                                          Click(imp.Button2)
                                          previewRows = imp.BindingContext(imp.GrdExcel.DataSource, imp.GrdExcel.DataMember).Count
@@ -299,7 +280,6 @@ Public Class StockJobsTests
         Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
             mb.OnDialog("frmGroup", Sub(d)
                                          Dim g = CType(d, frmGroup)
-                                         dialogs.Add(d)
                                          TypeCell(g.grGroup, 0, g.grGroup.NewRowIndex, "J9 Soups")
                                          Click(g.cmdSave)
                                          g.TabControl1.SelectedIndex = 1
@@ -780,7 +760,6 @@ Public Class StockJobsTests
     Private Shared Sub PickIndent(mb As MsgBoxAnswerer, no As Integer)
         mb.OnDialog("frmList_item", Sub(d)
                                             Dim l = CType(d, frmList_item)
-                                            dialogs.Add(d)
                                             Dim rows = CType(l.grdList.DataSource, DataTable).Rows.Count
                                             l.grdList.CurrentRowIndex = Enumerable.Range(0, rows).First(Function(i) CInt(l.grdList(i, 0)) = no)
                                             Raise(l.grdList, "OnDoubleClick", EventArgs.Empty)
