@@ -94,11 +94,17 @@ Public Class frmMain
 
     ''' <summary>
     ''' Each child window gets a BindingContext of its own when it joins the MDI client, as every
-    ''' Form has on .NET (Mono hands a child the main window's).
+    ''' Form has on .NET (Mono hands a child the main window's). Setting IsMdiContainer, Mono makes
+    ''' a client of its own beside the one Load added (which .NET takes) and opens child windows in
+    ''' it, laid out at 1x1; the added one gives it its colour and makes way for it.
     ''' </summary>
     Private Sub frmMain_ControlAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles Me.ControlAdded
         If TypeOf e.Control Is MdiClient Then
             AddHandler e.Control.ControlAdded, Sub(s As Object, c As ControlEventArgs) c.Control.BindingContext = New BindingContext
+            For Each c In Controls.OfType(Of MdiClient)().Where(Function(x) x IsNot e.Control).ToList()
+                e.Control.BackColor = c.BackColor
+                c.Dispose()
+            Next
         End If
     End Sub
 
@@ -1009,6 +1015,7 @@ Public Class frmMain
         Try
             Dim frmChangePass As New frmChangePassword
             frmChangePass.ShowDialog()
+            frmChangePass.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -55,20 +55,25 @@ Public Class LoginTests
         TestDb.Begin()
         Dim id = NewUser("login-change", "old-pw", 1)
         TestDb.Begin(id)
-        Dim f As New frmChangePassword
+        Dim m = TestDb.ShowMain()
+        Dim kept As Object = Nothing
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            f.txtOldPassword.Text = "old-pw"
-            f.txtNewPassword.Text = "new-pw"
-            f.txtConfirmPassword.Text = "new-pX"
-            f.cmdOK.PerformClick()
-            Assert.Equal("Change Password: New Password and Confirm Password Not Match", mb.Texts())
-            Assert.Equal("old-pw", TestDb.Scalar("Select cPassWord from Gen_TortaLioUser where nUserID = @p0", id))
-            f.txtConfirmPassword.Text = "new-pw"
-            f.cmdOK.PerformClick()
-            Assert.Equal("Change Password: Password Changed", mb.Shown.Last())
-            Assert.True(f.IsDisposed)
+            ' Change Password of the main window: a confirmation typed wrong is refused, the right one saves.
+            mb.OnDialog("frmChangePassword", Sub(d)
+                                                 Dim f = CType(d, frmChangePassword)
+                                                 f.txtOldPassword.Text = "old-pw"
+                                                 f.txtNewPassword.Text = "new-pw"
+                                                 f.txtConfirmPassword.Text = "new-pX"
+                                                 f.cmdOK.PerformClick()
+                                                 kept = TestDb.Scalar("Select cPassWord from Gen_TortaLioUser where nUserID = @p0", id)
+                                                 f.txtConfirmPassword.Text = "new-pw"
+                                                 f.cmdOK.PerformClick()
+                                             End Sub)
+            Assert.Null(TestDb.Open(Of frmChangePassword)(m, m.cmdUserUpdate))
+            Assert.Equal("Change Password: New Password and Confirm Password Not Match" & vbLf & "Change Password: Password Changed", mb.Texts())
         End Using
+        m.Dispose()
+        Assert.Equal("old-pw", kept)
         Using mb As New MsgBoxAnswerer()
             Dim refused = LogIn("login-change", "old-pw")
             Assert.False(refused.pbValid)

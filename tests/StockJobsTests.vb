@@ -661,13 +661,13 @@ Public Class StockJobsTests
         TestDb.Exec("insert into GenTortaLio_MatDispo (dDisposeDate, nItCode, nQty, nSellStore, nCompCode) values (@p0, @p1, 1, 321, 1)", day, paneer)
         TestDb.Exec("insert into GenTortaLio_MatIssue (dIssueDate, nItCode, nQty, nSellStore, nCompCode, nUserID, nForStore) values (@p0, @p1, 1, 321, 1, 1, 322)", day, paneer)
 
-        Dim f As New frmDayCloseStore With {.pnCompCode = 1}
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
+            Dim f = TestDb.Open(Of frmDayCloseStore)(m, m.cmdDayClose)
             f.dtpDate.Value = day
             Dim g = f.DataGridView1
             Dim p = LineOf(g, "J32 Paneer")
+            Assert.True(g.DisplayedRowCount(False) >= 2)
             ' Opening, in, transfer in, production, out (sales), transfer out, issue, dispose, system.
             Assert.Equal({0.0, 5, 3, 10, 2, 2, 1, 1, 12}, Enumerable.Range(2, 9).Select(Function(col) CDbl(g(col, p).Value)).ToArray())
             TypeCell(g, 11, p, "11")
@@ -729,7 +729,7 @@ Public Class StockJobsTests
             Assert.Contains("Conformation: Want to Delete DayClose for : " & day.ToString("dd-MMM-yyyy"), mb.Texts())
             Assert.EndsWith("ZenraLin: Completed Sucessfully, please close the form and open again", mb.Texts())
         End Using
-        f.Close()
+        m.Dispose()
         Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from Gen_DayClose_Main where nSellStore = 321")))
         Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from Gen_DayClose where nSellStore = 321")))
         Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from Gen_CALDEZODiff where nStoreCode = 321")))

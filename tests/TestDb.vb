@@ -34,11 +34,12 @@ Public Module TestDb
         Return m
     End Function
 
-    ''' <summary>Presses the main window's button as a click does; returns the MDI child it opened.</summary>
+    ''' <summary>Presses the main window's button as a click does; returns the MDI child it opened
+    ''' (Nothing for a modal dialog, over when the press returns).</summary>
     Public Function Open(Of T As Form)(ByVal m As frmMain, ByVal button As Control) As T
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
         Application.DoEvents()
-        Return m.MdiChildren.OfType(Of T)().Last()
+        Return m.MdiChildren.OfType(Of T)().LastOrDefault()
     End Function
 
     ''' <summary>A finished item of group 1 sold at the price; returns its code.</summary>
