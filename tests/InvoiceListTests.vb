@@ -137,18 +137,17 @@ Public Class InvoiceListTests
             login.txtPassword.Text = "log-pw"
             login.cmdOK.PerformClick()
             Assert.True(login.pbValid)
-            ' Leaving the program disposes the main window, which logs the exit.
-            Dim main As New frmMain
-            main.Dispose()
-            Dim f As New frmUserLog
-            f.Show()
-            Application.DoEvents()
+            ' Leaving the program disposes the main window, which logs the exit; the next start's
+            ' main window opens the User Log.
+            TestDb.ShowMain().Dispose()
+            Dim m = TestDb.ShowMain()
+            Dim f = TestDb.Open(Of frmUserLog)(m, m.cmdUserLog)
             f.cmdShow.PerformClick()
             Dim mine = f.DssoDetail1.Tables("RPT_UserLog").Rows.Cast(Of DataRow).Where(Function(r) CStr(r("cUserName")) = "log-user").Select(Function(r) CStr(r("cType"))).ToList()
             Assert.Equal({"Login", "Exit"}, mine)
             Assert.Equal(f.DssoDetail1.Tables("RPT_UserLog").Rows.Count, f.grdLog.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             Assert.Equal("", mb.Texts())
-            f.Close()
+            m.Dispose()
         End Using
         TestDb.Begin()
     End Sub

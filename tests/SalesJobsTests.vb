@@ -147,11 +147,18 @@ Public Class SalesJobsTests
         Return f
     End Function
 
-    ''' <summary>A new counter bill of the given group's items (name, qty), paid through frmCashCard by
-    ''' the given action; returns its nInvCode.</summary>
-    Private Function SaveBill(ByVal mb As MsgBoxAnswerer, ByVal group As String, ByVal pay As Action(Of frmCashCard),
+    ''' <summary>The main window as after start and login, in the seed's accounting year.</summary>
+    Private Shared Function ShowMain() As frmMain
+        Dim m = TestDb.ShowMain()
+        m.pdST_DT = New Date(2026, 4, 1) : m.pdED_DT = New Date(2027, 3, 31)
+        Return m
+    End Function
+
+    ''' <summary>A new counter bill (New Invoice of the main window) of the given group's items (name,
+    ''' qty), paid through frmCashCard by the given action; returns its nInvCode.</summary>
+    Private Function SaveBill(ByVal mb As MsgBoxAnswerer, ByVal m As frmMain, ByVal group As String, ByVal pay As Action(Of frmCashCard),
                               ByVal ParamArray lines() As String) As Long
-        Dim f = NewInvoiceForm()
+        Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
         For i = 0 To lines.Length - 1 Step 2
             PickItem(mb, lines(i), lines(i + 1))
             Click(f.PnlItemGroup, group)
@@ -272,8 +279,9 @@ Public Class SalesJobsTests
         TestDb.Exec("Insert into GenAGPassword (nPassFor, cPassword) values (1, 'j12secret')")
         Dim grp = NewGroup("J12 Meals")
         NewItem("J12 Thali", 100, grp, 50)
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            Dim f = NewInvoiceForm()
+            Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
             PickItem(mb, "J12 Thali", "2")
             Click(f.PnlItemGroup, "J12 Meals")
             OnDialog(mb, "frmPassword", Sub(p)
@@ -288,6 +296,7 @@ Public Class SalesJobsTests
             Pump()
             Assert.Equal("", mb.Texts())
         End Using
+        m.Dispose()
         Dim bill = TestDb.Rows("Select nDisc, nCash from Gen_AGInvMast where nInvCode = (Select max(nInvCode) from Gen_AGInvMast)").Rows(0)
         Assert.Equal(15.0, CDbl(bill("nDisc")))
         Assert.Equal(170.0, CDbl(bill("nCash")))
@@ -299,8 +308,9 @@ Public Class SalesJobsTests
         TestDb.Exec("Insert into GenAGPassword (nPassFor, cPassword) values (1, 'j12wsecret')")
         Dim grp = NewGroup("J12W Meals")
         NewItem("J12W Biryani", 120, grp, 50)
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            Dim f = NewInvoiceForm()
+            Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
             PickItem(mb, "J12W Biryani", "1")
             Click(f.PnlItemGroup, "J12W Meals")
             ' A wrong password is refused; the cashier then gives up.
@@ -318,6 +328,7 @@ Public Class SalesJobsTests
             Assert.Equal("0", f.txtDiscPer.Text)
             Assert.Equal("120", f.txtNetAmount.Text)
         End Using
+        m.Dispose()
     End Sub
 
     ' ---- J13 payment ---------------------------------------------------------------------
@@ -327,19 +338,21 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J13 Cakes")
         NewItem("J13 Cake", 400, grp, 10)
         Dim inv As Long
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            inv = SaveBill(mb, "J13 Cakes", Sub(p)
-                                                ' On credit without a note is refused; with one, 100 paid now in cash.
-                                                Later(p, Sub()
-                                                             p.cmdCredit.PerformClick()
-                                                             p.txtCreditNote.Text = "Mr Rao, pays Friday"
-                                                             p.txtPaidAmount.Text = "100"
-                                                             p.cmbCreditPaidBy.SelectedIndex = 0
-                                                             p.cmdCredit.PerformClick()
-                                                         End Sub)
-                                            End Sub, "J13 Cake", "1")
+            inv = SaveBill(mb, m, "J13 Cakes", Sub(p)
+                                                   ' On credit without a note is refused; with one, 100 paid now in cash.
+                                                   Later(p, Sub()
+                                                                p.cmdCredit.PerformClick()
+                                                                p.txtCreditNote.Text = "Mr Rao, pays Friday"
+                                                                p.txtPaidAmount.Text = "100"
+                                                                p.cmbCreditPaidBy.SelectedIndex = 0
+                                                                p.cmdCredit.PerformClick()
+                                                            End Sub)
+                                               End Sub, "J13 Cake", "1")
             Assert.EndsWith(": Please enter credit note detail", mb.Shown.Single())
         End Using
+        m.Dispose()
         Dim bill = TestDb.Rows("Select nInvType, nPayOn, cCreditNote, nOther, nCash from Gen_AGInvMast where nInvCode = @p0", inv).Rows(0)
         Assert.Equal(3, CInt(bill("nInvType")))
         Assert.Equal(2, CInt(bill("nPayOn")))
@@ -353,14 +366,16 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J13C Combos")
         NewItem("J13C Combo Meal", 220, grp, 10)
         Dim inv As Long
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            inv = SaveBill(mb, "J13C Combos", Sub(p) Later(p, Sub()
-                                                                  p.Button2.PerformClick()
-                                                                  p.txtCreditNote.Text = "CPN-7781"
-                                                                  p.Button2.PerformClick()
-                                                              End Sub), "J13C Combo Meal", "1")
+            inv = SaveBill(mb, m, "J13C Combos", Sub(p) Later(p, Sub()
+                                                                     p.Button2.PerformClick()
+                                                                     p.txtCreditNote.Text = "CPN-7781"
+                                                                     p.Button2.PerformClick()
+                                                                 End Sub), "J13C Combo Meal", "1")
             Assert.EndsWith("REquired Coupone No.", mb.Texts())
         End Using
+        m.Dispose()
         Dim bill = TestDb.Rows("Select nInvType, nOther, cPartyName from Gen_AGInvMast where nInvCode = @p0", inv).Rows(0)
         Assert.Equal(5, CInt(bill("nInvType")))
         Assert.Equal(220.0, CDbl(bill("nOther")))
@@ -373,6 +388,7 @@ Public Class SalesJobsTests
         NewItem("J13D Barfi", 350, grp, 10)
         TestDb.Exec("Update GenGeneralFunction set nDeno = 1")
         Dim inv As Long
+        Dim m = ShowMain()
         Try
             Using mb As New MsgBoxAnswerer()
                 ' Ctrl+C on the payment screen counts the cash in frmDenomation: 500 taken in and
@@ -387,12 +403,13 @@ Public Class SalesJobsTests
                                                                  deno.cmdOK.PerformClick()
                                                              End Sub)
                                              End Sub)
-                inv = SaveBill(mb, "J13D Sweets", Sub(p) Later(p, Sub() PressKey(p, Keys.C Or Keys.Control)), "J13D Barfi", "1")
+                inv = SaveBill(mb, m, "J13D Sweets", Sub(p) Later(p, Sub() PressKey(p, Keys.C Or Keys.Control)), "J13D Barfi", "1")
                 Assert.EndsWith("Balance Mis Match", mb.Texts())
             End Using
         Finally
             TestDb.Exec("Update GenGeneralFunction set nDeno = 0")
         End Try
+        m.Dispose()
         Dim counted = TestDb.Rows("Select d.nAmt, i.nInOut, i.nNo from Gen_AGInvDenomation i join GenDenomation d on d.nDenomation = i.nDenomation where i.nInvCode = @p0 order by i.nInOut, d.nAmt", inv)
         Assert.Equal({"500/0/1", "50/1/1", "100/1/1"}, counted.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0)) & "/" & CInt(r(1)) & "/" & CInt(r(2))).ToArray())
         Assert.Equal(1, CInt(TestDb.Scalar("Select nInvType from Gen_AGInvMast where nInvCode = @p0", inv)))
@@ -400,16 +417,6 @@ Public Class SalesJobsTests
     End Sub
 
     ' ---- J14-J16 table service ---------------------------------------------------------------
-
-    Private Function NewTableScreen() As frmShowTable
-        Dim t As New frmShowTable
-        t.pnCompCode = 1
-        t.pdST_DT = New Date(2026, 4, 1)
-        t.pdED_DT = New Date(2027, 3, 31)
-        t.Show()
-        Pump()
-        Return t
-    End Function
 
     Private Shared Function TableButton(ByVal t As frmShowTable, ByVal table As Integer) As Button
         Return Find(Of Button)(t, Function(b) b.Name.ToLower() = "tbl" & table)
@@ -438,13 +445,15 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J14 Tiffin")
         Dim dosa = NewItem("J14 Dosa", 60, grp, 30)
         Dim since = PrintedFiles()
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            Dim t = NewTableScreen()
+            Dim t = TestDb.Open(Of frmShowTable)(m, m.cmdTableWise)
             Assert.True(TableButton(t, 11).Visible)
             ' "OK (Add to Order)" with no item chosen is refused first.
             OrderAtTable(mb, t, 11, "J14 Tiffin", "J14 Dosa", "2", Sub(o) o.cmdOK.PerformClick())
             Assert.EndsWith("Item Not Selected", mb.Texts())
         End Using
+        m.Dispose()
         Dim order = TestDb.Rows("Select nOrderCode, nOpen, nCaptainID, nSellStore from Gen_AGOrderMast where nTableCode = 11").Rows.Cast(Of DataRow).Single()
         Assert.Equal(0, CInt(order("nOpen")))
         Assert.Equal(1L, CLng(order("nCaptainID")))
@@ -464,12 +473,14 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J14B Chaat")
         Dim pani = NewItem("J14B Pani Puri", 40, grp, 30)
         Dim bhel = NewItem("J14B Bhel", 50, grp, 30)
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            Dim t = NewTableScreen()
+            Dim t = TestDb.Open(Of frmShowTable)(m, m.cmdTableWise)
             OrderAtTable(mb, t, 12, "J14B Chaat", "J14B Pani Puri", "1")
             OrderAtTable(mb, t, 12, "J14B Chaat", "J14B Bhel", "2")
             Assert.Equal("", mb.Texts())
         End Using
+        m.Dispose()
         Dim order = TestDb.Rows("Select nOrderCode from Gen_AGOrderMast where nTableCode = 12").Rows.Cast(Of DataRow).Single()
         Dim items = TestDb.Rows("Select nItCode from Gen_AGOrderItem where nOrderCode = @p0 order by nItCode", order("nOrderCode"))
         Assert.Equal({pani, bhel}, items.Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))).ToArray())
@@ -479,8 +490,9 @@ Public Class SalesJobsTests
     Public Sub PreviousOrder_ShowsTheTablesOpenOrder()
         Dim grp = NewGroup("J15 Rolls")
         NewItem("J15 Kathi Roll", 90, grp, 30)
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            Dim t = NewTableScreen()
+            Dim t = TestDb.Open(Of frmShowTable)(m, m.cmdTableWise)
             OrderAtTable(mb, t, 13, "J15 Rolls", "J15 Kathi Roll", "3")
             Dim shown As DataTable = Nothing
             OnDialog(mb, "frmPreviousOrder", Sub(p)
@@ -504,14 +516,16 @@ Public Class SalesJobsTests
             Pump()
             Assert.EndsWith("No Open Order for this Table", mb.Texts())
         End Using
+        m.Dispose()
     End Sub
 
     <Fact>
     Public Sub GenerateInvoice_TurnsTheTablesOrderIntoABillAndClosesIt()
         Dim grp = NewGroup("J16 Pizza")
         Dim pizza = NewItem("J16 Margherita", 250, grp, 30)
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            Dim t = NewTableScreen()
+            Dim t = TestDb.Open(Of frmShowTable)(m, m.cmdTableWise)
             OrderAtTable(mb, t, 14, "J16 Pizza", "J16 Margherita", "2")
             OnDialog(mb, "frmCashCard", Sub(p) CType(p, frmCashCard).cmdCard.PerformClick())
             OnDialog(mb, "frmInvoiceNewEntry", Sub(i) Later(i, Sub() CType(i, frmInvoiceNewEntry).cmdSave.PerformClick()))
@@ -520,6 +534,7 @@ Public Class SalesJobsTests
             Pump()
             Assert.Equal("", mb.Texts())
         End Using
+        m.Dispose()
         Assert.Equal(1, CInt(TestDb.Scalar("Select nOpen from Gen_AGOrderMast where nTableCode = 14")))
         Dim bill = TestDb.Rows("Select nInvCode, nTableCode, nInvType, nCredit from Gen_AGInvMast where nInvCode = (Select max(nInvCode) from Gen_AGInvMast)").Rows(0)
         Assert.Equal(14L, CLng(bill("nTableCode")))
@@ -534,10 +549,9 @@ Public Class SalesJobsTests
 
     <Fact>
     Public Sub HappyHour_OfferSavedIsListedAndLeavesTheListWhenClosed()
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            Dim h As New frmHappyHour
-            h.Show()
-            Pump()
+            Dim h = TestDb.Open(Of frmHappyHour)(m, m.cmdHappy)
             h.cmdNew.PerformClick()
             h.txtTital.Text = "J19 Evening Half Price"
             h.dtpFromDate.Value = New Date(2026, 12, 1)
@@ -564,6 +578,7 @@ Public Class SalesJobsTests
             Assert.Equal(1, CInt(TestDb.Scalar("Select nActive from Gen_Happy where nHappyCode = @p0", offer("nHappyCode"))))
             Assert.Empty(h.DssoDetail1.Tables("Gen_Happy").Select("cTital = 'J19 Evening Half Price'"))
         End Using
+        m.Dispose()
     End Sub
 
     ' ---- J34 return deposit ----------------------------------------------------------------
@@ -573,12 +588,11 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J34 Bottles")
         NewItem("J34 Milk Bottle", 60, grp, 20, deposit:=15)
         Dim inv As Long
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            inv = SaveBill(mb, "J34 Bottles", Sub(p) p.cmdCASH.PerformClick(), "J34 Milk Bottle", "2")
+            inv = SaveBill(mb, m, "J34 Bottles", Sub(p) p.cmdCASH.PerformClick(), "J34 Milk Bottle", "2")
             Dim lineCode = CLng(TestDb.Scalar("Select nInvItemCode from Gen_AGInvItem where nInvCode = @p0", inv))
-            Dim r As New frmReturnDeposit
-            r.Show()
-            Pump()
+            Dim r = TestDb.Open(Of frmReturnDeposit)(m, m.cmdReturnDeposit)
             Dim listed = r.lstReturn.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = lineCode.ToString)
             Assert.Equal("30", listed.SubItems(5).Text)
             listed.Checked = True
@@ -589,6 +603,7 @@ Public Class SalesJobsTests
             Assert.DoesNotContain(lineCode.ToString, r.lstReturn.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
             Assert.Equal(1, CInt(TestDb.Scalar("Select nReturnDeposit from Gen_AGInvItem where nInvItemCode = @p0", lineCode)))
         End Using
+        m.Dispose()
     End Sub
 
     ' ---- sales report (frmSaleReport) ------------------------------------------------------
@@ -597,12 +612,10 @@ Public Class SalesJobsTests
     Public Sub SalesReport_ShowsASaleForItsDatesOnly()
         Dim grp = NewGroup("J37 Bakery")
         Dim bun = NewItem("J37 Bun", 12, grp, 40)
+        Dim m = ShowMain()
         Using mb As New MsgBoxAnswerer()
-            SaveBill(mb, "J37 Bakery", Sub(p) p.cmdCASH.PerformClick(), "J37 Bun", "5")
-            Dim rpt As New frmSaleReport
-            rpt.pnCompCode = 1
-            rpt.Show()
-            Pump()
+            SaveBill(mb, m, "J37 Bakery", Sub(p) p.cmdCASH.PerformClick(), "J37 Bun", "5")
+            Dim rpt = TestDb.Open(Of frmSaleReport)(m, m.Button2)
             rpt.dtpFromDate.Value = Today
             rpt.dtpToDate.Value = Today
             rpt.cmdGenerate.PerformClick()
@@ -618,5 +631,6 @@ Public Class SalesJobsTests
             Assert.Empty(CType(rpt.grdSale.DataSource, DataTable).Select("nItCode = " & bun))
             Assert.Equal("", mb.Texts())
         End Using
+        m.Dispose()
     End Sub
 End Class
