@@ -133,12 +133,7 @@ Public Class InvoiceListTests
         Begin()
         TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES ('log-user', 'log-pw', 0, 1, 1, 1)")
         Using mb As New MsgBoxAnswerer()
-            Dim login As New frmLogin
-            login.Show()
-            login.txtUserName.Text = "log-user"
-            login.txtPassword.Text = "log-pw"
-            login.cmdOK.PerformClick()
-            Assert.True(login.pbValid)
+            Assert.True(TestDb.LogIn(mb, "log-user", "log-pw").pbValid)
             ' Leaving the program disposes the main window, which logs the exit; the next start's
             ' main window opens the User Log.
             TestDb.ShowMain().Dispose()

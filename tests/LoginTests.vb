@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Log in (frmLogin) and change password (frmChangePassword), behind the licence check: each
-''' test makes a user of its own, as frmUserUpdate would have written it, and opens the dialog.
+''' test makes a user of its own, as frmUserUpdate would have written it, and opens the dialog
+''' as the program does (the login modally, as the start shows it).
 ''' </summary>
 Public Class LoginTests
     Private Shared Function NewUser(name As String, password As String, store As Integer) As Integer
@@ -8,25 +9,16 @@ Public Class LoginTests
         Return CInt(TestDb.Scalar("Select nUserID from Gen_TortaLioUser where cUserName = @p0", name))
     End Function
 
-    Private Shared Function LogIn(name As String, password As String) As frmLogin
-        Dim f As New frmLogin
-        f.Show()
-        f.txtUserName.Text = name
-        f.txtPassword.Text = password
-        f.cmdOK.PerformClick()
-        Application.DoEvents()
-        Return f
-    End Function
-
     <Fact>
     Public Sub RightLoginSetsTheUserGlobalsAndLogsTheLogin()
         TestDb.Begin()
         Dim id = NewUser("login-ok", "pw-ok", 1)
         Using mb As New MsgBoxAnswerer()
-            Dim f = LogIn("login-ok", "pw-ok")
+            Dim okClosed As Boolean
+            Dim f = TestDb.LogIn(mb, "login-ok", "pw-ok", okClosed)
             Assert.Equal("", mb.Texts())
             Assert.True(f.pbValid)
-            Assert.True(f.IsDisposed)
+            Assert.True(okClosed)
             Assert.Equal(1, f.pnCompCode)
         End Using
         Assert.Equal(id, GlbUserCode)
@@ -40,11 +32,11 @@ Public Class LoginTests
         TestDb.Begin()
         Dim id = NewUser("login-bad", "pw-right", 1)
         Using mb As New MsgBoxAnswerer()
-            Dim f = LogIn("login-bad", "pw-wrong")
+            Dim okClosed As Boolean
+            Dim f = TestDb.LogIn(mb, "login-bad", "pw-wrong", okClosed)
             Assert.Equal("Login: Invalid User Name or Password", mb.Texts())
             Assert.False(f.pbValid)
-            Assert.False(f.IsDisposed)
-            f.Close()
+            Assert.False(okClosed)
         End Using
         Assert.Equal(1, GlbUserCode)
         Assert.Equal(0, CInt(TestDb.Scalar("Select count(*) from Gen_TortaLioUserLog where nUserID = @p0", id)))
@@ -75,10 +67,8 @@ Public Class LoginTests
         m.Dispose()
         Assert.Equal("old-pw", kept)
         Using mb As New MsgBoxAnswerer()
-            Dim refused = LogIn("login-change", "old-pw")
-            Assert.False(refused.pbValid)
-            refused.Close()
-            Assert.True(LogIn("login-change", "new-pw").pbValid)
+            Assert.False(TestDb.LogIn(mb, "login-change", "old-pw").pbValid)
+            Assert.True(TestDb.LogIn(mb, "login-change", "new-pw").pbValid)
             Assert.Equal("Login: Invalid User Name or Password", mb.Texts())
         End Using
     End Sub

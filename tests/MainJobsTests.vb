@@ -189,6 +189,7 @@ Public Class MainJobsTests
         TestDb.Begin()
         Dim pizza = TestDb.NewItem("stop-pizza", 250), pasta = TestDb.NewItem("stop-pasta", 180)
         Dim m = TestDb.ShowMain()
+        m.pnCompCode = 1 : m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {New KeyEventArgs(Keys.F9)})
         Application.DoEvents()
         Dim s = m.MdiChildren.OfType(Of frmStopSell).Single()
@@ -208,30 +209,28 @@ Public Class MainJobsTests
             Assert.DoesNotContain(pizza, stopped())
             Assert.Equal(stopped().Count, s.grdStop.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         End Using
-        Assert.False(Sells(pasta, "stop-pasta"))
-        Assert.True(Sells(pizza, "stop-pizza"))
+        Assert.False(Sells(m, pasta, "stop-pasta"))
+        Assert.True(Sells(m, pizza, "stop-pizza"))
         Using mb As New MsgBoxAnswerer()
             s.txtCode.Text = CStr(pasta)
             s.chkStopSell.Checked = False
             s.cmdStopSell.PerformClick()
             Assert.Equal("ZenraLin: Sell Start", mb.Texts())
             Assert.DoesNotContain(pasta, stopped())
-            m.Dispose()
         End Using
-        Assert.True(Sells(pasta, "stop-pasta"))
+        Assert.True(Sells(m, pasta, "stop-pasta"))
+        m.Dispose()
     End Sub
 
-    ''' <summary>Enters the item by its code on the invoice screen (F9's neighbour, New Invoice)
-    ''' with stock not tracked, as a company set up so works; True when it may be saved.</summary>
-    Private Shared Function Sells(item As Integer, name As String) As Boolean
+    ''' <summary>Enters the item by its code on the main window's New Invoice with stock not
+    ''' tracked, as a company set up so works, and closes it; True when it may be saved.</summary>
+    Private Shared Function Sells(m As frmMain, item As Integer, name As String) As Boolean
         Dim keep = GlbUnerStock
         GlbUnerStock = 1
-        Dim inv As New frmInvoiceNewEntry
-        inv.pnCompCode = 1 : inv.pdST_DT = New Date(2026, 4, 1) : inv.pdED_DT = New Date(2027, 3, 31)
+        Dim inv As frmInvoiceNewEntry = Nothing
         Try
             Using mb As New MsgBoxAnswerer()
-                inv.Show()
-                Application.DoEvents()
+                inv = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
                 mb.Shown.Clear()
                 inv.txtBarCode.Text = CStr(item)
                 inv.txtITemName.Text = name
@@ -243,7 +242,7 @@ Public Class MainJobsTests
             End Using
         Finally
             GlbUnerStock = keep
-            inv.Dispose()
+            inv.Close()
         End Try
     End Function
 
@@ -337,17 +336,10 @@ Public Class MainJobsTests
         row.Cells(0).Value = If(value, 1, 0)
     End Sub
 
-    ''' <summary>Logs in through frmLogin; returns "logged in", else the messages it showed.</summary>
+    ''' <summary>Logs in through the login dialog; returns "logged in", else the messages it showed.</summary>
     Private Shared Function LogIn(name As String, password As String) As String
         Using mb As New MsgBoxAnswerer()
-            Dim l As New frmLogin
-            l.Show()
-            l.txtUserName.Text = name
-            l.txtPassword.Text = password
-            l.cmdOK.PerformClick()
-            Application.DoEvents()
-            If Not l.pbValid Then l.Close()
-            Return If(l.pbValid, "logged in", mb.Texts())
+            Return If(TestDb.LogIn(mb, name, password).pbValid, "logged in", mb.Texts())
         End Using
     End Function
 End Class

@@ -385,27 +385,24 @@ Public Class StockJobsTests
             Click(f.cmdSave)
             Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
             Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatDispo where nSellStore = 261")))
-        End Using
-        m.Dispose()
 
-        Dim rpt As New frmDisposeRerpot With {.pnCompCode = 1}
-        Using mb As New MsgBoxAnswerer()
-            rpt.Show()
-            Application.DoEvents()
+            ' The report, opened from the same main window.
+            mb.Shown.Clear()
+            Dim rpt = TestDb.Open(Of frmDisposeRerpot)(m, m.cmdDisposeMatReport)
             Pick(rpt.cmbStore, "J26 Bakery")
             rpt.dtpFromDate.Value = day
             rpt.dtpToDate.Value = day
             Click(rpt.cmdGenerate)
-            Dim shown = CType(rpt.grdReport.DataSource, DataTable)
-            Assert.Equal(2, shown.Rows.Count)
-            Assert.Equal(4.0, CDbl(shown.Select("cItName = 'J26 Milk'").Single()("nQty")))
+            Dim rows = CType(rpt.grdReport.DataSource, DataTable)
+            Assert.Equal(2, rows.Rows.Count)
+            Assert.Equal(4.0, CDbl(rows.Select("cItName = 'J26 Milk'").Single()("nQty")))
             rpt.dtpFromDate.Value = day.AddDays(1)
             rpt.dtpToDate.Value = day.AddDays(5)
             Click(rpt.cmdGenerate)
             Assert.Equal(0, CType(rpt.grdReport.DataSource, DataTable).Rows.Count)
             Assert.Equal("", mb.Texts())
         End Using
-        rpt.Close()
+        m.Dispose()
     End Sub
 
     ''' <summary>The text of the reports printed since the given moment (the Crystal stand-in writes one file a print).</summary>
@@ -532,28 +529,25 @@ Public Class StockJobsTests
             Click(f.cmdSave)
             Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
             Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatIssue where nSellStore = 281")))
-        End Using
-        m.Dispose()
 
-        Dim rpt As New frmIssueReport With {.pnCompCode = 1}
-        Using mb As New MsgBoxAnswerer()
-            rpt.Show()
-            Application.DoEvents()
+            ' The report, opened from the same main window.
+            mb.Shown.Clear()
+            Dim rpt = TestDb.Open(Of frmIssueReport)(m, m.cmdIssueReport)
             rpt.chkFrom.Checked = True
             Pick(rpt.cmbRptFromStore, "J28 Kitchen")
             rpt.dtpFromDate.Value = day
             rpt.dtpToDate.Value = day
             Click(rpt.cmdGenerate)
-            Dim shown = CType(rpt.grdSale.DataSource, DataTable)
-            Assert.Equal(2, shown.Rows.Count)
-            Assert.Equal(3.0, CDbl(shown.Select("cItName = 'J28 Lime'").Single()("nQty")))
+            Dim rows = CType(rpt.grdSale.DataSource, DataTable)
+            Assert.Equal(2, rows.Rows.Count)
+            Assert.Equal(3.0, CDbl(rows.Select("cItName = 'J28 Lime'").Single()("nQty")))
             rpt.dtpFromDate.Value = day.AddDays(1)
             rpt.dtpToDate.Value = day.AddDays(5)
             Click(rpt.cmdGenerate)
             Assert.Equal(0, CType(rpt.grdSale.DataSource, DataTable).Rows.Count)
             Assert.Equal("", mb.Texts())
         End Using
-        rpt.Close()
+        m.Dispose()
     End Sub
 
     ' J29 and the production report (J41): two production lines typed into the grid (opened from the main
@@ -593,27 +587,24 @@ Public Class StockJobsTests
             Click(f.cmdSave)
             Assert.EndsWith("ZenraLin: Store is Closed", mb.Texts())
             Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_Pro where nSellStore = 291")))
-        End Using
-        m.Dispose()
 
-        Dim rpt As New frmProductionReport With {.pnCompCode = 1}
-        Using mb As New MsgBoxAnswerer()
-            rpt.Show()
-            Application.DoEvents()
+            ' The report, opened from the same main window.
+            mb.Shown.Clear()
+            Dim rpt = TestDb.Open(Of frmProductionReport)(m, m.cmdProductionReport)
             Pick(rpt.cmbStore, "J29 Central Kitchen")
             rpt.dtpFromDate.Value = day
             rpt.dtpToDate.Value = day
             Click(rpt.cmdGenerate)
-            Dim shown = CType(rpt.grdReport.DataSource, DataTable)
-            Assert.Equal(2, shown.Rows.Count)
-            Assert.Equal(12.5, CDbl(shown.Select("cItName = 'J29 Makhani Gravy'").Single()("nQty")))
+            Dim rows = CType(rpt.grdReport.DataSource, DataTable)
+            Assert.Equal(2, rows.Rows.Count)
+            Assert.Equal(12.5, CDbl(rows.Select("cItName = 'J29 Makhani Gravy'").Single()("nQty")))
             rpt.dtpFromDate.Value = day.AddDays(-5)
             rpt.dtpToDate.Value = day.AddDays(-1)
             Click(rpt.cmdGenerate)
             Assert.Equal(0, CType(rpt.grdReport.DataSource, DataTable).Rows.Count)
             Assert.Equal("", mb.Texts())
         End Using
-        rpt.Close()
+        m.Dispose()
     End Sub
 
     ''' <summary>The grid line of an item (by its name in the given column).</summary>

@@ -43,6 +43,28 @@ Public Module TestDb
     End Function
 
     ''' <summary>
+    ''' Logs in as the start (frmMain_Load, behind the licence check) shows the login: frmLogin
+    ''' modal, the name and password typed, OK pressed (then Exit, when OK left it open; okClosed
+    ''' tells which), the dialog read and disposed. Returns the dialog.
+    ''' </summary>
+    Public Function LogIn(ByVal mb As MsgBoxAnswerer, ByVal name As String, ByVal password As String, Optional ByRef okClosed As Boolean = False) As frmLogin
+        Dim closed = False
+        mb.OnDialog("frmLogin", Sub(d)
+                                    Dim l = CType(d, frmLogin)
+                                    l.txtUserName.Text = name
+                                    l.txtPassword.Text = password
+                                    l.cmdOK.PerformClick()
+                                    closed = Not l.Visible
+                                    If Not closed Then l.cmdExit.PerformClick()
+                                End Sub)
+        Dim f As New frmLogin
+        f.ShowDialog()
+        f.Dispose()
+        okClosed = closed
+        Return f
+    End Function
+
+    ''' <summary>
     ''' Types a line into a grid as a user does: its new row (the last) made current, each value
     ''' typed into its cell's editing box (in a list cell, the entry of that text picked; Nothing
     ''' passes the cell over), then Tab, on until Tab reaches the next line.
