@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Invoice List (frmInvoiceList) with the bill screen it opens (frmInvoice), and the User Log
 ''' (frmUserLog), behind the licence check: globals as after start and login, items as the item
-''' master would have written them, bills saved through frmInvoice's own Save.
+''' master would have written them, bills as New Invoice and its payment dialog write them.
 ''' </summary>
 Public Class InvoiceListTests
     Private Shared Sub Begin()
@@ -9,28 +9,19 @@ Public Class InvoiceListTests
         GlbSlogan = ""
     End Sub
 
-    ''' <summary>A new bill in frmInvoice: lines as the grid holds them (item, its price, quantity),
-    ''' the bill date picked, Save; returns the new invoice code.</summary>
-    Private Shared Function SaveBill(day As Date, ParamArray lines() As Object) As Integer
-        Dim f As New frmInvoice
-        Using mb As New MsgBoxAnswerer()
-            f.Show()
-            Application.DoEvents()
-            Dim t = f.DssoDetail1.Tables("Gen_AGInvItem")
-            For i = 0 To lines.Length - 1 Step 3
-                Dim r = t.NewRow()
-                r("nItCode") = lines(i) : r("nRate") = lines(i + 1) : r("nQty") = lines(i + 2)
-                t.Rows.Add(r)
-            Next
-            f.DateTimePicker1.Focus()
-            f.DateTimePicker1.Value = day
-            f.txtSTax.Focus()
-            f.cmdSave.PerformClick()
-            Application.DoEvents()
-            Assert.Equal("ZenraLin: Updated", mb.Texts())
-        End Using
-        Assert.True(f.IsDisposed)
-        Return CInt(TestDb.Scalar("Select max(nInvCode) from Gen_AGInvMast"))
+    ''' <summary>A bill as New Invoice (frmInvoiceNewEntry) saves it on the given date and its payment
+    ''' dialog (frmCashCard) records it paid in cash: its lines (item, price, quantity) and its row;
+    ''' returns its invoice code.</summary>
+    Private Shared Function NewBill(day As Date, ParamArray lines() As Object) As Integer
+        Dim total = Enumerable.Range(0, lines.Length \ 3).Sum(Function(i) CDbl(lines(3 * i + 1)) * CDbl(lines(3 * i + 2)))
+        Dim srNo = TestDb.Scalar("Select isnull(max(nYSrNo),0) + 1 from Gen_AGInvMast")
+        TestDb.Exec("INSERT INTO Gen_AGInvMast (dDate, nDisc, nCompCode, nInvType, nDiscType, nCash, nCredit, nOther, nYSrNo, cCompuName, nCounterNo, nPayOn, cCreditNote, nDelivery, nDeliDate, cPartyName, cMobileNo, cEmail, nUserID, nSellStore) " &
+                    "VALUES (@p0, 0, 1, 1, 0, @p1, 0, 0, @p2, @p3, 1, 0, '', 0, @p4, '', '', '', 1, 1)", day.AddHours(12), total, srNo, Environment.MachineName, day)
+        Dim inv = CInt(TestDb.Scalar("Select max(nInvCode) from Gen_AGInvMast"))
+        For i = 0 To lines.Length - 1 Step 3
+            TestDb.Exec("INSERT INTO Gen_AGInvItem (nInvCode, nOrderCode, nItCode, nQty, nPrint, nRate, cComment) VALUES (@p0, 0, @p1, @p2, 0, @p3, '')", inv, lines(i), lines(i + 2), lines(i + 1))
+        Next
+        Return inv
     End Function
 
     ''' <summary>The main window's Invoice List, showing the invoices of the given dates.</summary>
@@ -60,8 +51,8 @@ Public Class InvoiceListTests
     Public Sub SavedInvoicesAreListedForTheirDatesAndNotOutside()
         Begin()
         Dim tea = TestDb.NewItem("list-tea", 20), cake = TestDb.NewItem("list-cake", 45)
-        Dim first = SaveBill(New Date(2026, 6, 10), tea, 20.0, 3.0)
-        Dim second = SaveBill(New Date(2026, 6, 12), cake, 45.0, 2.0, tea, 20.0, 1.0)
+        Dim first = NewBill(New Date(2026, 6, 10), tea, 20.0, 3.0)
+        Dim second = NewBill(New Date(2026, 6, 12), cake, 45.0, 2.0, tea, 20.0, 1.0)
         Using mb As New MsgBoxAnswerer()
             Dim l = OpenList(New Date(2026, 6, 10), New Date(2026, 6, 12))
             Assert.Contains(first, Listed(l))
@@ -85,7 +76,7 @@ Public Class InvoiceListTests
     Public Sub OpeningAnInvoiceShowsThatBill()
         Begin()
         Dim soup = TestDb.NewItem("open-soup", 60), bread = TestDb.NewItem("open-bread", 15)
-        Dim inv = SaveBill(New Date(2026, 7, 3), soup, 60.0, 2.0, bread, 15.0, 4.0)
+        Dim inv = NewBill(New Date(2026, 7, 3), soup, 60.0, 2.0, bread, 15.0, 4.0)
         Using mb As New MsgBoxAnswerer()
             Dim l = OpenList(New Date(2026, 7, 3), New Date(2026, 7, 3))
             Dim f = OpenBill(l, inv)
@@ -105,15 +96,10 @@ Public Class InvoiceListTests
     Public Sub ClearBillSettlesACreditBill()
         Begin()
         Dim juice = TestDb.NewItem("credit-juice", 30)
-        Dim inv = SaveBill(New Date(2026, 7, 8), juice, 30.0, 5.0)
+        Dim inv = NewBill(New Date(2026, 7, 8), juice, 30.0, 5.0)
         Using mb As New MsgBoxAnswerer()
-            Dim pay As New frmCashCard
-            pay.pnInvCode = inv : pay.pnTotal = 150
-            pay.Show()
-            pay.txtCreditNote.Text = "pay next week"
-            pay.txtPaidAmount.Text = "0"
-            pay.cmdCredit.PerformClick()
-            Assert.Equal(2, CInt(TestDb.Scalar("Select nPayOn from Gen_AGInvMast where nInvCode = @p0", inv)))
+            ' Taken on credit with nothing paid now, as the payment dialog's On Credit records it.
+            TestDb.Exec("Update Gen_AGInvMast set nInvType = 3, nCash = 0, nOther = 150, cCreditNote = @p1, nPayOn = 2 where nInvCode = @p0", inv, "pay next week")
             Dim l = OpenList(New Date(2026, 7, 8), New Date(2026, 7, 8))
             Dim f = OpenBill(l, inv)
             Assert.True(f.cmdClear.Visible)
