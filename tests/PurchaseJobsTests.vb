@@ -338,7 +338,15 @@ Public Class PurchaseJobsTests
         Dim butter = NewItem("Pj Inward Butter")
         Dim order = NewOrder("PJ-INW-PO", party, #9/1/2026#, New Object() {flour, 10, 0, 30, 0}, New Object() {butter, 5, 0, 200, 0})
         Dim pending = Function() TestDb.Rows("Select nComplet from Gen_PurchaseItem_Quat where nQuat_No = @p0 order by nItCode", order).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("nComplet"))).ToArray()
-        Dim f = OpenInward()
+        ' The order is looked up (F2) on the order screen, then received on the inward screen opened
+        ' beside it in the same main window, whose lists are its own.
+        Dim o = OpenOrder(), m = CType(o.MdiParent, frmMain)
+        Using mb As New MsgBoxAnswerer()
+            mb.OnDialog("frmList", Sub(l) PickInList(l, "nUcode", order))
+            Press(o, Keys.F2)
+            Assert.Equal("PJ-INW-PO", o.txtRefNo.Text)
+        End Using
+        Dim f = TestDb.Open(Of frmPurchase)(m, m.cmdPurchaseInward)
         Using mb As New MsgBoxAnswerer()
             mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", order))
             Press(f.txtOrderNo, Keys.F3)
