@@ -5,8 +5,8 @@ Imports System.Reflection
 ''' The main window's jobs. The start (frmMain_Load) meets the licence check, which refuses and
 ''' closes the window; every other test begins behind the check: the globals a registered copy
 ''' holds after start and login (TestDb.Begin), the rows it would have written (users, menus,
-''' bills), and the job's form opened directly. frmMain itself is used without its start: its
-''' buttons are pressed as a click raises them.
+''' bills), and the main window shown without its start (TestDb.ShowMain), its buttons pressed as a
+''' click raises them.
 ''' </summary>
 Public Class MainJobsTests
     Private Shared Sub Press(button As Control)
@@ -129,7 +129,7 @@ Public Class MainJobsTests
         TestDb.Begin()
         Dim user = NewUser("exit-user", "exit-pw")
         TestDb.Begin(user)
-        Dim f As New frmMain
+        Dim f = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer(MsgBoxResult.No, MsgBoxResult.Yes)
             Press(f.cmdExit)
             Assert.False(f.IsDisposed)
@@ -151,7 +151,7 @@ Public Class MainJobsTests
         Dim open1 = NewBill(user, New Date(2026, 8, 1)), open2 = NewBill(user, New Date(2026, 8, 2))
         Dim closed = NewBill(user, New Date(2026, 7, 30), 1), othersBill = NewBill(other, New Date(2026, 8, 1))
         TestDb.Begin(user)
-        Dim f As New frmMain
+        Dim f = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             mb.OnDialog("frmLogin", Sub(d)
                                         Dim l = CType(d, frmLogin)
@@ -261,7 +261,7 @@ Public Class MainJobsTests
         TestDb.Exec("INSERT INTO Gen_AGInvItem (nInvCode, nItCode, nQty, nRate) VALUES (@p0, @p1, 3, 60)", bill, fries)
         Dim used = "Select m.nItCode as nSold, m.nQty as nSoldQty, i.nItCode, i.nQty from Gen_TortaLioConsumtionMast as m " &
                    "inner join Gen_TortaLioConsumtionItem as i on i.nConsumtion = m.nConsumtion where m.nInvCode = @p0"
-        Dim f As New frmMain
+        Dim f = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             Press(f.cmdSyncroConsum)
             Press(f.cmdSyncroConsum)
