@@ -27,7 +27,6 @@ Public Class InvoiceListTests
     ''' <summary>The main window's Invoice List, showing the invoices of the given dates.</summary>
     Private Shared Function OpenList(from As Date, till As Date) As frmInvoiceList
         Dim m = TestDb.ShowMain()
-        m.pnCompCode = 1 : m.pdST_DT = New Date(2026, 4, 1) : m.pdED_DT = New Date(2027, 3, 31)
         Dim l = TestDb.Open(Of frmInvoiceList)(m, m.cmdInvoice)
         l.dtpFrom.Value = from : l.dtpTo.Value = till
         l.cmdShow.PerformClick()

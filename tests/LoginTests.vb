@@ -4,15 +4,10 @@
 ''' as the program does (the login modally, as the start shows it).
 ''' </summary>
 Public Class LoginTests
-    Private Shared Function NewUser(name As String, password As String, store As Integer) As Integer
-        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 0, @p2, 1, 1)", name, password, store)
-        Return CInt(TestDb.Scalar("Select nUserID from Gen_TortaLioUser where cUserName = @p0", name))
-    End Function
-
     <Fact>
     Public Sub RightLoginSetsTheUserGlobalsAndLogsTheLogin()
         TestDb.Begin()
-        Dim id = NewUser("login-ok", "pw-ok", 1)
+        Dim id = TestDb.NewUser("login-ok", "pw-ok", 1)
         Using mb As New MsgBoxAnswerer()
             Dim okClosed As Boolean
             Dim f = TestDb.LogIn(mb, "login-ok", "pw-ok", okClosed)
@@ -30,7 +25,7 @@ Public Class LoginTests
     <Fact>
     Public Sub WrongPasswordIsRefusedAndTheDialogStays()
         TestDb.Begin()
-        Dim id = NewUser("login-bad", "pw-right", 1)
+        Dim id = TestDb.NewUser("login-bad", "pw-right", 1)
         Using mb As New MsgBoxAnswerer()
             Dim okClosed As Boolean
             Dim f = TestDb.LogIn(mb, "login-bad", "pw-wrong", okClosed)
@@ -45,7 +40,7 @@ Public Class LoginTests
     <Fact>
     Public Sub ChangedPasswordLogsInAndTheOldOneNoLonger()
         TestDb.Begin()
-        Dim id = NewUser("login-change", "old-pw", 1)
+        Dim id = TestDb.NewUser("login-change", "old-pw", 1)
         TestDb.Begin(id)
         Dim m = TestDb.ShowMain()
         Dim kept As Object = Nothing

@@ -14,11 +14,6 @@ Public Class MainJobsTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function NewUser(name As String, password As String) As Integer
-        TestDb.Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 0, 1, 1, 1)", name, password)
-        Return CInt(TestDb.Scalar("Select nUserID from Gen_TortaLioUser where cUserName = @p0", name))
-    End Function
-
     Private Shared Function NewBill(user As Integer, day As Date, Optional closed As Integer = 0) As Integer
         TestDb.Exec("INSERT INTO Gen_AGInvMast (dDate, nCompCode, nInvType, nUserID, nSellStore, nClose, nPayOn) VALUES (@p0, 1, 1, @p1, 1, @p2, 0)", day, user, closed)
         Return CInt(TestDb.Scalar("Select max(nInvCode) from Gen_AGInvMast"))
@@ -34,7 +29,7 @@ Public Class MainJobsTests
     <Fact>
     Public Sub StartShowsRequiredRegistrationAndTheCheckClosesTheWindow()
         TestDb.Begin()
-        Dim user = NewUser("start-user", "start-pw")
+        Dim user = TestDb.NewUser("start-user", "start-pw")
         TestDb.Begin(user)
         Dim keepLoc = GlbLoc
         Dim menus = Count("Select count(*) from GenCALDEZOMenu")
@@ -127,7 +122,7 @@ Public Class MainJobsTests
     <Fact>
     Public Sub ExitAsksAndLogsTheExit()
         TestDb.Begin()
-        Dim user = NewUser("exit-user", "exit-pw")
+        Dim user = TestDb.NewUser("exit-user", "exit-pw")
         TestDb.Begin(user)
         Dim f = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer(MsgBoxResult.No, MsgBoxResult.Yes)
@@ -147,7 +142,7 @@ Public Class MainJobsTests
     <Fact>
     Public Sub BatchCloseClosesTheUsersOpenBillsAndAsksForTheLoginAgain()
         TestDb.Begin()
-        Dim user = NewUser("batch-user", "batch-pw"), other = NewUser("batch-other", "other-pw")
+        Dim user = TestDb.NewUser("batch-user", "batch-pw"), other = TestDb.NewUser("batch-other", "other-pw")
         Dim open1 = NewBill(user, New Date(2026, 8, 1)), open2 = NewBill(user, New Date(2026, 8, 2))
         Dim closed = NewBill(user, New Date(2026, 7, 30), 1), othersBill = NewBill(other, New Date(2026, 8, 1))
         TestDb.Begin(user)
@@ -189,7 +184,6 @@ Public Class MainJobsTests
         TestDb.Begin()
         Dim pizza = TestDb.NewItem("stop-pizza", 250), pasta = TestDb.NewItem("stop-pasta", 180)
         Dim m = TestDb.ShowMain()
-        m.pnCompCode = 1 : m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {New KeyEventArgs(Keys.F9)})
         Application.DoEvents()
         Dim s = m.MdiChildren.OfType(Of frmStopSell).Single()
@@ -286,7 +280,6 @@ Public Class MainJobsTests
             End If
         Next
         Dim main = TestDb.ShowMain()
-        main.pnCompCode = 1 : main.pdST_DT = #4/1/2026# : main.pdED_DT = #3/31/2027#
         Dim rights = Function(user As Integer) TestDb.Rows("Select nMenuNo, nA from GenTortaLioUserRights where nUserCode = @p0 and nMenuNo in (3, 8) order by nMenuNo", user).Rows.Cast(Of DataRow).Select(Function(r) $"{r("nMenuNo")}:{r("nA")}").ToList()
         Dim userId As Integer
         Using mb As New MsgBoxAnswerer()

@@ -95,7 +95,6 @@ Public Class PurchaseJobsTests
     ' The main window, in the seed's accounting year, opens the job's form with its button.
     Private Shared Function Open(Of T As Form)(ByVal button As Func(Of frmMain, Control)) As T
         Dim m = TestDb.ShowMain()
-        m.pnCompCode = 1 : m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Return TestDb.Open(Of T)(m, button(m))
     End Function
 

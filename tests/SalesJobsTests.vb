@@ -131,19 +131,9 @@ Public Class SalesJobsTests
     ''' <summary>The new invoice as the main window's button opens it.</summary>
     Private Function NewInvoiceForm() As frmInvoiceNewEntry
         Dim m = TestDb.ShowMain()
-        m.pnCompCode = 1
-        m.pdST_DT = New Date(2026, 4, 1)
-        m.pdED_DT = New Date(2027, 3, 31)
         Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
         Pump()
         Return f
-    End Function
-
-    ''' <summary>The main window as after start and login, in the seed's accounting year.</summary>
-    Private Shared Function ShowMain() As frmMain
-        Dim m = TestDb.ShowMain()
-        m.pdST_DT = New Date(2026, 4, 1) : m.pdED_DT = New Date(2027, 3, 31)
-        Return m
     End Function
 
     ''' <summary>A new counter bill (New Invoice of the main window) of the given group's items (name,
@@ -254,7 +244,6 @@ Public Class SalesJobsTests
     Public Sub NewInvoice_PaymentDialogsLetGoDoNotEndTheProgram()
         Dim vada = NewItem("J11G Vada", 10, NewGroup("J11G Snacks"), 50)
         Dim m = TestDb.ShowMain()
-        m.pdST_DT = New Date(2026, 4, 1) : m.pdED_DT = New Date(2027, 3, 31)
         Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
         For bill = 1 To 3
             Using mb As New MsgBoxAnswerer()
@@ -330,7 +319,7 @@ Public Class SalesJobsTests
         TestDb.Exec("Insert into GenAGPassword (nPassFor, cPassword) values (1, 'j12secret')")
         Dim grp = NewGroup("J12 Meals")
         NewItem("J12 Thali", 100, grp, 50)
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
             PickItem(mb, "J12 Thali", "2")
@@ -359,7 +348,7 @@ Public Class SalesJobsTests
         TestDb.Exec("Insert into GenAGPassword (nPassFor, cPassword) values (1, 'j12wsecret')")
         Dim grp = NewGroup("J12W Meals")
         NewItem("J12W Biryani", 120, grp, 50)
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
             PickItem(mb, "J12W Biryani", "1")
@@ -389,7 +378,7 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J13 Cakes")
         NewItem("J13 Cake", 400, grp, 10)
         Dim inv As Long
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             inv = SaveBill(mb, m, "J13 Cakes", Sub(p)
                                                    ' On credit without a note is refused; with one, 100 paid now in cash.
@@ -417,7 +406,7 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J13C Combos")
         NewItem("J13C Combo Meal", 220, grp, 10)
         Dim inv As Long
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             inv = SaveBill(mb, m, "J13C Combos", Sub(p) Later(p, Sub()
                                                                      p.Button2.PerformClick()
@@ -439,7 +428,7 @@ Public Class SalesJobsTests
         NewItem("J13D Barfi", 350, grp, 10)
         TestDb.Exec("Update GenGeneralFunction set nDeno = 1")
         Dim inv As Long
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Try
             Using mb As New MsgBoxAnswerer()
                 ' Ctrl+C on the payment screen counts the cash in frmDenomation: 500 taken in and
@@ -496,7 +485,7 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J14 Tiffin")
         Dim dosa = NewItem("J14 Dosa", 60, grp, 30)
         Dim since = PrintedFiles()
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             Dim t = TestDb.Open(Of frmShowTable)(m, m.cmdTableWise)
             Assert.True(TableButton(t, 11).Visible)
@@ -524,7 +513,7 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J14B Chaat")
         Dim pani = NewItem("J14B Pani Puri", 40, grp, 30)
         Dim bhel = NewItem("J14B Bhel", 50, grp, 30)
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             Dim t = TestDb.Open(Of frmShowTable)(m, m.cmdTableWise)
             OrderAtTable(mb, t, 12, "J14B Chaat", "J14B Pani Puri", "1")
@@ -541,7 +530,7 @@ Public Class SalesJobsTests
     Public Sub PreviousOrder_ShowsTheTablesOpenOrder()
         Dim grp = NewGroup("J15 Rolls")
         NewItem("J15 Kathi Roll", 90, grp, 30)
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             Dim t = TestDb.Open(Of frmShowTable)(m, m.cmdTableWise)
             OrderAtTable(mb, t, 13, "J15 Rolls", "J15 Kathi Roll", "3")
@@ -574,7 +563,7 @@ Public Class SalesJobsTests
     Public Sub GenerateInvoice_TurnsTheTablesOrderIntoABillAndClosesIt()
         Dim grp = NewGroup("J16 Pizza")
         Dim pizza = NewItem("J16 Margherita", 250, grp, 30)
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             Dim t = TestDb.Open(Of frmShowTable)(m, m.cmdTableWise)
             OrderAtTable(mb, t, 14, "J16 Pizza", "J16 Margherita", "2")
@@ -600,7 +589,7 @@ Public Class SalesJobsTests
 
     <Fact>
     Public Sub HappyHour_OfferSavedIsListedAndLeavesTheListWhenClosed()
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             Dim h = TestDb.Open(Of frmHappyHour)(m, m.cmdHappy)
             h.cmdNew.PerformClick()
@@ -639,7 +628,7 @@ Public Class SalesJobsTests
         Dim grp = NewGroup("J34 Bottles")
         NewItem("J34 Milk Bottle", 60, grp, 20, deposit:=15)
         Dim inv As Long
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             inv = SaveBill(mb, m, "J34 Bottles", Sub(p) p.cmdCASH.PerformClick(), "J34 Milk Bottle", "2")
             Dim lineCode = CLng(TestDb.Scalar("Select nInvItemCode from Gen_AGInvItem where nInvCode = @p0", inv))
@@ -663,7 +652,7 @@ Public Class SalesJobsTests
     Public Sub SalesReport_ShowsASaleForItsDatesOnly()
         Dim grp = NewGroup("J37 Bakery")
         Dim bun = NewItem("J37 Bun", 12, grp, 40)
-        Dim m = ShowMain()
+        Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             SaveBill(mb, m, "J37 Bakery", Sub(p) p.cmdCASH.PerformClick(), "J37 Bun", "5")
             Dim rpt = TestDb.Open(Of frmSaleReport)(m, m.Button2)

@@ -177,7 +177,6 @@ Public Class StockJobsTests
         IO.Directory.CreateDirectory(dir)
         Dim file = IO.Path.Combine(dir, "ItemMaster" & Now.ToString("dd-MMM-yyyy") & ".csv")
         Dim m = TestDb.ShowMain()
-        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
             Dim f = TestDb.Open(Of frmItemMaster)(m, m.cmdITemMaster)
             f.fld1.SelectedPath = dir
@@ -223,7 +222,6 @@ Public Class StockJobsTests
             "J8 Khoya,Milk solids,,300,250,KG,J8 Sweets,0401,6,6,0,0,2,1,R,N,0",
             """J8 Broken,line"})
         Dim m = TestDb.ShowMain()
-        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Dim previewRows As Integer = -1
         Using mb As New MsgBoxAnswerer(), dlg As New DialogPresser()
             mb.OnDialog("frmImport", Sub(d)
@@ -353,7 +351,6 @@ Public Class StockJobsTests
         SetStock(curd, 261, 3)
         Dim day = New Date(2026, 5, 10)
         Dim m = TestDb.ShowMain()
-        m.pnCompCode = 1
         Dim f = TestDb.Open(Of frmDisposeMaterial)(m, m.cmdDispose)
         Using mb As New MsgBoxAnswerer()
             f.DateTimePicker1.Value = day
@@ -495,7 +492,6 @@ Public Class StockJobsTests
         SetStock(mint, 281, 4)
         Dim day = New Date(2026, 7, 14)
         Dim m = TestDb.ShowMain()
-        m.pnCompCode = 1
         Dim f = TestDb.Open(Of frmIssueMaterial)(m, m.cmdMatIssue)
         Using mb As New MsgBoxAnswerer()
             f.DateTimePicker1.Value = day
@@ -726,7 +722,6 @@ Public Class StockJobsTests
         Dim halwa = NewItem("J33 Halwa", 0, 90)
         TestDb.Exec("update GenAGItemMaster set nItGrp1 = @p0, cItDesc = cItName + ' label' where nItCode in (@p1, @p2)", grp, kulfi, halwa)
         Dim m = TestDb.ShowMain(), shown = ""
-        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Using mb As New MsgBoxAnswerer()
             Dim f = TestDb.Open(Of frmPrintLabel)(m, m.Button1)
             Pick(f.cmbGroup, "J33 Desserts")
@@ -791,7 +786,6 @@ Public Class StockJobsTests
         NewIndent(3002, kofta, 10, day)
 
         Dim m = TestDb.ShowMain()
-        m.pdST_DT = #4/1/2026# : m.pdED_DT = #3/31/2027#
         Using mb As New MsgBoxAnswerer()
             Dim f = TestDb.Open(Of frmProduction_new)(m, m.cmdProduction)
             Assert.Equal("Kitchen", f.cmbFactory.Text)

@@ -22,13 +22,15 @@ Public Module TestDb
     ''' <summary>
     ''' The main window shown as a registered copy shows it after its start and login: its Load (the
     ''' start, which meets the licence check) is left out, so the window is made the MDI container
-    ''' Load would make it.
+    ''' Load would make it and given the user's accounting year Load would read.
     ''' </summary>
     Public Function ShowMain() As frmMain
         Dim m As New frmMain
         GetType(Form).GetEvent("Load").RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "frmMain_Load"))
         m.Controls.Add(New MdiClient With {.Dock = DockStyle.Fill, .Name = "mdiClient1", .BackColor = Drawing.Color.CornflowerBlue})
         m.IsMdiContainer = True
+        Dim year = Rows("Select y.dSt_date, y.dEd_date from TortaLiocurrent_year as y inner join Gen_TortaLioUser as u on y.nYcode = isnull(u.nYcode,1) where u.nUserID = @p0", GlbUserCode).Rows(0)
+        m.pdST_DT = year("dSt_date") : m.pdED_DT = year("dEd_date")
         m.Show()
         Application.DoEvents()
         Return m
@@ -90,6 +92,12 @@ Public Module TestDb
             If i >= values.Length - 1 AndAlso grd.CurrentCellAddress.Y <> row Then Exit For
         Next
     End Sub
+
+    ''' <summary>A live user (nActive 0) as User Update writes it, in company 1 and year 1; returns its nUserID.</summary>
+    Public Function NewUser(ByVal name As String, ByVal password As String, Optional ByVal store As Integer = 1) As Integer
+        Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 0, @p2, 1, 1)", name, password, store)
+        Return CInt(Scalar("Select nUserID from Gen_TortaLioUser where cUserName = @p0", name))
+    End Function
 
     ''' <summary>A finished item of group 1 sold at the price; returns its code.</summary>
     Public Function NewItem(ByVal name As String, ByVal price As Double) As Integer
