@@ -143,6 +143,7 @@ Public Class clsColor
                             ChildCTL.Font = New Font("ARIAL", 9, FontStyle.Regular)
                             AddHandler ChildCTL.Enter, AddressOf Got_Color
                             AddHandler ChildCTL.Leave, AddressOf Lost_Color
+                            Set_Text(ChildCTL)
                             Dim CTL1 As New TextBox
                             CTL1 = ChildCTL
                             ' Enter-key handling is attached only to single-line boxes, for the
@@ -235,6 +236,7 @@ Public Class clsColor
                     Child.ForeColor = Color.Brown
                     AddHandler Child.Enter, AddressOf Got_Color
                     AddHandler Child.Leave, AddressOf Lost_Color
+                    Set_Text(Child)
                     Child.Font = New Font("ARIAL", 9, FontStyle.Regular)
                     Dim CTL1 As New TextBox
                     CTL1 = Child
@@ -323,6 +325,19 @@ Public Class clsColor
         End If
     End Sub
     ''' <summary>
+    ''' Under Mono a bound box left blank is not parsed into its numeric column, so the focus can't
+    ''' leave it and its form can't close. There blank text writes DBNull, as .NET's formatting does.
+    ''' </summary>
+    Private Sub Set_Text(ByVal vBox As Control)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        For Each vBinding As Binding In vBox.DataBindings
+            AddHandler vBinding.Parse, AddressOf Blank_Parse
+        Next
+    End Sub
+    Private Sub Blank_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso CStr(e.Value).Trim.Length = 0 AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+    End Sub
+    ''' <summary>
     ''' Under Mono a bound grid's new row adds its data row as soon as the cursor enters it (twice,
     ''' the first committed blank), and a list column shows and parses the stored code instead of
     ''' the list's text. There list columns use ListCell, and a grid that keeps its new row is bound,
@@ -333,7 +348,9 @@ Public Class clsColor
     Private Sub Set_Grid(ByVal dgView As DataGridView)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
         For Each vCol In dgView.Columns.OfType(Of DataGridViewComboBoxColumn)()
-            vCol.CellTemplate = New ListCell With {.DataSource = vCol.DataSource, .DisplayMember = vCol.DisplayMember, .ValueMember = vCol.ValueMember}
+            ' Members that name their table first ("Table.Column", on a DataSet) are read from that table.
+            Dim vTable = vCol.DisplayMember.Substring(0, Max(vCol.DisplayMember.LastIndexOf("."c), 0))
+            vCol.CellTemplate = New ListCell With {.DataSource = If(vTable = "", vCol.DataSource, ListBindingHelper.GetList(vCol.DataSource, vTable)), .DisplayMember = vCol.DisplayMember.Substring(vCol.DisplayMember.LastIndexOf("."c) + 1), .ValueMember = vCol.ValueMember.Substring(vCol.ValueMember.LastIndexOf("."c) + 1)}
         Next
         If Not dgView.ReadOnly Then AddHandler dgView.Enter, AddressOf Grid_Open
     End Sub
@@ -506,6 +523,7 @@ Public Class clsColor
                     child.ForeColor = Color.Brown
                     AddHandler child.Enter, AddressOf Got_Color
                     AddHandler child.Leave, AddressOf Lost_Color
+                    Set_Text(child)
                     child.Font = New Font("ARIAL", 9, FontStyle.Regular)
                 End If
                 If TypeOf child Is DataGrid Then

@@ -120,12 +120,8 @@ Public Class frmInvoice
     End Sub
     Private Sub Fill_Item()
         Try
-            ' The grid's new row is off while the lines are loaded: Mono's grid would answer the first
-            ' loaded line with a blank line of its own and then show none of them.
-            grdItem.AllowUserToAddRows = False
             Me.DssoDetail1.Gen_AGInvItem.Clear()
             Fill_Adp(clsAllString.Get_All_Invoice_Item(pnOrderNo), Me.DssoDetail1.Gen_AGInvItem.TableName)
-            grdItem.AllowUserToAddRows = True
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill Item")
 
@@ -190,18 +186,7 @@ Public Class frmInvoice
     End Sub
 
     Private Sub frmInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For Each txt As TextBox In New TextBox() {txtOther, txtCard, txtCash, txtAVatPer, txtDiscPer, txtVatPer, txtTable}
-            AddHandler txt.DataBindings("Text").Parse, AddressOf Blank_Parse
-        Next
         Refresh_form()
-    End Sub
-
-    ''' <summary>
-    ''' A blank amount box stands for a null column, as .NET's binding formatting reads it; Mono's
-    ''' binding would refuse the blank text and keep the form from closing.
-    ''' </summary>
-    Private Sub Blank_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If TypeOf e.Value Is String AndAlso CStr(e.Value).Trim.Length = 0 Then e.Value = DBNull.Value
     End Sub
 
 

@@ -39,6 +39,8 @@ Public Class frmInvoiceList
             If grdInvoice.CurrentRow Is Nothing Then Exit Sub
             Dim obj As New frmInvoice
             obj.MdiParent = Me.MdiParent
+            Dim ocolor As New clsColor
+            ocolor.Set_Col(obj)
             obj.pnOrderNo = grdInvoice.CurrentRow.Cells("nInvCode").Value
             obj.pnCompCode = pnCompCode
             obj.pdST_DT = dtpFrom.Value

@@ -112,10 +112,6 @@ Public Class frmItemMaster
         DsMaterialManagement1.GenDiscType.Clear()
         DsMaterialManagement1.GenDiscType.AddGenDiscTypeRow(0, "NO")
         DsMaterialManagement1.GenDiscType.AddGenDiscTypeRow(1, "YES")
-        ' An empty numeric box writes DBNull, as .NET does (Mono would refuse to leave the box).
-        For Each txt As TextBox In New TextBox() {txtPrice, txtLanding, txtMinQty, txtMinOrd, txtCGST, txtSGST, txtIGST, txtCEss, txtDeposit}
-            AddHandler txt.DataBindings(0).Parse, Sub(o As Object, ce As ConvertEventArgs) If "".Equals(ce.Value) Then ce.Value = DBNull.Value
-        Next
         Refresh_Form()
 
     End Sub

@@ -80,15 +80,26 @@ Public Class InvoiceListTests
             Dim l = OpenList(New Date(2026, 7, 3), New Date(2026, 7, 3))
             Dim f = OpenBill(l, inv)
             Assert.Equal(inv, CInt(f.pnOrderNo))
-            Dim lines = f.grdItem.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells("nItCode").Value) & "x" & CDbl(r.Cells("nQty").Value)).OrderBy(Function(s) s).ToList()
+            ' Its lines, the grid's empty new line left out; the item column shows the items' names.
+            Dim rows = f.grdItem.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso Not IsDBNull(r.Cells("nItCode").Value))
+            Dim lines = rows.Select(Function(r) CInt(r.Cells("nItCode").Value) & "x" & CDbl(r.Cells("nQty").Value)).OrderBy(Function(s) s).ToList()
             Assert.Equal({bread & "x4", soup & "x2"}.OrderBy(Function(s) s).ToList(), lines)
+            Assert.Equal({"open-bread", "open-soup"}, rows.Select(Function(r) CStr(r.Cells("nItCode").FormattedValue)).OrderBy(Function(s) s))
             Assert.Equal("180", f.txtGrossTotal.Text)
             Assert.Equal(New Date(2026, 7, 3), f.DateTimePicker1.Value.Date)
             Assert.False(f.cmdClear.Visible)
             Assert.Equal("", mb.Texts())
+            ' A line added by its name takes the item's price, and Save stores it with the others.
+            TestDb.TypeLine(f.grdItem, "open-soup", Nothing, "1")
+            f.cmdSave.Focus()
+            f.cmdSave.PerformClick()
+            Assert.Equal("ZenraLin: Updated", mb.Texts())
             f.Close()
+            Assert.True(f.IsDisposed)
             l.MdiParent.Dispose()
         End Using
+        Dim saved = TestDb.Rows("Select nItCode, nQty, nRate from Gen_AGInvItem where nInvCode = @p0", inv).Rows.Cast(Of DataRow)
+        Assert.Equal({bread & "x4@15", soup & "x1@60", soup & "x2@60"}.OrderBy(Function(s) s).ToList(), saved.Select(Function(r) CStr(r(0) & "x" & r(1) & "@" & r(2))).OrderBy(Function(s) s).ToList())
     End Sub
 
     <Fact>

@@ -118,7 +118,8 @@ Public Class MainJobsTests
         Assert.Equal(0, Count("Select count(*) from sysobjects where name = 'FirstRunCheck'"))
     End Sub
 
-    ' J4: Exit asks first; No keeps the program, Yes leaves it and the exit (nType 1) is logged.
+    ' J4: Exit first closes the open window (a new bill's, its table box empty, too); then it
+    ' asks: No keeps the program, Yes leaves it and the exit (nType 1) is logged.
     <Fact>
     Public Sub ExitAsksAndLogsTheExit()
         TestDb.Begin()
@@ -126,6 +127,10 @@ Public Class MainJobsTests
         TestDb.Begin(user)
         Dim f = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer(MsgBoxResult.No, MsgBoxResult.Yes)
+            Dim bill = TestDb.Open(Of frmInvoiceNewEntry)(f, f.cmdNewInvoice)
+            Press(f.cmdExit)
+            Assert.True(bill.IsDisposed)
+            Assert.Empty(mb.Shown)
             Press(f.cmdExit)
             Assert.False(f.IsDisposed)
             Assert.Equal(0, Count("Select count(*) from Gen_TortaLioUserLog where nUserID = @p0", user))
