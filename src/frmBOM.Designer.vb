@@ -83,13 +83,13 @@ Partial Class frmBOM
         '
         Me.nItMCode.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.nItMCode.DataPropertyName = "nItMCode"
-        Me.nItMCode.DataSource = Me.DsMaterialManagement1.GenAGItemMaster1
-        Me.nItMCode.DisplayMember = "cItName"
+        Me.nItMCode.DataSource = Me.DsMaterialManagement1
+        Me.nItMCode.DisplayMember = "GenAGItemMaster1.cItName"
         Me.nItMCode.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.ComboBox
         Me.nItMCode.HeaderText = "Material Name"
         Me.nItMCode.MinimumWidth = 300
         Me.nItMCode.Name = "nItMCode"
-        Me.nItMCode.ValueMember = "nItCode"
+        Me.nItMCode.ValueMember = "GenAGItemMaster1.nItCode"
         '
         'NQtyDataGridViewTextBoxColumn
         '

@@ -104,14 +104,14 @@ Partial Class frmDisposeMaterial
         '
         Me.NItCodeDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
         Me.NItCodeDataGridViewTextBoxColumn.DataPropertyName = "nItCode"
-        Me.NItCodeDataGridViewTextBoxColumn.DataSource = Me.DsMaterialManagement1.GenAGItemMaster
-        Me.NItCodeDataGridViewTextBoxColumn.DisplayMember = "cItName"
+        Me.NItCodeDataGridViewTextBoxColumn.DataSource = Me.DsMaterialManagement1
+        Me.NItCodeDataGridViewTextBoxColumn.DisplayMember = "GenAGItemMaster.cItName"
         Me.NItCodeDataGridViewTextBoxColumn.HeaderText = "Item Name"
         Me.NItCodeDataGridViewTextBoxColumn.MinimumWidth = 200
         Me.NItCodeDataGridViewTextBoxColumn.Name = "NItCodeDataGridViewTextBoxColumn"
         Me.NItCodeDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.NItCodeDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.NItCodeDataGridViewTextBoxColumn.ValueMember = "nItCode"
+        Me.NItCodeDataGridViewTextBoxColumn.ValueMember = "GenAGItemMaster.nItCode"
         '
         'DsMaterialManagement1
         '
