@@ -221,8 +221,36 @@ Partial Public Class frmPurchase
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Recomputes the totals from the item lines and the tax rows, as the purchase order screen
+    ''' does. The lines have no per-line GST, so the overload without it is used. This screen has
+    ''' no bill discount, so Discount shows what the lines' Disc. % takes off.
+    ''' </summary>
     Private Sub Calculate_Tax()
         Try
+            Dim OBJH As New ClsFindNetAfterTax, RTT As ClsFindNetAfterTax.All_Tax_Detail
+            Dim RAects As ClsFindNetAfterTax.All_Tax_Table
+            Dim nTotQty, nFreeQty, nItDisc As Double
+            RAects = Nothing
+            RAects.DT_TaxGroup_Table = PurchaseDetail1.Gen_PurchaseTax_Pur
+            RAects.DT_Order_Table = PurchaseDetail1.Gen_PurchaseItem_Pur
+            RAects.cDisAmt_Fld_Name = "nDiscAmt"
+            RAects.cDisRate_Fld_Name = "nDiscPer"
+            RAects.cQty_Fld_Name = "nQty"
+            RAects.cRate_Fld_Name = "nRate"
+            RAects.nRound_Upto = GlbRound1
+            RTT = OBJH.Get_Total_Tax(sqlConn, Trn, RAects)
+            For Each vRow As DataRow In PurchaseDetail1.Gen_PurchaseItem_Pur.Select()
+                nTotQty = nTotQty + vRow("nQty")
+                nFreeQty = nFreeQty + vRow("nFreeQty")
+                nItDisc = nItDisc + vRow("nQty") * vRow("nRate") * vRow("nDiscPer") / 100
+            Next
+            txtTotalQty.Text = nTotQty
+            txtFreeTotal.Text = nFreeQty
+            txtGross.Text = RTT.Gross_Total
+            txtDisc.Text = Math.Round(nItDisc, GlbRound1)
+            txtTaxTotal.Text = RTT.Tax_Total
+            txtNet.Text = RTT.Net_Amount
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -230,7 +258,16 @@ Partial Public Class frmPurchase
 
     Private Sub cmdAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddItem.Click
         Try
-
+            ' A new row takes the column defaults, as a line typed into the grid does.
+            Dim vRow As DataRow = PurchaseDetail1.Gen_PurchaseItem_Pur.NewRow
+            vRow("nItCode") = cmbItemName.SelectedValue
+            vRow("nQty") = CDbl(txtQuantity.Text)
+            vRow("nRate") = CDbl(txtRate.Text)
+            vRow("nDiscPer") = Val(txtDiscount.Text)
+            vRow("cItDesc") = txtItemDesc.Text
+            PurchaseDetail1.Gen_PurchaseItem_Pur.Rows.Add(vRow)
+            Calculate_Tax()
+            cmbItemName.Focus()
         Catch ex As Exception
             cmbItemName.Focus()
         End Try

@@ -361,6 +361,16 @@ Public Class PurchaseJobsTests
             TestDb.TypeLine(f.grdItem, "Pj Inward Butter", "Pj Inward Store", "200", "5")
             Assert.Equal("Pj Inward Butter|Pj Inward Store", f.grdItem(0, 1).FormattedValue & "|" & f.grdItem(1, 1).FormattedValue)
             f.cmbTaxGroup.SelectedIndex = f.cmbTaxGroup.FindStringExact("GST 5%")
+            Dim totals = Function() String.Join(" ", f.txtTotalQty.Text, f.txtFreeTotal.Text, f.txtGross.Text, f.txtDisc.Text, f.txtTaxTotal.Text, f.txtNet.Text)
+            Assert.Equal("11 0 1180 0 59 1239", totals())
+            ' A line added from the boxes below the grid, with its own discount; then a blank Qty adds none.
+            f.cmbItemName.SelectedIndex = f.cmbItemName.FindStringExact("Pj Inward Flour")
+            f.txtQuantity.Text = "4" : f.txtRate.Text = "30" : f.txtDiscount.Text = "10" : f.txtItemDesc.Text = "top-up"
+            f.cmdAddItem.PerformClick()
+            Assert.Equal("15 0 1288 12 64.4 1352.4", totals())
+            f.txtQuantity.Text = ""
+            f.cmdAddItem.PerformClick()
+            Assert.Equal(3, f.PurchaseDetail1.Gen_PurchaseItem_Pur.Rows.Count)
             f.btnSave.PerformClick()
             Assert.Equal("ZenraLin: Purchase Updated", mb.Texts())
         End Using
@@ -368,10 +378,10 @@ Public Class PurchaseJobsTests
         Assert.Equal(CDbl(party), CDbl(grn("nPartycode")))
         Assert.Equal(CDbl(order), CDbl(grn("nQuat_no")))
         Assert.Equal(#9/5/2026#, CDate(grn("dDate")).Date)
-        Dim lines = TestDb.Rows("Select nItCode, nRate, nQty from Gen_PurchaseItem_Pur where nPOrd_No = @p0 order by nItCode", grn("nUcode"))
-        Assert.Equal({flour & ": 30 x 6", butter & ": 200 x 5"}, lines.Rows.Cast(Of DataRow).Select(Function(l) l("nItCode") & ": " & CDbl(l("nRate")) & " x " & CDbl(l("nQty"))).ToArray())
-        Assert.Equal(1, TestDb.Rows("Select * from Gen_PurchaseTax_Pur where nPurOrdNo = @p0 and nTaxCode = 1", grn("nUcode")).Rows.Count)
-        Assert.Equal({6.0, 5.0}, pending())
+        Dim lines = TestDb.Rows("Select nItCode, nRate, nQty, nDiscPer from Gen_PurchaseItem_Pur where nPOrd_No = @p0 order by nItCode, nQty", grn("nUcode"))
+        Assert.Equal({flour & ": 30 x 4 less 10", flour & ": 30 x 6 less 0", butter & ": 200 x 5 less 0"}, lines.Rows.Cast(Of DataRow).Select(Function(l) l("nItCode") & ": " & CDbl(l("nRate")) & " x " & CDbl(l("nQty")) & " less " & CDbl(l("nDiscPer"))).ToArray())
+        Assert.Equal(64.4, CDbl(TestDb.Scalar("Select nTaxAmt from Gen_PurchaseTax_Pur where nPurOrdNo = @p0 and nTaxCode = 1", grn("nUcode"))))
+        Assert.Equal({10.0, 5.0}, pending())
 
         Using mb As New MsgBoxAnswerer(MsgBoxResult.Yes)
             mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", grn("nUcode")))
