@@ -343,7 +343,8 @@ Public Class clsColor
     ''' the list's text. There list columns use ListCell, and a grid that keeps its new row is bound,
     ''' when first entered (its form in place by then), to a NewRowView of its table, whose pending
     ''' new row stands last and is in the table only once something is typed in it and it is left
-    ''' (or its last cell reached), as on .NET.
+    ''' (or its last cell reached), as on .NET. Until then, from when it is bound, it keeps no new
+    ''' row: one that does misses the rows code puts in its table.
     ''' </summary>
     Private Sub Set_Grid(ByVal dgView As DataGridView)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
@@ -352,17 +353,30 @@ Public Class clsColor
             Dim vTable = vCol.DisplayMember.Substring(0, Max(vCol.DisplayMember.LastIndexOf("."c), 0))
             vCol.CellTemplate = New ListCell With {.DataSource = If(vTable = "", vCol.DataSource, ListBindingHelper.GetList(vCol.DataSource, vTable)), .DisplayMember = vCol.DisplayMember.Substring(vCol.DisplayMember.LastIndexOf("."c) + 1), .ValueMember = vCol.ValueMember.Substring(vCol.ValueMember.LastIndexOf("."c) + 1)}
         Next
-        If Not dgView.ReadOnly Then AddHandler dgView.Enter, AddressOf Grid_Open
+        If dgView.ReadOnly Then Exit Sub
+        If dgView.FindForm().MdiParent Is Nothing Then AddHandler dgView.BindingContextChanged, AddressOf Grid_Bound Else Grid_Bound(dgView, Nothing)
     End Sub
     ''' <summary>
-    ''' The grid first entered: one that keeps its new row is bound to a NewRowView of its table.
+    ''' The grid bound, its form in the main window (reading AllowUserToAddRows reaches the
+    ''' BindingContext, so not before): one that keeps its new row drops it until first entered.
+    ''' </summary>
+    Private Sub Grid_Bound(ByVal sender As Object, ByVal e As EventArgs)
+        Dim vGrid As DataGridView = sender
+        RemoveHandler vGrid.BindingContextChanged, AddressOf Grid_Bound
+        If Not vGrid.AllowUserToAddRows Then Exit Sub
+        vGrid.AllowUserToAddRows = False
+        AddHandler vGrid.Enter, AddressOf Grid_Open
+    End Sub
+    ''' <summary>
+    ''' The grid first entered is bound to a NewRowView of its table (one on no table gets its new
+    ''' row back).
     ''' </summary>
     Private Sub Grid_Open(ByVal sender As Object, ByVal e As EventArgs)
         Dim vGrid As DataGridView = sender
         RemoveHandler vGrid.Enter, AddressOf Grid_Open
         Dim vTable = If(TypeOf vGrid.DataSource Is DataSet, CType(vGrid.DataSource, DataSet).Tables(vGrid.DataMember), TryCast(vGrid.DataSource, DataTable))
-        If vTable Is Nothing OrElse Not vGrid.AllowUserToAddRows Then Exit Sub
-        vGrid.AllowUserToAddRows = False
+        vGrid.AllowUserToAddRows = vTable Is Nothing
+        If vTable Is Nothing Then Exit Sub
         vGrid.DataSource = Nothing
         vGrid.DataMember = ""
         vGrid.DataSource = New NewRowView(vTable)

@@ -383,11 +383,23 @@ Public Class PurchaseJobsTests
         Assert.Equal(64.4, CDbl(TestDb.Scalar("Select nTaxAmt from Gen_PurchaseTax_Pur where nPurOrdNo = @p0 and nTaxCode = 1", grn("nUcode"))))
         Assert.Equal({10.0, 5.0}, pending())
 
+        ' On a fresh inward window whose grid is never entered, Add shows its line, and F2 shows the
+        ' lines of the reopened inward.
+        Dim g = TestDb.Open(Of frmPurchase)(m, m.cmdPurchaseInward)
+        Dim shown = Function() g.grdItem.Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells(0).FormattedValue) <> "")
+        Dim order2 = NewOrder("PJ-INW-PO2", party, #9/2/2026#, New Object() {butter, 3, 0, 200, 0})
         Using mb As New MsgBoxAnswerer(MsgBoxResult.Yes)
+            mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", order2))
+            Press(g.txtOrderNo, Keys.F3)
+            g.cmbItemName.SelectedIndex = g.cmbItemName.FindStringExact("Pj Inward Butter")
+            g.txtQuantity.Text = "1" : g.txtRate.Text = "200"
+            g.cmdAddItem.PerformClick()
+            Assert.Equal(1, shown())
             mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", grn("nUcode")))
-            Press(f, Keys.F2)
-            Assert.Equal(CStr(order), f.txtOrderNo.Text)
-            f.cmdDelete.PerformClick()
+            Press(g, Keys.F2)
+            Assert.Equal(CStr(order), g.txtOrderNo.Text)
+            Assert.Equal(3, shown())
+            g.cmdDelete.PerformClick()
             Assert.Equal("Conformation: Are You Sure for Delete this Purchase" & vbLf & "ZenraLin: Purchase Inward Deteleted", mb.Texts())
         End Using
         Assert.Equal(0, TestDb.Rows("Select * from Gen_PurchaseMast_Pur where nUcode = @p0", grn("nUcode")).Rows.Count)

@@ -326,7 +326,9 @@ Public Class StockJobsTests
             Assert.Equal(0.05, CDbl(dt.Rows(0)("nQty")))
             Assert.Equal(rice, CInt(dt.Rows(1)("nItMCode")))
             Assert.Equal(0.25, CDbl(dt.Rows(1)("nQty")))
-            ' Read back: the product's lines show again in the grid, by material name.
+            ' Read back on a fresh BOM window: the product's lines show in its grid, by material name.
+            f.Close()
+            f = TestDb.Open(Of frmBOM)(m, m.cmdBOM)
             Pick(f.cmbProduct, "J10 Veg Biryani")
             Assert.Equal({"J10 Basmati Rice", "J10 Ghee"}, Shown(f.grdMaterialDetail, 0))
         End Using
