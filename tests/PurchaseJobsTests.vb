@@ -386,7 +386,6 @@ Public Class PurchaseJobsTests
         ' On a fresh inward window whose grid is never entered, Add shows its line, and F2 shows the
         ' lines of the reopened inward.
         Dim g = TestDb.Open(Of frmPurchase)(m, m.cmdPurchaseInward)
-        Dim shown = Function() g.grdItem.Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells(0).FormattedValue) <> "")
         Dim order2 = NewOrder("PJ-INW-PO2", party, #9/2/2026#, New Object() {butter, 3, 0, 200, 0})
         Using mb As New MsgBoxAnswerer(MsgBoxResult.Yes)
             mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", order2))
@@ -394,11 +393,11 @@ Public Class PurchaseJobsTests
             g.cmbItemName.SelectedIndex = g.cmbItemName.FindStringExact("Pj Inward Butter")
             g.txtQuantity.Text = "1" : g.txtRate.Text = "200"
             g.cmdAddItem.PerformClick()
-            Assert.Equal(1, shown())
+            Assert.Equal(1, Shown(g.grdItem, 0).Length)
             mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", grn("nUcode")))
             Press(g, Keys.F2)
             Assert.Equal(CStr(order), g.txtOrderNo.Text)
-            Assert.Equal(3, shown())
+            Assert.Equal(3, Shown(g.grdItem, 0).Length)
             g.cmdDelete.PerformClick()
             Assert.Equal("Conformation: Are You Sure for Delete this Purchase" & vbLf & "ZenraLin: Purchase Inward Deteleted", mb.Texts())
         End Using

@@ -335,11 +335,6 @@ Public Class StockJobsTests
         m.Dispose()
     End Sub
 
-    ''' <summary>The texts a grid column shows in its lines, in order.</summary>
-    Private Shared Function Shown(grd As DataGridView, col As Integer) As String()
-        Return grd.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(col).FormattedValue)).Where(Function(x) x <> "").OrderBy(Function(x) x).ToArray()
-    End Function
-
     ' J26 and the dispose report (J39): two lines typed into the grid (opened from the main window) are
     ' saved with their date, store and company; more than the stock and a closed day are refused; the
     ' report shows the lines for their date only.

@@ -93,6 +93,11 @@ Public Module TestDb
         Next
     End Sub
 
+    ''' <summary>The texts a grid column shows in its lines, in order.</summary>
+    Public Function Shown(ByVal grd As DataGridView, ByVal col As Integer) As String()
+        Return grd.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(col).FormattedValue)).Where(Function(x) x <> "").OrderBy(Function(x) x).ToArray()
+    End Function
+
     ''' <summary>A live user (nActive 0) as User Update writes it, in company 1 and year 1; returns its nUserID.</summary>
     Public Function NewUser(ByVal name As String, ByVal password As String, Optional ByVal store As Integer = 1) As Integer
         Exec("INSERT INTO Gen_TortaLioUser (cUserName, cPassWord, nActive, nStore, nCompCode, nYcode) VALUES (@p0, @p1, 0, @p2, 1, 1)", name, password, store)
