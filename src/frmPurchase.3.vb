@@ -87,6 +87,7 @@ Partial Public Class frmPurchase
                         ADD_EDIT = True
                         pnOrder_No = .nUcode
                         Fill_OrderMaster()
+                        fill_item(Val(txtOrderNo.Text))
                         Fill_OrderITem()
                         Fill_PurchaseTax()
                     End If

@@ -384,7 +384,7 @@ Public Class PurchaseJobsTests
         Assert.Equal({10.0, 5.0}, pending())
 
         ' On a fresh inward window whose grid is never entered, Add shows its line, and F2 shows the
-        ' lines of the reopened inward.
+        ' lines of the reopened inward by name, and lists its order's items to add.
         Dim g = TestDb.Open(Of frmPurchase)(m, m.cmdPurchaseInward)
         Dim order2 = NewOrder("PJ-INW-PO2", party, #9/2/2026#, New Object() {butter, 3, 0, 200, 0})
         Using mb As New MsgBoxAnswerer(MsgBoxResult.Yes)
@@ -397,7 +397,8 @@ Public Class PurchaseJobsTests
             mb.OnDialog("frmList_item", Sub(l) PickInList(l, "nUcode", grn("nUcode")))
             Press(g, Keys.F2)
             Assert.Equal(CStr(order), g.txtOrderNo.Text)
-            Assert.Equal(3, Shown(g.grdItem, 0).Length)
+            Assert.Equal({"Pj Inward Butter", "Pj Inward Flour", "Pj Inward Flour"}, Shown(g.grdItem, 0))
+            Assert.Equal({"Pj Inward Butter", "Pj Inward Flour"}, g.cmbItemName.Items.Cast(Of Object).Select(Function(x) g.cmbItemName.GetItemText(x)).ToArray())
             g.cmdDelete.PerformClick()
             Assert.Equal("Conformation: Are You Sure for Delete this Purchase" & vbLf & "ZenraLin: Purchase Inward Deteleted", mb.Texts())
         End Using
