@@ -93,7 +93,7 @@ Public Module TestDb
         Next
     End Sub
 
-    ''' <summary>The texts a grid column shows in its lines, in order.</summary>
+    ''' <summary>The texts a grid column shows in its lines (blank ones left out), sorted.</summary>
     Public Function Shown(ByVal grd As DataGridView, ByVal col As Integer) As String()
         Return grd.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(col).FormattedValue)).Where(Function(x) x <> "").OrderBy(Function(x) x).ToArray()
     End Function
