@@ -185,7 +185,7 @@ Public Class ClsFindNetAfterTax
 
 
             ' A positive rate wins; otherwise only a positive fTaxAmt is taken as a fixed amount.
-            If (Not IsDBNull(DT_Cost.Rows(ctr).Item("fTaxRate")) And DT_Cost.Rows(ctr).Item("fTaxRate") > 0) Then
+            If (Not IsDBNull(DT_Cost.Rows(ctr).Item("fTaxRate")) AndAlso DT_Cost.Rows(ctr).Item("fTaxRate") > 0) Then
 
                 If DT_Cost.Rows(ctr).Item("fTaxRate") > 0 Then
                     ' Example: nCost 1000 at 10% gives 100; a following 5% row without a formula
@@ -193,7 +193,7 @@ Public Class ClsFindNetAfterTax
                     nTaxTotal = (gCost * DT_Cost.Rows(ctr).Item("fTaxRate")) / 100
                 End If
 
-            ElseIf (Not IsDBNull(DT_Cost.Rows(ctr).Item("fTaxAmt")) And DT_Cost.Rows(ctr).Item("fTaxAmt") > 0) Then
+            ElseIf (Not IsDBNull(DT_Cost.Rows(ctr).Item("fTaxAmt")) AndAlso DT_Cost.Rows(ctr).Item("fTaxAmt") > 0) Then
                 If DT_Cost.Rows(ctr).Item("fTaxAmt") > 0 Then
                     nTaxTotal = DT_Cost.Rows(ctr).Item("fTaxAmt")
                 End If
@@ -363,13 +363,13 @@ Public Class ClsFindNetAfterTax
             End If
 
 
-            If (Not IsDBNull(DT_Cost.Rows(ctr).Item("fTaxRate")) And DT_Cost.Rows(ctr).Item("fTaxRate") > 0) Then
+            If (Not IsDBNull(DT_Cost.Rows(ctr).Item("fTaxRate")) AndAlso DT_Cost.Rows(ctr).Item("fTaxRate") > 0) Then
 
                 If DT_Cost.Rows(ctr).Item("fTaxRate") > 0 Then
                     nTaxTotal = (gCost * DT_Cost.Rows(ctr).Item("fTaxRate")) / 100
                 End If
 
-            ElseIf (Not IsDBNull(DT_Cost.Rows(ctr).Item("fTaxAmt")) And DT_Cost.Rows(ctr).Item("fTaxAmt") > 0) Then
+            ElseIf (Not IsDBNull(DT_Cost.Rows(ctr).Item("fTaxAmt")) AndAlso DT_Cost.Rows(ctr).Item("fTaxAmt") > 0) Then
                 If DT_Cost.Rows(ctr).Item("fTaxAmt") > 0 Then
                     nTaxTotal = DT_Cost.Rows(ctr).Item("fTaxAmt")
                 End If
@@ -449,6 +449,7 @@ Public Class ClsFindNetAfterTax
 
                     ' A null DORN rounds the line to nRound_Upto places and a percentage discount
                     ' to GlbRound1 places. DORN = 0 uses the unrounded products.
+                    Itcostdisc = 0 : discounttotal = 0
                     If IsDBNull(Tax_Table.DT_Order_Table.Rows(RowC).Item("DORN")) Then
 
                         Itcostdisc = 0
@@ -707,14 +708,14 @@ Public Class ClsFindNetAfterTax
                 ' A positive rate wins over fTaxAmt. Otherwise fTaxAmt is used as a fixed amount
                 ' when it is positive or lies between -1 and 0. Zero, or -1 and below, leave this
                 ' row's tax at 0.
-                If (Not IsDBNull(Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate")) And Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate") > 0) Then
+                If (Not IsDBNull(Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate")) AndAlso Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate") > 0) Then
 
                     If Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate") > 0 Then
                         nTaxTotal = Math.Round((pBasicCost * Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate")) / 100, GlbRound1)
                     End If
 
 
-                ElseIf (Not IsDBNull(Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt")) And (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > 0 Or (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") < 0 And Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > -1))) Then
+                ElseIf (Not IsDBNull(Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt")) AndAlso (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > 0 Or (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") < 0 And Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > -1))) Then
                     If Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > 0 Or (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") < 0 And Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > -1) Then
                         nTaxTotal = Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt")
                     End If
@@ -878,7 +879,7 @@ Public Class ClsFindNetAfterTax
             nTaxTotal = 0
 
             '        ---- Discount % Calculation ----
-            If Tax_Table.nItDisc_Per_Amt = 0 Then
+            If Tax_Table.nDisc_Para = 0 Then
                 nDiscComper = Math.Round((Itcosttotal * Tax_Table.Disocunt_Rate / 100), Tax_Table.nRound_Upto)
                 nNetamtall = Itcosttotal - Math.Round((Itcosttotal * Tax_Table.Disocunt_Rate / 100), Tax_Table.nRound_Upto)
             Else
@@ -1011,14 +1012,14 @@ Public Class ClsFindNetAfterTax
                     pBasicCost = pActualCost
                 End If
 
-                If (Not IsDBNull(Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate")) And Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate") > 0) Then
+                If (Not IsDBNull(Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate")) AndAlso Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate") > 0) Then
 
                     If Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate") > 0 Then
                         nTaxTotal = Math.Round((pBasicCost * Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxRate")) / 100, GlbRound1)
                     End If
 
 
-                ElseIf (Not IsDBNull(Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt")) And (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > 0 Or (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") < 0 And Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > -1))) Then
+                ElseIf (Not IsDBNull(Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt")) AndAlso (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > 0 Or (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") < 0 And Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > -1))) Then
                     If Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > 0 Or (Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") < 0 And Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt") > -1) Then
                         nTaxTotal = Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("fTaxAmt")
                     End If
