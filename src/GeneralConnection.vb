@@ -30,9 +30,10 @@ Public Class GeneralConnection
                 vbFailConnection = False
 
             Catch ex As Exception
-                ' In web mode a failed open returns silently and leaves vbFailConnection as it
-                ' was.
+                ' In web mode a failed open returns silently and sets vbFailConnection to
+                ' True.
                 If GlbWebBase = True Then
+                    vbFailConnection = True
                     Exit Sub
                 End If
 
