@@ -82,7 +82,7 @@ Public Class SearchItem
 
             If e.KeyCode = Keys.Down Then
 
-                If lstITem.FocusedItem.Index < lstITem.Items.Count - 1 Then
+                If lstITem.FocusedItem IsNot Nothing AndAlso lstITem.FocusedItem.Index < lstITem.Items.Count - 1 Then
 
                     lstITem.FocusedItem = lstITem.Items(lstITem.FocusedItem.Index + 1)
                     txtItem.Text = lstITem.Items(lstITem.FocusedItem.Index).Text
@@ -96,7 +96,7 @@ Public Class SearchItem
 
             ElseIf e.KeyCode = Keys.Up Then
 
-                If lstITem.FocusedItem.Index > 0 Then
+                If lstITem.FocusedItem IsNot Nothing AndAlso lstITem.FocusedItem.Index > 0 Then
                     lstITem.Items(lstITem.FocusedItem.Index).BackColor = Color.White
                     lstITem.FocusedItem = lstITem.Items(lstITem.FocusedItem.Index - 1)
                     txtItem.Text = lstITem.Items(lstITem.FocusedItem.Index).Text
@@ -106,10 +106,14 @@ Public Class SearchItem
                 End If
             ElseIf e.KeyCode = Keys.Enter Then
 
-                pnItCode = lstITem.Items(lstITem.FocusedItem.Index).Tag
-                ' This is the display text, so it includes the "{code}" suffix.
-                pcItName = lstITem.Items(lstITem.FocusedItem.Index).Text
-                pbValid = True
+                If lstITem.FocusedItem IsNot Nothing Then
+                    pnItCode = lstITem.Items(lstITem.FocusedItem.Index).Tag
+                    ' This is the display text, so it includes the "{code}" suffix.
+                    pcItName = lstITem.Items(lstITem.FocusedItem.Index).Text
+                    pbValid = True
+                Else
+                    pbValid = False
+                End If
                 Me.Close()
             Else
 
@@ -131,6 +135,8 @@ Public Class SearchItem
 
     Private Sub lstITem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstITem.SelectedIndexChanged
 
-        txtItem.Text = lstITem.Items(lstITem.FocusedItem.Index).Text
+        If lstITem.FocusedItem IsNot Nothing Then
+            txtItem.Text = lstITem.Items(lstITem.FocusedItem.Index).Text
+        End If
     End Sub
 End Class
