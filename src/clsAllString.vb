@@ -84,8 +84,9 @@ Public Class clsAllString
 
             vsSelect = "SELECT a.nItCode, a.cItName, a.cItDesc, a.nItPrimaryCode, a.cItImage, " &
                      " a.cItImageBig, a.nPrice, a.nLanding, a.cItUnit, " &
-                     " isnull((" & vcCriteria & " = a.nItCode),0) as nQty" &
+                     " isnull((" & vcCriteria & "a.nItCode),0) as nQty" &
                      " FROM GenAGItemMaster as a"
+            Get_InvConsumtion_Total = vsSelect
         End Get
         Set(value As String)
         End Set
@@ -760,7 +761,7 @@ Public Class clsAllString
                          " isnull(Gen_AGInvItem.nSGST,0) as nSGST, isnull(Gen_AGInvItem.nCGST,0) as nCGST , " &
                          " isnull(Gen_AGInvItem.nIGST,0) as nIGST, isnull(Gen_AGInvItem.nCess,0) as nCess, " &
                          " Gen_AGInvItem.nPrint, " &
-                         " Gen_AGInvItem.nRate ,(Gen_AGInvItem.nRate *(1-isnull(Gen_AGInvMast.nDisc,0))) as nAFDRate, " &
+                         " Gen_AGInvItem.nRate ,(Gen_AGInvItem.nRate *(1-(isnull(Gen_AGInvMast.nDisc,0)/100))) as nAFDRate, " &
                          "  Gen_AGInvItem.nStatus,0 as nDel,ISNULL(Gen_AGInvMast.nDiscType, 0) AS nDiscType, isnull(Gen_AGInvMast.nInvCancel,0) as nInvCancel, " &
                          " isnull(GenAGItemMaster.nItGrp1,0) as nItGrp1, " &
                          " GenAGItemMaster.nItPrimaryCode, Day(Gen_AGInvMast.dDate) as ndDay  " &
@@ -787,7 +788,7 @@ Public Class clsAllString
                          "+ convert(varchar,Month(Gen_AGInvMast.dDate))+'-'" &
                          "+convert(varchar,Day(Gen_AGInvMast.dDate)) + ' '  " &
                          " + convert(varchar,datepart(HH,Gen_AGInvMast.dDate)) + ':' + " &
-                         " convert(varchar,datepart(MM,Gen_AGInvMast.dDate)) + ':00'  )) " &
+                         " convert(varchar,datepart(MI,Gen_AGInvMast.dDate)) + ':00'  ) " &
                          " between convert(datetime,'" & Format(pdST_DT, "yyyy-MM-dd") & " " & vnFromTime & ":00:00') and " &
                          " convert(datetime,'" & Format(pdED_DT, "yyyy-MM-dd") & " " & vnToTime & ":00:00')", "") _
                             & " and isnull(Gen_AGInvMast.nCompCode,1) = " & pnCompCode _
@@ -1040,6 +1041,7 @@ Public Class clsAllString
                         " (ISNULL(dbo.Gen_AGInvMast.nInvCancel, 0) = 0) " &
                         " AND (ISNULL(dbo.Gen_AGInvMast.nCompCode, 1) = " & pnCompCode & ") " &
                               IIf(vnSaleStore > 0, " and Gen_AGInvMast.nSellStore = " & vnSaleStore, "") &
+                              IIf(vnUserID > 0, " and Gen_AGInvMast.nUserID = " & vnUserID, "") &
                                " And " & Get_Date_yyyyMMdd("Gen_AGInvMast.dDate", "") &
                                 " between Convert(Datetime,'" & pdST_DT.ToString("yyyy-MM-dd") & "') " &
                                 " And convert(Datetime,'" & pdED_DT.ToString("yyyy-MM-dd") & "')" &
@@ -1108,13 +1110,7 @@ Public Class clsAllString
         If vnItCode > 0 Then
             vcCrit = " Where GenAGItemMaster.nItCode = " & vnItCode
         End If
-        If vnUserID > 0 Then
-            If vcCrit.Trim.Length > 0 Then
-                vcCrit = vcCrit & " And nUserID = " & vnUserID
-            Else
-                vcCrit = " Where nUserID = " & vnUserID
-            End If
-        End If
+        Get_Sale_ItemWise = Get_Sale_ItemWise & vcCrit
         If vnSaleStore > 0 Then
             Get_Sale_ItemWise = Get_Sale_ItemWise & " And GenAGItemMaster.nItPrimaryCode = " & vnSaleStore
         End If
