@@ -22,9 +22,9 @@ Public Class clsAmounttoWord
         varStringNum = Num1.ToString
         varDecimalValue = varStringNum.IndexOf(".")
         If varDecimalValue > 0 Then
-            ' Takes every digit after the dot, e.g. 12.75 gives "75", which becomes "Seventy
-            ' Five".
-            varDecimalPart = Microsoft.VisualBasic.Right(varStringNum, varStringNum.Trim.Length - (varDecimalValue + 1))
+            ' Takes the first two digits after the dot, padding a single digit with a zero, e.g.
+            ' 12.75 gives "75", which becomes "Seventy Five", and 12.5 gives "50".
+            varDecimalPart = Microsoft.VisualBasic.Left(Microsoft.VisualBasic.Right(varStringNum, varStringNum.Trim.Length - (varDecimalValue + 1)) & "0", 2)
             ' A fraction that evaluates to zero adds no fractional words.
             If Val(varDecimalPart) > 0 Then
                 If varDecimalPart.Trim.Length > 0 Then
@@ -55,7 +55,7 @@ Public Class clsAmounttoWord
                     Case Is >= 10
                         If Val(varIntegerPart) > 0 Then
                             tmpStrg = Microsoft.VisualBasic.Left(varIntegerPart, 1)
-                            varLeftWord = Return_Single_Char(tmpStrg) & "Abaj "
+                            varLeftWord = varLeftWord & Return_Single_Char(tmpStrg) & "Abaj "
                             varIntegerPart = Microsoft.VisualBasic.Right(varIntegerPart, varIntegerPart.Trim.Length - 1)
                         Else
                             varIntegerPart = Microsoft.VisualBasic.Right(varIntegerPart, varIntegerPart.Trim.Length - 1)
