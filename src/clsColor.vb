@@ -130,8 +130,8 @@ Public Class clsColor
                             Set_Grid(dgView)
                         End If
                         If TypeOf ChildCTL Is GroupBox Then
-                            Tab1.Backcolor = Color.OldLace
-                            Tab1.ForeColor = Color.Blue
+                            ChildCTL.Backcolor = Color.OldLace
+                            ChildCTL.ForeColor = Color.Blue
                             SET_GRP(ChildCTL)
                         End If
                         If TypeOf ChildCTL Is Label Then
@@ -213,8 +213,8 @@ Public Class clsColor
                     AddHandler Child.KeyPress, AddressOf txtDiscount_KeyPress
                 End If
                 If TypeOf Child Is TabControl Then
-                    CTL.Backcolor = Color.OldLace
-                    CTL.ForeColor = Color.Blue
+                    Child.Backcolor = Color.OldLace
+                    Child.ForeColor = Color.Blue
                     SET_TAB(Child)
                 End If
                 If TypeOf Child Is DataGrid Then
@@ -572,8 +572,8 @@ Public Class clsColor
                     child.Font = New Font("ARIAL", 9, FontStyle.Regular)
                 End If
                 If TypeOf child Is Button Then
-                    Child3.BackColor = Color.AntiqueWhite
-                    Child3.ForeColor = Color.Blue
+                    child.BackColor = Color.AntiqueWhite
+                    child.ForeColor = Color.Blue
                 End If
                 ' Nested tab pages get their own colours and handlers in SET_TAB.
                 If TypeOf child Is TabControl Then
