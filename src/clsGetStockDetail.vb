@@ -9,6 +9,7 @@ Public Class clsGetStockDetail
         Dim dsstk As New DataSet
         Dim dtstk As New DSMaterialManagement
         Dim strInsert As String = ""
+        Dim Gen_Connect As GeneralConnection = Nothing
         Try
             strInsert = "1 :" & Now.ToString
             Dim cmdstr As String
@@ -22,7 +23,6 @@ Public Class clsGetStockDetail
             Dim DT_MatIss As String = "DTMATISSUE"
             Dim DT_Pro As String = "DTPRO"
             Dim DT_Diff As String = "DTDIFFTRN"
-            Dim Gen_Connect As GeneralConnection
 
             Dim nStk_Day As String
             nStk_Day = clsAllString.Get_Opening_stk(vdST_DT, vnItCode, vnStore, vnCompCode)
@@ -222,6 +222,8 @@ Public Class clsGetStockDetail
             ' computed quantities.
             Return dtstk
 
+        Finally
+            If Gen_Connect IsNot Nothing Then Gen_Connect.cnn("CLS")
         End Try
 
     End Function
