@@ -30,9 +30,11 @@ Public Class clsList
             AdpTemp.Fill(DStemp, "List1")
         Catch sqlex As SqlException
             MessageBox.Show(sqlex.ToString(), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' On a SQL error nothing is shown, and nUcode keeps whatever it held from the previous
-            ' call.
+            ' On a SQL error nothing is shown, and nUcode is set to 0 as for an empty result.
+            nUcode = 0
             Exit Sub
+        Finally
+            cnn.Business_conn.Close()
         End Try
         '-----------block for formatting the designing of datagridview
         With frmlist.grdList
