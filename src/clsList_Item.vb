@@ -48,6 +48,7 @@ Public Class clsList_Item
             AdpTemp.Fill(DStemp, "List1")
         Catch sqlex As SqlException
             MessageBox.Show(sqlex.ToString(), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cnn.cnn("CLS")
             Exit Sub
         End Try
         '-------------------------------ITEM TABLE DETAIL----------------------------------
@@ -62,6 +63,7 @@ Public Class clsList_Item
             MessageBox.Show(sqlex.ToString(), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' If the detail query fails after the master succeeded, no dialog is shown and the
             ' public results keep their previous values.
+            cnn.cnn("CLS")
             Exit Sub
         End Try
         '-----------block for formatting the designing of datagridview MAster
