@@ -90,15 +90,16 @@ Public Class clsPartyInfo
             MsgBox(ex.Message)
             Contect_Update = False
         End Try
-        Return True
+        Return Contect_Update
     End Function
     ''' <summary>
     ''' Inserts only the rows with DORN = 0 and stops at the first failed insert. Earlier inserts
-    ''' stay in the transaction. With an empty table, or no DORN = 0 row, the function returns its
-    ''' default, False.
+    ''' stay in the transaction. With an empty table, or no DORN = 0 row, there is nothing to
+    ''' insert and the function returns True.
     ''' </summary>
     Private Function Cont_Add(ByVal Sqlconn As SqlConnection, ByVal SqlTrn As SqlTransaction, _
                 ByVal DT_cont As DataTable, Optional ByVal vnPrt_Code As Integer = 0) As Boolean
+        Cont_Add = True
         Try
             For lp As Integer = 0 To DT_cont.Rows.Count - 1 Step 1
                 If DT_cont.Rows(lp)("DORN") = 0 Then
@@ -119,6 +120,7 @@ Public Class clsPartyInfo
     ''' whatever the previous row's result was.
     ''' </summary>
     Private Function Cont_Edit(ByVal SqlConn As SqlConnection, ByVal SqlTrn As SqlTransaction, ByVal DT_cont As DataTable, Optional ByVal vnPrt_code As Integer = 0) As Boolean
+        Dim vbAllOk As Boolean = True
         Try
             For lp As Integer = 0 To DT_cont.Rows.Count - 1 Step 1
                 If DT_cont.Rows(lp)("DORN") = 0 Then 'status  =0 -> update 
@@ -126,12 +128,13 @@ Public Class clsPartyInfo
                 Else ' Status = 1 -> Del 
                     Cont_Edit = Cont_Del_Proc(SqlConn, SqlTrn, DT_cont.Rows(lp), vnPrt_code)
                 End If
+                If Not Cont_Edit Then vbAllOk = False
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
             Return False
         End Try
-        Return True
+        Return vbAllOk
     End Function
 
     ''' <summary>
@@ -539,8 +542,10 @@ Public Class clsPartyInfo
         End With
         Try
             cmdTemp.ExecuteNonQuery()
+            cn.cnn("CLS")
         Catch ex As SqlException
             MessageBox.Show(ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cn.cnn("CLS")
             Exit Sub
         End Try
         If cmdTemp.Parameters("@nRecn").Value > 0 Then
@@ -630,8 +635,10 @@ Public Class clsPartyInfo
         Dim adpPrtNam As New SqlDataAdapter(cmdTemp)
         Try
             adpPrtNam.Fill(dsTemp, "CONTNAM")
+            cn.cnn("CLS")
         Catch ex As SqlException
             MessageBox.Show(ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cn.cnn("CLS")
             Exit Function
         End Try
         Get_contName = dsTemp.Tables("CONTNAM")
@@ -657,8 +664,10 @@ Public Class clsPartyInfo
         Dim adpPrtNam As New SqlDataAdapter(cmdTemp)
         Try
             adpPrtNam.Fill(dsTemp, "PRTNAM")
+            cn.cnn("CLS")
         Catch ex As SqlException
             MessageBox.Show(ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cn.cnn("CLS")
             Exit Function
         End Try
         Get_SalesExec = dsTemp.Tables("PRTNAM")
@@ -684,8 +693,10 @@ Public Class clsPartyInfo
         Dim adpPrtNam As New SqlDataAdapter(cmdTemp)
         Try
             adpPrtNam.Fill(dsTemp, "PRTNAM")
+            cn.cnn("CLS")
         Catch ex As SqlException
             MessageBox.Show(ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cn.cnn("CLS")
             Exit Function
         End Try
         Get_Supplier = dsTemp.Tables("PRTNAM")
@@ -710,8 +721,10 @@ Public Class clsPartyInfo
         Dim adpPrtNam As New SqlDataAdapter(cmdTemp)
         Try
             adpPrtNam.Fill(dsTemp, "PRTNAM")
+            cn.cnn("CLS")
         Catch ex As SqlException
             MessageBox.Show(ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cn.cnn("CLS")
             Exit Function
         End Try
         Get_mediaName = dsTemp.Tables("PRTNAM")
@@ -736,8 +749,10 @@ Public Class clsPartyInfo
         Dim adpPrtNam As New SqlDataAdapter(cmdTemp)
         Try
             adpPrtNam.Fill(dsTemp, "PRTNAM")
+            cn.cnn("CLS")
         Catch ex As SqlException
             MessageBox.Show(ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cn.cnn("CLS")
             Exit Function
         End Try
         Get_PartyName = dsTemp.Tables("PRTNAM")
