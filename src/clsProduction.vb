@@ -23,6 +23,7 @@ Public Class clsProduction
     Public cmdTemp As SqlCommand
     Public dsTemp As DataSet
     Public Disp_Comp_Srno As Double
+    Private mRoundTrn As SqlTransaction
 
     ''' <summary>
     ''' Opens the picker of a company's open indents and stores the chosen indent key in
@@ -182,8 +183,10 @@ Public Class clsProduction
             cmdadp = New SqlDataAdapter(cmdTemp)
             Try
                 cmdadp.Fill(dsTemp, "Factory")
+                ObjCnn.cnn("CLS")
             Catch sq As SqlException
                 MessageBox.Show(sq.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ObjCnn.cnn("CLS")
                 Exit Function
             End Try
             Return (dsTemp.Tables("Factory"))
@@ -238,8 +241,8 @@ Public Class clsProduction
     ''' <summary>
     ''' Cuts the issued material of one item on production order nProNo back to what the sent
     ''' quantity needs. It calls EDIT_MATINFO_FOR_ROUNDOFF once for each material line that was
-    ''' issued beyond that need. Its command has no transaction set, and it is not given the SqlTrn
-    ''' of Edit_Pro_Round.
+    ''' issued beyond that need. Its read and command run in the SqlTrn of Edit_Pro_Round, held
+    ''' in mRoundTrn.
     ''' </summary>
     Private Function Trnsfer_BOM(Optional ByVal nItCode As Double = 0, _
                         Optional ByVal nQty As Double = 0, Optional ByVal nProNo As Double = 0, _
@@ -252,7 +255,8 @@ Public Class clsProduction
             Cnn.cnn("OPEN")
             cmdProd.CommandType = CommandType.StoredProcedure
             cmdProd.CommandText = "EDIT_MATINFO_FOR_ROUNDOFF"
-            cmdProd.Connection = Cnn.Business_conn
+            cmdProd.Connection = mRoundTrn.Connection
+            cmdProd.Transaction = mRoundTrn
             With cmdProd.Parameters
                 .Add(New SqlParameter("@vnItCode", SqlDbType.Float)).Value = 0
                 .Add(New SqlParameter("@vnIt_MCode", SqlDbType.Float)).Value = 0
@@ -274,7 +278,7 @@ Public Class clsProduction
                     " WHERE Gen_MatInfo.nProNo = " & nProNo & " AND Gen_MatInfo.nItCode = " & nItCode
             Dim Dt As New DataTable
             Dim obj As New clsTestDataSet
-            obj.call_datset(vcSql, " ", " ", 0)
+            obj.call_datset_withConn(mRoundTrn.Connection, mRoundTrn, vcSql, " ", " ", 0)
             Dt = obj.TempDataset.Tables(0)
             If Dt.Rows.Count > 0 Then
                 For Qty = 0 To Dt.Rows.Count - 1
@@ -287,10 +291,11 @@ Public Class clsProduction
                         Try
                             cmdProd.ExecuteNonQuery()
                         Catch ex As Exception
-                            ' A failing line shows its message and the loop moves on, so the
-                            ' remaining lines are still adjusted.
+                            ' A failing line shows its message and stops the adjustment, so the
+                            ' caller can roll back.
                             MsgBox(ex.Message)
-                            Continue For
+                            Cnn.cnn("CLS")
+                            Return False
                         End Try
 
 
@@ -298,6 +303,7 @@ Public Class clsProduction
                 Next
             End If
             Cnn.cnn("CLS")
+            Return True
         Catch ex As Exception
             MsgBox(ex.Message, , "clsPro-Get-Item-00005")
         End Try
@@ -315,6 +321,7 @@ Public Class clsProduction
         Cnn.cnn("OPEN")
         Dim SqlTrn As SqlTransaction
         SqlTrn = Cnn.Business_conn.BeginTransaction
+        mRoundTrn = SqlTrn
         Try
             Dim Vn1 As Integer = 0
             Dim vn2 As Integer = DT_Item.Rows.Count - 1
@@ -348,7 +355,11 @@ Public Class clsProduction
                     If DT_Item.Rows(Vn1).Item("nRound") <> 3 Then
                         ' The quantity passed is the unsent remainder, nQty - nSendQty, and the
                         ' order quantity is nQty. See Trnsfer_BOM for how the two combine.
-                        Trnsfer_BOM(DT_Item.Rows(Vn1).Item("nItCode"), (DT_Item.Rows(Vn1).Item("nQty") - DT_Item.Rows(Vn1).Item("nSendQty")), DT_Item.Rows(Vn1).Item("nProOrd_No"), vnCompCode, DT_Item.Rows(Vn1).Item("nQty"))
+                        If Trnsfer_BOM(DT_Item.Rows(Vn1).Item("nItCode"), (DT_Item.Rows(Vn1).Item("nQty") - DT_Item.Rows(Vn1).Item("nSendQty")), DT_Item.Rows(Vn1).Item("nProOrd_No"), vnCompCode, DT_Item.Rows(Vn1).Item("nQty")) = False Then
+                            SqlTrn.Rollback()
+                            Cnn.cnn("CLS")
+                            Return False
+                        End If
                     End If
                     ' Mode 4 is the same value Update_Production uses to route here. Only nUcode,
                     ' nItCode, the company, nRound and nProOrd_No carry data; the rest are sent as
@@ -369,17 +380,20 @@ Public Class clsProduction
                         cmdchal.ExecuteNonQuery()
                     Catch sqlex As SqlException
                         SqlTrn.Rollback()
+                        Cnn.cnn("CLS")
                         Return False
                     End Try
                 End If
             Next
             SqlTrn.Commit()
+            Cnn.cnn("CLS")
             Return True
         Catch ex As Exception
             Edit_Pro_Round = False
             ' All ProductionItem_Pro calls share SqlTrn, so this rollback also undoes the rows
             ' written before the error.
             SqlTrn.Rollback()
+            Cnn.cnn("CLS")
             MsgBox(ex.Message, , "clsPro-Get-Item-00006")
         End Try
 
@@ -544,7 +558,7 @@ Public Class clsProduction
                 .Add(New SqlParameter("@vdDate", SqlDbType.DateTime)).Value = ary(6)
                 .Add(New SqlParameter("@vcRef_no", SqlDbType.VarChar, 50)).Value = ary(7)
                 .Add(New SqlParameter("@vcDel_Place", SqlDbType.VarChar, 50)).Value = ary(8)
-                .Add(New SqlParameter("@vcComment", SqlDbType.VarChar, 50)).Value = ary(9)
+                .Add(New SqlParameter("@vcComment", SqlDbType.VarChar, 1000)).Value = ary(9)
                 .Add(New SqlParameter("@vnCompCode", SqlDbType.Float)).Value = ary(10)
                 .Add(New SqlParameter("@vnFactCode", SqlDbType.Float)).Value = ary(11)
                 .Add(New SqlParameter("@vnComp_Srno", SqlDbType.Float)).Value = ary(12)
@@ -556,6 +570,7 @@ Public Class clsProduction
 
             Catch sq As SqlException
                 MessageBox.Show(sq.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ObjBConn.cnn("CLS")
                 Exit Function
             End Try
             Dim dtItem As DataTable
@@ -621,9 +636,12 @@ Public Class clsProduction
                     cmdProd.ExecuteNonQuery()
                 Catch sq As SqlException
                     MessageBox.Show(sq.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ObjBConn.cnn("CLS")
                     Exit Function
                 End Try
             Next
+            ObjBConn.cnn("CLS")
+            Edit_Pro = True
         Catch ex As Exception
             MsgBox(ex.Message, , "clsPro-Get-Item-00008")
 
@@ -746,8 +764,10 @@ Public Class clsProduction
             End With
             Try
                 cmdProd.ExecuteNonQuery()
+                ObjBConn.cnn("CLS")
             Catch sq As SqlException
                 MessageBox.Show(sq.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ObjBConn.cnn("CLS")
                 Exit Function
             End Try
             ' A NULL in a numeric or date output cannot be converted. The error is caught, and the
@@ -788,7 +808,7 @@ Public Class clsProduction
                     End If
                 Case 1
                     If Me.Edit_MatInfo(Sqlconn, SqlTrn, DT_MItem, vnUcode, vnProNo, vnItCode, vdDate) = False Then
-                        Update_MatInfo = False
+                        Return False
                     End If
             End Select
 
@@ -912,7 +932,7 @@ Public Class clsProduction
             dt = ary(0)
             Dim Vn2 As Double = dt.Rows.Count - 1
             For Vn1 = 0 To Vn2
-                If ary(3) > 0 Then
+                If dt.Rows(Vn1).Item("nUcode") > 0 Then
                     cmdProd.Parameters("@AD").Value = 1
                     cmdProd.Parameters("@vnUcode").Value = dt.Rows(Vn1).Item("nUcode")
                     cmdProd.Parameters("@vnProNo").Value = ary(2)
