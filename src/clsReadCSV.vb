@@ -39,6 +39,7 @@ Public Class clsReadCSV
                             Dim datarow As DataRow = dt.NewRow()
 
                             For Each row As String In fieldData
+                                If i >= dt.Columns.Count Then Exit For
                                 datarow(i) = row.ToString
                                 i += 1
                             Next
@@ -50,7 +51,7 @@ Public Class clsReadCSV
                     Catch ex As FileIO.MalformedLineException
                         ' A malformed line is reported and skipped, and reading carries on with
                         ' the next line.
-                        Dim msg As String = "Line " & ex.Message & "is not valid and will be skipped."
+                        Dim msg As String = "Line " & ex.LineNumber & " is not valid and will be skipped."
                         MsgBox(msg)
                     End Try
                 End While
@@ -77,12 +78,12 @@ Public Class clsReadCSV
                 i = i + 1
             Next
             ReDim Preserve colOutput(i - 1)
-            csvText.AppendLine(String.Join(",", Array.ConvertAll(Of Object, String)(colOutput, Function(o) If(o.ToString().Contains(","), """" & o.ToString() & """", o))))
+            csvText.AppendLine(String.Join(",", Array.ConvertAll(Of Object, String)(colOutput, Function(o) If(o.ToString().Contains(","), """" & o.ToString().Replace("""", """""") & """", o))))
 
             For Each row As DataRow In sourceTable.Rows
                 ' Values containing a comma are wrapped in double quotes so the reader keeps them
                 ' as one field. Other values are written as they are.
-                csvText.AppendLine(String.Join(",", Array.ConvertAll(Of Object, String)(row.ItemArray, Function(o) If(o.ToString().Contains(","), """" & o.ToString() & """", o.ToString()))))
+                csvText.AppendLine(String.Join(",", Array.ConvertAll(Of Object, String)(row.ItemArray, Function(o) If(o.ToString().Contains(","), """" & o.ToString().Replace("""", """""") & """", o.ToString()))))
             Next
 
             IO.File.WriteAllText(vcFilePath, csvText.ToString())
