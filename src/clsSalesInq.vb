@@ -147,6 +147,7 @@ Public Class clsSalesInq
         Catch ex As Data.SqlClient.SqlException
             MessageBox.Show(ex.ToString, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' On a SqlException, every field keeps the value it held before the call.
+            SqlCmd.Connection.Close()
             Exit Function
         End Try
         pnComp_srno = SqlCmd.Parameters("@vnComp_Srno").Value
@@ -167,6 +168,7 @@ Public Class clsSalesInq
         pnSalesExec = SqlCmd.Parameters("@vnSales_exec").Value
         pnDropDown = SqlCmd.Parameters("@vnDropDown").Value
         pnDropDownReson = SqlCmd.Parameters("@vnDropDownReson").Value
+        SqlCmd.Connection.Close()
     End Function
     Private Function Add_Inq(ByVal SqlConn As Data.SqlClient.SqlConnection, ByVal SqlTrn As Data.SqlClient.SqlTransaction, _
                             ByVal ParamArray ary() As Object) As Boolean
