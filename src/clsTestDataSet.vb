@@ -40,6 +40,7 @@ Public Class clsTestDataSet
             DA.Fill(DT)
         Catch ex As SqlException
             MsgBox(ex.Message)
+            Gcls.cnn("CLS")
             Return (False)
         End Try
         Gcls.cnn("CLS")
@@ -73,6 +74,7 @@ Public Class clsTestDataSet
             Cmd.ExecuteNonQuery()
         Catch ex As SqlException
             MsgBox(ex.Message, , Er_Msg)
+            Gcls.cnn("CLS")
             Return (False)
         End Try
 
@@ -155,6 +157,7 @@ Public Class clsTestDataSet
             End If
         Catch ex As SqlException
             MsgBox(ex.Message, , Er_Msg)
+            Gcls.cnn("CLS")
             Return (False)
         End Try
         Gcls.cnn("CLS")
