@@ -16,7 +16,7 @@ Public Class clsRowFunctions
         Else
             For w = 0 To DT_table.Rows.Count - 1
                 Dim dr As DataRow = DT_table.Rows(w)
-                If dr(arr1(0)) = arr1(1) Then
+                If Not IsDBNull(dr(arr1(0))) AndAlso dr(arr1(0)) = arr1(1) Then
                     Get_Recno = w
 
                     Exit For
