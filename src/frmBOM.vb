@@ -12,6 +12,7 @@ Public Class frmBOM
             Dim dataadapter As New SqlDataAdapter(Str, cnn.Business_conn)
             ' Fill adds to the rows already in the table, so callers clear it first.
             dataadapter.Fill(DsMaterialManagement1, cTableName)
+            cnn.cnn("CLS")
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
@@ -126,11 +127,13 @@ Public Class frmBOM
             ' Commits the row still being edited in the grid so that Update includes it.
             Me.BindingContext(DsMaterialManagement1, "GenTortaLioBOM").EndCurrentEdit()
 
-            ' The grid does not show nItCode, so new rows get the product code here; every row is
-            ' stamped with the product selected at save time.
+            ' The grid does not show nItCode, so new rows get the product code here; every row not
+            ' deleted in the grid is stamped with the product selected at save time.
             For i = 0 To DsMaterialManagement1.GenTortaLioBOM.Count - 1
 
-                DsMaterialManagement1.GenTortaLioBOM(i).nItCode = cmbProduct.SelectedValue
+                If DsMaterialManagement1.GenTortaLioBOM(i).RowState <> System.Data.DataRowState.Deleted Then
+                    DsMaterialManagement1.GenTortaLioBOM(i).nItCode = cmbProduct.SelectedValue
+                End If
 
             Next
 
@@ -140,6 +143,7 @@ Public Class frmBOM
 
             GenTortaLioBOMTableAdapter1.Connection = cnn.Business_conn
             GenTortaLioBOMTableAdapter1.Update(DsMaterialManagement1.GenTortaLioBOM)
+            cnn.cnn("CLS")
 
             MsgBox("Updated")
             Refresh_Form()
