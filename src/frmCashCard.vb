@@ -116,7 +116,12 @@ Public Class frmCashCard
             ElseIf e.KeyCode = Keys.P And e.Control Then
                 Update_Info(4, "")
             ElseIf e.KeyCode = Keys.U And e.Control Then
-                Update_Info(5, "")
+                If txtCreditNote.Text.Trim.Length > 0 Then
+                    Update_Info(5, "")
+                Else
+                    MsgBox("REquired Coupone No.")
+                    txtCreditNote.Focus()
+                End If
             ElseIf e.KeyCode = Keys.B And e.Control Then
                 If txtCreditNote.Text.Trim.Length > 5 Then
                     Update_Info(3, txtCreditNote.Text)
