@@ -35,6 +35,7 @@ Public Class frmCustomizedDeno
                     Me.BindingContext(DssoDetail1, "GenDenomation_In").EndCurrentEdit()
                     Me.BindingContext(DssoDetail1, "GenDenomation_Out").EndCurrentEdit()
 
+                    DssoDetail1.Gen_AGInvDenomation.Clear()
                     For i As Integer = 0 To DssoDetail1.GenDenomation_In.Count - 1
                         With DssoDetail1.GenDenomation_In(i)
                             If .IsnNoNull = False Then
@@ -89,6 +90,10 @@ Public Class frmCustomizedDeno
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "OK")
+        Finally
+            If Trn.Connection IsNot Nothing Then Trn.Rollback()
+            Trn.Dispose()
+            myConn.Business_conn.Close()
         End Try
     End Sub
 
@@ -117,6 +122,7 @@ Public Class frmCustomizedDeno
             myConn.cnn("OPEN")
             da = New SqlClient.SqlDataAdapter(str, myConn.Business_conn)
             da.Fill(DssoDetail1.GenDenomation)
+            myConn.Business_conn.Close()
             DssoDetail1.GenDenomation_In.Clear()
             DssoDetail1.GenDenomation_Out.Clear()
             txtInAmount.Text = "0"
@@ -186,25 +192,29 @@ Public Class frmCustomizedDeno
             ' An index of -1 means a header cell, which holds no value to check.
             If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
             ' Column 0 is bound to cDesc, so the entered text must parse to a number equal to some
-            ' nAmt. A match returns without recomputing the total. No match disables OK.
+            ' nAmt. A match goes on to recompute the total. No match disables OK.
             If e.ColumnIndex = 0 Then
-                cmdOK.Enabled = True
+                cmdOK.Enabled = False
+                Dim bMatch As Boolean = False
                 For i As Integer = 0 To DssoDetail1.GenDenomation.Count - 1
                     With DssoDetail1.GenDenomation(i)
-                        If .nAmt = CDbl(GrdDenomation.Item(e.ColumnIndex, e.RowIndex).Value.ToString) Then Exit Sub
+                        If .nAmt = CDbl(GrdDenomation.Item(e.ColumnIndex, e.RowIndex).Value.ToString) Then bMatch = True : Exit For
 
                     End With
                 Next
-                MsgBox("Demomation Wrong")
-                cmdOK.Enabled = False
-                Exit Sub
+                If Not bMatch Then
+                    MsgBox("Demomation Wrong")
+                    cmdOK.Enabled = False
+                    Exit Sub
+                End If
+                cmdOK.Enabled = True
             End If
 
             Dim nFinal As Double = 0
             For Each r As DataGridViewRow In GrdDenomation.Rows
                 ' The total sums column 0 times column 1 over all rows. For example, 3 x 500 plus
                 ' 2 x 100 gives 1700.
-                nFinal += r.Cells(0).Value * r.Cells(1).Value
+                nFinal += Val(r.Cells(0).Value & "") * Val(r.Cells(1).Value & "")
             Next
             txtInAmount.Text = CStr(nFinal)
             Call Fill_Bal()
@@ -222,21 +232,25 @@ Public Class frmCustomizedDeno
 
             If e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
             If e.ColumnIndex = 0 Then
-                cmdOK.Enabled = True
+                cmdOK.Enabled = False
+                Dim bMatch As Boolean = False
                 For i As Integer = 0 To DssoDetail1.GenDenomation.Count - 1
                     With DssoDetail1.GenDenomation(i)
-                        If .nAmt = CDbl(DataGridView2.Item(e.ColumnIndex, e.RowIndex).Value.ToString) Then Exit Sub
+                        If .nAmt = CDbl(DataGridView2.Item(e.ColumnIndex, e.RowIndex).Value.ToString) Then bMatch = True : Exit For
 
                     End With
                 Next
-                MsgBox("Demomation Wrong")
-                cmdOK.Enabled = False
-                Exit Sub
+                If Not bMatch Then
+                    MsgBox("Demomation Wrong")
+                    cmdOK.Enabled = False
+                    Exit Sub
+                End If
+                cmdOK.Enabled = True
             End If
 
             Dim nFinal As Double = 0
             For Each r As DataGridViewRow In DataGridView2.Rows
-                nFinal += r.Cells(0).Value * r.Cells(1).Value
+                nFinal += Val(r.Cells(0).Value & "") * Val(r.Cells(1).Value & "")
             Next
             txtOut.Text = CStr(nFinal)
             Call Fill_Bal()
