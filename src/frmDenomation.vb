@@ -23,6 +23,7 @@ Public Class frmDenomation
                     ' before the rows are read.
                     Me.BindingContext(DssoDetail1, "GenDenomation_In").EndCurrentEdit()
                     Me.BindingContext(DssoDetail1, "GenDenomation_Out").EndCurrentEdit()
+                    DssoDetail1.Gen_AGInvDenomation.Clear()
 
                     For imlp As Integer = 0 To DssoDetail1.GenDenomation_In.Count - 1
                         With DssoDetail1.GenDenomation_In(imlp)
@@ -69,6 +70,9 @@ Public Class frmDenomation
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, , "OK")
+        Finally
+            Trn.Dispose()
+            lcon1.Business_conn.Close()
         End Try
     End Sub
 
@@ -105,6 +109,7 @@ Public Class frmDenomation
 
             lcon.Fill(DssoDetail1.GenDenomation_In)
             lcon.Fill(DssoDetail1.GenDenomation_Out)
+            lcon1.Business_conn.Close()
 
             ' Fill_Bal computes only when both totals are non-empty, so the balance first shows
             ' minus the invoice amount.
