@@ -5,9 +5,10 @@ Public Class frmDisposeMaterial
         Me.Close()
     End Sub
     Private Sub Fill_Adp(ByVal Str As String, ByVal cTableName As String)
+        Dim Business_conn As GeneralConnection = Nothing
         Try
             Dim Adp As SqlDataAdapter
-            Dim Business_conn As New GeneralConnection()
+            Business_conn = New GeneralConnection()
             Business_conn.cnn("OPEN")
             Adp = New SqlDataAdapter(Str, Business_conn.Business_conn)
             Adp.Fill(DsMaterialManagement1, cTableName)
@@ -15,6 +16,8 @@ Public Class frmDisposeMaterial
             ' Errors are shown here, not thrown, so callers carry on with whatever rows were
             ' loaded.
             MsgBox(ex.Message, , "Fill_Adp")
+        Finally
+            If Business_conn IsNot Nothing Then Business_conn.cnn("CLS")
         End Try
     End Sub
     Private Sub Fill_MaterialItem()
@@ -58,6 +61,7 @@ Public Class frmDisposeMaterial
         Refresh_Form()
     End Sub
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+        Dim Business_conn As GeneralConnection = Nothing
         Try
             If Not clsAllString.Get_Close_Valid(DateTimePicker1.Value, cmbStore.SelectedValue) Then
                 MsgBox("Store is Closed")
@@ -76,10 +80,14 @@ Public Class frmDisposeMaterial
                 DsStock = CStorck.Get_StockTable(Row.nItCode, DateTimePicker1.Value, DateTimePicker1.Value, cmbStore.SelectedValue, pnCompCode, 0)
                 ' When no day-close row comes back for the item, no stock check is made and the
                 ' row is accepted.
+                Dim nTotQty As Decimal = 0
+                For Each OthRow As DSMaterialManagement.GenTortaLio_MatDispoRow In DsMaterialManagement1.GenTortaLio_MatDispo
+                    If OthRow.nItCode = Row.nItCode Then nTotQty += OthRow.nQty
+                Next
                 If DsStock.Gen_DayClose.Count > 0 Then
                     ' Only a strictly lower stock refuses: closing qty 5 against 6 is refused,
                     ' while 5 against 5 passes.
-                    If DsStock.Gen_DayClose.Item(0).nCloseQty < Row.nQty Then
+                    If DsStock.Gen_DayClose.Item(0).nCloseQty < nTotQty Then
                         cmdSave.Enabled = False
                         MsgBox("Stock is not Present")
                         Exit Sub
@@ -89,7 +97,7 @@ Public Class frmDisposeMaterial
                 End If
 
             Next
-            Dim Business_conn As New GeneralConnection()
+            Business_conn = New GeneralConnection()
             Business_conn.cnn("OPEN")
 
             For i As Integer = 0 To DsMaterialManagement1.GenTortaLio_MatDispo.Count - 1
@@ -106,6 +114,7 @@ Public Class frmDisposeMaterial
             Refresh_Form()
         Catch ex As Exception
             MsgBox(ex.Message, , "Save Click")
+            If Business_conn IsNot Nothing Then Business_conn.cnn("CLS")
         End Try
 
     End Sub
@@ -123,7 +132,7 @@ Public Class frmDisposeMaterial
             If e.ColumnIndex = 1 And e.RowIndex >= 0 Then
                 Dim cellcombo As New DataGridViewComboBoxCell
                 cellcombo = grdItem.Item(0, e.RowIndex)
-                If Not IsDBNull(cellcombo) Then
+                If Not IsDBNull(cellcombo.Value) AndAlso cellcombo.Value IsNot Nothing Then
                     If cellcombo.Value > 0 Then
                         Dim CStorck As New clsGetStockDetail
                         Dim DsStock As New DSMaterialManagement
