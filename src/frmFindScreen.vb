@@ -117,8 +117,10 @@ Public Class frmFindScreen
 
         Dim vnIndex As Integer
         Try
-            If IsNothing(lstDetail.FocusedItem.Index) = False Then
+            If lstDetail.FocusedItem IsNot Nothing Then
                 vnIndex = lstDetail.FocusedItem.Index
+            ElseIf e.KeyCode = 33 OrElse e.KeyCode = 34 OrElse e.KeyCode = 38 OrElse e.KeyCode = 40 Then
+                Exit Sub
             End If
 
             Select Case e.KeyCode
@@ -166,7 +168,7 @@ Public Class frmFindScreen
                     Call fill_List()
             End Select
 
-            lstDetail.EnsureVisible(lstDetail.FocusedItem.Index)
+            If lstDetail.FocusedItem IsNot Nothing Then lstDetail.EnsureVisible(lstDetail.FocusedItem.Index)
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Key Up")
@@ -183,7 +185,7 @@ Public Class frmFindScreen
             VNvALID = False
             DT_TBL.DefaultView.RowFilter = ""
             Me.Close()
-        ElseIf e.KeyCode = Keys.Enter Then
+        ElseIf e.KeyCode = Keys.Enter AndAlso lstDetail.FocusedItem IsNot Nothing Then
             VNvALID = True
             If pcColDispName1.Trim.Length = 0 Then
                 ' SubItems(0) is the row's own text, so the code's index equals the number of
