@@ -9,6 +9,7 @@ Public Class frmGroup
             Dim da As SqlDataAdapter
             da = New SqlDataAdapter(Str, gcon.Business_conn)
             da.Fill(DsMaterialManagement1, cTableName)
+            gcon.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
         End Try
@@ -51,6 +52,7 @@ Public Class frmGroup
             GenCon.cnn("OPEN")
             GenAGItemPrimaryTableAdapter1.Connection = GenCon.Business_conn
             GenAGItemPrimaryTableAdapter1.Update(DsMaterialManagement1.GenAGItemPrimary)
+            GenCon.cnn("CLS")
             MsgBox("Updated")
             Refresh_form()
         Catch ex As Exception
@@ -80,7 +82,9 @@ Public Class frmGroup
             ' table, so both keep the same order. The image name is never null here because the
             ' load query turns nulls into '' and a new row takes the column's '' default.
             If ComboBox1.SelectedIndex >= 0 AndAlso DsMaterialManagement1.GenAGItemPrimary.Item(ComboBox1.SelectedIndex).cPrimarySImage.Trim.Length > 0 Then
-                pct1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\" & DsMaterialManagement1.GenAGItemPrimary.Item(ComboBox1.SelectedIndex).cPrimarySImage)
+                Using bmpFile As New System.Drawing.Bitmap(Application.StartupPath & "\" & DsMaterialManagement1.GenAGItemPrimary.Item(ComboBox1.SelectedIndex).cPrimarySImage)
+                    pct1.Image = New System.Drawing.Bitmap(bmpFile)
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
