@@ -49,7 +49,11 @@ Public Class frmHappyHour
 
                 DssoDetail1.Gen_Happy.Clear()
 
-                adp3.Fill(Me.DssoDetail1.Gen_Happy)
+                Try
+                    adp3.Fill(Me.DssoDetail1.Gen_Happy)
+                Finally
+                    vcnn.Business_conn.Close()
+                End Try
 
 
             End With
@@ -117,7 +121,11 @@ Public Class frmHappyHour
                 SqlDataAdapter1.UpdateCommand.Connection = vobjGeneralConnection.Business_conn
 
                 ' This sends every changed row in the table, not just the current one.
-                SqlDataAdapter1.Update(Me.DssoDetail1.Gen_Happy)
+                Try
+                    SqlDataAdapter1.Update(Me.DssoDetail1.Gen_Happy)
+                Finally
+                    vobjGeneralConnection.Business_conn.Close()
+                End Try
 
                 EnableDisable(False)
 
