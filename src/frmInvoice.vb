@@ -20,6 +20,7 @@ Public Class frmInvoice
             oGeneralConnection.cnn("OPEN")
             SqlDa = New SqlDataAdapter(Str, oGeneralConnection.Business_conn)
             SqlDa.Fill(Me.DssoDetail1, cTableName)
+            oGeneralConnection.cnn("CLS")
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
@@ -238,11 +239,15 @@ Public Class frmInvoice
             SqlUpdate.Transaction = SqlTrn
             SqlUpdate.ExecuteNonQuery()
             Dim l1 As Integer
-            ' Ingredient rows already stored for this invoice are removed first, so saving a
-            ' reopened bill rebuilds them from the current lines instead of adding a second set.
+            ' Consumption rows (masters and their ingredient rows) already stored for this invoice
+            ' are removed first, so saving a reopened bill rebuilds them from the current lines
+            ' instead of adding a second set.
             cmd.CommandText = "Delete from Gen_TortaLioConsumtionItem where nConsumtion in (Select nConsumtion from Gen_TortaLioConsumtionMast where nInvCode = " & nInvCode & " )"
             cmd.Connection = conn.Business_conn
             cmd.Transaction = SqlTrn
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "Delete from Gen_TortaLioConsumtionMast where nInvCode = @nInvCode"
+            cmd.Parameters.AddWithValue("@nInvCode", nInvCode)
             cmd.ExecuteNonQuery()
             '  Call InvCode Based Delete Old Records
             Me.DsMaterialManagement1.Gen_TortaLioConsumtionItem.Clear()
@@ -314,8 +319,10 @@ Public Class frmInvoice
             Me.Close()
 
         Catch ex As Exception
-            SqlTrn.Rollback()
+            If SqlTrn.Connection IsNot Nothing Then SqlTrn.Rollback()
             MsgBox(ex.Message, , "Save Click")
+        Finally
+            conn.cnn("CLS")
         End Try
     End Sub
 
@@ -360,10 +367,10 @@ Public Class frmInvoice
             If txtSTax.Text.Trim.Length > 0 Then
                 If Convert.ToDouble(txtSTax.Text) > 0 Then
                     nSTax = Val(txtAftDisc.Text) * Val(txtSTax.Text) / 100
-                    txtSTotal.Text = nSTax
                 End If
 
             End If
+            txtSTotal.Text = nSTax
             nvalue = 0.0
             nAvalue = 0.0
             If IsNumeric(txtVatPer.Text) Then
@@ -441,6 +448,7 @@ Public Class frmInvoice
                     ' A percentage discount of at most 10 applies without approval. A larger one,
                     ' or a fixed amount, needs frmPassword.
                     If Me.DssoDetail1.GenAGDisc(cmbDisc.SelectedIndex).nDiscPer <= 10 And Me.DssoDetail1.GenAGDisc(cmbDisc.SelectedIndex).nDiscType = 0 Then
+                        nDiscType = 0
                         txtDiscPer.Text = Me.DssoDetail1.GenAGDisc(cmbDisc.SelectedIndex).nDiscPer
                         Calcualte_tota()
                         Exit Sub
@@ -460,6 +468,7 @@ Public Class frmInvoice
                         ' A rejected approval goes back to the first entry and 0%.
                         If ofrmPassword.pbValid = False Then
                             MsgBox("No Right of Discount")
+                            nDiscType = 0
                             cmbDisc.SelectedIndex = 0
                             txtDiscPer.Text = "0"
                             Exit Sub
@@ -478,6 +487,7 @@ Public Class frmInvoice
                     End If
 
                 Else
+                    nDiscType = 0
                     txtDiscPer.Text = "0"
                 End If
                 Calcualte_tota()
@@ -503,6 +513,8 @@ Public Class frmInvoice
             ' balance is -8.
             If Val(txtReserved.Text) < Val(txtNetAmount.Text) Then
                 txtBalance.Text = Val(txtReserved.Text) - Val(txtNetAmount.Text)
+            Else
+                txtBalance.Text = 0
             End If
 
         Catch ex As Exception
@@ -524,7 +536,7 @@ Public Class frmInvoice
                 txtOther.Enabled = False
                 txtReserved.Focus()
             Else
-                txtCard.Text = Val(txtCash.Text) - Val(txtNetAmount.Text)
+                txtCard.Text = Val(txtNetAmount.Text) - Val(txtCash.Text)
                 txtCard.Enabled = True
                 txtOther.Enabled = True
                 txtCard.Focus()
@@ -549,7 +561,7 @@ Public Class frmInvoice
                 txtOther.Enabled = False
                 txtReserved.Focus()
             Else
-                txtOther.Text = Val(txtCash.Text) + Val(txtCard.Text) - Val(txtNetAmount.Text)
+                txtOther.Text = Val(txtNetAmount.Text) - Val(txtCash.Text) - Val(txtCard.Text)
                 txtCard.Enabled = True
                 txtOther.Enabled = True
 
