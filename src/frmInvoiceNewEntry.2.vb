@@ -14,6 +14,7 @@ Partial Public Class frmInvoiceNewEntry
             ClsConnection.cnn("OPEN")
             SqlDataAdapter1 = New SqlDataAdapter(Str, ClsConnection.Business_conn)
             SqlDataAdapter1.Fill(dsso, cTableName)
+            ClsConnection.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fill_Adp")
         End Try
@@ -25,6 +26,7 @@ Partial Public Class frmInvoiceNewEntry
             ClsConnection.cnn("OPEN")
             SqlDataAdapter1 = New SqlDataAdapter(Str, ClsConnection.Business_conn)
             SqlDataAdapter1.Fill(DssoDetail1, cTableName)
+            ClsConnection.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fill_Adp")
         End Try
@@ -195,6 +197,7 @@ Partial Public Class frmInvoiceNewEntry
         Dim nCount As Integer
         Dim nFound As Integer = 0
         Dim d As Integer
+        Dim bNoSave As Boolean = False
         Try
             vnDisc1 = 0
             Me.dtpOrderDate.Value = Now
@@ -292,22 +295,23 @@ Partial Public Class frmInvoiceNewEntry
                                     If nStopSell = 0 Then
                                         If DsStock.Gen_DayClose.Count > 0 Then
                                             ' Save is re-enabled here for each item that has a
-                                            ' stock row. The final Save state comes from the items
-                                            ' processed last.
-                                            cmdSave.Enabled = True
+                                            ' stock row, unless an earlier item blocked it.
+                                            cmdSave.Enabled = Not bNoSave
                                             ClsCurrItem.nStock = DsStock.Gen_DayClose(0).nCloseQty
                                             Fill_StoreStock(.nItCode)
                                             If GlbUnerStock = 0 Then
-                                                If DsStock.Gen_DayClose(0).nCloseQty < grdItem(0, d).Value Then
+                                                If DsStock.Gen_DayClose(0).nCloseQty < ClsCurrItem.nQty Then
+                                                    bNoSave = True
                                                     cmdSave.Enabled = False
                                                     MsgBox(ClsCurrItem.cItName & "Stock is not Present")
                                                 End If
                                             Else
-                                                cmdSave.Enabled = True
+                                                cmdSave.Enabled = Not bNoSave
                                             End If
                                         End If
 
                                     Else
+                                        bNoSave = True
                                         cmdSave.Enabled = False
                                         MsgBox(ClsCurrItem.cItName & " Item has stop Sell please remove it")
                                     End If
@@ -353,9 +357,10 @@ Partial Public Class frmInvoiceNewEntry
                     ' Each other store's closing quantity runs from GlbPreviousDayClose up to the
                     ' bill date.
                     DsStock = ClsGet.Get_StockTable(vnItCode, GlbPreviousDayClose, Me.DateTimePicker1.Value, .nSellStore, pnCompCode, 1)
-                    ' If no Gen_DayClose row comes back, indexing row 0 throws. The loop then
-                    ' stops, and the remaining stores keep 0.00.
-                    .nStk1 = DsStock.Gen_DayClose(0).nCloseQty
+                    ' If no Gen_DayClose row comes back, this store keeps 0.00.
+                    If DsStock.Gen_DayClose.Count > 0 Then
+                        .nStk1 = DsStock.Gen_DayClose(0).nCloseQty
+                    End If
                 End With
             Next nCount
             Dim ColumnToSortNow As DataGridViewColumn = New DataGridViewColumn()
