@@ -161,8 +161,8 @@ Partial Public Class frmInvoiceNewEntry
                 ' intact.
                 vnLastComd.CommandText = vnQuery & " Declare @vnYMax as Bigint;" _
                             & "Declare @vnToken as bigint;" _
-                            & "  " & IIf(GlbSrNo = 0, " SET @vnYMax = isnull((Select max(isnull(nYSrNo,0)) from  Gen_AGInvMast where " & clsAllString.Get_Date_yyyyMMdd("dDate", "") & " BETWEEN Convert(Datetime,'" & pdST_DT.ToString("yyyy-MM-dd") & "') And Convert(Datetime,'" & pdED_DT.ToString("yyyy-MM-dd") & "')),0) + 1", " SET @vnYMax = (Select max(isnull(nYSrNo,0)) from  Gen_AGInvMast " _
-                    & "where  Month(dDate) = " & Now.Date.Month & " And Year(dDate) = " & Now.Date.Year & " And day(dDate) = " & Now.Date.Day & "); ") _
+                            & "  " & IIf(GlbSrNo = 0, " SET @vnYMax = isnull((Select max(isnull(nYSrNo,0)) from  Gen_AGInvMast where " & clsAllString.Get_Date_yyyyMMdd("dDate", "") & " BETWEEN Convert(Datetime,'" & pdST_DT.ToString("yyyy-MM-dd") & "') And Convert(Datetime,'" & pdED_DT.ToString("yyyy-MM-dd") & "')),0) + 1", " SET @vnYMax = isnull((Select max(isnull(nYSrNo,0)) from  Gen_AGInvMast " _
+                    & "where  Month(dDate) = " & Now.Date.Month & " And Year(dDate) = " & Now.Date.Year & " And day(dDate) = " & Now.Date.Day & "),0); ") _
                             & " ; Set @vnToken = isnull((Select max(nCounterNo) from Gen_AGInvMast where " & clsAllString.Get_Date_yyyyMMdd("dDate", "") & " = " & clsAllString.Get_Date_yyyyMMdd("getdate()", "") & " ),0) + 1 ;" _
                             & "Update Gen_AGInvMast set nDelivery = " & IIf(chkDeli.Checked = True, 1, 0) & ",nDeliDate = Convert(Datetime,'" & dtpOrderDate.Value.ToString("yyyy-MM-dd") & "') ," _
                             & "nUserID = " & GlbUserCode & ",nCounterNo = @vnToken ,cCompuName = '" & System.Environment.MachineName & "',cPartyName= '" & IIf(txtPartyName.Text.Trim.Length > 0, txtPartyName.Text.Replace("'", "''"), "") & "'," _
@@ -252,6 +252,8 @@ Partial Public Class frmInvoiceNewEntry
                 vnTrans.Rollback()
             End If
             MsgBox(ex.Message, , "Save Click")
+        Finally
+            vnGeneralConnection.Business_conn.Close()
         End Try
     End Sub
 
