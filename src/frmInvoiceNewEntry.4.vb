@@ -54,6 +54,7 @@ Partial Public Class frmInvoiceNewEntry
                                     End If
                                 End If
                                 Dim RptPrintKOT_grp As New RptPrintKOT_Grp
+                                Try
 
                                 cMsg = "2nd"
                                 ' The second argument selects the store and the third the invoice
@@ -101,8 +102,10 @@ Partial Public Class frmInvoiceNewEntry
                                 ' is closed and disposed inside the loop.
                                 RptPrintKOT_grp.PrintToPrinter(1, False, 0, 0)
                                 cMsg = "11th"
+                                Finally
                                 RptPrintKOT_grp.Close()
                                 RptPrintKOT_grp.Dispose()
+                                End Try
 
 
                             Next i
@@ -132,6 +135,7 @@ Partial Public Class frmInvoiceNewEntry
                                 End If
                                 cMsg = "12th"
                                 Dim RptPrintKOT_grp As New RptPrintKOT_Grp
+                                Try
 
                                 vcPrintQuery = clsAllString.Get_Print_Bill(vnInvNo, 0, clsDs.TempDataset.Tables(0).Rows.Item(i).Item("nInvItemCode"))
                                 cMsg = "13th"
@@ -172,8 +176,10 @@ Partial Public Class frmInvoiceNewEntry
                                 RptPrintKOT_grp.SetParameterValue("cDuplicate", vcDuplicate.Trim)
                                 RptPrintKOT_grp.PrintToPrinter(1, False, 0, 0)
                                 cMsg = "25th"
+                                Finally
                                 RptPrintKOT_grp.Close()
                                 RptPrintKOT_grp.Dispose()
+                                End Try
 
                             Next i
                         End If
@@ -248,25 +254,23 @@ Partial Public Class frmInvoiceNewEntry
 
                     Dim jj As Integer
                     ' This accumulates the tax summary per rate. An existing RptTaxAmt row with
-                    ' the same CGST, SGST or cess rate absorbs this line's amount. Each of the
-                    ' three rates is matched independently.
+                    ' the same CGST, SGST and cess rates absorbs this line's amounts. The three
+                    ' rates are matched together on one row.
                     For jj = 0 To DSPrint.RptTaxAmt.Count - 1
-                        If DSPrint.RptTaxAmt.Item(jj).nCGST = DSPrint.Rpt_PrintBill_Grp.Item(i).nCGST Then
+                        If DSPrint.RptTaxAmt.Item(jj).nCGST = DSPrint.Rpt_PrintBill_Grp.Item(i).nCGST _
+                           AndAlso DSPrint.RptTaxAmt.Item(jj).nSGST = DSPrint.Rpt_PrintBill_Grp.Item(i).nSGST _
+                           AndAlso DSPrint.RptTaxAmt.Item(jj).nCess = DSPrint.Rpt_PrintBill_Grp.Item(i).nCess Then
                             DSPrint.RptTaxAmt.Item(jj).nCGSTAmt = DSPrint.RptTaxAmt.Item(jj).nCGSTAmt + nSGSTAmt
                             nFlSameSGST = 1
-                        End If
-                        If DSPrint.RptTaxAmt.Item(jj).nSGST = DSPrint.Rpt_PrintBill_Grp.Item(i).nSGST Then
                             DSPrint.RptTaxAmt.Item(jj).nSGSTAmt = DSPrint.RptTaxAmt.Item(jj).nSGSTAmt + nCGSTAmt
                             nFlSameCGST = 1
-                        End If
-                        If DSPrint.RptTaxAmt.Item(jj).nCess = DSPrint.Rpt_PrintBill_Grp.Item(i).nCess Then
                             DSPrint.RptTaxAmt.Item(jj).nCessAmt = DSPrint.RptTaxAmt.Item(jj).nCessAmt + nCessAmt
                             nFlSameCess = 1
                         End If
                     Next
                     cMsg = "29th"
-                    ' A new summary row is added only when neither the CGST nor the SGST rate
-                    ' matched an existing row. A match on cess alone does not prevent the new row.
+                    ' A new summary row is added only when no existing row matched all three
+                    ' rates of this line.
                     If nFlSameSGST = 0 And nFlSameCGST = 0 Then
                         DSPrint.RptTaxAmt.AddRptTaxAmtRow(nCGSTper, nSGSTper, (nCGSTper + nSGSTper), nCGSTAmt, nSGSTAmt, nCGSTAmt + nSGSTAmt, nCessper, nCessAmt)
                     End If
@@ -298,6 +302,7 @@ Partial Public Class frmInvoiceNewEntry
                 Next
                 cMsg = "32th"
                 Dim RptPrintKOT As New RptPrintKOT_Grp_Bill
+                Try
                 cMsg = "33th"
                 Dim RptSubReport As New ReportDocument
                 cMsg = "34th"
@@ -328,7 +333,7 @@ Partial Public Class frmInvoiceNewEntry
                                               & vbCrLf & MdlParameter.GlbCompAdd1 _
                                               & IIf(MdlParameter.GlbCompAdd2.Trim.Length > 0, vbCrLf & MdlParameter.GlbCompAdd2, "") _
                                               & IIf(MdlParameter.GlbCompAdd3.Trim.Length > 0, vbCrLf & MdlParameter.GlbCompAdd3, "") _
-                                              & MdlParameter.GlbCompCity _
+                                              & vbCrLf & MdlParameter.GlbCompCity _
                                               & IIf(MdlParameter.GlbWebSite.Trim.Length > 0, vbCrLf & MdlParameter.GlbWebSite, "") _
                                               & IIf(MdlParameter.GlbEmail.Trim.Length > 0, vbCrLf & MdlParameter.GlbEmail, ""))
                 cMsg = "39th"
@@ -347,9 +352,11 @@ Partial Public Class frmInvoiceNewEntry
 
                 RptPrintKOT.PrintToPrinter(1, False, 0, 0)
                 cMsg = "44th"
+                Finally
                 RptPrintKOT.Close()
 
                 RptPrintKOT.Dispose()
+                End Try
             End If
 
         Catch ex As Exception
