@@ -81,6 +81,7 @@ Partial Public Class frmInvoiceNewEntry
                 pfrmSearchItem.Dispose()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, , "Cell Begin Edit")
         End Try
     End Sub
 
@@ -118,6 +119,7 @@ Partial Public Class frmInvoiceNewEntry
                     ' with type 0, or any percentage with a nonzero type, goes to the password
                     ' dialog.
                     If DssoDetail1.GenAGDisc(cmbDisc.SelectedIndex).nDiscPer <= 10 And DssoDetail1.GenAGDisc(cmbDisc.SelectedIndex).nDiscType = 0 Then
+                        nDiscType = 0
                         txtDiscPer.Text = DssoDetail1.GenAGDisc(cmbDisc.SelectedIndex).nDiscPer
                         Calcualte_tota()
                         Exit Sub
@@ -154,6 +156,7 @@ Partial Public Class frmInvoiceNewEntry
                         txtDisc.Text = pfrmPassword.pnDisc.ToString
                     End If
                 Else
+                    nDiscType = 0
                     txtDiscPer.Text = "0"
                 End If
                 Calcualte_tota()
@@ -259,11 +262,11 @@ Partial Public Class frmInvoiceNewEntry
                             End If
                         End If
                         If vnStop = 0 Then
-                            ' A line is written to Gen_AG_CurrentSaleEntry only when a day-close
-                            ' stock row came back for the item.
-                            If pobjStockDS.Gen_DayClose.Count > 0 Then
+                            ' When stock is checked, a line is written to Gen_AG_CurrentSaleEntry
+                            ' only when a day-close stock row came back for the item.
+                            If GlbUnerStock <> 0 OrElse pobjStockDS.Gen_DayClose.Count > 0 Then
                                 cmdSave.Enabled = True
-                                grdItem(2, e.RowIndex).Value = pobjStockDS.Gen_DayClose(0).nCloseQty
+                                If pobjStockDS.Gen_DayClose.Count > 0 Then grdItem(2, e.RowIndex).Value = pobjStockDS.Gen_DayClose(0).nCloseQty
                                 Fill_StoreStock(OneItem.nItCode)
                                 If GlbUnerStock = 0 Then
                                     If pobjStockDS.Gen_DayClose(0).nCloseQty < grdItem(0, e.RowIndex).Value Then
@@ -361,7 +364,7 @@ Partial Public Class frmInvoiceNewEntry
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Item Entry")
         End Try
 
     End Sub
@@ -374,12 +377,14 @@ Partial Public Class frmInvoiceNewEntry
     Private Sub txtReserved_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtReserved.Leave
         Try
             If txtReserved.Text.Trim.Length > 0 And txtNetAmount.Text.Trim.Length > 0 Then
-                ' The balance is change due and is set only when the amount received exceeds the
+                ' The balance is change due and is positive only when the amount received exceeds the
                 ' net amount. For example, 500 received against a net of 420 gives 80. Otherwise
-                ' the previous balance stays. The TextChanged handler below repeats this
+                ' the balance is 0. The TextChanged handler below repeats this
                 ' calculation.
                 If Val(txtReserved.Text) > Val(txtNetAmount.Text) Then
                     txtBalance.Text = Val(txtReserved.Text) - Val(txtNetAmount.Text)
+                Else
+                    txtBalance.Text = "0"
                 End If
 
             End If
@@ -393,6 +398,8 @@ Partial Public Class frmInvoiceNewEntry
             If txtReserved.Text.Trim.Length > 0 And txtNetAmount.Text.Trim.Length > 0 Then
                 If Val(txtReserved.Text) > Val(txtNetAmount.Text) Then
                     txtBalance.Text = Val(txtReserved.Text) - Val(txtNetAmount.Text)
+                Else
+                    txtBalance.Text = "0"
                 End If
 
             End If
@@ -431,7 +438,7 @@ Partial Public Class frmInvoiceNewEntry
                 txtOther.Enabled = False
                 txtReserved.Focus()
             Else
-                txtOther.Text = Val(txtCash.Text) + Val(txtCard.Text) - Val(txtNetAmount.Text)
+                txtOther.Text = Val(txtNetAmount.Text) - Val(txtCash.Text) - Val(txtCard.Text)
                 txtCard.Enabled = True
                 txtOther.Enabled = True
                 txtOther.Focus()
