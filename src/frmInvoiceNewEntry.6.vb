@@ -130,6 +130,7 @@ Partial Public Class frmInvoiceNewEntry
             GnCon.cnn("OPEN")
             Dim adp As New SqlDataAdapter(Str, GnCon.Business_conn)
             adp.Fill(Me.DssoDetail1, cTableName)
+            GnCon.cnn("CLS")
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
@@ -174,7 +175,9 @@ Partial Public Class frmInvoiceNewEntry
                         vcCmd.BackgroundImageLayout = ImageLayout.Stretch
                         ' The image path is taken relative to the application folder. A missing
                         ' file throws and stops the remaining buttons from being filled.
-                        vcCmd.BackgroundImage = New Bitmap(New Bitmap(Application.StartupPath & "\" & DssoDetail1.GenAGItemPrimary(lnCtgCnt).cPrimarySImage))
+                        Using vcTmpImage As New Bitmap(Application.StartupPath & "\" & DssoDetail1.GenAGItemPrimary(lnCtgCnt).cPrimarySImage)
+                            vcCmd.BackgroundImage = New Bitmap(vcTmpImage)
+                        End Using
                     End If
                 End If
             Next
