@@ -206,7 +206,7 @@ Partial Class frmInvoiceNewEntry
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.CustomFormat = "dd-MMM-yyyy hh:mm"
+        Me.DateTimePicker1.CustomFormat = "dd-MMM-yyyy HH:mm"
         Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DssoDetail1, "Gen_AGInvMast.dDate", True))
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker1.Location = New System.Drawing.Point(410, 16)
