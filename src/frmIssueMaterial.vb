@@ -9,14 +9,17 @@ Public Class frmIssueMaterial
     ''' holds.
     ''' </summary>
     Private Sub Fill_Adp(ByVal Str As String, ByVal cTableName As String)
+        Dim ObjGLConn As GeneralConnection = Nothing
         Try
 
-            Dim ObjGLConn As New GeneralConnection
+            ObjGLConn = New GeneralConnection
             ObjGLConn.cnn("OPEN")
             Dim adp As New SqlDataAdapter(Str, ObjGLConn.Business_conn)
             adp.Fill(DsMaterialManagement1, cTableName)
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
+        Finally
+            If ObjGLConn IsNot Nothing Then ObjGLConn.cnn("CLS")
         End Try
     End Sub
     Private Sub Fill_MaterialItem()
@@ -73,6 +76,7 @@ Public Class frmIssueMaterial
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+        Dim ObjGLConn As GeneralConnection = Nothing
         Try
 
             ' Only the source store's day close is checked; the destination store is not.
@@ -85,7 +89,7 @@ Public Class frmIssueMaterial
             ' Commits the row still being edited so that it is included in the loop and in Update.
             Me.BindingContext(DsMaterialManagement1, "GenTortaLio_MatIssue").EndCurrentEdit()
 
-            Dim ObjGLConn As New GeneralConnection
+            ObjGLConn = New GeneralConnection
             ObjGLConn.cnn("OPEN")
 
             ' Date and stores are stamped on every row at save time, so changing them after
@@ -109,6 +113,7 @@ Public Class frmIssueMaterial
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Save Click")
+            If ObjGLConn IsNot Nothing Then ObjGLConn.cnn("CLS")
         End Try
     End Sub
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
@@ -124,7 +129,8 @@ Public Class frmIssueMaterial
         Try
             ' Column 2 is Qty, so the stock check runs only after a quantity edit.
             If e.ColumnIndex = 2 Then
-                If grdItem.Item(1, e.RowIndex).Value < 0 Then
+                If grdItem.Item(2, e.RowIndex).Value < 0 Then
+                    cmdSave.Enabled = False
                     Exit Sub
                 End If
                 Dim HelpK As Integer = 0
@@ -149,7 +155,7 @@ Public Class frmIssueMaterial
                             If GlbUnerStock = 0 Then
                                 ' Save stays disabled until a later quantity edit finds enough
                                 ' closing stock; reloading the form does not re-enable it.
-                                If dsGetStock.Gen_DayClose(0).nCloseQty < grdItem.Item(2, e.RowIndex).Value Then
+                                If dsGetStock.Gen_DayClose(0).nCloseQty < Get_Item_Qty_Total(nItCode) Then
                                     cmdSave.Enabled = False
                                     MsgBox("Stock is not Present")
                                 End If
@@ -170,8 +176,19 @@ Public Class frmIssueMaterial
 
             End If
         Catch ex As Exception
-
+            cmdSave.Enabled = False
+            MsgBox(ex.Message, , "Item End Edit")
         End Try
     End Sub
+
+    Private Function Get_Item_Qty_Total(ByVal nItCode As Object) As Decimal
+        Dim nTotal As Decimal = 0
+        For Each r As DataGridViewRow In grdItem.Rows
+            If Not r.IsNewRow AndAlso Object.Equals(r.Cells(0).Value, nItCode) AndAlso Not IsDBNull(r.Cells(2).Value) Then
+                nTotal += CDec(r.Cells(2).Value)
+            End If
+        Next
+        Return nTotal
+    End Function
 
 End Class
