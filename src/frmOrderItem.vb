@@ -202,7 +202,7 @@ Public Class frmOrderItem
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, , "Cell End Edit")
         End Try
     End Sub
     Private Sub grdItem_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdItem.CellLeave
@@ -301,7 +301,7 @@ Public Class frmOrderItem
                 VnItFrm.Dispose()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, , "Cell Begin Edit")
         End Try
     End Sub
     Private Sub Fill_StoreStock(ByVal vnItCode As Integer)
@@ -314,7 +314,7 @@ Public Class frmOrderItem
                 With DssoDetail1.GenSalesStore1(vni)
                     vcStktb = New DSMaterialManagement
                     vcStktb = vcglass1.Get_StockTable(vnItCode, pdDate, pdDate, .nSellStore, pnCompCode, 0)
-                    .nStk1 = vcStktb.Gen_DayClose(0).nCloseQty
+                    If vcStktb.Gen_DayClose.Count > 0 Then .nStk1 = vcStktb.Gen_DayClose(0).nCloseQty
                 End With
             Next
 
@@ -331,6 +331,7 @@ Public Class frmOrderItem
 
     Private Sub cmdOKKOT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOKKOT.Click
         Dim vnFlg As Integer = 0
+        Dim vcNewMast As DSSODetail.Gen_AGOrderMastRow = Nothing
         Dim clsG As New GeneralConnection()
         clsG.cnn("OPEN")
         ' The transaction starts before the Try. The master insert, if one is needed, and the item
@@ -363,7 +364,7 @@ Public Class frmOrderItem
                     If clsTES.TempDataset.Tables(0).Rows.Count > 0 Then
                         vnOrderCode = clsTES.TempDataset.Tables(0).Rows(0)("nOrderCode")
                     Else
-                        DssoDetail1.Gen_AGOrderMast.AddGen_AGOrderMastRow(vnTable, Now.Date, 0, 0, MdlParameter.GlbUserCode, MdlParameter.GlbSalesStore)
+                        vcNewMast = DssoDetail1.Gen_AGOrderMast.AddGen_AGOrderMastRow(vnTable, Now.Date, 0, 0, MdlParameter.GlbUserCode, MdlParameter.GlbSalesStore)
                         Gen_AGOrderMastTableAdapter1.Update(DssoDetail1.Gen_AGOrderMast)
                         ' The new order code is read from the insert command's @vnOut output
                         ' parameter. This only works after Update has run the insert.
@@ -399,9 +400,15 @@ Public Class frmOrderItem
             Me.Close()
         Catch ex As Exception
             If vnFlg = 1 Then
+                If vcNewMast IsNot Nothing Then
+                    DssoDetail1.Gen_AGOrderMast.Rows.Remove(vcNewMast)
+                End If
+                DssoDetail1.Gen_AGOrderItem.Clear()
                 Trn.Rollback()
             End If
             MsgBox(ex.Message, , "OK")
+        Finally
+            clsG.cnn("CLS")
         End Try
     End Sub
     Private Sub Print_Invoice(ByVal vnInvNo As Double)
@@ -462,6 +469,7 @@ Public Class frmOrderItem
             ' was loaded.
             Dim adp As New SqlClient.SqlDataAdapter(Str, CnnGeneral.Business_conn)
             adp.Fill(DssoDetail1, cTableName)
+            CnnGeneral.cnn("CLS")
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
@@ -479,6 +487,7 @@ Public Class frmOrderItem
             CnnGeneral.cnn("OPEN")
             Dim adp As New SqlClient.SqlDataAdapter(Str, CnnGeneral.Business_conn)
             adp.Fill(DssoDetail1, cTableName)
+            CnnGeneral.cnn("CLS")
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
@@ -527,7 +536,9 @@ Public Class frmOrderItem
                         vcBttn.BackgroundImageLayout = ImageLayout.Stretch
                         ' The image path is relative to the program folder. A missing file raises,
                         ' is caught, and leaves the remaining buttons unfilled.
-                        vcBttn.BackgroundImage = New Bitmap(New Bitmap(System.Windows.Forms.Application.StartupPath & "\" & DssoDetail1.GenAGItemPrimary(vnI).cPrimarySImage))
+                        Using vcImg As New Bitmap(System.Windows.Forms.Application.StartupPath & "\" & DssoDetail1.GenAGItemPrimary(vnI).cPrimarySImage)
+                            vcBttn.BackgroundImage = New Bitmap(vcImg)
+                        End Using
                     End If
 
                 End If
