@@ -74,6 +74,9 @@ Public Class frmPartyInformation
         Me.txtSST.Text = ""
         Me.txtState.Text = ""
         Me.txtWeb.Text = ""
+        Me.txtComm.Text = ""
+        Me.txtRange.Text = ""
+        Me.txtVendorCode.Text = ""
         Me.tabCollection.SelectedIndex = 0
         Fill_Party_List()
         ' Party code 0 is loaded here, so a new party starts with the contact table's column
@@ -388,9 +391,11 @@ Public Class frmPartyInformation
         Dim vnPos As Integer
         If MsgBox("Delete " + Me.LstCont.Text + " From Contect Person", MsgBoxStyle.YesNo, "Conformation") = MsgBoxResult.Yes Then
             Dim Cls_temp As New clsPartyInfo
-            vnPos = Cls_temp.Get_contect_Present(DS_Contect.Tables(0), Me.LstCont.SelectedValue)
+            vnPos = Cls_temp.Get_contect_Present(DS_Contect.Tables(0), "" & Me.LstCont.SelectedValue)
             ' Deleting only sets the flag. The row stays in the table until the party is saved.
-            DS_Contect.Tables(0).Rows(vnPos).Item("DORN") = 1
+            If vnPos <> -1 Then
+                DS_Contect.Tables(0).Rows(vnPos).Item("DORN") = 1
+            End If
         End If
     End Sub
 
@@ -400,9 +405,11 @@ Public Class frmPartyInformation
 
         If Not vbContUpd Then
             Dim Cls_temp As New clsPartyInfo
-            vnPos = Cls_temp.Get_contect_Present(DS_Contect.Tables(0), Me.LstCont.SelectedValue)
+            vnPos = Cls_temp.Get_contect_Present(DS_Contect.Tables(0), "" & Me.LstCont.SelectedValue)
 
-            Cont_Set_Field(DS_Contect.Tables(0).Rows(vnPos))
+            If vnPos <> -1 Then
+                Cont_Set_Field(DS_Contect.Tables(0).Rows(vnPos))
+            End If
         End If
     End Sub
 
@@ -422,6 +429,10 @@ Public Class frmPartyInformation
             ' edit vnPRT_CODE; here 2 is passed with every field blank. The result is read back
             ' from pnPartyCode and the pc properties.
             BJL.Party_Update(conn.Business_conn, transaction, 2, 0, "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", 0, 0, 0, "", "", 0, "", "")
+            transaction.Commit()
+            If (conn.Business_conn.State = ConnectionState.Open) Then
+                conn.Business_conn.Close()
+            End If
             ' A code of 0 or less resets the form to add mode.
             If BJL.pnPartyCode > 0 Then
                 vnPRT_CODE = BJL.pnPartyCode
@@ -546,11 +557,13 @@ Public Class frmPartyInformation
             Else
                 MsgBox("Please Enter Valid Value")
                 Me.TxtPartyName.Focus()
+                transaction.Rollback()
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
             ' Rollback comes after the message and before the connection is closed.
             transaction.Rollback()
+        Finally
             If (conn.Business_conn.State = ConnectionState.Open) Then
                 conn.Business_conn.Close()
             End If
@@ -634,7 +647,8 @@ Public Class frmPartyInformation
             Try
                 ' This relies on the list being bound to the table's unsorted, unfiltered default
                 ' view, so a list index equals a row index. If the cell cannot be assigned, for
-                ' example a DBNull, the vendor code box keeps its previous text.
+                ' example a DBNull, the vendor code box is left blank.
+                txtVendorCode.Text = ""
                 txtVendorCode.Text = DT_List_Party.Rows(Me.LstParty.SelectedIndex).Item("cVendorCode")
             Catch ex As Exception
 
