@@ -13,6 +13,7 @@ Public Class frmPrintLabel
             ' Fill appends to the table, so callers clear it first; errors only show a message and
             ' the caller carries on.
             adp.Fill(DsMaterialManagement1, cTableName)
+            cn.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
         End Try
@@ -98,6 +99,12 @@ Public Class frmPrintLabel
 
                 End With
             Next
+            If TypeOf CrystalReportViewer1.ReportSource Is rptLabal Then
+                Dim oldRpt As rptLabal = CType(CrystalReportViewer1.ReportSource, rptLabal)
+                CrystalReportViewer1.ReportSource = Nothing
+                oldRpt.Close()
+                oldRpt.Dispose()
+            End If
             rpt = New rptLabal
             If PrinterCombo1.cmbPrinter.SelectedIndex > -1 Then
                 rpt.PrintOptions.PrinterName = PrinterCombo1.cmbPrinter.Text
