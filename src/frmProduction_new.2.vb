@@ -64,7 +64,7 @@ Partial Public Class frmProduction_new
                          "GenGodown_Trn.nCompCode , GenGodown_Trn.dDate , " & vbCrLf & _
                          "0.00 as fQty ," & vbCrLf & _
                          "0.00 as fOpbal , " & vbCrLf & _
-                         "GenItemStock.nGodCode, GenItemStock.nRackCode," & _
+                         " GenGodown_Trn.nGDCode, GenGodown_Trn.nRackCode," & _
                          "GenGodown_Trn.nQty as fOldQty  " & _
                          "FROM GenReckMaster INNER JOIN GenGodown_Trn ON GenReckMaster.nUcode = " & vbCrLf & _
                          "GenGodown_Trn.nRackCode INNER JOIN GenGodown ON GenGodown_Trn.nGDCode = GenGodown.nUCode " & vbCrLf & _
@@ -116,7 +116,7 @@ Partial Public Class frmProduction_new
             ' is kept apart from the required one.
             StrSql = "SELECT Gen_MatInfo.nIt_MCode , " & _
             "isnull(Gen_MatInfo.nJob,0) as nJob , Convert(varchar,GenItemMaster.nItCode) as cItemCode , " & _
-            " GenItemMaster.cItName as cItDesc , GenItemMaster.cItUnit , Get_MatInfo.nQty as Req, " & _
+            " GenItemMaster.cItName as cItDesc , GenItemMaster.cItUnit , Gen_MatInfo.nQty as Req, " & _
             " Gen_MatInfo.nQtyFinal as Issue, " & _
             "Gen_MatInfo.nItCode, Gen_MatInfo.nProceeCode, GenProcessDefination.cProcess , " & _
             "isnull(Gen_MatInfo.nAlterProcessCode,0.00) as nAlterProcessCode , " & _
@@ -462,7 +462,7 @@ Partial Public Class frmProduction_new
             ' The table is emptied first so that earlier rows do not remain when the list is
             ' reloaded.
             ProductionOrder1.GenItemMaster_AlterName.Clear()
-            ObjCon.call_datset_Type("Select nItCode,cItName,cItUnit as cItDesc " & _
+            ObjCon.call_datset_Type("Select nItCode,cItName as cItDesc,cItUnit " & _
                                     "from GenAGItemMaster ", _
                                     ProductionOrder1.GenItemMaster_AlterName, 0)
             With cmbAlterNameItem
