@@ -243,6 +243,8 @@ Partial Public Class frmProduction_new
         Catch ec As Exception
             MsgBox(ec.Message)
             SqlTrn.Rollback()
+        Finally
+            Business_conn.Business_conn.Close()
         End Try
     End Sub
 
