@@ -445,8 +445,8 @@ Partial Public Class frmPurchaseQuatation1
             For i = 0 To DT_TaxGroup.Rows.Count - 1
                 If DT_TaxGroup.Rows(i).Item("nDefSal") = 1 Then
 
-                    ' FindString matches the first entry that starts with the name, ignoring case.
-                    cmbTaxGroup.SelectedIndex = cmbTaxGroup.FindString(DT_TaxGroup.Rows(i).Item("cGroupName"))
+                    ' FindStringExact matches the first entry with exactly this name, ignoring case.
+                    cmbTaxGroup.SelectedIndex = cmbTaxGroup.FindStringExact(DT_TaxGroup.Rows(i).Item("cGroupName"))
                     Exit For
                 End If
             Next
@@ -454,6 +454,7 @@ Partial Public Class frmPurchaseQuatation1
         Else
             MsgBox("Please First Create The Taxgroup")
             Me.Close()
+            Exit Sub
         End If
 
         Create_TaxGroupGrd_Stru(cmbTaxGroup.SelectedValue)
@@ -629,7 +630,7 @@ Partial Public Class frmPurchaseQuatation1
         Dim STR As String
         For i = 0 To DT_Item.Rows.Count - 1
             STR = Strings.Left(DT_Item.Rows(i).Item("cItDesc"), cmbItemName.Text.Trim.Length)
-            If UCase(STR) = UCase(cmbItemName.Text) Then
+            If UCase(STR) = UCase(cmbItemName.Text.Trim) Then
                 GetItemName = DT_Item.Rows(i).Item("cItDesc")
                 Exit For
             End If
@@ -654,9 +655,9 @@ Partial Public Class frmPurchaseQuatation1
 
             .Tables(0).Rows(nRows).Item("cItUnit") = txtUnit.Text
 
-            .Tables(0).Rows(nRows).Item("nQty") = TxtQty.Text
+            .Tables(0).Rows(nRows).Item("nQty") = Val(TxtQty.Text)
 
-            .Tables(0).Rows(nRows).Item("nRate") = TxtRate.Text
+            .Tables(0).Rows(nRows).Item("nRate") = Val(TxtRate.Text)
             ' A blank box stores 0, and Val also gives 0 for text that is not a number.
             .Tables(0).Rows(nRows).Item("nCGST") = IIf(txtCGST.Text.Trim.Length > 0, Val(txtCGST.Text), 0)
             .Tables(0).Rows(nRows).Item("nSGST") = IIf(txtSGST.Text.Trim.Length > 0, Val(txtSGST.Text), 0)
@@ -695,7 +696,7 @@ Partial Public Class frmPurchaseQuatation1
         RC.Item("nItCode") = cmbItemName.SelectedValue
         RC.Item("cItDesc") = txtItemDesc.Text
         RC.Item("nQty") = Val(TxtQty.Text)
-        RC.Item("cItemCode") = cmbItemName.Text
+        RC.Item("cItemCode") = Convert.ToString(cmbItemName.SelectedValue)
         RC.Item("cItUnit") = txtUnit.Text
         RC.Item("nRate") = Val(TxtRate.Text)
 
