@@ -200,6 +200,7 @@ Partial Public Class frmPurchaseQuatation1
         Catch ex As Exception
             MsgBox(ex.Message)
             Business_trn.Rollback()
+        Finally
             If BusinessConnection.Business_conn.State = ConnectionState.Open Then
                 BusinessConnection.Business_conn.Close()
             End If
