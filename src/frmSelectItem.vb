@@ -26,6 +26,7 @@ Public Class frmSelectItem
             'Fill Master Table
             Adp = New SqlClient.SqlDataAdapter(Str, gcn.Business_conn)
             Adp.Fill(DssoDetail1, cTableName)
+            gcn.cnn("CLS")
 
         Catch ex As Exception
             ' Errors are shown and not raised again, so the form still opens. An empty table shows
@@ -62,7 +63,7 @@ Public Class frmSelectItem
         Try
             'Up to which Time
             'If Button Next is past over the number of Rows, Quite
-            If cmdNext.Tag > DssoDetail1.GenAGItemMaster.Count Then Exit Sub
+            If cmdNext.Tag > 0 AndAlso cmdNext.Tag >= DssoDetail1.GenAGItemMaster.Count Then Exit Sub
 
             'Disable All Controls
             For y = 1 To 36
@@ -101,7 +102,7 @@ Public Class frmSelectItem
             ' cmdNext.Tag holds the row index the next page starts at, and cmdPrev.Tag the start
             ' of the page shown. From the designer value 0 the first page shows rows 0 to 35, then
             ' Prev becomes 0 and Next becomes 36.
-            cmdNext.Tag = cmdNext.Tag + 35 + IIf(cmdNext.Tag = 0, 1, 0)
+            cmdNext.Tag = cmdNext.Tag + 36
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fill Button")
@@ -395,9 +396,9 @@ Public Class frmSelectItem
 
             'Enable required by reading from Data Table
             x = 0
-            ' Walks back 35 rows from cmdPrev.Tag, or 36 when it is 36. With Prev at 36 this
+            ' Walks back 36 rows from cmdPrev.Tag. With Prev at 36 this
             ' redraws rows 0 to 35.
-            For i = cmdPrev.Tag - (35 + IIf(cmdPrev.Tag = 36, 1, 0)) To cmdPrev.Tag - (35 + IIf(cmdPrev.Tag = 36, 1, 0)) + 35
+            For i = cmdPrev.Tag - 36 To cmdPrev.Tag - 36 + 35
                 If DssoDetail1.GenAGItemMaster.Count <= i Then
                     Exit For
                 Else
@@ -412,10 +413,10 @@ Public Class frmSelectItem
             Next i
 
             'Reset the Tag of Next and Previous
-            cmdNext.Tag = cmdPrev.Tag + 35
-            ' Uses cmdPrev.Tag before it changes, so with Prev at 36 Next becomes 71 and Prev
+            cmdNext.Tag = cmdPrev.Tag
+            ' Uses cmdPrev.Tag before it changes, so with Prev at 36 Next becomes 36 and Prev
             ' returns to 0. At 0 the guard above ignores further Previous taps.
-            cmdPrev.Tag = cmdPrev.Tag - (35 + IIf(cmdPrev.Tag = 36, 1, 0))
+            cmdPrev.Tag = cmdPrev.Tag - 36
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fill Button")
