@@ -15,7 +15,11 @@ Public Class frmSelectItemGroup
             Dim Newadp As New SqlDataAdapter(Str, NewConnection.Business_conn)
             ' Errors are only shown here, not rethrown. After a failed load the table stays empty
             ' and no buttons appear.
-            Newadp.Fill(DssoDetail1, cTableName)
+            Try
+                Newadp.Fill(DssoDetail1, cTableName)
+            Finally
+                Newadp.SelectCommand.Connection.Close()
+            End Try
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
         End Try
