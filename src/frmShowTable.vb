@@ -38,7 +38,7 @@ Public Class frmShowTable
     Private Sub Refresh_form()
         Dim Sqltrn As SqlClient.SqlTransaction
         Dim Sqlcmd As SqlClient.SqlCommand
-        Dim cnn As GeneralConnection
+        Dim cnn As GeneralConnection = Nothing
         Dim vnCount As Integer
         Dim vncnt As Integer
         Try
@@ -76,6 +76,8 @@ Public Class frmShowTable
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Load")
+        Finally
+            If cnn IsNot Nothing AndAlso cnn.Business_conn IsNot Nothing Then cnn.Business_conn.Close()
         End Try
 
     End Sub
@@ -117,7 +119,7 @@ Public Class frmShowTable
     Private Sub tkrOrderPrint_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tkrOrderPrint.Tick
         Dim Sqltrn As SqlClient.SqlTransaction
         Dim Sqlcmd As SqlClient.SqlCommand
-        Dim cnn As GeneralConnection
+        Dim cnn As GeneralConnection = Nothing
         Dim Str As String
         Dim vnCount As Integer
         Dim vncnt As Integer
@@ -165,7 +167,11 @@ Public Class frmShowTable
             End If
             tkrOrderPrint.Enabled = True
         Catch ex As Exception
+            tkrOrderPrint.Enabled = False
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Tick Print Order")
+            tkrOrderPrint.Enabled = True
+        Finally
+            If cnn IsNot Nothing AndAlso cnn.Business_conn IsNot Nothing Then cnn.Business_conn.Close()
         End Try
 
     End Sub
