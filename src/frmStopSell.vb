@@ -44,6 +44,7 @@ Public Class frmStopSell
       SQL = "Select * from GenAGItemMaster where isnull(nStop,0) = 1 order by cItDesc"
       BIZ_CMD = New SqlClient.SqlDataAdapter(SQL, biz.Business_conn)
       BIZ_CMD.Fill(DsMaterialManagement1.GenAGItemMaster1)
+      biz.cnn("CLS")
 
       txtCode.Text = ""
       txtCode.Focus()
@@ -77,13 +78,14 @@ Public Class frmStopSell
         BIZ_CMD.Parameters.AddWithValue("@nItCode", CDbl(txtCode.Text))
         BIZ_CMD.Connection = biz.Business_conn
         BIZ_CMD.ExecuteNonQuery()
+        biz.cnn("CLS")
 
         MsgBox("Sell " & IIf(chkStopSell.Checked, "Stop", "Start"))
         Refresh_form()
 
       End If
     Catch ex As Exception
-      MsgBox("Stop Sell")
+      MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Stop Sell")
     End Try
   End Sub
 End Class
