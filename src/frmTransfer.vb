@@ -43,6 +43,7 @@ Public Class frmTransfer
 
             obj_Adp_Stock = New SqlClient.SqlDataAdapter(Str, connection.Business_conn)
             obj_Adp_Stock.Fill(DsMaterialManagement1, cTableName)
+            connection.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
         End Try
@@ -103,6 +104,11 @@ Public Class frmTransfer
         Dim clsStock As clsGetStockDetail = New clsGetStockDetail
         Dim dsStock As DSMaterialManagement = New DSMaterialManagement
 
+        If Not IsNumeric(txtQty.Text) Then
+            MsgBox("Enter a valid quantity")
+            Exit Sub
+        End If
+
         ' If no Gen_DayClose row comes back, the quantity is saved without a stock check.
         dsStock = clsStock.Get_StockTable(cmbItem.SelectedValue, dtpDate.Value, dtpDate.Value, cmbFromStore.SelectedValue, 1)
         If dsStock.Gen_DayClose.Count > 0 Then
@@ -149,6 +155,7 @@ Public Class frmTransfer
             cmd.Parameters.AddWithValue("@dDate", dtpDate.Value.ToString("yyyy-MM-dd"))
             cmd.Parameters.AddWithValue("@nUserID", MdlParameter.GlbUserCode)
             cmd.ExecuteNonQuery()
+            con.cnn("CLS")
             MsgBox("Updated")
 
             ' The listing is reloaded so the new transfer appears in the grid.
@@ -168,6 +175,10 @@ Public Class frmTransfer
 
     Private Sub dtpTo_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpTo.ValueChanged
         Call Fill_Transfer()
+    End Sub
+
+    Private Sub Transfer_Input_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQty.TextChanged, cmbItem.SelectedIndexChanged, cmbFromStore.SelectedIndexChanged, dtpDate.ValueChanged
+        cmdUpdate.Enabled = True
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
