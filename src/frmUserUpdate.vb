@@ -9,12 +9,12 @@ Public Class frmUserUpdate
     End Sub
 
     Private Sub Refresh_form()
+        Dim oCnn As GeneralConnection = Nothing
         Try
             cmbUser.Enabled = True
             Dim sqlAdp As SqlDataAdapter
             Dim sqlstr As String = "Select * from Gen_TortaLioUser Order by cUserName"
 
-            Dim oCnn As GeneralConnection
             oCnn = New GeneralConnection
             Call oCnn.cnn("OPEN")
             sqlAdp = New SqlDataAdapter(sqlstr, oCnn.Business_conn)
@@ -37,6 +37,8 @@ Public Class frmUserUpdate
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Refresh Form")
+        Finally
+            If oCnn IsNot Nothing AndAlso oCnn.Business_conn IsNot Nothing Then oCnn.Business_conn.Close()
         End Try
     End Sub
     Private Sub frmUserUpdate_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -45,13 +47,13 @@ Public Class frmUserUpdate
 
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbUser.SelectedIndexChanged
+        Dim oCnn As GeneralConnection = Nothing
         Try
 
             Dim sqlAdp As SqlDataAdapter
             Dim sSql As String = "SELECT nUserID, cUserName, cPassWord, " _
                 & " isnull(nActive,0) as nActive, isnull(nStore,0) as nStore, " _
                 & " nCompCode, nYcode FROM Gen_TortaLioUser where nUserID = @nUserID"
-            Dim oCnn As GeneralConnection
             oCnn = New GeneralConnection
             Call oCnn.cnn("OPEN")
             sqlAdp = New SqlDataAdapter(sSql, oCnn.Business_conn)
@@ -78,6 +80,8 @@ Public Class frmUserUpdate
             sqlAdp.Fill(Me.DsUserDetail1.GenTortaLioUserRights)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Select Change")
+        Finally
+            If oCnn IsNot Nothing AndAlso oCnn.Business_conn IsNot Nothing Then oCnn.Business_conn.Close()
         End Try
     End Sub
 
@@ -146,6 +150,9 @@ Public Class frmUserUpdate
                 Trn.Rollback()
             End If
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Save Click")
+        Finally
+            If Trn IsNot Nothing Then Trn.Dispose()
+            If oCnn.Business_conn IsNot Nothing Then oCnn.Business_conn.Close()
         End Try
     End Sub
 
@@ -167,13 +174,12 @@ Public Class frmUserUpdate
 
 
     Private Sub cmdNew_Click(sender As System.Object, e As System.EventArgs) Handles cmdNew.Click
+        Dim oCnn As GeneralConnection = Nothing
         Try
             vbADDEDIT = False
             Me.DsUserDetail1.Gen_TortaLioUser.Clear()
             Me.DsUserDetail1.Gen_TortaLioUser.AcceptChanges()
             Me.BindingContext(Me.DsUserDetail1, "Gen_TortaLioUser").AddNew()
-
-            Dim oCnn As GeneralConnection
 
             oCnn = New GeneralConnection
             Call oCnn.cnn("OPEN")
@@ -208,6 +214,8 @@ Public Class frmUserUpdate
             cmdCancel.Enabled = True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "New Click")
+        Finally
+            If oCnn IsNot Nothing AndAlso oCnn.Business_conn IsNot Nothing Then oCnn.Business_conn.Close()
         End Try
 
     End Sub
