@@ -127,7 +127,7 @@ Public Class frm_SalesQuatation_Single
             Dim Rpt As New rptPOPrint_A5
             Rpt.SetDataSource(PurchaseDetail1)
             Rpt.SetParameterValue("cCompName", MdlParameter.GlbBrandName)
-            Rpt.SetParameterValue("cAdd1", "" & IIf(MdlParameter.GlbManageBy.Trim.Length > 0, MdlParameter.GlbManageBy, "") & IIf(MdlParameter.GlbCompName.Trim.Length > 0, "" & IIf(MdlParameter.GlbManageBy.Trim.Length > 0, vbCrLf, "") & "" & MdlParameter.GlbCompName, "") & vbCrLf & "" & MdlParameter.GlbCompAdd1 & IIf(MdlParameter.GlbCompAdd2.Trim.Length > 0, vbCrLf & "" & MdlParameter.GlbCompAdd2, "") & "" & IIf(MdlParameter.GlbCompAdd3.Trim.Length > 0, vbCrLf & "" & MdlParameter.GlbCompAdd3, "") & "" & MdlParameter.GlbCompCity & IIf(MdlParameter.GlbWebSite.Trim.Length > 0, vbCrLf & "" & MdlParameter.GlbWebSite, "") & IIf(MdlParameter.GlbEmail.Trim.Length > 0, vbCrLf & "" & MdlParameter.GlbEmail, ""))
+            Rpt.SetParameterValue("cAdd1", "" & IIf(MdlParameter.GlbManageBy.Trim.Length > 0, MdlParameter.GlbManageBy, "") & IIf(MdlParameter.GlbCompName.Trim.Length > 0, "" & IIf(MdlParameter.GlbManageBy.Trim.Length > 0, vbCrLf, "") & "" & MdlParameter.GlbCompName, "") & vbCrLf & "" & MdlParameter.GlbCompAdd1 & IIf(MdlParameter.GlbCompAdd2.Trim.Length > 0, vbCrLf & "" & MdlParameter.GlbCompAdd2, "") & "" & IIf(MdlParameter.GlbCompAdd3.Trim.Length > 0, vbCrLf & "" & MdlParameter.GlbCompAdd3, "") & vbCrLf & MdlParameter.GlbCompCity & IIf(MdlParameter.GlbWebSite.Trim.Length > 0, vbCrLf & "" & MdlParameter.GlbWebSite, "") & IIf(MdlParameter.GlbEmail.Trim.Length > 0, vbCrLf & "" & MdlParameter.GlbEmail, ""))
 
 
             Dim nAmount As Double = 0.0, nNetAmt As Double = 0.0
@@ -217,7 +217,7 @@ Public Class frm_SalesQuatation_Single
                 ' The loop index is used as the combo index. This holds only while the combo shows
                 ' DT_Quat's default view unsorted and unfiltered. The match must be exact; only
                 ' the blank check trims.
-                If DT_Quat.Rows(iLoop)("cRef_no") = txtRefNo.Text Then
+                If DT_Quat.Rows(iLoop)("cRef_no").ToString() = txtRefNo.Text Then
                     cmbQuatation.SelectedIndex = iLoop
                     Exit Sub
                 End If
