@@ -16,6 +16,7 @@ Public Class frmPurchaseRpt
             GenObj.cnn("OPEN")
             adp = New SqlDataAdapter(Str, GenObj.Business_conn)
             adp.Fill(Me.PurchaseDetail1, cTableName)
+            GenObj.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fill_Adp")
         End Try
@@ -109,6 +110,12 @@ Public Class frmPurchaseRpt
             ' Fill_PurchaseReport shows its own errors. If the query failed, the report below is
             ' still built from the cleared, empty table.
             Fill_PurchaseReport()
+            If TypeOf CrystalReportViewer1.ReportSource Is ReportClass Then
+                Dim oldRpt As ReportClass = CType(CrystalReportViewer1.ReportSource, ReportClass)
+                CrystalReportViewer1.ReportSource = Nothing
+                oldRpt.Close()
+                oldRpt.Dispose()
+            End If
 
             If rdNormal.Checked = True Then
                 Dim rpt As New rptPurchase_Guj
