@@ -76,6 +76,7 @@ Public Class InvoiceListTests
         Begin()
         Dim soup = TestDb.NewItem("open-soup", 60), bread = TestDb.NewItem("open-bread", 15)
         Dim inv = NewBill(New Date(2026, 7, 3), soup, 60.0, 2.0, bread, 15.0, 4.0)
+        TestDb.Exec("INSERT INTO GenAGDisc (cDiscName, nDiscPer, nDiscType, nDiscAmt) VALUES ('open-50 off', 50, 1, 50), ('open-5%', 5, 0, 0)")
         Using mb As New MsgBoxAnswerer()
             Dim l = OpenList(New Date(2026, 7, 3), New Date(2026, 7, 3))
             Dim f = OpenBill(l, inv)
@@ -88,6 +89,13 @@ Public Class InvoiceListTests
             Assert.Equal("180", f.txtGrossTotal.Text)
             Assert.Equal(New Date(2026, 7, 3), f.DateTimePicker1.Value.Date)
             Assert.False(f.cmdClear.Visible)
+            ' A fixed 50 off (granted), then 5% chosen instead: the 5% is taken, not the 50.
+            mb.OnDialog("frmPassword", Sub(p) CType(p, frmPassword).cmdOK.PerformClick())
+            Dim disc = f.DssoDetail1.GenAGDisc
+            f.cmbDisc.SelectedIndex = disc.Rows.IndexOf(disc.Select("cDiscName = 'open-50 off'")(0))
+            Assert.Equal("130", f.txtNetAmount.Text)
+            f.cmbDisc.SelectedIndex = disc.Rows.IndexOf(disc.Select("cDiscName = 'open-5%'")(0))
+            Assert.Equal("171", f.txtNetAmount.Text)
             Assert.Equal("", mb.Texts())
             ' A line added by its name takes the item's price, and Save stores it with the others.
             TestDb.TypeLine(f.grdItem, "open-soup", Nothing, "1")
@@ -96,6 +104,11 @@ Public Class InvoiceListTests
             Assert.Equal("ZenraLin: Updated", mb.Texts())
             f.Close()
             Assert.True(f.IsDisposed)
+            ' Saved again, its consumption is rebuilt, not added to: one master row a line.
+            f = OpenBill(l, inv)
+            f.cmdSave.PerformClick()
+            Assert.Equal(3, CInt(TestDb.Scalar("Select count(*) from Gen_TortaLioConsumtionMast where nInvCode = @p0", inv)))
+            f.Close()
             l.MdiParent.Dispose()
         End Using
         Dim saved = TestDb.Rows("Select nItCode, nQty, nRate from Gen_AGInvItem where nInvCode = @p0", inv).Rows.Cast(Of DataRow)

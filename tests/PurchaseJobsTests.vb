@@ -154,6 +154,68 @@ Public Class PurchaseJobsTests
     End Sub
 
     <Fact>
+    Public Sub PartyWithoutContactsIsSavedWhenTheUserGoesOn()
+        Dim f = Open(Of frmPartyInformation)(Function(m) m.cmdPartyDetail)
+        f.TxtPartyName.Text = "Pj Party Lone"
+        Using mb As New MsgBoxAnswerer(MsgBoxResult.Yes)
+            f.cmdSave.PerformClick()
+            Assert.Contains("Pj Party Lone Save Successfully", mb.Texts())
+        End Using
+        Assert.Equal(1, TestDb.Rows("Select * from GenPartyInfo where cPartyName = @p0", "Pj Party Lone").Rows.Count)
+        f.MdiParent.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NextPartySavedTakesNoCodesOfThePartyBefore()
+        Dim f = Open(Of frmPartyInformation)(Function(m) m.cmdPartyDetail)
+        Using mb As New MsgBoxAnswerer()
+            For Each name In {"Pj Party Vendor", "Pj Party Next"}
+                f.TxtPartyName.Text = name
+                If name = "Pj Party Vendor" Then f.txtVendorCode.Text = "V-77" : f.txtComm.Text = "Agent" : f.txtRange.Text = "R2"
+                f.tabCollection.SelectedIndex = 1
+                f.cmdContAdd.PerformClick()
+                f.txtContName.Text = "Ravi"
+                f.cmdContUpdate.PerformClick()
+                f.cmdSave.PerformClick()
+            Next
+            Assert.Contains("Pj Party Next Save Successfully", mb.Texts())
+        End Using
+        Dim codes = TestDb.Scalar("Select isnull(cVendorCode,'') + '|' + isnull(cComm,'') + '|' + isnull(cRange,'') from GenPartyInfo where cPartyName = @p0", "Pj Party Next")
+        Assert.Equal("||", codes)
+        f.MdiParent.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ContactDeleteWithNoContactListedDoesNothing()
+        Dim f = Open(Of frmPartyInformation)(Function(m) m.cmdPartyDetail)
+        f.tabCollection.SelectedIndex = 1
+        Using mb As New MsgBoxAnswerer()
+            f.cmdContCancle.PerformClick()
+            f.cmdContAdd.PerformClick()
+            f.txtContName.Text = "Solo"
+            f.cmdContUpdate.PerformClick()
+            f.LstCont.SelectedIndex = f.LstCont.FindStringExact("Solo")
+            f.cmdContCancle.PerformClick()
+            f.cmdContCancle.PerformClick()
+            Assert.Contains("Delete Solo From Contect Person", mb.Texts())
+        End Using
+        Assert.Equal(0, f.LstCont.Items.Count)
+        f.MdiParent.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseOrderLineUpdatedWithABlankRate()
+        NewParty("Pj Rate Supplier", "Asha")
+        NewItem("Pj Rate Oil")
+        Dim f = OpenOrder()
+        AddLine(f, "Pj Rate Oil", "5", "80", "0")
+        Assert.Equal(400.0, Val(f.txtGrossAmt.Text))
+        AddLine(f, "Pj Rate Oil", "6", "", "0")
+        Assert.Equal(0.0, Val(f.txtGrossAmt.Text))
+        f.MdiParent.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub ContactWithoutANameIsRefused()
         Dim f = Open(Of frmPartyInformation)(Function(m) m.cmdPartyDetail)
         f.tabCollection.SelectedIndex = 1
@@ -211,6 +273,33 @@ Public Class PurchaseJobsTests
         Assert.Equal(12.0, CDbl(TestDb.Scalar("Select nQty from Gen_PurchaseItem_Quat where nQuat_No = @p0 and nItCode = @p1", order, rice)))
         Assert.Equal(1, TestDb.Rows("Select * from Gen_PurchaseMast_Quat where cRef_no = @p0", "PJ-PO-1").Rows.Count)
         f.MdiParent.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseOrderLineRemovedAddsNoGst()
+        NewParty("Pj Rm Supplier", "Asha")
+        NewItem("Pj Rm Rice")
+        NewItem("Pj Rm Dal")
+        Dim f = OpenOrder()
+        Using mb As New MsgBoxAnswerer(MsgBoxResult.Yes)
+            AddGstLine(f, "Pj Rm Rice", "10", "100")
+            AddGstLine(f, "Pj Rm Dal", "4", "50")
+            ' Dal removed from the list, then Rice's line given again: 1000 with 9 % CGST and SGST.
+            f.grdItemDetail.CurrentRowIndex = 1
+            f.MenuItem1.PerformClick()
+            AddGstLine(f, "Pj Rm Rice", "10", "100")
+            Assert.StartsWith("ZenraLin: Remove Item", mb.Texts())
+        End Using
+        Assert.Equal(1180.0, Val(f.txtGrossAmt.Text))
+        f.MdiParent.Dispose()
+    End Sub
+
+    Private Shared Sub AddGstLine(ByVal f As frmPurchaseQuatation1, ByVal item As String, ByVal qty As String, ByVal rate As String)
+        f.TabQuatCtrl.SelectedIndex = 1
+        Application.DoEvents()
+        f.cmbItemName.SelectedIndex = f.cmbItemName.FindStringExact(item)
+        f.txtCGST.Text = "9" : f.txtSGST.Text = "9"
+        AddLine(f, item, qty, rate, "0")
     End Sub
 
     <Fact>

@@ -153,6 +153,30 @@ Public Class SalesJobsTests
 
     ' ---- J11 new invoice -------------------------------------------------------------------
 
+    ' A group of 40 items in the item picker: Next, Previous, Next shows the second page again.
+    <Fact>
+    Public Sub NewInvoice_ItemPickerPagesBackAndForth()
+        Dim grp = NewGroup("J11 Many")
+        For i = 1 To 40
+            NewItem("J11 M" & i.ToString("00"), 10, grp, 5)
+        Next
+        Dim shown As String = Nothing
+        Using mb As New MsgBoxAnswerer()
+            Dim f = NewInvoiceForm()
+            OnDialog(mb, "frmSelectItem", Sub(d)
+                                             Dim s = CType(d, frmSelectItem)
+                                             s.cmdNext.PerformClick()
+                                             s.cmdPrev.PerformClick()
+                                             s.cmdNext.PerformClick()
+                                             shown = s.cmdGrp1.Text
+                                             s.Button1.PerformClick()
+                                         End Sub)
+            Click(f.PnlItemGroup, "J11 Many")
+            Pump()
+        End Using
+        Assert.Equal("J11 M37", shown)
+    End Sub
+
     <Fact>
     Public Sub NewInvoice_SavesBillWithSerialsStockAndPrintsKotAndBill()
         Dim grp = NewGroup("J11 Snacks")
@@ -209,6 +233,30 @@ Public Class SalesJobsTests
         Dim printedBill = Printed(since).Single(Function(t) t.StartsWith("Report: RptPrintKOT_Grp_Bill.rpt"))
         Assert.Contains("J11 Tea", printedBill)
         Assert.Contains("[RptTaxAmt]", printedBill)
+    End Sub
+
+    ' J11's bill: its tax summary (RptTaxAmt) has a row for each set of rates, so a line with cess at
+    ' the same GST as another keeps its cess.
+    <Fact>
+    Public Sub NewInvoice_BillTaxSummaryKeepsTheCessOfEachRate()
+        Dim grp = NewGroup("J11C Sweets")
+        NewItem("J11C Barfi", 105, grp, 50)
+        TestDb.Exec("Update GenAGItemMaster set nCess = 1 where nItCode = @p0", NewItem("J11C Laddu", 106, grp, 50))
+        Dim since = PrintedFiles()
+        Using mb As New MsgBoxAnswerer()
+            Dim f = NewInvoiceForm()
+            PickItem(mb, "J11C Barfi", "1")
+            Click(f.PnlItemGroup, "J11C Sweets")
+            PickItem(mb, "J11C Laddu", "1")
+            Click(f.PnlItemGroup, "J11C Sweets")
+            OnDialog(mb, "frmCashCard", Sub(p) CType(p, frmCashCard).cmdCASH.PerformClick())
+            f.cmdSave.PerformClick()
+            Pump()
+        End Using
+        ' Its rows: nSGST | nCGST | nIGST | nSGSTAmt | nCGSTAmt | nIGSTAmt | nCess | nCessAmt
+        Dim bill = Printed(since).Single(Function(t) t.StartsWith("Report: RptPrintKOT_Grp_Bill.rpt")).Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        Dim rows = bill.SkipWhile(Function(l) l <> "[RptTaxAmt]").Skip(2).TakeWhile(Function(l) l.Contains(" | "))
+        Assert.Equal({"0", "1"}, rows.Select(Function(r) r.Split({" | "}, StringSplitOptions.None)(6)).OrderBy(Function(c) c))
     End Sub
 
     ' J11 with items keyed by code (the settings' code entry, no touch screen): two lines typed into the
@@ -285,6 +333,25 @@ Public Class SalesJobsTests
             Click(f.PnlItemGroup, "J11R Drinks")
             Pump()
             Assert.EndsWith("Stock is not Present", mb.Shown.Last())
+            Assert.False(f.cmdSave.Enabled)
+        End Using
+    End Sub
+
+    ' J11 reopened with the lines the user left unbilled: a line short of stock and a stopped item are
+    ' refused, and an item in stock after them does not turn Save back on.
+    <Fact>
+    Public Sub NewInvoice_UnbilledLinesShortOfStockOrStoppedKeepSaveOff()
+        Dim grp = NewGroup("J11U Drinks")
+        Dim juice = NewItem("J11U Juice", 25, grp, 1)
+        Dim lassi = NewItem("J11U Lassi", 30, grp, 20, stopSell:=1)
+        Dim tea = NewItem("J11U Tea", 15, grp, 50)
+        For Each line In {New Long() {juice, 3}, New Long() {lassi, 1}, New Long() {tea, 1}}
+            TestDb.Exec("Insert into Gen_AG_CurrentSaleEntry (nItCode, nQty, nUserID) values (@p0, @p1, @p2)", line(0), line(1), GlbUserCode)
+        Next
+        Using mb As New MsgBoxAnswerer()
+            Dim f = NewInvoiceForm()
+            Assert.Equal({"ZenraLin: J11U JuiceStock is not Present", "ZenraLin: J11U Lassi Item has stop Sell please remove it"},
+                         mb.Shown.Where(Function(t) t.StartsWith("ZenraLin: ")))
             Assert.False(f.cmdSave.Enabled)
         End Using
     End Sub
@@ -409,11 +476,13 @@ Public Class SalesJobsTests
         Dim m = TestDb.ShowMain()
         Using mb As New MsgBoxAnswerer()
             inv = SaveBill(mb, m, "J13C Combos", Sub(p) Later(p, Sub()
+                                                                     PressKey(p, Keys.U Or Keys.Control)
                                                                      p.Button2.PerformClick()
                                                                      p.txtCreditNote.Text = "CPN-7781"
                                                                      p.Button2.PerformClick()
                                                                  End Sub), "J13C Combo Meal", "1")
             Assert.EndsWith("REquired Coupone No.", mb.Texts())
+            Assert.Equal(2, mb.Shown.Where(Function(x) x.EndsWith("REquired Coupone No.")).Count())
         End Using
         m.Dispose()
         Dim bill = TestDb.Rows("Select nInvType, nOther, cPartyName from Gen_AGInvMast where nInvCode = @p0", inv).Rows(0)
@@ -669,6 +738,32 @@ Public Class SalesJobsTests
             rpt.cmdGenerate.PerformClick()
             Pump()
             Assert.Empty(CType(rpt.grdSale.DataSource, DataTable).Select("nItCode = " & bun))
+            Assert.Equal("", mb.Texts())
+        End Using
+        m.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SalesReport_ShowsTheRateAfterTheBillsDiscount()
+        TestDb.Exec("Insert into GenAGDisc (cDiscName, nDiscPer, nDiscType, nDiscAmt) values ('J37 Ten', 10, 0, 0)")
+        Dim grp = NewGroup("J37 Cakes")
+        Dim cake = NewItem("J37 Cake", 50, grp, 40)
+        Dim m = TestDb.ShowMain()
+        Using mb As New MsgBoxAnswerer()
+            Dim f = TestDb.Open(Of frmInvoiceNewEntry)(m, m.cmdNewInvoice)
+            PickItem(mb, "J37 Cake", "2")
+            Click(f.PnlItemGroup, "J37 Cakes")
+            ChooseDiscount(f, "J37 Ten")
+            OnDialog(mb, "frmCashCard", Sub(p) CType(p, frmCashCard).cmdCASH.PerformClick())
+            f.cmdSave.PerformClick()
+            Pump()
+            Dim rpt = TestDb.Open(Of frmSaleReport)(m, m.Button2)
+            rpt.dtpFromDate.Value = Today
+            rpt.dtpToDate.Value = Today
+            rpt.cmdGenerate.PerformClick()
+            Pump()
+            ' 50 less the bill's 10 %.
+            Assert.Equal(45.0, CDbl(CType(rpt.grdSale.DataSource, DataTable).Select("nItCode = " & cake).Single()("nAFDRate")))
             Assert.Equal("", mb.Texts())
         End Using
         m.Dispose()

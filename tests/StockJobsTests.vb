@@ -267,6 +267,28 @@ Public Class StockJobsTests
         Assert.StartsWith("Item Name,Description,Store,Rate,", sample(1))
     End Sub
 
+    ' J8: a line ending in a comma (as spreadsheets save empty trailing cells) is read with the lines after it.
+    <Fact>
+    Public Sub ItemImportReadsLineWithTrailingComma()
+        TestDb.Begin()
+        Dim csv = IO.Path.Combine(IO.Path.GetTempPath(), "j8comma" & Guid.NewGuid().ToString("N") & ".csv")
+        IO.File.WriteAllLines(csv, {"ItemName,Desc1,Rate", "J8 Peda,Milk sweet,20,", "J8 Barfi,Milk sweet,25"})
+        Dim m = TestDb.ShowMain()
+        Dim previewRows As Integer = -1
+        Using mb As New MsgBoxAnswerer()
+            mb.OnDialog("frmImport", Sub(d)
+                                         Dim imp = CType(d, frmImport)
+                                         Type(imp.TextBox1, csv)
+                                         Click(imp.Button2)
+                                         previewRows = imp.BindingContext(imp.GrdExcel.DataSource, imp.GrdExcel.DataMember).Count
+                                         imp.Close()
+                                     End Sub)
+            Click(TestDb.Open(Of frmItemMaster)(m, m.cmdITemMaster).cmdImport)
+        End Using
+        m.Dispose()
+        Assert.Equal(2, previewRows)
+    End Sub
+
     ' J9: a group typed into frmGroup's grid (opened by the item master's "+") is saved and offered in the
     ' item master; an image chosen for it is copied beside the program and named in the group.
     <Fact>
@@ -335,6 +357,32 @@ Public Class StockJobsTests
         m.Dispose()
     End Sub
 
+    ' J10: a saved line deleted in the grid (selected, Delete key) and saved again leaves the other line.
+    <Fact>
+    Public Sub BomLineDeletedAndSaved()
+        TestDb.Begin()
+        Dim product = NewItem("J10d Dal Makhani", 0, 180)
+        NewItem("J10d Urad Dal", 1)
+        Dim butter = NewItem("J10d Butter", 1)
+        Dim m = TestDb.ShowMain()
+        Dim f = TestDb.Open(Of frmBOM)(m, m.cmdBOM)
+        Using mb As New MsgBoxAnswerer()
+            Pick(f.cmbProduct, "J10d Dal Makhani")
+            TestDb.TypeLine(f.grdMaterialDetail, "J10d Urad Dal", "0.2")
+            TestDb.TypeLine(f.grdMaterialDetail, "J10d Butter", "0.03")
+            Click(f.cmdSave)
+            Pick(f.cmbProduct, "J10d Dal Makhani")
+            Dim dal = f.grdMaterialDetail.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).FormattedValue) = "J10d Urad Dal")
+            f.grdMaterialDetail.CurrentCell = dal.Cells(0)
+            dal.Selected = True
+            Raise(f.grdMaterialDetail, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+            Click(f.cmdSave)
+            Assert.Equal("ZenraLin: Updated" & vbLf & "ZenraLin: Updated", mb.Texts())
+        End Using
+        m.Dispose()
+        Assert.Equal({CObj(butter)}, TestDb.Rows("select nItMCode from GenTortaLioBOM where nItCode = @p0", product).Rows.Cast(Of DataRow).Select(Function(r) CObj(CInt(r(0)))))
+    End Sub
+
     ' J26 and the dispose report (J39): two lines typed into the grid (opened from the main window) are
     ' saved with their date, store and company; more than the stock and a closed day are refused; the
     ' report shows the lines for their date only.
@@ -371,6 +419,13 @@ Public Class StockJobsTests
             Assert.Equal(4.0, CDbl(dt.Rows(1)("nQty")))
             Assert.Equal("Spoiled", dt.Rows(1)("cReson"))
             Assert.Equal(1, CInt(dt.Rows(1)("nCompCode")))
+
+            ' One item on two lines is checked on their sum: 2 + 2 of curd is more than its stock.
+            TestDb.TypeLine(f.grdItem, "J26 Curd", "2")
+            TestDb.TypeLine(f.grdItem, "J26 Curd", "2")
+            Click(f.cmdSave)
+            Assert.EndsWith("ZenraLin: Stock is not Present", mb.Texts())
+            Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatDispo where nSellStore = 261")))
 
             ' A closed day: the store has been closed on a later date.
             CloseDay(261, day.AddDays(2))
@@ -470,7 +525,38 @@ Public Class StockJobsTests
             Type(f.txtQty, "16")
             Click(f.cmdUpdate)
             Assert.EndsWith("ZenraLin: Stock is not Present", mb.Texts())
+            ' The quantity corrected after the refusal is checked again; a blank one is refused.
+            Type(f.txtQty, "2")
+            Click(f.cmdUpdate)
+            Assert.EndsWith("ZenraLin: To Store is Closed", mb.Texts())
+            Type(f.txtQty, "")
+            Click(f.cmdUpdate)
+            Assert.EndsWith("ZenraLin: Enter a valid quantity", mb.Texts())
             Assert.Equal(1, CInt(TestDb.Scalar("select count(*) from Gen_StoreTransfer where nItCode = @p0", oil)))
+        End Using
+        m.Dispose()
+    End Sub
+
+    ' J28: one item on two lines is checked against the stock on their sum, and a negative quantity
+    ' leaves Save off.
+    <Fact>
+    Public Sub IssueChecksTheStockOnTheItemsLinesTogether()
+        TestDb.Begin(1, 283)
+        NewStore(283, "J28S Kitchen")
+        Dim salt = NewItem("J28S Salt", 1, 5, 283)
+        SetStock(salt, 283, 8)
+        Dim m = TestDb.ShowMain()
+        Dim f = TestDb.Open(Of frmIssueMaterial)(m, m.cmdMatIssue)
+        Using mb As New MsgBoxAnswerer()
+            TestDb.TypeLine(f.grdItem, Nothing, "J28S Salt", "5")
+            Assert.True(f.cmdSave.Enabled)
+            TestDb.TypeLine(f.grdItem, Nothing, "J28S Salt", "4")
+            Assert.Equal("ZenraLin: Stock is not Present", mb.Texts())
+            Assert.False(f.cmdSave.Enabled)
+            TypeCell(f.grdItem, 2, 1, "3")
+            Assert.True(f.cmdSave.Enabled)
+            TypeCell(f.grdItem, 2, 1, "-1")
+            Assert.False(f.cmdSave.Enabled)
         End Using
         m.Dispose()
     End Sub
@@ -795,6 +881,9 @@ Public Class StockJobsTests
             Click(f.cmdUPD)
             Click(f.cmdUPD)
             Assert.Equal("J30 Dal Makhani", f.cmbItemCode.Text)
+            ' The alternate-item list names the items, each with its unit beside it.
+            Pick(f.cmbAlterNameItem, "J30 Cashew")
+            Assert.Equal("KG", f.txtAltUnit.Text)
             ' Mono's combo raises its selection event while the alternate-item list is bound, before
             ' any material is worked out (.NET does not), and the program's handler reports that it
             ' has no stock table yet; those messages are left out here.
