@@ -31,6 +31,7 @@ Public Class StoreCombo
             Dim adp1 As New SqlDataAdapter(Str, GenCon.Business_conn)
             ' Rows land in the named table of DsStore1, which the combo is bound to.
             adp1.Fill(DsStore1, cTableName)
+            GenCon.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fill_Adp")
         End Try
