@@ -22,6 +22,7 @@ Public Class frmDayCloseStore
             ConPurchase.cnn("OPEN")
             Adp = New SqlDataAdapter(Str, ConPurchase.Business_conn)
             Adp.Fill(Me.DsMaterialManagement1, cTableName)
+            ConPurchase.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fill_Adp")
         End Try
