@@ -21,6 +21,7 @@ Public Class frmItemMaster
             oDbConnection.cnn("OPEN")
             sqlda = New SqlDataAdapter(Str, oDbConnection.Business_conn)
             sqlda.Fill(Me.DsMaterialManagement1, cTableName)
+            oDbConnection.cnn("CLS")
 
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
