@@ -22,6 +22,7 @@ Public Class frmProduction
 
             AdpDept = New SqlDataAdapter(Str, CGneralConnection.Business_conn)
             AdpDept.Fill(DsMaterialManagement1, cTableName)
+            CGneralConnection.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
         End Try
