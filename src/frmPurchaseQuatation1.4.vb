@@ -459,12 +459,9 @@ Partial Public Class frmPurchaseQuatation1
     End Sub
 
     Private Sub lstPrtName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstPrtName.KeyDown
-        ' Ctrl+N adds a new party from the party list. Any other key sets Bombaric.
+        ' Ctrl+N adds a new party from the party list.
         If e.KeyCode = Keys.N And e.Control = True Then
-            Bombaric = False
             Add_Party()
-        Else
-            Bombaric = True
         End If
     End Sub
 

@@ -76,7 +76,6 @@ Partial Public Class frmPurchaseQuatation1
     ''' </summary>
     Dim DT_Currency As New DataTable
     Dim DV_Currency As New DataView
-    Dim Bombaric As Boolean = False
     Dim PrtFill As Boolean = False
 
     ''' <summary>
