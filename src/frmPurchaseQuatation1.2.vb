@@ -438,7 +438,7 @@ Partial Public Class frmPurchaseQuatation1
 
         ' The first group is the fallback, and a group with nDefSal = 1 replaces it.
         If DT_TaxGroup.Rows.Count > 0 Then
-            Jung = True
+            vbTaxGroupBound = True
 
             cmbTaxGroup.SelectedIndex = 0
 

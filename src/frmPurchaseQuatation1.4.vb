@@ -6,9 +6,9 @@ Partial Public Class frmPurchaseQuatation1
 #Region "Form Related"
     ' Create_TaxGroupGrd_Stru
     Private Sub Create_TaxGroupGrd_Stru(Optional ByVal vn_TaxCode As Double = 0)
-        ' The tax code is used only while Jung is set. Otherwise the structure is built for code
+        ' The tax code is used only while vbTaxGroupBound is set. Otherwise the structure is built for code
         ' 0, so the grid shows an empty tax group until a group is picked after loading.
-        Create_TaxGroup_Stru(IIf(Jung, vn_TaxCode, 0))
+        Create_TaxGroup_Stru(IIf(vbTaxGroupBound, vn_TaxCode, 0))
         Dim Cols() As Object
         Dim A As New DataGridTextBoxColumn
         Dim B, C, Z, QT As DataGridTextBoxColumn
@@ -296,9 +296,9 @@ Partial Public Class frmPurchaseQuatation1
     End Sub
 
     Private Sub cmbTaxGroup_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTaxGroup.SelectedIndexChanged
-        ' Jung keeps this handler idle while the combos are being bound. Totals are redone only
+        ' vbTaxGroupBound keeps this handler idle while the combos are being bound. Totals are redone only
         ' once there is a gross amount to tax.
-        If Jung = True Then
+        If vbTaxGroupBound = True Then
             ' With no taxes listed in cmbTax there is nothing to apply, so the grid is left as it
             ' is.
             If Not (cmbTax.Items.Count > 0) Then Exit Sub

@@ -8,7 +8,7 @@ Partial Public Class frmPurchaseQuatation1
     ''' A Double holds whole-number codes exactly only up to 2^53, so larger codes lose precision.
     ''' </summary>
     Dim vnInq_Ucode As Double = 0.0
-    Dim Jung As Boolean = False
+    Dim vbTaxGroupBound As Boolean = False
     Dim DT_Name As DataTable
     Dim DV_Name As DataView
     Dim DT_PayMode As DataTable
