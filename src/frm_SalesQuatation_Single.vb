@@ -6,7 +6,7 @@ Public Class frm_SalesQuatation_Single
 
     Dim DT_Quat As New DataTable
     Dim DV_Quat As New DataView
-    Dim Jungle As Boolean = False
+    Dim vbQuatBound As Boolean = False
 
     ''' <summary>
     ''' The caller sets these before the form loads; Load reads them once.
@@ -37,7 +37,7 @@ Public Class frm_SalesQuatation_Single
 
         Dim DsTemp As New clsTestDataSet
         DsTemp.call_datset(StrSql, " ", " ", 0)
-        ' When no orders fall in the range, the combo is not bound and Jungle stays False, so the
+        ' When no orders fall in the range, the combo is not bound and vbQuatBound stays False, so the
         ' detail fields stay blank.
         If DsTemp.TempDataset.Tables(0).Rows.Count > 0 Then
             DT_Quat = New DataTable
@@ -49,9 +49,9 @@ Public Class frm_SalesQuatation_Single
                 .DisplayMember = "nComp_Srno"
                 .ValueMember = "nUcode"
             End With
-            ' Jungle is set only after binding, so SelectedIndexChanged events raised while
+            ' vbQuatBound is set only after binding, so SelectedIndexChanged events raised while
             ' binding skip Set_detail.
-            Jungle = True
+            vbQuatBound = True
         End If
 
         Call Set_detail()
@@ -60,7 +60,7 @@ Public Class frm_SalesQuatation_Single
 
 
     Private Sub Set_detail()
-        If Jungle = True Then
+        If vbQuatBound = True Then
             Dim obj As New clsRowFunctions
             obj.DT_table = DT_Quat
             ' A result of -1 (no match) leaves the fields unchanged.
