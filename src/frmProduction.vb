@@ -159,10 +159,6 @@ Public Class frmProduction
                     Exit Sub
                 End If
 
-                Dim nRowVal As Integer = 0
-                Dim JagaValue
-                JagaValue = grdItem.Item(0, e.RowIndex).Value
-                nRowVal = 1
                 Me.Refresh()
 
             End If
