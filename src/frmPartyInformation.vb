@@ -424,38 +424,38 @@ Public Class frmPartyInformation
             Dim conn As New GeneralConnection
             conn.cnn("OPEN")
             Dim transaction As SqlTransaction = conn.Business_conn.BeginTransaction()
-            Dim BJL As New clsPartyInfo
+            Dim objParty As New clsPartyInfo
             ' The third argument selects the operation. The save path passes 0 to add and 1 to
             ' edit vnPRT_CODE; here 2 is passed with every field blank. The result is read back
             ' from pnPartyCode and the pc properties.
-            BJL.Party_Update(conn.Business_conn, transaction, 2, 0, "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", 0, 0, 0, "", "", 0, "", "")
+            objParty.Party_Update(conn.Business_conn, transaction, 2, 0, "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", 0, 0, 0, "", "", 0, "", "")
             transaction.Commit()
             If (conn.Business_conn.State = ConnectionState.Open) Then
                 conn.Business_conn.Close()
             End If
             ' A code of 0 or less resets the form to add mode.
-            If BJL.pnPartyCode > 0 Then
-                vnPRT_CODE = BJL.pnPartyCode
+            If objParty.pnPartyCode > 0 Then
+                vnPRT_CODE = objParty.pnPartyCode
                 ADD_EDIT = True
-                Set_Other_Detail(BJL.pnPartyCode)
-                Me.TxtPartyName.Text = BJL.pcPartyName.Trim
-                Me.TxtAdd1.Text = BJL.pcAdd1.Trim
-                Me.txtAdd2.Text = BJL.pcAdd2.Trim
-                Me.txtAdd3.Text = BJL.pcAdd3.Trim
-                Me.txtCity.Text = BJL.pcCity.Trim
-                Me.txtState.Text = BJL.pcState.Trim
-                Me.txtPincode.Text = BJL.pcPinCode.Trim
-                Me.txtNation.Text = BJL.pcNation.Trim
-                Me.txtCST.Text = BJL.pcCST
-                Me.txtSST.Text = BJL.pcSST
-                Me.txtExcise.Text = BJL.pcExcis
-                Me.txtEmail.Text = BJL.pcMail
-                Me.txtWeb.Text = BJL.pcWeb
-                Me.txtPho1.Text = BJL.pcPhO1
-                Me.txtPhR1.Text = BJL.pcPhH1
-                Me.txtFax1.Text = BJL.pcFax1
-                Me.txtMob1.Text = BJL.pcMob1
-                Me.Text = "Edit Party : " + BJL.pcPartyName.Trim
+                Set_Other_Detail(objParty.pnPartyCode)
+                Me.TxtPartyName.Text = objParty.pcPartyName.Trim
+                Me.TxtAdd1.Text = objParty.pcAdd1.Trim
+                Me.txtAdd2.Text = objParty.pcAdd2.Trim
+                Me.txtAdd3.Text = objParty.pcAdd3.Trim
+                Me.txtCity.Text = objParty.pcCity.Trim
+                Me.txtState.Text = objParty.pcState.Trim
+                Me.txtPincode.Text = objParty.pcPinCode.Trim
+                Me.txtNation.Text = objParty.pcNation.Trim
+                Me.txtCST.Text = objParty.pcCST
+                Me.txtSST.Text = objParty.pcSST
+                Me.txtExcise.Text = objParty.pcExcis
+                Me.txtEmail.Text = objParty.pcMail
+                Me.txtWeb.Text = objParty.pcWeb
+                Me.txtPho1.Text = objParty.pcPhO1
+                Me.txtPhR1.Text = objParty.pcPhH1
+                Me.txtFax1.Text = objParty.pcFax1
+                Me.txtMob1.Text = objParty.pcMob1
+                Me.Text = "Edit Party : " + objParty.pcPartyName.Trim
                 Me.cmdSave.Text = "&Save"
             Else
                 Refresh_form()
@@ -493,14 +493,14 @@ Public Class frmPartyInformation
             If Me.TxtPartyName.Text.Trim.Length > 0 Then
 
 
-                Dim BJL As New clsPartyInfo
+                Dim objParty As New clsPartyInfo
                 ' The comparison includes the ampersand of the access key, so changing the button
                 ' caption changes which branch runs.
                 If Me.cmdSave.Text.Trim = "&Save" Then
                     ' ADD_EDIT is False for a new party. Dbl_CLK and the F2 lookup set it True
                     ' together with vnPRT_CODE.
                     If Not ADD_EDIT Then   'Add Code
-                        If Not BJL.Party_Update(conn.Business_conn, transaction, 0, 0, Me.TxtPartyName.Text.Trim(), _
+                        If Not objParty.Party_Update(conn.Business_conn, transaction, 0, 0, Me.TxtPartyName.Text.Trim(), _
                       Me.TxtAdd1.Text, Me.txtAdd2.Text, Me.txtAdd3.Text, Me.txtCity.Text, Me.txtState.Text, _
                       Me.txtNation.Text, Me.txtPincode.Text, Me.txtCST.Text, Me.txtSST.Text, Me.txtExcise.Text, _
                       Me.txtPho1.Text, "", Me.txtPhR1.Text, "", Me.txtMob1.Text, "", Me.txtFax1.Text & ",", 0, 0, 0, Me.txtWeb.Text, Me.txtEmail.Text, 0, "", "") Then
@@ -508,8 +508,8 @@ Public Class frmPartyInformation
                         End If
                         Dim cmd As New SqlCommand
                         ' This must run after Party_Update in the same transaction, because the
-                        ' new party code is read from BJL.pnPartyCode.
-                        cmd.CommandText = "Update GenPartyInfo Set cComm=@cComm,cRange = @cRange,cVendorCode = @cVendorCode Where nPartyCode = " & BJL.pnPartyCode
+                        ' new party code is read from objParty.pnPartyCode.
+                        cmd.CommandText = "Update GenPartyInfo Set cComm=@cComm,cRange = @cRange,cVendorCode = @cVendorCode Where nPartyCode = " & objParty.pnPartyCode
                         cmd.Parameters.AddWithValue("@cComm", Me.txtComm.Text)
                         cmd.Parameters.AddWithValue("@cRange", Me.txtRange.Text)
                         cmd.Parameters.AddWithValue("@cVendorCode", Me.txtVendorCode.Text.Trim)
@@ -518,12 +518,12 @@ Public Class frmPartyInformation
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
 
-                        vnPRT_CODE = BJL.pnPartyCode
-                        If Not BJL.Contect_Update(conn.Business_conn, transaction, 0, DS_Contect.Tables(0), vnPRT_CODE) Then
+                        vnPRT_CODE = objParty.pnPartyCode
+                        If Not objParty.Contect_Update(conn.Business_conn, transaction, 0, DS_Contect.Tables(0), vnPRT_CODE) Then
                             Throw New Exception("Party Updatation fail in Contact Update")
                         End If
                     Else           ' Edit Party Code
-                        If Not BJL.Party_Update(conn.Business_conn, transaction, 1, vnPRT_CODE, Me.TxtPartyName.Text.Trim(), _
+                        If Not objParty.Party_Update(conn.Business_conn, transaction, 1, vnPRT_CODE, Me.TxtPartyName.Text.Trim(), _
                       Me.TxtAdd1.Text, Me.txtAdd2.Text, Me.txtAdd3.Text, Me.txtCity.Text, Me.txtState.Text, _
                       Me.txtNation.Text, Me.txtPincode.Text, Me.txtCST.Text, Me.txtSST.Text, Me.txtExcise.Text, _
                       Me.txtPho1.Text, "", Me.txtPhR1.Text, "", Me.txtMob1.Text, "", Me.txtFax1.Text, 0, 0, 0, Me.txtWeb.Text, Me.txtEmail.Text, 0, "", "") Then
@@ -540,7 +540,7 @@ Public Class frmPartyInformation
                         cmd.Transaction = transaction
                         cmd.ExecuteNonQuery()
 
-                        If Not BJL.Contect_Update(conn.Business_conn, transaction, 1, DS_Contect.Tables(0), vnPRT_CODE) Then
+                        If Not objParty.Contect_Update(conn.Business_conn, transaction, 1, DS_Contect.Tables(0), vnPRT_CODE) Then
                             Throw New Exception("Party Updatation fail in Contact Updation")
                         End If
                     End If
@@ -629,21 +629,21 @@ Public Class frmPartyInformation
     Private Sub Dbl_CLK()
         Dim lnCode As Double = 0
 
-        Dim BJL As New clsPartyInfo
+        Dim objParty As New clsPartyInfo
         If DT_List_Party.Rows.Count > 0 Then
             ' SelectedValue is nPartyCode, as set by Fill_Party_List.
             vnPRT_CODE = LstParty.SelectedValue
             ADD_EDIT = True
             Set_Other_Detail(LstParty.SelectedValue)
-            BJL.Get_PartyInfo(LstParty.SelectedValue)
+            objParty.Get_PartyInfo(LstParty.SelectedValue)
 
-            Me.TxtPartyName.Text = BJL.pcPartyName.Trim
-            Me.TxtAdd1.Text = BJL.pcAdd1.Trim
-            Me.txtAdd2.Text = BJL.pcAdd2.Trim
-            Me.txtAdd3.Text = BJL.pcAdd3.Trim
-            Me.cmbState.SelectedIndex = Me.cmbState.FindString(BJL.pcState)
-            Me.cmbCity.SelectedIndex = Me.cmbCity.FindString(BJL.pcCity)
-            Me.cmbNation.SelectedIndex = Me.cmbNation.FindString(BJL.pcNation)
+            Me.TxtPartyName.Text = objParty.pcPartyName.Trim
+            Me.TxtAdd1.Text = objParty.pcAdd1.Trim
+            Me.txtAdd2.Text = objParty.pcAdd2.Trim
+            Me.txtAdd3.Text = objParty.pcAdd3.Trim
+            Me.cmbState.SelectedIndex = Me.cmbState.FindString(objParty.pcState)
+            Me.cmbCity.SelectedIndex = Me.cmbCity.FindString(objParty.pcCity)
+            Me.cmbNation.SelectedIndex = Me.cmbNation.FindString(objParty.pcNation)
             Try
                 ' This relies on the list being bound to the table's unsorted, unfiltered default
                 ' view, so a list index equals a row index. If the cell cannot be assigned, for
@@ -654,19 +654,19 @@ Public Class frmPartyInformation
 
             End Try
 
-            Me.txtCity.Text = BJL.pcCity.Trim
-            Me.txtState.Text = BJL.pcState.Trim
-            Me.txtPincode.Text = BJL.pcPinCode.Trim
-            Me.txtNation.Text = BJL.pcNation.Trim
-            Me.txtCST.Text = BJL.pcCST
-            Me.txtSST.Text = BJL.pcSST
-            Me.txtExcise.Text = BJL.pcExcis
-            Me.txtEmail.Text = BJL.pcMail
-            Me.txtWeb.Text = BJL.pcWeb
-            Me.txtPho1.Text = BJL.pcPhO1
-            Me.txtPhR1.Text = BJL.pcPhH1
-            Me.txtFax1.Text = BJL.pcFax1
-            Me.txtMob1.Text = BJL.pcMob1
+            Me.txtCity.Text = objParty.pcCity.Trim
+            Me.txtState.Text = objParty.pcState.Trim
+            Me.txtPincode.Text = objParty.pcPinCode.Trim
+            Me.txtNation.Text = objParty.pcNation.Trim
+            Me.txtCST.Text = objParty.pcCST
+            Me.txtSST.Text = objParty.pcSST
+            Me.txtExcise.Text = objParty.pcExcis
+            Me.txtEmail.Text = objParty.pcMail
+            Me.txtWeb.Text = objParty.pcWeb
+            Me.txtPho1.Text = objParty.pcPhO1
+            Me.txtPhR1.Text = objParty.pcPhH1
+            Me.txtFax1.Text = objParty.pcFax1
+            Me.txtMob1.Text = objParty.pcMob1
 
             Dim Call_Sp As New clsTestDataSet
             ' isnull turns missing values into empty strings, so assigning them to the text boxes
@@ -677,7 +677,7 @@ Public Class frmPartyInformation
                     txtRange.Text = Call_Sp.TempDataset.Tables(0).Rows(0)("cRange")
                 End If
             End If
-            Me.Text = "Edit Party : " + BJL.pcPartyName.Trim
+            Me.Text = "Edit Party : " + objParty.pcPartyName.Trim
             Me.TxtPartyName.Focus()
             Me.cmdSave.Text = "&Save"
         End If
