@@ -229,18 +229,18 @@ Partial Public Class frmPurchase
     ''' </summary>
     Private Sub Calculate_Tax()
         Try
-            Dim OBJH As New ClsFindNetAfterTax, RTT As ClsFindNetAfterTax.All_Tax_Detail
-            Dim RAects As ClsFindNetAfterTax.All_Tax_Table
+            Dim objNetTax As New ClsFindNetAfterTax, vTaxResult As ClsFindNetAfterTax.All_Tax_Detail
+            Dim vTaxInput As ClsFindNetAfterTax.All_Tax_Table
             Dim nTotQty, nFreeQty, nItDisc As Double
-            RAects = Nothing
-            RAects.DT_TaxGroup_Table = PurchaseDetail1.Gen_PurchaseTax_Pur
-            RAects.DT_Order_Table = PurchaseDetail1.Gen_PurchaseItem_Pur
-            RAects.cDisAmt_Fld_Name = "nDiscAmt"
-            RAects.cDisRate_Fld_Name = "nDiscPer"
-            RAects.cQty_Fld_Name = "nQty"
-            RAects.cRate_Fld_Name = "nRate"
-            RAects.nRound_Upto = GlbRound1
-            RTT = OBJH.Get_Total_Tax(sqlConn, Trn, RAects)
+            vTaxInput = Nothing
+            vTaxInput.DT_TaxGroup_Table = PurchaseDetail1.Gen_PurchaseTax_Pur
+            vTaxInput.DT_Order_Table = PurchaseDetail1.Gen_PurchaseItem_Pur
+            vTaxInput.cDisAmt_Fld_Name = "nDiscAmt"
+            vTaxInput.cDisRate_Fld_Name = "nDiscPer"
+            vTaxInput.cQty_Fld_Name = "nQty"
+            vTaxInput.cRate_Fld_Name = "nRate"
+            vTaxInput.nRound_Upto = GlbRound1
+            vTaxResult = objNetTax.Get_Total_Tax(sqlConn, Trn, vTaxInput)
             For Each vRow As DataRow In PurchaseDetail1.Gen_PurchaseItem_Pur.Select()
                 nTotQty = nTotQty + vRow("nQty")
                 nFreeQty = nFreeQty + vRow("nFreeQty")
@@ -248,10 +248,10 @@ Partial Public Class frmPurchase
             Next
             txtTotalQty.Text = nTotQty
             txtFreeTotal.Text = nFreeQty
-            txtGross.Text = RTT.Gross_Total
+            txtGross.Text = vTaxResult.Gross_Total
             txtDisc.Text = Math.Round(nItDisc, GlbRound1)
-            txtTaxTotal.Text = RTT.Tax_Total
-            txtNet.Text = RTT.Net_Amount
+            txtTaxTotal.Text = vTaxResult.Tax_Total
+            txtNet.Text = vTaxResult.Net_Amount
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

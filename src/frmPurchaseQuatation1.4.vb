@@ -257,31 +257,31 @@ Partial Public Class frmPurchaseQuatation1
     ''' </summary>
     Private Sub Calculate_Tax_Total()
         Try
-            Dim OBJH As New ClsFindNetAfterTax, RTT As ClsFindNetAfterTax.All_Tax_Detail
-            Dim RAects As ClsFindNetAfterTax.All_Tax_Table
-            RAects = Nothing : RTT = Nothing
-            RAects.DT_TaxGroup_Table = DT_TaxGroupDetail
-            RAects.DT_Order_Table = DS_QuatItem.Tables(0)
+            Dim objNetTax As New ClsFindNetAfterTax, vTaxResult As ClsFindNetAfterTax.All_Tax_Detail
+            Dim vTaxInput As ClsFindNetAfterTax.All_Tax_Table
+            vTaxInput = Nothing : vTaxResult = Nothing
+            vTaxInput.DT_TaxGroup_Table = DT_TaxGroupDetail
+            vTaxInput.DT_Order_Table = DS_QuatItem.Tables(0)
             ' Val turns an empty or non-numeric discount into 0 instead of failing.
-            RAects.Disocunt_Rate = Val(txtDisc.Text)
-            RAects.cDisAmt_Fld_Name = "nDiscAmt"
-            RAects.cDisRate_Fld_Name = "nDiscPer"
-            RAects.cQty_Fld_Name = "nQty"
-            RAects.cRate_Fld_Name = "nRate"
-            RAects.nRound_Upto = GlbRound1
-            RAects.nItDisc_Per_Amt = pItDisc_Para
-            RTT = OBJH.Get_Total_Tax(RAects)
-            txtGross1.Text = RTT.Gross_Total
-            txtGrossAmt.Text = RTT.Gross_Total
-            txtCharges.Text = RTT.Tax_Total
-            txtAmt1.Text = RTT.Tax_Total
-            txtNetAmt.Text = RTT.Net_Amount
-            txtNet.Text = RTT.Net_Amount
-            txtDiscAmt.Text = RTT.DiscountAmt
-            txtDis1.Text = RTT.DiscountAmt
+            vTaxInput.Disocunt_Rate = Val(txtDisc.Text)
+            vTaxInput.cDisAmt_Fld_Name = "nDiscAmt"
+            vTaxInput.cDisRate_Fld_Name = "nDiscPer"
+            vTaxInput.cQty_Fld_Name = "nQty"
+            vTaxInput.cRate_Fld_Name = "nRate"
+            vTaxInput.nRound_Upto = GlbRound1
+            vTaxInput.nItDisc_Per_Amt = pItDisc_Para
+            vTaxResult = objNetTax.Get_Total_Tax(vTaxInput)
+            txtGross1.Text = vTaxResult.Gross_Total
+            txtGrossAmt.Text = vTaxResult.Gross_Total
+            txtCharges.Text = vTaxResult.Tax_Total
+            txtAmt1.Text = vTaxResult.Tax_Total
+            txtNetAmt.Text = vTaxResult.Net_Amount
+            txtNet.Text = vTaxResult.Net_Amount
+            txtDiscAmt.Text = vTaxResult.DiscountAmt
+            txtDis1.Text = vTaxResult.DiscountAmt
             ' The field now refers to the table returned by the calculation, not the one it held
             ' before.
-            DT_TaxGroupDetail = RTT.DT_TaxGroup_Return_Table
+            DT_TaxGroupDetail = vTaxResult.DT_TaxGroup_Return_Table
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
