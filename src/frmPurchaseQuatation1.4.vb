@@ -366,8 +366,8 @@ Partial Public Class frmPurchaseQuatation1
     End Sub
     Private Sub Add_Party()
         Dim Obj As New frmPartyInformation
-        Dim Ocr As New clsColor
-        Ocr.Set_Col(Obj)
+        Dim ocolor As New clsColor
+        ocolor.Set_Col(Obj)
         Obj.isShowDilog = True
         Obj.ShowDialog()
         Obj.Dispose()
@@ -386,12 +386,12 @@ Partial Public Class frmPurchaseQuatation1
 #End Region
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         ' The print form gets the same company and date range this form was opened with.
-        Dim Obv As New frm_SalesQuatation_Single
-        Obv.nCompCode = nCompCode
-        Obv.dED_Dt = dEd_date
-        Obv.dSt_Dt = dSt_date
-        Obv.ShowDialog()
-        Obv.Dispose()
+        Dim frmPrint As New frm_SalesQuatation_Single
+        frmPrint.nCompCode = nCompCode
+        frmPrint.dED_Dt = dEd_date
+        frmPrint.dSt_Dt = dSt_date
+        frmPrint.ShowDialog()
+        frmPrint.Dispose()
     End Sub
 
     Private Sub Label31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label31.Click
@@ -627,22 +627,22 @@ Partial Public Class frmPurchaseQuatation1
     ''' </summary>
     Private Sub txtSearchItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearchItem.KeyDown
         Try
-            Dim Dbj As New SearchItem
-            Dim Ocr As New clsColor
-            Ocr.Set_Col(Dbj)
-            Dbj.ShowDialog()
-            If Dbj.pbValid = True Then
+            Dim frmSearch As New SearchItem
+            Dim ocolor As New clsColor
+            ocolor.Set_Col(frmSearch)
+            frmSearch.ShowDialog()
+            If frmSearch.pbValid = True Then
                 If DT_Item.Rows.Count > 0 Then
                     ' The filter is built from the returned item code, so the code must be numeric
                     ' for the expression to parse.
-                    Dim RZ() As DataRow = DT_Item.Select("nItCode = " & Dbj.pnItCode, "nItCode")
-                    If RZ.Length > 0 Then
-                        cmbItemName.SelectedValue = Dbj.pnItCode
+                    Dim drItems() As DataRow = DT_Item.Select("nItCode = " & frmSearch.pnItCode, "nItCode")
+                    If drItems.Length > 0 Then
+                        cmbItemName.SelectedValue = frmSearch.pnItCode
                     End If
                 End If
-                cmbItemName.SelectedValue = Dbj.pnItCode
+                cmbItemName.SelectedValue = frmSearch.pnItCode
             End If
-            Dbj.Dispose()
+            frmSearch.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, , "Search Item")
         End Try
