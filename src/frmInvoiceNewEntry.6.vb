@@ -73,14 +73,14 @@ Partial Public Class frmInvoiceNewEntry
                         If GlbUnerStock = 0 Then
                             dsstock = objStock.Get_StockTable(.nItCode, DateTimePicker1.Value, DateTimePicker1.Value, GlbSalesStore, pnCompCode, 0)
                         End If
-                        Dim votlt As New clsTestDataSet
+                        Dim clsStopFlag As New clsTestDataSet
                         Dim vnStop As Integer = 0
                         ' The stop flag is read from the database rather than the cached master
                         ' row, so a stop set after the form loaded still applies. Null counts as
                         ' 0.
-                        If votlt.call_datset("Select isnull(nStop,0) as nStop from GenAGItemMaster where nItCode = " & .nItCode, " ", " ", 0) Then
-                            If votlt.TempDataset.Tables(0).Rows.Count > 0 Then
-                                vnStop = votlt.TempDataset.Tables(0).Rows(0).Item("nStop")
+                        If clsStopFlag.call_datset("Select isnull(nStop,0) as nStop from GenAGItemMaster where nItCode = " & .nItCode, " ", " ", 0) Then
+                            If clsStopFlag.TempDataset.Tables(0).Rows.Count > 0 Then
+                                vnStop = clsStopFlag.TempDataset.Tables(0).Rows(0).Item("nStop")
                             End If
                         End If
                         ' A stopped item, or one short of stock, is still added as a line. Only
