@@ -119,14 +119,14 @@ Public Class frmOrderItem
                             ' Stock is reset to 0 first, so a value from an earlier item does not
                             ' stay when no day-close row is found.
                             grdItem.Item(2, e.RowIndex).Value = 0
-                            Dim vcglass1 As New clsGetStockDetail
+                            Dim objStock As New clsGetStockDetail
                             Dim vcStktb As New DSMaterialManagement
                             ' The stock check applies only when GlbUnerStock is 0. If the closing
                             ' quantity is below the row's quantity, OK & KOT is disabled until a
                             ' later check on an item with enough stock enables it again. For
                             ' example, closing 3 and quantity 5 disables it.
                             If MdlParameter.GlbUnerStock = 0 Then
-                                vcStktb = vcglass1.Get_StockTable(.nItCode, pdDate, pdDate, MdlParameter.GlbSalesStore, pnCompCode, 0)
+                                vcStktb = objStock.Get_StockTable(.nItCode, pdDate, pdDate, MdlParameter.GlbSalesStore, pnCompCode, 0)
                                 If vcStktb.Gen_DayClose.Count > 0 Then
                                     cmdOKKOT.Enabled = True
                                     grdItem.Item(2, e.RowIndex).Value = vcStktb.Gen_DayClose(0).nCloseQty
@@ -180,10 +180,10 @@ Public Class frmOrderItem
                                 grdItem.Item(12, e.RowIndex).Value = .nACCGST
                                 grdItem.Item(13, e.RowIndex).Value = .nACCess
 
-                                Dim vcglass1 As New clsGetStockDetail
+                                Dim objStock As New clsGetStockDetail
                                 Dim vcStktb As New DSMaterialManagement
                                 If MdlParameter.GlbUnerStock = 0 Then
-                                    vcStktb = vcglass1.Get_StockTable(.nItCode, pdDate, pdDate, MdlParameter.GlbSalesStore, pnCompCode, 0)
+                                    vcStktb = objStock.Get_StockTable(.nItCode, pdDate, pdDate, MdlParameter.GlbSalesStore, pnCompCode, 0)
                                     If vcStktb.Gen_DayClose.Count > 0 Then
                                         cmdOKKOT.Enabled = True
                                         grdItem.Item(2, e.RowIndex).Value = vcStktb.Gen_DayClose(0).nCloseQty
@@ -280,10 +280,10 @@ Public Class frmOrderItem
                             grdItem.Item(3, e.RowIndex).Value = .cItName
                             grdItem.Item(4, e.RowIndex).Value = .nPrice
                             grdItem.Item(2, e.RowIndex).Value = 0
-                            Dim vcglass1 As New clsGetStockDetail
+                            Dim objStock As New clsGetStockDetail
                             Dim vcStktb As New DSMaterialManagement
                             If MdlParameter.GlbUnerStock = 0 Then
-                                vcStktb = vcglass1.Get_StockTable(.nItCode, pdDate, pdDate, MdlParameter.GlbSalesStore, pnCompCode, 0)
+                                vcStktb = objStock.Get_StockTable(.nItCode, pdDate, pdDate, MdlParameter.GlbSalesStore, pnCompCode, 0)
                                 If vcStktb.Gen_DayClose.Count > 0 Then
                                     cmdOKKOT.Enabled = True
                                     grdItem.Item(2, e.RowIndex).Value = vcStktb.Gen_DayClose(0).nCloseQty
@@ -306,14 +306,14 @@ Public Class frmOrderItem
     End Sub
     Private Sub Fill_StoreStock(ByVal vnItCode As Integer)
         Try
-            Dim vcglass1 As New clsGetStockDetail
+            Dim objStock As New clsGetStockDetail
             Dim vcStktb As New DSMaterialManagement
             ' Each listed store gets its closing stock for pdDate in nStk1. Any error is reported
             ' under "Fill Other Store", and the stores after it keep their old values.
             For vni As Integer = 0 To DssoDetail1.GenSalesStore1.Count - 1
                 With DssoDetail1.GenSalesStore1(vni)
                     vcStktb = New DSMaterialManagement
-                    vcStktb = vcglass1.Get_StockTable(vnItCode, pdDate, pdDate, .nSellStore, pnCompCode, 0)
+                    vcStktb = objStock.Get_StockTable(vnItCode, pdDate, pdDate, .nSellStore, pnCompCode, 0)
                     If vcStktb.Gen_DayClose.Count > 0 Then .nStk1 = vcStktb.Gen_DayClose(0).nCloseQty
                 End With
             Next
