@@ -256,10 +256,10 @@ Public Class frmInvoice
             Me.DsMaterialManagement1.Gen_TortaLioConsumtionItem.AcceptChanges()
             Me.DsMaterialManagement1.Gen_TortaLioConsumtionMast.Clear()
             Me.DsMaterialManagement1.Gen_TortaLioConsumtionMast.AcceptChanges()
-            Dim cHsh As Double = 0D
+            Dim vnConsumtion As Double = 0D
             Dim l2 As Integer = 0
             Dim cQuery As String = ""
-            Dim odts5 As New clsTestDataSet
+            Dim clsBom As New clsTestDataSet
             For l1 = 0 To Me.DssoDetail1.Gen_AGInvItem.Count - 1
                 If Me.DssoDetail1.Gen_AGInvItem(l1).RowState <> DataRowState.Deleted Then
                     ' Every remaining line is stamped with the invoice code before the items are
@@ -269,21 +269,21 @@ Public Class frmInvoice
                     ' can be read back from @vnOut and used for that line's ingredient rows.
                     Me.DsMaterialManagement1.Gen_TortaLioConsumtionMast.AddGen_TortaLioConsumtionMastRow(nInvCode, Me.DssoDetail1.Gen_AGInvItem(l1).nItCode, Me.DssoDetail1.Gen_AGInvItem(l1).nQty)
                     Gen_TortaLioConsumtionMastTableAdapter1.Update(Me.DsMaterialManagement1.Gen_TortaLioConsumtionMast)
-                    cHsh = 0D
-                    cHsh = Gen_TortaLioConsumtionMastTableAdapter1.Adapter.InsertCommand.Parameters("@vnOut").Value
+                    vnConsumtion = 0D
+                    vnConsumtion = Gen_TortaLioConsumtionMastTableAdapter1.Adapter.InsertCommand.Parameters("@vnOut").Value
                     ' Each recipe ingredient's quantity is multiplied by the dish quantity, so 0.2
                     ' per plate with 3 plates gives 0.6. The query runs on the save connection and
                     ' transaction so it sees this save's uncommitted rows.
-                    cQuery = "SELECT " & cHsh & " as nConsumtion, nItMCode as nItCode,(nQty *" & Me.DssoDetail1.Gen_AGInvItem(l1).nQty & " ) as nQty  FROM GenTortaLioBOM where nItCode = " & Me.DssoDetail1.Gen_AGInvItem(l1).nItCode
-                    odts5 = New clsTestDataSet
-                    If (odts5.call_datset_withConn(conn.Business_conn, SqlTrn, cQuery, " ", " ", 0)) Then
-                        For l2 = 0 To odts5.TempDataset.Tables(0).Rows.Count - 1
-                            Me.DsMaterialManagement1.Gen_TortaLioConsumtionItem.AddGen_TortaLioConsumtionItemRow(cHsh, odts5.TempDataset.Tables(0).Rows(l2).Item("nItCode"), odts5.TempDataset.Tables(0).Rows(l2).Item("nQty"))
+                    cQuery = "SELECT " & vnConsumtion & " as nConsumtion, nItMCode as nItCode,(nQty *" & Me.DssoDetail1.Gen_AGInvItem(l1).nQty & " ) as nQty  FROM GenTortaLioBOM where nItCode = " & Me.DssoDetail1.Gen_AGInvItem(l1).nItCode
+                    clsBom = New clsTestDataSet
+                    If (clsBom.call_datset_withConn(conn.Business_conn, SqlTrn, cQuery, " ", " ", 0)) Then
+                        For l2 = 0 To clsBom.TempDataset.Tables(0).Rows.Count - 1
+                            Me.DsMaterialManagement1.Gen_TortaLioConsumtionItem.AddGen_TortaLioConsumtionItemRow(vnConsumtion, clsBom.TempDataset.Tables(0).Rows(l2).Item("nItCode"), clsBom.TempDataset.Tables(0).Rows(l2).Item("nQty"))
                         Next
                     Else
                         ' A failed recipe query aborts the save, and the catch rolls back the
                         ' whole bill.
-                        Throw New Exception(odts5.cErr_msg)
+                        Throw New Exception(clsBom.cErr_msg)
                     End If
 
                     Gen_TortaLioConsumtionItemTableAdapter1.Update(Me.DsMaterialManagement1.Gen_TortaLioConsumtionItem)
