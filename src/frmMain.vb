@@ -1128,11 +1128,9 @@ Public Class frmMain
             ' written to the invoices.
             ncmd.Parameters.Add(New SqlParameter("@vnOut", SqlDbType.BigInt)).Direction = ParameterDirection.Output
             ncmd.ExecuteNonQuery()
-            Dim nBoy As Long
             ' If no identity comes back, only the batch row is committed and no invoice is
             ' stamped.
             If ncmd.Parameters("@vnOut").Value > 0 Then
-                nBoy = ncmd.Parameters("@vnOut").Value
                 Sql = " Update Gen_AGInvMast set nBatchNo=  " & ncmd.Parameters("@vnOut").Value & " ,nClose = 1 Where nBatchNo is null " & _
                     " and isnull(nClose,0) = 0 and nUserID = " & GlbUserCode
                 ncmd.CommandText = Sql
