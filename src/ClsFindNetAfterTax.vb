@@ -54,7 +54,7 @@ Public Class ClsFindNetAfterTax
         Dim cObjClsRecNo As clsRowFunctions
         Dim lTaxRecNo As Integer
         Dim DT_FrmlTbl As New DataTable
-        Dim AddNRAddRecNoLst, LAddRecNo, lInclOthers, MAddRecNo As Integer
+        Dim nSAddCount, LAddRecNo, lInclOthers, MAddRecNo As Integer
         Dim SAddLst() As Integer
         Dim lNotConsider As Boolean
         Dim pActualCost, reStockcost, repActcost, nTaxTotal, gCost As Double
@@ -78,7 +78,7 @@ Public Class ClsFindNetAfterTax
         '-------------------------
 
         LAddRecNo = -1 : lInclOthers = -1 : MAddRecNo = -1
-        AddNRAddRecNoLst = 0
+        nSAddCount = 0
         ReDim SAddLst(0)
         SAddLst(0) = -1
 
@@ -95,9 +95,9 @@ Public Class ClsFindNetAfterTax
                         cObjClsRecNo.DT_table = DT_FrmlTbl
                         MAddRecNo = cObjClsRecNo.Get_Recno("cCalc", "$")
                         If MAddRecNo > -1 Then
-                            ReDim Preserve SAddLst(AddNRAddRecNoLst)
-                            SAddLst(AddNRAddRecNoLst) = DT_Cost.Rows(ctr).Item("nTaxCode")
-                            AddNRAddRecNoLst = AddNRAddRecNoLst + 1
+                            ReDim Preserve SAddLst(nSAddCount)
+                            SAddLst(nSAddCount) = DT_Cost.Rows(ctr).Item("nTaxCode")
+                            nSAddCount = nSAddCount + 1
                         End If
                     End If
                 End If
@@ -244,7 +244,7 @@ Public Class ClsFindNetAfterTax
         Dim cObjClsRecNo As clsRowFunctions
         Dim lTaxRecNo As Integer
         Dim DT_FrmlTbl As New DataTable
-        Dim AddNRAddRecNoLst, LAddRecNo, lInclOthers, MAddRecNo As Integer
+        Dim nSAddCount, LAddRecNo, lInclOthers, MAddRecNo As Integer
         Dim SAddLst() As Integer
         Dim lNotConsider As Boolean
         Dim pActualCost, reStockcost, repActcost, nTaxTotal, gCost As Double
@@ -268,7 +268,7 @@ Public Class ClsFindNetAfterTax
         '-------------------------
 
         LAddRecNo = -1 : lInclOthers = -1 : MAddRecNo = -1
-        AddNRAddRecNoLst = 0
+        nSAddCount = 0
         ReDim SAddLst(0)
         SAddLst(0) = -1
 
@@ -285,9 +285,9 @@ Public Class ClsFindNetAfterTax
                         cObjClsRecNo.DT_table = DT_FrmlTbl
                         MAddRecNo = cObjClsRecNo.Get_Recno("cCalc", "$")
                         If MAddRecNo > -1 Then
-                            ReDim Preserve SAddLst(AddNRAddRecNoLst)
-                            SAddLst(AddNRAddRecNoLst) = DT_Cost.Rows(ctr).Item("nTaxCode")
-                            AddNRAddRecNoLst = AddNRAddRecNoLst + 1
+                            ReDim Preserve SAddLst(nSAddCount)
+                            SAddLst(nSAddCount) = DT_Cost.Rows(ctr).Item("nTaxCode")
+                            nSAddCount = nSAddCount + 1
                         End If
                     End If
                 End If
@@ -417,7 +417,7 @@ Public Class ClsFindNetAfterTax
 
         Dim cObjClsRecNo As clsRowFunctions
         Dim lTaxRecNo As Integer
-        Dim AddNRAddRecNoLst, LAddRecNo, lInclOthers, AddRecNo, MAddRecNo As Integer
+        Dim nSAddCount, LAddRecNo, lInclOthers, AddRecNo, MAddRecNo As Integer
         Dim SAddLst() As Integer
         Dim lNotConsider As Boolean
         Dim pActualCost, bCost, repActcost, nTaxTotal, pBasicCost As Double
@@ -569,7 +569,7 @@ Public Class ClsFindNetAfterTax
             pActualCost = nNetamtall
             bCost = nNetamtall
             LAddRecNo = -1 : lInclOthers = -1 : AddRecNo = -1 : MAddRecNo = -1
-            AddNRAddRecNoLst = 0
+            nSAddCount = 0
             ReDim SAddLst(0)
             SAddLst(0) = -1
 
@@ -586,9 +586,9 @@ Public Class ClsFindNetAfterTax
                             cObjClsRecNo.DT_table = DT_FrmlTbl
                             MAddRecNo = cObjClsRecNo.Get_Recno("cCalc", "$")
                             If MAddRecNo > -1 Then
-                                ReDim Preserve SAddLst(AddNRAddRecNoLst)
-                                SAddLst(AddNRAddRecNoLst) = Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("nTaxCode")
-                                AddNRAddRecNoLst = AddNRAddRecNoLst + 1
+                                ReDim Preserve SAddLst(nSAddCount)
+                                SAddLst(nSAddCount) = Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("nTaxCode")
+                                nSAddCount = nSAddCount + 1
                             End If
                         End If
                     End If
@@ -791,7 +791,7 @@ Public Class ClsFindNetAfterTax
 
         Dim cObjClsRecNo As clsRowFunctions
         Dim lTaxRecNo As Integer
-        Dim AddNRAddRecNoLst, LAddRecNo, lInclOthers, AddRecNo, MAddRecNo As Integer
+        Dim nSAddCount, LAddRecNo, lInclOthers, AddRecNo, MAddRecNo As Integer
         Dim SAddLst() As Integer
         Dim lNotConsider As Boolean
         Dim pActualCost, bCost, repActcost, nTaxTotal, pBasicCost As Double
@@ -901,7 +901,7 @@ Public Class ClsFindNetAfterTax
             pActualCost = nNetamtall
             bCost = nNetamtall
             LAddRecNo = -1 : lInclOthers = -1 : AddRecNo = -1 : MAddRecNo = -1
-            AddNRAddRecNoLst = 0
+            nSAddCount = 0
             ReDim SAddLst(0)
             SAddLst(0) = -1
 
@@ -918,9 +918,9 @@ Public Class ClsFindNetAfterTax
                             cObjClsRecNo.DT_table = DT_FrmlTbl
                             MAddRecNo = cObjClsRecNo.Get_Recno("cCalc", "$")
                             If MAddRecNo > -1 Then
-                                ReDim Preserve SAddLst(AddNRAddRecNoLst)
-                                SAddLst(AddNRAddRecNoLst) = Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("nTaxCode")
-                                AddNRAddRecNoLst = AddNRAddRecNoLst + 1
+                                ReDim Preserve SAddLst(nSAddCount)
+                                SAddLst(nSAddCount) = Tax_Table.DT_TaxGroup_Table.Rows(RowC).Item("nTaxCode")
+                                nSAddCount = nSAddCount + 1
                             End If
                         End If
                     End If
