@@ -605,17 +605,17 @@ Public Class frmPartyInformation
             ' list selection as it is.
             If Char.IsLetterOrDigit(Chr(e.KeyValue)) Then
                 Dim vnCnt As Double = 0
-                Dim Lstn As Integer
-                While Lstn <= (DT_List_Party.Rows.Count - 1)
+                Dim vnRow As Integer
+                While vnRow <= (DT_List_Party.Rows.Count - 1)
                     ' The match is a case-insensitive prefix test on the trimmed text. Because the
                     ' table is ordered by cPartyName, the first hit is the alphabetically first
                     ' party. For example, typing "ab" selects the first name starting with "AB".
                     ' If nothing matches, the selection is unchanged.
-                    If UCase(Strings.Left(DT_List_Party.Rows(Lstn)("cPartyName"), Me.TxtPartyName.Text.Trim.Length)) = UCase(Me.TxtPartyName.Text.Trim) Then
-                        LstParty.SelectedIndex = LstParty.FindString(DT_List_Party.Rows(Lstn)("cPartyName"))
+                    If UCase(Strings.Left(DT_List_Party.Rows(vnRow)("cPartyName"), Me.TxtPartyName.Text.Trim.Length)) = UCase(Me.TxtPartyName.Text.Trim) Then
+                        LstParty.SelectedIndex = LstParty.FindString(DT_List_Party.Rows(vnRow)("cPartyName"))
                         Exit While
                     End If
-                    Lstn = Lstn + 1
+                    vnRow = vnRow + 1
                 End While
             End If
         End If

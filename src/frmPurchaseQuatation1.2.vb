@@ -259,11 +259,11 @@ Partial Public Class frmPurchaseQuatation1
     ''' </summary>
     Private Sub Set_item(Optional ByVal vnItCode As Integer = 0)
 
-        Dim Di_Cn As Integer = 0
+        Dim vnRow As Integer = 0
 
-        For Di_Cn = 0 To DT_Item.Rows.Count - 1
+        For vnRow = 0 To DT_Item.Rows.Count - 1
 
-            If DT_Item.Rows(Di_Cn).Item("nItCode") = vnItCode Then
+            If DT_Item.Rows(vnRow).Item("nItCode") = vnItCode Then
 
                 Dim VO_Stock As New clsGetStockDetail, DS_Stock As New DSMaterialManagement, Dt_Obj As clsTestDataSet
                 DS_Stock = VO_Stock.Get_StockTable(vnItCode, GlbPreviousDayClose, txtQuatDate.Value, GlbSalesStore, nCompCode, 1)
@@ -275,8 +275,8 @@ Partial Public Class frmPurchaseQuatation1
                     txtStock1.Text = DS_Stock.Gen_DayClose(0).nCloseQty
                 End If
 
-                txtItemDesc.Text = DT_Item.Rows(Di_Cn).Item("cItDesc")
-                txtUnit.Text = DT_Item.Rows(Di_Cn).Item("cItUnit")
+                txtItemDesc.Text = DT_Item.Rows(vnRow).Item("cItDesc")
+                txtUnit.Text = DT_Item.Rows(vnRow).Item("cItUnit")
 
                 Dt_Obj = New clsTestDataSet
 
