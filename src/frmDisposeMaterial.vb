@@ -32,13 +32,13 @@ Public Class frmDisposeMaterial
     End Sub
     Private Sub fill_Store()
         Try
-            Dim Strthis As String = "Select * from GenSalesStore " & _
+            Dim StrSql As String = "Select * from GenSalesStore " & _
                                     "where isnull(nActive,0) = 0 " & _
                                     IIf(GlbSalesStore > 0, " and nSellStore = " & GlbSalesStore, "") & _
                                     " Order by cSellStoreName "
             DsMaterialManagement1.GenSalesStore.Clear()
             DsMaterialManagement1.GenSalesStore.AcceptChanges()
-            Fill_Adp(Strthis, DsMaterialManagement1.GenSalesStore.TableName)
+            Fill_Adp(StrSql, DsMaterialManagement1.GenSalesStore.TableName)
             DsMaterialManagement1.GenSalesStore.AcceptChanges()
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill Store")
@@ -70,14 +70,14 @@ Public Class frmDisposeMaterial
             ' Commit the grid's pending edit into its row first, so the stock check and the Update
             ' see the last value typed.
             Me.BindingContext(DsMaterialManagement1, "GenTortaLio_MatDispo").EndCurrentEdit()
-            Dim CStorck As New clsGetStockDetail
+            Dim clsStock As New clsGetStockDetail
             Dim DsStock As New DSMaterialManagement
             ' Every row is checked before anything is written; the first short row disables Save
             ' and ends the save with nothing stored.
             For Each Row As DSMaterialManagement.GenTortaLio_MatDispoRow In DsMaterialManagement1.GenTortaLio_MatDispo
                 DsStock = New DSMaterialManagement
-                CStorck = New clsGetStockDetail
-                DsStock = CStorck.Get_StockTable(Row.nItCode, DateTimePicker1.Value, DateTimePicker1.Value, cmbStore.SelectedValue, pnCompCode, 0)
+                clsStock = New clsGetStockDetail
+                DsStock = clsStock.Get_StockTable(Row.nItCode, DateTimePicker1.Value, DateTimePicker1.Value, cmbStore.SelectedValue, pnCompCode, 0)
                 ' When no day-close row comes back for the item, no stock check is made and the
                 ' row is accepted.
                 Dim nTotQty As Decimal = 0
@@ -134,9 +134,9 @@ Public Class frmDisposeMaterial
                 cellcombo = grdItem.Item(0, e.RowIndex)
                 If Not IsDBNull(cellcombo.Value) AndAlso cellcombo.Value IsNot Nothing Then
                     If cellcombo.Value > 0 Then
-                        Dim CStorck As New clsGetStockDetail
+                        Dim clsStock As New clsGetStockDetail
                         Dim DsStock As New DSMaterialManagement
-                        DsStock = CStorck.Get_StockTable(cellcombo.Value, DateTimePicker1.Value, DateTimePicker1.Value, cmbStore.SelectedValue, pnCompCode, 0)
+                        DsStock = clsStock.Get_StockTable(cellcombo.Value, DateTimePicker1.Value, DateTimePicker1.Value, cmbStore.SelectedValue, pnCompCode, 0)
                         If DsStock.Gen_DayClose.Count > 0 Then
                             If DsStock.Gen_DayClose.Item(0).nCloseQty < grdItem.Item(1, e.RowIndex).Value Then
                                 cmdSave.Enabled = False
