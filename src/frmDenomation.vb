@@ -46,10 +46,10 @@ Public Class frmDenomation
                         End With
                     Next
 
-                    Dim lOb As New clsTestDataSet
+                    Dim lo_Query As New clsTestDataSet
                     ' Existing rows for this invoice are deleted first, so saving again replaces
                     ' the counts instead of adding to them.
-                    lOb.ExecuteCommand(lcon1.Business_conn, Trn, "Delete from Gen_AGInvDenomation where nInvCode = " & CLng(lblInvNo.Text), " ", " ", 0)
+                    lo_Query.ExecuteCommand(lcon1.Business_conn, Trn, "Delete from Gen_AGInvDenomation where nInvCode = " & CLng(lblInvNo.Text), " ", " ", 0)
                     Gen_AGInvDenomationTableAdapter1.Connection = lcon1.Business_conn
                     Gen_AGInvDenomationTableAdapter1.Transaction = Trn
                     Gen_AGInvDenomationTableAdapter1.Update(DssoDetail1.Gen_AGInvDenomation)

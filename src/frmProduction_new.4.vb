@@ -188,7 +188,7 @@ Partial Public Class frmProduction_new
                 ' Only the date part is compared, and both limits are inclusive.
                 If dtpDate.Value.Date >= dST_Date.Date And dtpDate.Value.Date <= dED_Date.Date Then
                     Dim Production As New clsProduction
-                    Dim gdn As New clsGodown
+                    Dim clsGdn As New clsGodown
                     If ADDEDIT = False Then
                         ' Each step throws on failure so that the Catch rolls back everything done
                         ' so far. The order number used by the later steps comes from
@@ -197,7 +197,7 @@ Partial Public Class frmProduction_new
                         If Production.Update_Production(Business_conn.Business_conn, SqlTrn, 0, DSItemDetail.Tables(0), dST_Date, dED_Date, 0, 0, Val(txtIndent.Text), dtpDate.Value.Date, txtOrderNo.Text, "", txtComment.Text, nCompCode, cmbFactory.SelectedValue, 0, "") = False Then Throw New Exception("Updation Fail")
                         If Production.Update_MatInfo(Business_conn.Business_conn, SqlTrn, 0, DSMItemDetail.Tables(0), 0, Production.pnProOrder_No, cmbItemCode.SelectedValue, dtpDate.Value) = False Then Throw New Exception("Material Updation Fail")
                         If UpStock.Update_Stock(Business_conn.Business_conn, SqlTrn, 0, DT_Qty1, 1, Production.pnProOrder_No, 1) = False Then Throw New Exception("Stock Updation of Material Fail")
-                        If gdn.Update_Godown_Trn(Business_conn.Business_conn, SqlTrn, 0, DT_Qty1, nCompCode, Production.pnProOrder_No, 0, False) = False Then Throw New Exception("Godown Trnasction of Material Fail")
+                        If clsGdn.Update_Godown_Trn(Business_conn.Business_conn, SqlTrn, 0, DT_Qty1, nCompCode, Production.pnProOrder_No, 0, False) = False Then Throw New Exception("Godown Trnasction of Material Fail")
                         Dim Cmd As New SqlClient.SqlCommand
                         Cmd.Connection = Business_conn.Business_conn
                         Cmd.Transaction = SqlTrn
@@ -222,7 +222,7 @@ Partial Public Class frmProduction_new
                         If Production.Update_MatInfo(Business_conn.Business_conn, SqlTrn, 1, DSMItemDetail.Tables(0), 0, vnProOrno, cmbItemCode.SelectedValue, dtpDate.Value.Date) = False Then Throw New Exception("Material Updation Fail")
 
                         If UpStock.Update_Stock(Business_conn.Business_conn, SqlTrn, 1, DT_Qty1, 0, Production.pnProOrder_No, 1) = False Then Throw New Exception("Stock Updation of Material Fail")
-                        If gdn.Update_Godown_Trn(Business_conn.Business_conn, SqlTrn, 1, DT_Qty1, nCompCode, Production.pnProOrder_No, 0, False) = False Then Throw New Exception("Godown Trnasction of Material fail")
+                        If clsGdn.Update_Godown_Trn(Business_conn.Business_conn, SqlTrn, 1, DT_Qty1, nCompCode, Production.pnProOrder_No, 0, False) = False Then Throw New Exception("Godown Trnasction of Material fail")
                         SqlTrn.Commit()
 
                     End If

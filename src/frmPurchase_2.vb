@@ -39,7 +39,7 @@ Partial Public Class frmPurchase
                       " Gen_PurchaseItem_Quat as Gen_PurchaseItem_Pur ON GenItemMaster.nItCode = " & _
                       " Gen_PurchaseItem_Pur.nItCode where  Gen_PurchaseItem_Pur.nQuat_No in(" & Condstr & ") "
 
-                Dim loLis As New clsList_Item
+                Dim loList As New clsList_Item
 
                 Dim ColUcode As New DataGridTextBoxColumn
                 With ColUcode
@@ -105,17 +105,17 @@ Partial Public Class frmPurchase
                 Dcol(5) = ColItUnit
                 Dcol(6) = ColQty
 
-                loLis.cFiltCol = "nPOrd_No"
+                loList.cFiltCol = "nPOrd_No"
                 Dim lcFilt As String = ""
 
                 lcFilt = "Purchase Order"
 
-                loLis.List_call(lsSql, sqlstr, 4, lcFilt, Dcol(0), Dcol(1), Dcol(2), Dcol(3), Dcol(4), Dcol(5), Dcol(6))
+                loList.List_call(lsSql, sqlstr, 4, lcFilt, Dcol(0), Dcol(1), Dcol(2), Dcol(3), Dcol(4), Dcol(5), Dcol(6))
                 ' Nothing further happens unless the list returns a positive nUcode.
-                If loLis.nUcode > 0 Then
+                If loList.nUcode > 0 Then
                     ' Items are filled before the master lookup, so they stay on screen even when
                     ' the lookup below fails.
-                    fill_item(loLis.nUcode)
+                    fill_item(loList.nUcode)
                     Dim loDs1 As New clsTestDataSet
 
                     Dim lsSql1 As String = "SELECT Gen_PurchaseMast_Quat.nUcode as nUcode,Gen_PurchaseMast_Quat.dDate as dDate, " & _
@@ -126,7 +126,7 @@ Partial Public Class frmPurchase
                      " GenPartyInfo,GenPartyContact where " & _
                      " Gen_PurchaseMast_Quat.nPartyCode = GenPartyInfo.nPartyCode  And " & _
                      " GenPartyContact.nPContCode = Gen_PurchaseMast_Quat.nContCode And " & _
-                     " Gen_PurchaseMast_Quat.nCompCode = " & pnCompCode & " and Gen_PurchaseMast_Quat.nUcode = " & loLis.nUcode & " Order by Gen_PurchaseMast_Quat.nComp_Srno"
+                     " Gen_PurchaseMast_Quat.nCompCode = " & pnCompCode & " and Gen_PurchaseMast_Quat.nUcode = " & loList.nUcode & " Order by Gen_PurchaseMast_Quat.nComp_Srno"
 
                     If loDs1.call_datset(lsSql1, " ", " ", 0) Then
                         If loDs1.TempDataset.Tables(0).Rows.Count > 0 Then
@@ -137,7 +137,7 @@ Partial Public Class frmPurchase
                             Fill_ContInfo()
                             ' The box receives the quotation's nUcode, not the nComp_Srno shown as
                             ' Order No. in the list.
-                            txtOrderNo.Text = loLis.nUcode
+                            txtOrderNo.Text = loList.nUcode
 
 
                         Else

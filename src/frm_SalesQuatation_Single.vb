@@ -157,10 +157,10 @@ Public Class frm_SalesQuatation_Single
 
             Rpt.SetParameterValue("cGSTNo", MdlParameter.GlbGSTNo)
 
-            Dim Am As New clsAmounttoWord
+            Dim objWord As New clsAmounttoWord
             ' The words use the total rounded to whole rupees, but nNetTotal gets the unrounded
             ' sum. Math.Round rounds halves to even, so 212.50 reads as 212.
-            Rpt.SetParameterValue("cAmountinWord", Am.ConvertWord(Math.Round(nAmount, 0), "Rs.", "Paise"))
+            Rpt.SetParameterValue("cAmountinWord", objWord.ConvertWord(Math.Round(nAmount, 0), "Rs.", "Paise"))
             Rpt.SetParameterValue("nNetTotal", nAmount)
             Crv1.ReportSource = Rpt
             Crv1.Show()
