@@ -607,8 +607,8 @@ Partial Public Class frmPurchaseQuatation1
 
     Private Sub frmSalesQuatation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Refresh_Form()
-        Dim vbVariable As New clsColor
-        vbVariable.Set_Col(Me)
+        Dim ocolor As New clsColor
+        ocolor.Set_Col(Me)
 
     End Sub
 

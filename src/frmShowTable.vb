@@ -183,8 +183,8 @@ Public Class frmShowTable
     Private Sub Call_table(ByVal vnTable As Integer)
         Try
             Dim frm As New frmOrderItem
-            Dim vnclrclass As New clsColor
-            vnclrclass.Set_Col(frm)
+            Dim ocolor As New clsColor
+            ocolor.Set_Col(frm)
             frm.vnCodeName = vnCodeName
 
 
