@@ -658,10 +658,10 @@ Public Class frmMain
     End Sub
     Private Sub cmdBOM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBOM.Click
         Try
-            Dim objculadd As New frmBOM
-            objculadd.MdiParent = Me
-            clscol.Set_Col(objculadd)
-            objculadd.Show()
+            Dim ofrmBOM As New frmBOM
+            ofrmBOM.MdiParent = Me
+            clscol.Set_Col(ofrmBOM)
+            ofrmBOM.Show()
         Catch ex As Exception
             MsgBox(ex.Message, , "BOM")
         End Try
@@ -692,15 +692,15 @@ Public Class frmMain
 
     Private Sub purchase_Inw()
         Try
-            Dim frmculcat As New frmPurchase
-            frmculcat.MdiParent = Me
-            frmculcat.pnCompCode = pnCompCode
-            frmculcat.vdST_DT = pdST_DT
-            frmculcat.vdED_DT = pdED_DT
-            frmculcat.WindowState = FormWindowState.Maximized
-            clscol.Set_Col(frmculcat)
+            Dim frmPurInw As New frmPurchase
+            frmPurInw.MdiParent = Me
+            frmPurInw.pnCompCode = pnCompCode
+            frmPurInw.vdST_DT = pdST_DT
+            frmPurInw.vdED_DT = pdED_DT
+            frmPurInw.WindowState = FormWindowState.Maximized
+            clscol.Set_Col(frmPurInw)
 
-            frmculcat.Show()
+            frmPurInw.Show()
         Catch ex As Exception
             MsgBox(ex.Message, , "Purchase ORder")
         End Try
@@ -1029,14 +1029,14 @@ Public Class frmMain
 
     Private Sub cmdTableWise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTableWise.Click
         Try
-            Dim TAB As New frmShowTable
-            clscol.Set_Col(TAB)
-            TAB.MdiParent = Me
-            TAB.pdED_DT = pdED_DT
-            TAB.pdST_DT = pdST_DT
-            TAB.pnCompCode = pnCompCode
-            TAB.WindowState = FormWindowState.Maximized
-            TAB.Show()
+            Dim ofrmTable As New frmShowTable
+            clscol.Set_Col(ofrmTable)
+            ofrmTable.MdiParent = Me
+            ofrmTable.pdED_DT = pdED_DT
+            ofrmTable.pdST_DT = pdST_DT
+            ofrmTable.pnCompCode = pnCompCode
+            ofrmTable.WindowState = FormWindowState.Maximized
+            ofrmTable.Show()
         Catch ex As Exception
             MsgBox(ex.Message, , "Table Wise")
         End Try
