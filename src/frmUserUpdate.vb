@@ -100,7 +100,7 @@ Public Class frmUserUpdate
     End Sub
     Dim Trn As SqlTransaction
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles cmdSave.Click
-        Dim MsgorNot As Integer = 1
+        Dim vnRollback As Integer = 1
         Dim oCnn As GeneralConnection
 
         oCnn = New GeneralConnection
@@ -133,20 +133,20 @@ Public Class frmUserUpdate
                 Me.GenTortaLioUserRightsTableAdapter1.Update(Me.DsUserDetail1.GenTortaLioUserRights)
             Else
                 Me.Gen_TortaLioUserTableAdapter1.Update(Me.DsUserDetail1.Gen_TortaLioUser)
-                Dim vnCocde As Long = 0
-                vnCocde = Me.Gen_TortaLioUserTableAdapter1.Adapter.InsertCommand.Parameters("@vnOut").Value
+                Dim vnUserCode As Long = 0
+                vnUserCode = Me.Gen_TortaLioUserTableAdapter1.Adapter.InsertCommand.Parameters("@vnOut").Value
                 Dim ii As Long
                 For ii = 0 To Me.DsUserDetail1.GenTortaLioUserRights.Count - 1
-                    Me.DsUserDetail1.GenTortaLioUserRights(ii).nUserCode = vnCocde
+                    Me.DsUserDetail1.GenTortaLioUserRights(ii).nUserCode = vnUserCode
                 Next
                 Me.GenTortaLioUserRightsTableAdapter1.Update(Me.DsUserDetail1.GenTortaLioUserRights)
             End If
             Trn.Commit()
-            MsgorNot = 0
+            vnRollback = 0
             MsgBox("Updated")
             Call Refresh_form()
         Catch ex As Exception
-            If MsgorNot = 1 Then
+            If vnRollback = 1 Then
                 Trn.Rollback()
             End If
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Save Click")
