@@ -196,14 +196,10 @@ Public Class frmUserUpdate
             Me.DsUserDetail1.GenTortaLioUserRights.AcceptChanges()
             Dim datS As New clsTestDataSet
             If datS.call_datset(sSql, " ", " ", 0) = True Then
-                Dim TestDT As DataTable
-                TestDT = datS.TempDataset.Tables(0)
-
                 Dim vnI As Integer = 0
                 For vnI = 0 To datS.TempDataset.Tables(0).Rows.Count - 1
                     Me.DsUserDetail1.GenTortaLioUserRights.AddGenTortaLioUserRightsRow(0, 0, "", datS.TempDataset.Tables(0).Rows(vnI).Item("nMenuNo"), 0, datS.TempDataset.Tables(0).Rows(vnI).Item("cMenu"))
                 Next
-                TestDT = Nothing
             End If
 
             txtUserName.Focus()
