@@ -208,7 +208,7 @@ Partial Public Class frmProduction_new
         Dim vcSqlstr1 As String
         Dim ConQty As Double
 
-        Dim O_DBL As New clsTestDataSet
+        Dim clsBom As New clsTestDataSet
         Dim vnItMaterial As String
 
 
@@ -244,25 +244,25 @@ Partial Public Class frmProduction_new
             & "INNER JOIN GenAGItemMaster as GenItemMaster ON  GenBOM.nItMCode = GenItemMaster.nItCode  " _
             & "Where GenBOM.nItCode = " & vnItCode & " " _
             & "ORDER BY GenItemMaster.cItName "
-        O_DBL.call_datset(vcSqlstr, " ", " ", 0)
+        clsBom.call_datset(vcSqlstr, " ", " ", 0)
         vnUnsufficient = 0
-        If O_DBL.TempDataset.Tables(0).Rows.Count > 0 Then
+        If clsBom.TempDataset.Tables(0).Rows.Count > 0 Then
             ' The list starts with "0" so it is never empty and each material code follows a
             ' comma, e.g. "0,12,15" for materials 12 and 15.
             vnItMaterial = "0"
-            For n = 0 To O_DBL.TempDataset.Tables(0).Rows.Count - 1
-                vnItMaterial = vnItMaterial & "," & O_DBL.TempDataset.Tables(0).Rows(n).Item("nIt_MCode")
+            For n = 0 To clsBom.TempDataset.Tables(0).Rows.Count - 1
+                vnItMaterial = vnItMaterial & "," & clsBom.TempDataset.Tables(0).Rows(n).Item("nIt_MCode")
             Next
             ' Stock for all listed materials is loaded here, before the loop below asks Get_Stock
             ' for each one.
             Get_stock_Info_para(vnItMaterial)
-            For n = 0 To O_DBL.TempDataset.Tables(0).Rows.Count - 1
+            For n = 0 To clsBom.TempDataset.Tables(0).Rows.Count - 1
 
-                Update_MaterialInf(O_DBL.TempDataset.Tables(0).Rows(n).Item("nIt_MCode"), _
-                                O_DBL.TempDataset.Tables(0).Rows(n).Item("cItemCode"), _
-                        O_DBL.TempDataset.Tables(0).Rows(n).Item("cItDesc"), _
-                                O_DBL.TempDataset.Tables(0).Rows(n).Item("cItUnit"), O_DBL.TempDataset.Tables(0).Rows(n).Item("fIt_Qty"), O_DBL.TempDataset.Tables(0).Rows(n).Item("Req"),
-                        O_DBL.TempDataset.Tables(0).Rows(n).Item("cProcess"), O_DBL.TempDataset.Tables(0).Rows(n).Item("nProceeCode"), 0, 0)
+                Update_MaterialInf(clsBom.TempDataset.Tables(0).Rows(n).Item("nIt_MCode"), _
+                                clsBom.TempDataset.Tables(0).Rows(n).Item("cItemCode"), _
+                        clsBom.TempDataset.Tables(0).Rows(n).Item("cItDesc"), _
+                                clsBom.TempDataset.Tables(0).Rows(n).Item("cItUnit"), clsBom.TempDataset.Tables(0).Rows(n).Item("fIt_Qty"), clsBom.TempDataset.Tables(0).Rows(n).Item("Req"),
+                        clsBom.TempDataset.Tables(0).Rows(n).Item("cProcess"), clsBom.TempDataset.Tables(0).Rows(n).Item("nProceeCode"), 0, 0)
 
             Next
             If vnUnsufficient = 0 Then
