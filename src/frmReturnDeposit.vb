@@ -44,9 +44,9 @@ Public Class frmReturnDeposit
 
             ' The table is cleared before Fill so repeated refreshes do not stack rows.
             DssoDetail1.Rpt_PrintBill_Grp.Clear()
-            Dim rsData As New GeneralConnection
-            rsData.cnn("OPEN")
-            Dim daData As New SqlDataAdapter(SQLQuery, rsData.Business_conn)
+            Dim conn As New GeneralConnection
+            conn.cnn("OPEN")
+            Dim daData As New SqlDataAdapter(SQLQuery, conn.Business_conn)
             daData.Fill(DssoDetail1.Rpt_PrintBill_Grp)
             ' Columns are cleared too, because this runs again after every update and would
             ' otherwise add the columns twice.
@@ -91,8 +91,8 @@ Public Class frmReturnDeposit
 
     Private Sub cmdUpdate_Click(sender As System.Object, e As System.EventArgs) Handles cmdUpdate.Click
         Try
-            Dim rsData As New GeneralConnection
-            rsData.cnn("OPEN")
+            Dim conn As New GeneralConnection
+            conn.cnn("OPEN")
             ' Each checked item gets its own update on the one open connection. If one fails, the
             ' ones before it stay marked, and the list is not refreshed.
             For n As Integer = 0 To lstReturn.Items.Count - 1 Step 1
@@ -103,7 +103,7 @@ Public Class frmReturnDeposit
                         Dim Com As New SqlCommand
                         Com.CommandText = SQLQuery
                         Com.Parameters.AddWithValue("@nInvItemCode", lstReturn.Items(n).Text.ToString)
-                        Com.Connection = rsData.Business_conn
+                        Com.Connection = conn.Business_conn
                         Com.ExecuteNonQuery()
                     End If
 
