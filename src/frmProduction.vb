@@ -17,12 +17,12 @@ Public Class frmProduction
     Private Sub Fill_Adp(ByVal Str As String, ByVal cTableName As String)
         Try
             Dim AdpDept As SqlDataAdapter
-            Dim CGneralConnection As New GeneralConnection
-            Call CGneralConnection.cnn("OPEN")
+            Dim oGeneralConnection As New GeneralConnection
+            Call oGeneralConnection.cnn("OPEN")
 
-            AdpDept = New SqlDataAdapter(Str, CGneralConnection.Business_conn)
+            AdpDept = New SqlDataAdapter(Str, oGeneralConnection.Business_conn)
             AdpDept.Fill(DsMaterialManagement1, cTableName)
-            CGneralConnection.cnn("CLS")
+            oGeneralConnection.cnn("CLS")
         Catch ex As Exception
             MsgBox(ex.Message, , "Fill_Adp")
         End Try
@@ -97,8 +97,8 @@ Public Class frmProduction
             Me.BindingContext(DsMaterialManagement1, "GenTortaLio_Pro").EndCurrentEdit()
 
 
-            Dim CloGeneralConnection As New GeneralConnection
-            Call CloGeneralConnection.cnn("OPEN")
+            Dim oGeneralConnection As New GeneralConnection
+            Call oGeneralConnection.cnn("OPEN")
 
 
             Dim i As Integer
@@ -113,10 +113,10 @@ Public Class frmProduction
 
             Next
 
-            GenTortaLio_ProTableAdapter1.Connection = CloGeneralConnection.Business_conn
+            GenTortaLio_ProTableAdapter1.Connection = oGeneralConnection.Business_conn
             GenTortaLio_ProTableAdapter1.Update(DsMaterialManagement1.GenTortaLio_Pro)
 
-            CloGeneralConnection.cnn("CLS")
+            oGeneralConnection.cnn("CLS")
 
             MsgBox("Updated")
 
