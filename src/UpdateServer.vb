@@ -58,7 +58,7 @@ Public Class UpdateServer
     Public Function Update_Server(Optional ByVal ServerPath As String = "") As String
         Dim strServerName As String
         Dim StrPath As String
-        Dim sw As System.IO.StreamReader
+        Dim sr As System.IO.StreamReader
         Dim readdata As String
         Dim x As Integer, y As Integer, c As Integer, n As Integer
         Dim t As String
@@ -74,9 +74,9 @@ Public Class UpdateServer
         c = 2
         n = 0
         ' This read is outside the Try, so a missing file throws to the caller.
-        sw = New System.IO.StreamReader(strServerName)
-        readdata = sw.ReadToEnd
-        sw.Close()
+        sr = New System.IO.StreamReader(strServerName)
+        readdata = sr.ReadToEnd
+        sr.Close()
         ' A blank file or one starting with "NA" means no server is stored yet, so the user is
         ' asked.
         If Microsoft.VisualBasic.Left(readdata, 2) = "NA" Or readdata.Trim.Length = 0 Then
@@ -97,9 +97,9 @@ Public Class UpdateServer
         Else
 
             Try
-                sw = New System.IO.StreamReader(strServerName)
-                readdata = sw.ReadToEnd
-                sw.Close()
+                sr = New System.IO.StreamReader(strServerName)
+                readdata = sr.ReadToEnd
+                sr.Close()
                 If Microsoft.VisualBasic.Left(readdata, 2) = "NA" Then
                     MsgBox("Please Contect software Vendor")
                     ServerName = "NA"
