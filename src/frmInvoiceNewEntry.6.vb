@@ -499,8 +499,8 @@ Partial Public Class frmInvoiceNewEntry
     Private Sub cmdOrderBaseKOT_Click(sender As System.Object, e As System.EventArgs) Handles cmdOrderBaseKOT.Click
         Try
             Dim frmOrderItem1 As New frmOrderItem
-            Dim clsColor As New clsColor
-            clsColor.Set_Col(frmOrderItem1)
+            Dim ocolor As New clsColor
+            ocolor.Set_Col(frmOrderItem1)
             frmOrderItem1.vnCodeName = vnCodeName
             frmOrderItem1.pdDate = dtpOrderDate.Value
             frmOrderItem1.pnCompCode = pnCompCode

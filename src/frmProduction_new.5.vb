@@ -5,7 +5,7 @@ Partial Public Class frmProduction_new
         Try
             ' The event also comes when "Based on Indent" is chosen and this one is unchecked.
             If Not rdAllItem.Checked Then Exit Sub
-            Dim clsTestDataSet As New clsTestDataSet
+            Dim oclsTestDataSet As New clsTestDataSet
             Dim cSqlString As String
             ' Only pnPacking = 1 adds the nProcessType = 3 filter; any other value lists every
             ' item that has a bill of materials.
@@ -18,7 +18,7 @@ Partial Public Class frmProduction_new
             " Order by cItName"
 
             ' If the query fails, all controls keep their current state.
-            If clsTestDataSet.call_datset(cSqlString, " ", " ", 0) = True Then
+            If oclsTestDataSet.call_datset(cSqlString, " ", " ", 0) = True Then
                 cmdIndent.Enabled = False
                 ' Indent is forced to "0" because entry is now by job number.
                 txtIndent.Text = "0"
@@ -26,7 +26,7 @@ Partial Public Class frmProduction_new
                 cmdJob.Enabled = True
                 txtJobNo.Enabled = True
                 DT_Item = New DataTable()
-                DT_Item = clsTestDataSet.TempDataset.Tables(0)
+                DT_Item = oclsTestDataSet.TempDataset.Tables(0)
                 DV_Item = DT_Item.DefaultView
 
                 ' With no rows, the combo keeps its previous data source and enabled state.
