@@ -225,10 +225,6 @@ Partial Public Class frmInvoiceNewEntry
         End Try
     End Sub
 
-    Private Sub frmSelectItemGroup_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-
-    End Sub
-
     ''' <summary>
     ''' Every group button handler passes its own Tag to call_item.
     ''' </summary>

@@ -575,10 +575,6 @@ Public Class frmOrderItem
             MsgBox(ex.Message, , "Select Item")
         End Try
     End Sub
-    Private Sub frmSelectItemGroup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-    End Sub
-
 
     Private Sub cmdGrp1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGrp1.Click
         Call call_item(cmdGrp1.Tag)
