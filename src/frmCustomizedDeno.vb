@@ -97,7 +97,7 @@ Public Class frmCustomizedDeno
         End Try
     End Sub
 
-    Private Sub frmDenomation_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmCustomizedDeno_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.Control Then
             If e.KeyCode = Keys.O Then
                 DataGridView2.Focus()
@@ -108,7 +108,7 @@ Public Class frmCustomizedDeno
         End If
     End Sub
 
-    Private Sub frmDenomation_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmCustomizedDeno_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
             lblInvNo.Text = pnInvNo_Comp.ToString
             lblInvAmt.Text = pnInvAmount.ToString

@@ -400,7 +400,7 @@ Partial Public Class frmInvoiceNewEntry
     Private Sub frmInvoiceNewEntry_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
 
     End Sub
-    Private Sub frmInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInvoiceNewEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Refresh_form then sets both pickers to Now, including the time of day.
         Me.DateTimePicker1.Value = Now.Date
         Me.dtpOrderDate.Value = Now.Date

@@ -69,7 +69,7 @@ Public Class frmIssueMaterial
             MsgBox(ex.Message, , "Refrehs Form")
         End Try
     End Sub
-    Private Sub frmDisposeMaterial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmIssueMaterial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Refresh_Form()
 

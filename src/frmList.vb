@@ -20,7 +20,7 @@ Public Class frmList
     Public dST_Date, dED_Date As Date
     Public DV_List As DataView
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The year list is queried only when nShow_Year is 1; any other value leaves DT_Year and
         ' DV_Year as the caller set them.

@@ -34,7 +34,7 @@ Public Class frmList_item
     Public nComp_Date_ZeroIndex As Integer = 0
     Public dCompDate As Date
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmList_item_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If nShow_Year = 1 Then
             Dim MyDataSet As clsTestDataSet

@@ -697,7 +697,7 @@ Public Class frmPartyInformation
         Me.Close()
     End Sub
 
-    Private Sub frmItemMaster_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub frmPartyInformation_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         If isShowDilog Then
             Exit Sub
 
@@ -705,7 +705,7 @@ Public Class frmPartyInformation
         Me.Tag = "55"
     End Sub
 
-    Private Sub frmItemMaster_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub frmPartyInformation_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If isShowDilog Then
 
             Exit Sub

@@ -78,7 +78,7 @@ Public Class frmProduction
     End Sub
 
 
-    Private Sub frmDisposeMaterial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmProduction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call Refresh_Form()
     End Sub
 

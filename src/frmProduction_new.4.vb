@@ -278,12 +278,12 @@ Partial Public Class frmProduction_new
 
     End Sub
 
-    Private Sub frmSalesOrder_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub frmProduction_new_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Dim clr As New clsColor.Set_cmdColor_Form
         clr.Lost_Form = Me
     End Sub
 
-    Private Sub frmSalesOrder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmProduction_new_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim Clr As New clsColor.Set_cmdColor_Form
         Me.Tag = "23"
         Clr.Get_Form = Me

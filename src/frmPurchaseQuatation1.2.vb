@@ -605,7 +605,7 @@ Partial Public Class frmPurchaseQuatation1
     End Sub
 
 
-    Private Sub frmSalesQuatation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPurchaseQuatation1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Refresh_Form()
         Dim ocolor As New clsColor
         ocolor.Set_Col(Me)

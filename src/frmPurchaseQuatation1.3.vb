@@ -211,7 +211,7 @@ Partial Public Class frmPurchaseQuatation1
     ''' A form-level KeyDown fires while a child control has focus only when KeyPreview is set on
     ''' the form.
     ''' </summary>
-    Private Sub frmSalesQuat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmPurchaseQuatation1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F2 Then
             Dim obj As New clsPurchaseQuatation1
             obj.nList_Year = 0

@@ -515,12 +515,12 @@ Partial Public Class frmPurchaseQuatation1
         Next
     End Function
 
-    Private Sub frmSalesOrder_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub frmPurchaseQuatation1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Dim Objc As New clsColor.Set_cmdColor_Form
         Objc.Lost_Form = Me
     End Sub
 
-    Private Sub frmSalesOrder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmPurchaseQuatation1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim Objc As New clsColor.Set_cmdColor_Form
 
         ' Tag is set before the form is handed to the colour helper.

@@ -9,7 +9,7 @@ Public Class frmSaleReport
     Public pdST_DT, pdED_DT As Date
     Public pnCompCode As Integer = 1
 
-    Private Sub frmInventory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSaleReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.dtpFromDate.Value = Convert.ToDateTime(Now.Date.Year & "-" & Now.Date.Month & "-1")
             Me.dtpToDate.Value = Now.Date
