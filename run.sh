@@ -4,7 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 . ./stubs/env.sh
 
-dotnet build src/ZenraLin.vbproj -nologo -v q -p:FullBuild=true
+dotnet build src/ZenraLin.vbproj -nologo -v q
 start_sqlserver "$PWD/data"
 cd src/bin/Debug/net48
 MONO_IOMAP=all mono ZenraLin.exe
