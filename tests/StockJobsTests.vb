@@ -110,7 +110,7 @@ Public Class StockJobsTests
         TestDb.Exec("insert into Gen_DayClose_Main (nUserID, dDate, dEnterDate, nSellStore, nCompCode) values (1, @p0, @p0, @p1, 1)", d, store)
     End Sub
 
-    ' J6 and issues 8 and 26: a new item (its Landing left empty) and an edit saved through frmItemMaster's
+    ' J6: a new item (its Landing left empty) and an edit saved through frmItemMaster's
     ' own adapter, read back and listed; the form then closes with its Exit.
     <Fact>
     Public Sub ItemMasterSavesNewAndEditedItem()
@@ -462,7 +462,7 @@ Public Class StockJobsTests
         Return String.Join(vbLf, IO.Directory.GetFiles(folder).Where(Function(x) IO.File.GetLastWriteTime(x) >= t.AddSeconds(-1)).OrderBy(Function(x) x).Select(Function(x) IO.File.ReadAllText(x)))
     End Function
 
-    ' J27 (and issues 16, 10): a transfer between two stores is saved with its date and user, listed by
+    ' J27: a transfer between two stores is saved with its date and user, listed by
     ' dates and from-store, and printed with its title; a closed to-store and more than the stock are refused.
     <Fact>
     Public Sub TransferSavedListedAndPrinted()
@@ -794,7 +794,7 @@ Public Class StockJobsTests
         Assert.True(clsAllString.Get_Close_Valid(day, 321))
     End Sub
 
-    ' J33 (and issue 10): the ticked items of a group, each with its number of copies, show in the label
+    ' J33: the ticked items of a group, each with its number of copies, show in the label
     ' report in the viewer (its text filling the viewer); items not ticked do not.
     <Fact>
     Public Sub LabelsShowChosenItemsWithCopies()
@@ -845,7 +845,7 @@ Public Class StockJobsTests
                                         End Sub)
     End Sub
 
-    ' J30 (issues 15, 6 and 26): opened from the main window in All Item mode, the product shown
+    ' J30: opened from the main window in All Item mode, the product shown
     ' first has its description and unit; a product picked, updated twice and saved keeps its
     ' product, and save writes the production order through the stored procedures, its material
     ' information and the stock and godown rows, and tells the new order number; the saved material
@@ -907,7 +907,7 @@ Public Class StockJobsTests
             Assert.Equal(-1.0, CDbl(TestDb.Scalar("select sum(fQty) from GenItemStock where nItCode = @p0", butter)))
             Assert.Equal(2, CInt(TestDb.Scalar("select count(*) from GenGodown_Trn where nOrderNo = @p0", order)))
 
-            ' Issue 6: the order's material information and the indent, filled typed by the program's own code.
+            ' The order's material information and the indent, filled typed by the program's own code.
             Dim po As New ProductionOrder
             Assert.True(New clsTestDataSet().call_datset_Type("select nUcode, nProNo, nItCode, nIt_MCode, nQty, dDate, nQtyFinal, nIssue, nJob from Gen_MatInfo where nProNo = " & order & " order by nIssue", po.Tables("Gen_MatInfo"), 0))
             Dim mat = po.Tables("Gen_MatInfo").Rows.Cast(Of ProductionOrder.Gen_MatInfoRow).ToList()
