@@ -1,6 +1,5 @@
 Imports System.Data
 Imports System.Data.SqlClient
-Imports System.IO.Ports
 
 ''' <summary>
 ''' Callers fill DT_TBL and the column names before showing the form. After it closes, VNvALID,

@@ -1,5 +1,4 @@
 Imports System.Data.DataTable
-Imports System.Data.OleDb
 Partial Public Class frmInvoiceNewEntry
     Inherits System.Windows.Forms.Form
 

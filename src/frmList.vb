@@ -4,7 +4,6 @@ Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports CrystalDecisions.Shared
 Imports CrystalDecisions.CrystalReports.Engine
-Imports System.Data.OleDb
 
 ''' <summary>
 ''' Lookup dialog: the caller sets nShow_Year and cCur_Year, shows the form, and reads the chosen

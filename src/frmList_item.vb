@@ -4,7 +4,6 @@ Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports CrystalDecisions.Shared
 Imports CrystalDecisions.CrystalReports.Engine
-Imports System.Data.OleDb
 
 ''' <summary>
 ''' Like frmList, plus grdItem showing the rows of DV_List_it that belong to the current grdList

@@ -1,7 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Data
 Imports System.ComponentModel
-Imports ZenraLin.UtilityModule
 Public Class frmPartyInformation
     Public isShowDilog As Boolean = False
     Dim DT_Type As DataTable

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 Imports System.Data.SqlClient
 
 Partial Public Class frmProduction_new

@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 ''' <summary>
 ''' Pairs with the designer partial, which declares and lays out every control.
 ''' Sales report (frmMain "Sale Report"): "Generate Sales" lists the bill lines of the date range
