@@ -32,7 +32,7 @@ Public Class frmList
 
             MyDataSet.call_datset(strSQL, "DT_YEAR", " ", 0)
             ' The query result is read from the first table of TempDataset.
-            DT_Year = CType(MyDataSet.TempDataset.Tables(0), DataTable)
+            DT_Year = MyDataSet.TempDataset.Tables(0)
             DV_Year = DT_Year.DefaultView
             With cmbCur_Year
                 .DataSource = DV_Year

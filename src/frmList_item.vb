@@ -43,7 +43,7 @@ Public Class frmList_item
             strSQL = "SELECT nYcode, dSt_date, dEd_date, nfrz, cyearName FROM current_year Order by cyearName"
 
             MyDataSet.call_datset(strSQL, "DT_YEAR", " ", 0)
-            DT_Year = CType(MyDataSet.TempDataset.Tables(0), DataTable)
+            DT_Year = MyDataSet.TempDataset.Tables(0)
             DV_Year = DT_Year.DefaultView
             With cmbCur_Year
                 .DataSource = DV_Year
