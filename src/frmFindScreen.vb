@@ -118,28 +118,28 @@ Public Class frmFindScreen
         Try
             If lstDetail.FocusedItem IsNot Nothing Then
                 vnIndex = lstDetail.FocusedItem.Index
-            ElseIf e.KeyCode = 33 OrElse e.KeyCode = 34 OrElse e.KeyCode = 38 OrElse e.KeyCode = 40 Then
+            ElseIf e.KeyCode = Keys.PageUp OrElse e.KeyCode = Keys.PageDown OrElse e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down Then
                 Exit Sub
             End If
 
             Select Case e.KeyCode
                 ' Arrow and page keys copy the focused row's text into the box without
                 ' refiltering.
-                Case 40 'down arow
+                Case Keys.Down
                     If lstDetail.FocusedItem.Index < lstDetail.Items.Count - 1 Then
                         lstDetail.Items(vnIndex + 1).Selected = True
                         lstDetail.Items(vnIndex + 1).Focused = True
                         txtName.Text = lstDetail.FocusedItem.Text
                     End If
 
-                Case 38 'up arow
+                Case Keys.Up
                     If lstDetail.FocusedItem.Index > 0 Then
                         lstDetail.Items(vnIndex - 1).Selected = True
                         lstDetail.Items(vnIndex - 1).Focused = True
                         txtName.Text = lstDetail.FocusedItem.Text
                     End If
 
-                Case 34 'page down
+                Case Keys.PageDown
                     ' Paging moves 10 rows, clamped to the first or last row. For example, with 25
                     ' rows and focus on 20, it lands on 24.
                     If lstDetail.FocusedItem.Index + 10 < lstDetail.Items.Count - 1 Then
@@ -151,7 +151,7 @@ Public Class frmFindScreen
                     End If
                     txtName.Text = lstDetail.FocusedItem.Text
 
-                Case 33 'page up
+                Case Keys.PageUp
                     If lstDetail.FocusedItem.Index - 10 < 0 Then
                         lstDetail.Items(0).Selected = True
                         lstDetail.Items(0).Focused = True
