@@ -595,8 +595,8 @@ Public Class clsColor
 
     End Function
     Private Sub txtSheetName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Chr(13) is the carriage return that KeyPress reports for the Enter key.
-        If e.keychar = Chr(13) Then
+        ' ControlChars.Cr is the carriage return that KeyPress reports for the Enter key.
+        If e.keychar = ControlChars.Cr Then
             ' SendKeys moves focus to the next control in tab order, as if Tab were pressed. The
             ' Enter character is not marked handled, so the control still receives it.
             SendKeys.Send("{tab}")

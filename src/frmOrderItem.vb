@@ -219,7 +219,7 @@ Public Class frmOrderItem
     Private Sub grdItem_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles grdItem.KeyPress
         Try
             ' Enter is turned into Tab, so it moves to the next cell instead of the next row.
-            If e.KeyChar = ChrW(13) Then
+            If e.KeyChar = ControlChars.Cr Then
                 SendKeys.Send("{TAB}")
                 e.Handled = True
             End If
