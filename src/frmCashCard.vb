@@ -16,7 +16,7 @@ Public Class frmCashCard
             ' nOther. Mode 3 also sets nPayOn=2 and writes the advance to nCash, nCredit or nOther
             ' for combo index 0, 1 or anything else. Mode 5 stores the txtCreditNote text in
             ' cPartyName.
-            lo_Query.ExecuteCommand("Update Gen_AGInvMast set  nInvType = " & vnMode & IIf(vnMode = 1, ", nCash = " & pnTotal, IIf(vnMode = 2, ", nCredit = " & pnTotal, ", nOther = " & pnTotal)) & " , cCreditNote='" & vcNote.Replace("'", "''") & "'" & IIf(vnMode = 3, ",nPayOn=2 " & IIf(Me.cmbCreditPaidBy.SelectedIndex = 0, ", nCash = " & vcPaidAmount, IIf(Me.cmbCreditPaidBy.SelectedIndex = 1, ", nCredit = " & vcPaidAmount, ", nOther = " & vcPaidAmount)), "") & IIf(vnMode = 5, " ,cPartyName = '" & txtCreditNote.Text.ToString.Replace("'", "''") & "'", "") & " where nInvCode = " & pnInvCode, " ", " ", 0)
+            lo_Query.ExecuteCommand("Update Gen_AGInvMast set  nInvType = " & vnMode & IIf(vnMode = 1, ", nCash = " & pnTotal, IIf(vnMode = 2, ", nCredit = " & pnTotal, ", nOther = " & pnTotal)) & " , cCreditNote='" & vcNote.Replace("'", "''") & "'" & IIf(vnMode = 3, ",nPayOn=2 " & IIf(Me.cmbCreditPaidBy.SelectedIndex = 0, ", nCash = " & vcPaidAmount, IIf(Me.cmbCreditPaidBy.SelectedIndex = 1, ", nCredit = " & vcPaidAmount, ", nOther = " & vcPaidAmount)), "") & IIf(vnMode = 5, " ,cPartyName = '" & txtCreditNote.Text.Replace("'", "''") & "'", "") & " where nInvCode = " & pnInvCode, " ", " ", 0)
             ' Reached only when the update did not throw. Otherwise the form stays open and the
             ' caller sees pbValid unchanged.
             pbValid = True

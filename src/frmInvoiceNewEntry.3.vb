@@ -168,12 +168,12 @@ Partial Public Class frmInvoiceNewEntry
                             & "nUserID = " & GlbUserCode & ",nCounterNo = @vnToken ,cCompuName = '" & System.Environment.MachineName & "',cPartyName= '" & IIf(txtPartyName.Text.Trim.Length > 0, txtPartyName.Text.Replace("'", "''"), "") & "'," _
                             & " cMobileNo='" & IIf(txtMobile.Text.Trim.Length > 0, txtMobile.Text.Replace("'", "''"), "") & "',cEmail='" & IIf(txtEmail.Text.Trim.Length > 0, txtEmail.Text.Replace("'", "''"), "") & "'," _
                             & " nCompCode = " & pnCompCode & ",nYSrNo = " & IIf(GlbSrNo = 0, "@vnYMax", " Case when @vnYMax = 0 then " & GlbSrNoFrom & " else @vnYMax + 1 End") _
-                            & " ,cCreditNote = '" & txtCreditNote.Text.ToString.Replace("'", "''") & "',nPayOn = " & vnPaymentOn & " Where nInvCode = " & vnNewrowID.ToString & ";"
+                            & " ,cCreditNote = '" & txtCreditNote.Text.Replace("'", "''") & "',nPayOn = " & vnPaymentOn & " Where nInvCode = " & vnNewrowID.ToString & ";"
             Else
                 ' An existing order keeps its serial, token, user and company; only delivery,
                 ' credit note, payment and party fields change.
                 vnLastComd.CommandText = vnQuery & " Update Gen_AGInvMast set nDelivery = " & IIf(chkDeli.Checked = True, 1, 0) & ",nDeliDate = Convert(Datetime,'" & dtpOrderDate.Value.ToString("yyyy-MM-dd") & "') ," _
-                         & "cCreditNote = '" & txtCreditNote.Text.ToString.Replace("'", "''") & "',nPayOn = " & vnPaymentOn & ",cPartyName= '" & IIf(txtPartyName.Text.Trim.Length > 0, txtPartyName.Text.Replace("'", "''"), "") & "'," _
+                         & "cCreditNote = '" & txtCreditNote.Text.Replace("'", "''") & "',nPayOn = " & vnPaymentOn & ",cPartyName= '" & IIf(txtPartyName.Text.Trim.Length > 0, txtPartyName.Text.Replace("'", "''"), "") & "'," _
                             & " cMobileNo='" & IIf(txtMobile.Text.Trim.Length > 0, txtMobile.Text.Replace("'", "''"), "") & "',cEmail='" & IIf(txtEmail.Text.Trim.Length > 0, txtEmail.Text.Replace("'", "''"), "") & "'" _
                             & " Where nInvCode = " & vnNewrowID.ToString & ";"
             End If

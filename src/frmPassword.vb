@@ -14,11 +14,11 @@ Public Class frmPassword
                 Me.Close()
                 Exit Sub
             End If
-            If (txtPassword.Text.ToString.Length > 0) And pnDisType = 0 Then
+            If (txtPassword.Text.Length > 0) And pnDisType = 0 Then
                 Dim tempAdp As clsTestDataSet = New clsTestDataSet
                 If tempAdp.call_datset("Select * from GenAGPassword where isnull(nPassFor,0) = " & pnPassFor, " ", " ", 0) Then
                     For i As Integer = 0 To tempAdp.TempDataset.Tables(0).Rows.Count - 1
-                        If tempAdp.TempDataset.Tables(0).Rows(i)("cPassword") = txtPassword.Text.ToString Then
+                        If tempAdp.TempDataset.Tables(0).Rows(i)("cPassword") = txtPassword.Text Then
                             pnDisc = txtDiscPer.Text
                             pbValid = True
                             Me.Close()

@@ -102,7 +102,7 @@ Public Class frmReturnDeposit
                         SQLQuery = "Update Gen_AGInvItem  set nReturnDeposit = 1  where nInvItemCode = @nInvItemCode"
                         Dim Com As New SqlCommand
                         Com.CommandText = SQLQuery
-                        Com.Parameters.AddWithValue("@nInvItemCode", lstReturn.Items(n).Text.ToString)
+                        Com.Parameters.AddWithValue("@nInvItemCode", lstReturn.Items(n).Text)
                         Com.Connection = conn.Business_conn
                         Com.ExecuteNonQuery()
                     End If
