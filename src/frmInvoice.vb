@@ -269,7 +269,6 @@ Public Class frmInvoice
                     ' can be read back from @vnOut and used for that line's ingredient rows.
                     Me.DsMaterialManagement1.Gen_TortaLioConsumtionMast.AddGen_TortaLioConsumtionMastRow(nInvCode, Me.DssoDetail1.Gen_AGInvItem(l1).nItCode, Me.DssoDetail1.Gen_AGInvItem(l1).nQty)
                     Gen_TortaLioConsumtionMastTableAdapter1.Update(Me.DsMaterialManagement1.Gen_TortaLioConsumtionMast)
-                    vnConsumtion = 0D
                     vnConsumtion = Gen_TortaLioConsumtionMastTableAdapter1.Adapter.InsertCommand.Parameters("@vnOut").Value
                     ' Each recipe ingredient's quantity is multiplied by the dish quantity, so 0.2
                     ' per plate with 3 plates gives 0.6. The query runs on the save connection and

@@ -232,7 +232,6 @@ Partial Public Class frmPurchase
             Dim objNetTax As New ClsFindNetAfterTax, vTaxResult As ClsFindNetAfterTax.All_Tax_Detail
             Dim vTaxInput As ClsFindNetAfterTax.All_Tax_Table
             Dim nTotQty, nFreeQty, nItDisc As Double
-            vTaxInput = Nothing
             vTaxInput.DT_TaxGroup_Table = PurchaseDetail1.Gen_PurchaseTax_Pur
             vTaxInput.DT_Order_Table = PurchaseDetail1.Gen_PurchaseItem_Pur
             vTaxInput.cDisAmt_Fld_Name = "nDiscAmt"

@@ -259,7 +259,6 @@ Partial Public Class frmPurchaseQuatation1
         Try
             Dim objNetTax As New ClsFindNetAfterTax, vTaxResult As ClsFindNetAfterTax.All_Tax_Detail
             Dim vTaxInput As ClsFindNetAfterTax.All_Tax_Table
-            vTaxInput = Nothing : vTaxResult = Nothing
             vTaxInput.DT_TaxGroup_Table = DT_TaxGroupDetail
             vTaxInput.DT_Order_Table = DS_QuatItem.Tables(0)
             ' Val turns an empty or non-numeric discount into 0 instead of failing.
