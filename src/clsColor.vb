@@ -74,7 +74,7 @@ Public Class clsColor
         Sender.ForeColor = Color.Brown
     End Sub
     Private Function SET_TAB(ByVal A1 As Object)
-        Dim Tab1 As New Control, Tab2 As New Control, CTL As New Control
+        Dim Tab2 As New Control, CTL As New Control
         Dim ChildCTL As New Control
         Dim Tab_Cmb As New ComboBox, Grp1 As New Control
         Dim dt1 As New DateTimePicker, dg As New DataGrid, dgView As New DataGridView
@@ -191,7 +191,7 @@ Public Class clsColor
         End If
     End Function
     Private Function SET_GRP(ByVal A1 As Object)
-        Dim Tab1 As New Control, Tab2 As New Control, CTL As New Control
+        Dim Tab1 As New Control, Tab2 As New Control
         Dim ChildCTL As New Control
         Dim Tab_Cmb As New ComboBox, Grp1 As New Control
         Dim dt1 As New DateTimePicker, dg As New DataGrid, dgView As New DataGridView
@@ -498,7 +498,7 @@ Public Class clsColor
             A1.AutoScaleMode = Windows.Forms.AutoScaleMode.None
             A1.StartPosition = FormStartPosition.CenterScreen
             Dim Tab1 As New Control, Tab2 As New Control, Tab3 As New Control, Grp1 As New Control
-            Dim ChildCTL As New Control, Grp2 As New Control, Child3 As New Control
+            Dim ChildCTL As New Control, Grp2 As New Control
             Dim Tab_Cmb As New ComboBox
             Dim dt1 As New DateTimePicker, dg As New DataGrid, dgView As New DataGridView
             Dim Cmb As ComboBox, Lbl As New Label
