@@ -77,7 +77,7 @@ Public Class frmShowTable
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Load")
         Finally
-            If cnn IsNot Nothing AndAlso cnn.Business_conn IsNot Nothing Then cnn.Business_conn.Close()
+            If cnn IsNot Nothing Then cnn.cnn("CLS")
         End Try
 
     End Sub
@@ -171,7 +171,7 @@ Public Class frmShowTable
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Tick Print Order")
             tkrOrderPrint.Enabled = True
         Finally
-            If cnn IsNot Nothing AndAlso cnn.Business_conn IsNot Nothing Then cnn.Business_conn.Close()
+            If cnn IsNot Nothing Then cnn.cnn("CLS")
         End Try
 
     End Sub

@@ -38,7 +38,7 @@ Public Class frmUserUpdate
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Refresh Form")
         Finally
-            If oCnn IsNot Nothing AndAlso oCnn.Business_conn IsNot Nothing Then oCnn.Business_conn.Close()
+            If oCnn IsNot Nothing Then oCnn.cnn("CLS")
         End Try
     End Sub
     Private Sub frmUserUpdate_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -81,7 +81,7 @@ Public Class frmUserUpdate
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Select Change")
         Finally
-            If oCnn IsNot Nothing AndAlso oCnn.Business_conn IsNot Nothing Then oCnn.Business_conn.Close()
+            If oCnn IsNot Nothing Then oCnn.cnn("CLS")
         End Try
     End Sub
 
@@ -152,7 +152,7 @@ Public Class frmUserUpdate
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Save Click")
         Finally
             If Trn IsNot Nothing Then Trn.Dispose()
-            If oCnn.Business_conn IsNot Nothing Then oCnn.Business_conn.Close()
+            oCnn.cnn("CLS")
         End Try
     End Sub
 
@@ -211,7 +211,7 @@ Public Class frmUserUpdate
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "New Click")
         Finally
-            If oCnn IsNot Nothing AndAlso oCnn.Business_conn IsNot Nothing Then oCnn.Business_conn.Close()
+            If oCnn IsNot Nothing Then oCnn.cnn("CLS")
         End Try
 
     End Sub
