@@ -89,6 +89,14 @@ Public Class frmIssueMaterial
             ' Commits the row still being edited so that it is included in the loop and in Update.
             Me.BindingContext(DsMaterialManagement1, "GenTortaLio_MatIssue").EndCurrentEdit()
 
+            ' Every line's quantity check runs again, so a line found short is not saved because a
+            ' later line had enough stock and turned Save back on. A line with no quantity yet (the
+            ' new line) is passed over, as Get_Item_Qty_Total does.
+            For Each r As DataGridViewRow In grdItem.Rows
+                If Not r.IsNewRow AndAlso Not IsDBNull(r.Cells(2).Value) Then grdItem_CellEndEdit(grdItem, New DataGridViewCellEventArgs(2, r.Index))
+                If cmdSave.Enabled = False Then Exit Sub
+            Next
+
             ObjGLConn = New GeneralConnection
             ObjGLConn.cnn("OPEN")
 

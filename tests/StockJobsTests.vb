@@ -538,13 +538,14 @@ Public Class StockJobsTests
     End Sub
 
     ' J28: one item on two lines is checked against the stock on their sum, and a negative quantity
-    ' leaves Save off.
+    ' leaves Save off; a short line is refused at Save though a later line turned Save back on.
     <Fact>
     Public Sub IssueChecksTheStockOnTheItemsLinesTogether()
         TestDb.Begin(1, 283)
         NewStore(283, "J28S Kitchen")
         Dim salt = NewItem("J28S Salt", 1, 5, 283)
         SetStock(salt, 283, 8)
+        SetStock(NewItem("J28S Pepper", 1, 5, 283), 283, 8)
         Dim m = TestDb.ShowMain()
         Dim f = TestDb.Open(Of frmIssueMaterial)(m, m.cmdMatIssue)
         Using mb As New MsgBoxAnswerer()
@@ -557,6 +558,13 @@ Public Class StockJobsTests
             Assert.True(f.cmdSave.Enabled)
             TypeCell(f.grdItem, 2, 1, "-1")
             Assert.False(f.cmdSave.Enabled)
+            TypeCell(f.grdItem, 2, 1, "4")
+            TestDb.TypeLine(f.grdItem, Nothing, "J28S Pepper", "1")
+            Assert.True(f.cmdSave.Enabled)
+            Click(f.cmdSave)
+            Assert.EndsWith("ZenraLin: Stock is not Present", mb.Texts())
+            Assert.False(f.cmdSave.Enabled)
+            Assert.Equal(0, CInt(TestDb.Scalar("select count(*) from GenTortaLio_MatIssue where nSellStore = 283")))
         End Using
         m.Dispose()
     End Sub
