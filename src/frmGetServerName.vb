@@ -82,7 +82,7 @@ Public Class frmGetServerName
                     MsgBox("Specify Database")
                     Valid1 = False
                     Exit Sub
-                ElseIf txtDatabase1.Text.Trim.Length > 0 And txtDatabase1.Text.Trim.Length > 0 Then
+                ElseIf txtDatabase1.Text.Trim.Length > 0 And UCase(txtDatabase2.Text.Trim) <> "NA" Then
                     If UCase(txtDatabase1.Text.Trim) = "NA" Then
                         MsgBox("Please Specify The Database Name or Contect Vendor")
                         txtDatabase1.Focus()
@@ -156,9 +156,11 @@ Public Class frmGetServerName
                     sqlcmd.ExecuteNonQuery()
                     val1 = True
                 Catch ex As Exception
-                    ' An attach failure shows no message and does not stop the DSN and save steps
-                    ' that follow.
-                    val1 = False
+                    ' An attach failure is shown, and the DSN and save steps that follow are not
+                    ' run.
+                    MsgBox(ex.Message)
+                    Update_Info = False
+                    Exit Function
                 End Try
             Else
                 Try
@@ -172,7 +174,9 @@ Public Class frmGetServerName
                     sqlcmd.ExecuteNonQuery()
                     val1 = True
                 Catch ex As Exception
-                    val1 = False
+                    MsgBox(ex.Message)
+                    Update_Info = False
+                    Exit Function
                 End Try
             End If
             If val1 = True Then

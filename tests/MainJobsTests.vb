@@ -61,7 +61,8 @@ Public Class MainJobsTests
     End Sub
 
     ' J2 (and the check of clsGetServerInfo): SrvName.txt holding NA brings up frmGetServerName as
-    ' frmMain's server lookup calls it; the server and a database attached from a file under a new
+    ' frmMain's server lookup calls it; a second database left at NA and an attach that fails are
+    ' refused and save nothing; the server and a database attached from a file under a new
     ' name (no ODBC DSN on this machine) are saved into SrvName.txt, read back by the second
     ' lookup, and the program connects to them.
     <Fact>
@@ -91,13 +92,22 @@ Public Class MainJobsTests
                                                     g.txtDatabase1.Text = "NA"
                                                     g.Button1.PerformClick()
                                                     g.txtDatabase1.Text = dbName
-                                                    g.rdAttech.Checked = True
-                                                    g.txtfile1.Text = dbFile
                                                     g.rdNoDSN.Checked = True
+                                                    g.RadioButton2.Checked = True
+                                                    g.Button1.PerformClick()
+                                                    g.RadioButton1.Checked = True
+                                                    g.rdAttech.Checked = True
+                                                    g.txtfile1.Text = dbFile & ".missing"
+                                                    g.Button1.PerformClick()
+                                                    Assert.Equal("NA", File.ReadAllText(srvFile))
+                                                    g.txtfile1.Text = dbFile
                                                     g.Button1.PerformClick()
                                                 End Sub)
                 Assert.Equal(server, lookup.Update_Server(Application.StartupPath))
+                Assert.StartsWith("ZenraLin: Unable to open the physical file", mb.Shown(3))
+                mb.Shown.RemoveAt(3)
                 Assert.Equal({"ZenraLin: Please Specify The Database Name or Contect Vendor",
+                              "ZenraLin: Please Specify The Second Database Name or Contect Vendor",
                               "ZenraLin: You Must Have Administrator Rights on the server",
                               "ZenraLin: Database Sucessfully Atteched",
                               "ZenraLin: Server Information Updated Sucessfully"}, mb.Shown)
