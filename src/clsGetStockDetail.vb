@@ -218,8 +218,9 @@ Public Class clsGetStockDetail
 
 
         Catch ex As Exception
-            ' Any error returns the table as filled so far, with no message, so some rows may lack
+            ' Any error is shown, and the table is returned as filled so far, so some rows may lack
             ' computed quantities.
+            MsgBox(ex.Message, , "Get_StockTable")
             Return dtstk
 
         Finally
