@@ -218,7 +218,7 @@ Module MdlParameter
             ' GlbIPUserPass is assigned only when c1ECC is "1". Otherwise it keeps its earlier
             ' value, which starts as "".
             If comp_1.c1ECC.ToString = "1" Then
-                GlbIPUserPass = "<DB_PASSWORD>"
+                GlbIPUserPass = My.MySettings.Default.IPUserPass
             End If
         End If
 

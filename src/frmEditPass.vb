@@ -7,7 +7,7 @@ Public Class frmEditPass
     ''' vcPass.
     ''' </summary>
     Public pnValid As Boolean = False
-    Public vcPass = "VZ@RETURN"
+    Public vcPass = My.MySettings.Default.EditPass
 
     Private Sub frmEditPass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

@@ -117,5 +117,23 @@ Namespace My
                 Return CType(Me("coffee_30122018ConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("VZ@RETURN")>  _
+        Public ReadOnly Property EditPass() As String
+            Get
+                Return CType(Me("EditPass"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<DB_PASSWORD>")>  _
+        Public ReadOnly Property IPUserPass() As String
+            Get
+                Return CType(Me("IPUserPass"),String)
+            End Get
+        End Property
     End Class
 End Namespace
